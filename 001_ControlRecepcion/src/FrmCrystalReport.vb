@@ -1,0 +1,6 @@
+''' <summary>
+''' Report viewer crvInforme fills this window, which always opens maximized.
+''' </summary>
+Public Class FrmCrystalReport
+
+End Class

@@ -1,0 +1,282 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Mantenedor_Ciudad
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.grpCiudad = New System.Windows.Forms.GroupBox
+        Me.txtId = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.btnCancelar = New System.Windows.Forms.Button
+        Me.btnGrabar = New System.Windows.Forms.Button
+        Me.tbxNombre = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.staLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.Status = New System.Windows.Forms.StatusStrip
+        Me.staProgress = New System.Windows.Forms.ToolStripProgressBar
+        Me.dgrPrincipal = New System.Windows.Forms.DataGridView
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.btnNuevo = New System.Windows.Forms.ToolStripButton
+        Me.btnGuardar = New System.Windows.Forms.ToolStripButton
+        Me.btnEliminar = New System.Windows.Forms.ToolStripButton
+        Me.ddlRegion = New System.Windows.Forms.ComboBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.grpRegion = New System.Windows.Forms.GroupBox
+        Me.grpCiudad.SuspendLayout()
+        CType(Me.dgrPrincipal, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ToolStrip1.SuspendLayout()
+        Me.grpRegion.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'grpCiudad
+        '
+        Me.grpCiudad.Controls.Add(Me.txtId)
+        Me.grpCiudad.Controls.Add(Me.Label2)
+        Me.grpCiudad.Controls.Add(Me.btnCancelar)
+        Me.grpCiudad.Controls.Add(Me.btnGrabar)
+        Me.grpCiudad.Controls.Add(Me.tbxNombre)
+        Me.grpCiudad.Controls.Add(Me.Label1)
+        Me.grpCiudad.Enabled = False
+        Me.grpCiudad.Location = New System.Drawing.Point(6, 82)
+        Me.grpCiudad.Name = "grpCiudad"
+        Me.grpCiudad.Size = New System.Drawing.Size(324, 119)
+        Me.grpCiudad.TabIndex = 3
+        Me.grpCiudad.TabStop = False
+        Me.grpCiudad.Text = "Nueva Ciudad"
+        '
+        'txtId
+        '
+        Me.txtId.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtId.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtId.Location = New System.Drawing.Point(51, 21)
+        Me.txtId.MaxLength = 6
+        Me.txtId.Name = "txtId"
+        Me.txtId.Size = New System.Drawing.Size(48, 20)
+        Me.txtId.TabIndex = 4
+        Me.txtId.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(6, 24)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(40, 13)
+        Me.Label2.TabIndex = 4
+        Me.Label2.Text = "Código"
+        '
+        'btnCancelar
+        '
+        Me.btnCancelar.Image = My.Resources.Resources.salir
+        Me.btnCancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnCancelar.Location = New System.Drawing.Point(228, 73)
+        Me.btnCancelar.Name = "btnCancelar"
+        Me.btnCancelar.Size = New System.Drawing.Size(88, 40)
+        Me.btnCancelar.TabIndex = 7
+        Me.btnCancelar.Text = "Cancelar"
+        Me.btnCancelar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnCancelar.UseVisualStyleBackColor = True
+        '
+        'btnGrabar
+        '
+        Me.btnGrabar.Image = My.Resources.Resources.save_32
+        Me.btnGrabar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGrabar.Location = New System.Drawing.Point(136, 73)
+        Me.btnGrabar.Name = "btnGrabar"
+        Me.btnGrabar.Size = New System.Drawing.Size(86, 40)
+        Me.btnGrabar.TabIndex = 6
+        Me.btnGrabar.Text = "Grabar"
+        Me.btnGrabar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnGrabar.UseVisualStyleBackColor = True
+        '
+        'tbxNombre
+        '
+        Me.tbxNombre.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.tbxNombre.Location = New System.Drawing.Point(51, 47)
+        Me.tbxNombre.MaxLength = 100
+        Me.tbxNombre.Name = "tbxNombre"
+        Me.tbxNombre.Size = New System.Drawing.Size(265, 20)
+        Me.tbxNombre.TabIndex = 5
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(6, 50)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(44, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Nombre"
+        '
+        'staLabel
+        '
+        Me.staLabel.AutoToolTip = True
+        Me.staLabel.BackColor = System.Drawing.SystemColors.Control
+        Me.staLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.staLabel.Name = "staLabel"
+        Me.staLabel.Size = New System.Drawing.Size(622, 17)
+        Me.staLabel.Spring = True
+        Me.staLabel.Text = "Listo"
+        Me.staLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Status
+        '
+        Me.Status.AllowMerge = False
+        Me.Status.Location = New System.Drawing.Point(0, 445)
+        Me.Status.Name = "Status"
+        Me.Status.RenderMode = System.Windows.Forms.ToolStripRenderMode.ManagerRenderMode
+        Me.Status.Size = New System.Drawing.Size(339, 22)
+        Me.Status.SizingGrip = False
+        Me.Status.TabIndex = 99
+        Me.Status.Text = "Listo"
+        '
+        'staProgress
+        '
+        Me.staProgress.Name = "staProgress"
+        Me.staProgress.Size = New System.Drawing.Size(100, 16)
+        Me.staProgress.Visible = False
+        '
+        'dgrPrincipal
+        '
+        Me.dgrPrincipal.AllowUserToAddRows = False
+        Me.dgrPrincipal.AllowUserToDeleteRows = False
+        Me.dgrPrincipal.AllowUserToResizeColumns = False
+        Me.dgrPrincipal.AllowUserToResizeRows = False
+        Me.dgrPrincipal.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.dgrPrincipal.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.Disable
+        Me.dgrPrincipal.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrPrincipal.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
+        Me.dgrPrincipal.Location = New System.Drawing.Point(3, 207)
+        Me.dgrPrincipal.Name = "dgrPrincipal"
+        Me.dgrPrincipal.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgrPrincipal.Size = New System.Drawing.Size(327, 226)
+        Me.dgrPrincipal.TabIndex = 8
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnNuevo, Me.btnGuardar, Me.btnEliminar})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(339, 25)
+        Me.ToolStrip1.TabIndex = 97
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnNuevo.Image = My.Resources.Resources.documents_32
+        Me.btnNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnNuevo.Name = "btnNuevo"
+        Me.btnNuevo.Size = New System.Drawing.Size(23, 22)
+        Me.btnNuevo.Text = "Nuevo"
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnGuardar.Image = My.Resources.Resources.save_32
+        Me.btnGuardar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnGuardar.Name = "btnGuardar"
+        Me.btnGuardar.Size = New System.Drawing.Size(23, 22)
+        Me.btnGuardar.Text = "Guardar"
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnEliminar.Image = My.Resources.Resources.delete_32
+        Me.btnEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.Size = New System.Drawing.Size(23, 22)
+        Me.btnEliminar.Text = "Eliminar"
+        '
+        'ddlRegion
+        '
+        Me.ddlRegion.DisplayMember = "Region"
+        Me.ddlRegion.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ddlRegion.FormattingEnabled = True
+        Me.ddlRegion.Location = New System.Drawing.Point(51, 21)
+        Me.ddlRegion.Name = "ddlRegion"
+        Me.ddlRegion.Size = New System.Drawing.Size(265, 21)
+        Me.ddlRegion.TabIndex = 2
+        Me.ddlRegion.ValueMember = "Id"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(6, 24)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(41, 13)
+        Me.Label3.TabIndex = 102
+        Me.Label3.Text = "Región"
+        '
+        'grpRegion
+        '
+        Me.grpRegion.Controls.Add(Me.Label3)
+        Me.grpRegion.Controls.Add(Me.ddlRegion)
+        Me.grpRegion.Location = New System.Drawing.Point(6, 28)
+        Me.grpRegion.Name = "grpRegion"
+        Me.grpRegion.Size = New System.Drawing.Size(324, 48)
+        Me.grpRegion.TabIndex = 1
+        Me.grpRegion.TabStop = False
+        Me.grpRegion.Text = "Región"
+        '
+        'Frm_Mantenedor_Ciudad
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(339, 467)
+        Me.Controls.Add(Me.grpRegion)
+        Me.Controls.Add(Me.grpCiudad)
+        Me.Controls.Add(Me.Status)
+        Me.Controls.Add(Me.dgrPrincipal)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Frm_Mantenedor_Ciudad"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Mantenedor Ciudad"
+        Me.grpCiudad.ResumeLayout(False)
+        Me.grpCiudad.PerformLayout()
+        CType(Me.dgrPrincipal, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.grpRegion.ResumeLayout(False)
+        Me.grpRegion.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents grpCiudad As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCancelar As System.Windows.Forms.Button
+    Friend WithEvents btnGrabar As System.Windows.Forms.Button
+    Friend WithEvents tbxNombre As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents staLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Status As System.Windows.Forms.StatusStrip
+    Friend WithEvents staProgress As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents dgrPrincipal As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ddlRegion As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents grpRegion As System.Windows.Forms.GroupBox
+    Friend WithEvents btnNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnGuardar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnEliminar As System.Windows.Forms.ToolStripButton
+End Class
