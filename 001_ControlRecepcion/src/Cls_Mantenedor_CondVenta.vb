@@ -13,7 +13,7 @@ Public Class Cls_Mantenedor_CondVenta
         Modificar = 2
     End Enum
     Private WithEvents objform As Frm_Mantenedor_Condventa
-    Private clsBaseDatos As clsconector.CLS_BaseDatos
+    Private clsBaseDatos As CLS_BaseDatos
     Private _nombre_actual As String
     Private Estado_formulario As Integer
     Private bolModificar As Boolean
@@ -234,7 +234,7 @@ Public Class Cls_Mantenedor_CondVenta
 
     Sub New(ByVal objformPrincipal As Form)
         Me.objform = New Frm_Mantenedor_Condventa
-        clsBaseDatos = New clsconector.CLS_BaseDatos
+        clsBaseDatos = New CLS_BaseDatos
         Call ConfigurarGrilla()
         ' Permissions must load before CargarForm, which enables the delete button from
         ' bolEliminar. ConfigurarGrilla runs first so the data binds to the columns it defines.

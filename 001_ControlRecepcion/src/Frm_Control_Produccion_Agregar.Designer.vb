@@ -31,7 +31,7 @@ Partial Class Frm_Control_Produccion_Agregar
         Me.RAZON_SOCIAL = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblFechaPrograma = New System.Windows.Forms.Label()
-        Me.tbxFecha = New Controles_Personalizado.dtpFecha()
+        Me.tbxFecha = New fecha.UcsFecha()
         Me.grpCabecera = New System.Windows.Forms.GroupBox()
         Me.ddlTurno = New System.Windows.Forms.ComboBox()
         Me.tbxControl = New System.Windows.Forms.TextBox()
@@ -254,7 +254,7 @@ Partial Class Frm_Control_Produccion_Agregar
     Friend WithEvents dtgPrincipal As System.Windows.Forms.DataGridView
     Friend WithEvents lblFechaPrograma As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents tbxFecha As Controles_Personalizado.dtpFecha
+    Friend WithEvents tbxFecha As fecha.UcsFecha
     Friend WithEvents grpCabecera As System.Windows.Forms.GroupBox
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents tbxControl As System.Windows.Forms.TextBox

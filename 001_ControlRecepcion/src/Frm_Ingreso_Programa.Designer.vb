@@ -28,7 +28,7 @@ Partial Class Frm_Ingreso_Programa
         Me.dtgPrincipal = New System.Windows.Forms.DataGridView()
         Me.RAZON_SOCIAL = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grpEncabezado = New System.Windows.Forms.GroupBox()
-        Me.dtpFechaPrograma = New Controles_Personalizado.dtpFecha()
+        Me.dtpFechaPrograma = New fecha.UcsFecha()
         Me.lblFechaPrograma = New System.Windows.Forms.Label()
         Me.tbxNPrograma = New System.Windows.Forms.TextBox()
         Me.lblNGuia = New System.Windows.Forms.Label()
@@ -337,5 +337,5 @@ Partial Class Frm_Ingreso_Programa
     Friend WithEvents btnImprimir As System.Windows.Forms.Button
     Friend WithEvents btnGuardar As System.Windows.Forms.Button
     Friend WithEvents btnBuscar As System.Windows.Forms.Button
-    Friend WithEvents dtpFechaPrograma As Controles_Personalizado.dtpFecha
+    Friend WithEvents dtpFechaPrograma As fecha.UcsFecha
 End Class

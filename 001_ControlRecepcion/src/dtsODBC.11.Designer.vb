@@ -562,7 +562,7 @@ Partial Public Class dtsODBC
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddpaOrdenTrabajo_RptRow(ByVal row As paOrdenTrabajo_RptRow)
+        Public Overloads Sub AddpaOrdenTrabajo_RptRow(ByVal row As paOrdenTrabajo_RptRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -29,6 +29,8 @@ Public Class Texto
         Binario
         Fecha
         FechaHora
+        Numero2
+        NumeroDecimal
     End Enum
 
     Enum ValidarDato
@@ -37,6 +39,10 @@ Public Class Texto
         ''' </summary>
         ValidarTrue = True
         ValidarFalso = False
+        Obligatorio = ValidarTrue
+        noValidar = ValidarFalso
+        Ninguna = ValidarFalso
+        Texto = ValidarFalso
     End Enum
 
     Protected digitos() As Char
