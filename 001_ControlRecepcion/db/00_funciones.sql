@@ -1,0 +1,33 @@
+-- Helpers shared by the procedures of Control de Recepción (MariaDB).
+-- Loaded first, into a fresh database Evtanor, like every file of this folder in name order.
+
+DELIMITER $$
+
+-- A date that arrives as text in one of the shapes the program sends:
+-- 'yyyyMMdd' (filters), 'dd/MM/yyyy' (date boxes), 'dd-MM-yyyy H:mm:ss' (Date.ToString, es-CL),
+-- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL or '' gives NULL.
+CREATE FUNCTION fnFecha(p VARCHAR(30)) RETURNS DATETIME DETERMINISTIC
+BEGIN
+    DECLARE t VARCHAR(30) DEFAULT TRIM(p);
+    IF t IS NULL OR t = '' THEN RETURN NULL; END IF;
+    IF t REGEXP '^[0-9]{8}$' THEN RETURN STR_TO_DATE(t, '%Y%m%d'); END IF;
+    IF t REGEXP '^[0-9]{1,2}/[0-9]{1,2}/[0-9]{4}' THEN
+        RETURN COALESCE(STR_TO_DATE(t, '%d/%m/%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d/%m/%Y'));
+    END IF;
+    IF t REGEXP '^[0-9]{1,2}-[0-9]{1,2}-[0-9]{4}' THEN
+        RETURN COALESCE(STR_TO_DATE(t, '%d-%m-%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d-%m-%Y'));
+    END IF;
+    RETURN COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
+END$$
+
+-- A WHERE text built by the program in SQL Server syntax, made MariaDB syntax before PREPARE.
+CREATE FUNCTION fnFiltro(p TEXT) RETURNS TEXT DETERMINISTIC
+BEGIN
+    DECLARE t TEXT DEFAULT IFNULL(p, '');
+    SET t = REGEXP_REPLACE(t, '(?i)CONVERT\\s*\\(\\s*CHAR\\s*\\(\\s*10\\s*\\)\\s*,\\s*([^,()]+?)\\s*,\\s*112\\s*\\)', 'DATE_FORMAT(\\1,\'%Y%m%d\')');
+    SET t = REGEXP_REPLACE(t, '(?i)CONVERT\\s*\\(\\s*VARCHAR\\s*(\\(\\s*[0-9]+\\s*\\))?\\s*,\\s*([^()]+?)\\s*\\)', 'CAST(\\2 AS CHAR)');
+    SET t = REGEXP_REPLACE(t, '(?i)\\blen\\s*\\(', 'CHAR_LENGTH(');
+    RETURN t;
+END$$
+
+DELIMITER ;
