@@ -1,0 +1,500 @@
+-- Control de Recepción: hanging/unhanging on beams, production control, quality control, rework programs,
+-- reprocessing records, the auxiliary (express) process and the reports of those jobs (MariaDB).
+-- Loaded after 00_funciones.sql, 10_base.sql, 20_maestros.sql and 30_recepcion.sql into the same database.
+-- Result codes: >0 done (the row's Id), 0 nothing done / refused, -1 refused (shift), -2 (hang record) in use.
+-- Program lines (TBL_PROGRAMA_DETALLE, 30_recepcion.sql) carry the sums kept here: CANT_COLGADO = hung,
+-- CANT_DESCOLGADO / KILOS_DESCOL = unhung, recomputed from the hang records after every change; the bounds
+-- (hung vs programmed, unhung vs hung, controlled vs unhung) are reported by paAlarma_Sel, which the screens
+-- check after each save. A quality control closes a line (ESTADO_GUIA = 1) only when it covers the whole
+-- programmed quantity; its reprocessed quantity goes into a rework program (TBL_PROGRAMA_CONTROL_CALIDAD).
+
+-- The quality control's date and user, kept apart from the line's own audit columns.
+ALTER TABLE TBL_PROGRAMA_DETALLE ADD COLUMN IF NOT EXISTS Fecha_Control DATETIME NULL,
+                                 ADD COLUMN IF NOT EXISTS Id_UsuarioCC INT NULL;
+
+-- ---------------------------------------------------------------- tables
+-- Hang record: one product quantity hung on a beam for a program line, later unhung with kilos.
+CREATE TABLE TBL_CONTROL_VIGA (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_Programa INT NOT NULL,
+    Id_ProgramaDet INT NOT NULL,
+    Id_Viga INT NOT NULL,
+    Id_Cliente INT NULL,
+    Id_Producto INT NULL,
+    Id_Guia INT NULL,
+    Cod_Comp VARCHAR(20) NULL,
+    Nom_Producto VARCHAR(100) NULL,
+    Cantidad_Col INT NOT NULL,
+    Id_TurnoColgado INT NULL,
+    Fecha_Col DATETIME NULL,
+    ObservacionColgado VARCHAR(255) NULL,
+    Id_UsuarioCol INT NULL,
+    Cantidad_Descol INT NULL,
+    Kilo_Descol DECIMAL(14,3) NULL,
+    Reproceso INT NOT NULL DEFAULT 0,
+    Motivo VARCHAR(255) NULL,
+    Id_TurnoDesColgado INT NULL,
+    Fecha_Descol DATETIME NULL,
+    ObservacionDescolgado VARCHAR(255) NULL,
+    Id_UsuarioDescol INT NULL,
+    Id_ControlViga INT NULL,
+    Fecha_Mod DATETIME NULL,
+    KEY IX_CV_PROGRAMA (Id_Programa),
+    KEY IX_CV_PRGDET (Id_ProgramaDet),
+    KEY IX_CV_VIGA (Id_Viga),
+    KEY IX_CV_CONTROL (Id_ControlViga)
+);
+
+-- Production control of a shift: free-text measurements (the screen sends and reads them as text).
+CREATE TABLE TBL_CONTROL_VIGA_DATOS (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Programa VARCHAR(100) NULL,
+    Fecha DATETIME NULL,
+    Turno VARCHAR(40) NULL,
+    Id_Turno INT NULL,
+    E_Colgado VARCHAR(50) NULL, E_Horno VARCHAR(50) NULL, Gas_Inicio VARCHAR(50) NULL, Sup_Turno VARCHAR(50) NULL,
+    Asis_Desc VARCHAR(50) NULL, Kilogramo VARCHAR(50) NULL, N_Lote VARCHAR(50) NULL, Alt_Inicial VARCHAR(50) NULL,
+    Alt_Final VARCHAR(50) NULL, AlturaIntermedia VARCHAR(50) NULL, N_Inmer_Horno VARCHAR(50) NULL,
+    Doble_Inmersion VARCHAR(50) NULL, N_Viga_Cargada VARCHAR(50) NULL, Tierra VARCHAR(50) NULL, Mate VARCHAR(50) NULL,
+    Estano VARCHAR(50) NULL, Aluminio VARCHAR(50) NULL, Plomo VARCHAR(50) NULL, Acido_Clorihidrico VARCHAR(50) NULL,
+    Desengrasante VARCHAR(50) NULL, Cloruro_Zinc VARCHAR(50) NULL, Cloruro_Amoniaco VARCHAR(50) NULL,
+    Sal_Flux VARCHAR(50) NULL, ProcesoTurno VARCHAR(50) NULL, Reproceso VARCHAR(50) NULL, Rechazado VARCHAR(50) NULL,
+    Total VARCHAR(50) NULL, Inspector VARCHAR(50) NULL,
+    Observaciones VARCHAR(255) NULL,
+    Id_Usuario INT NULL,
+    Fecha_Mod DATETIME NULL,
+    KEY IX_CVD_FECHA (Fecha, Id_Turno)
+);
+
+-- The unhung records a production control covers (a record belongs to at most one control).
+CREATE TABLE TBL_CONTROL_VIGA_DETALLE (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_ControlViga INT NOT NULL,
+    Id_ControlRegistro INT NOT NULL,
+    Viga INT NULL,
+    Nro_Programa DECIMAL(18,0) NULL,
+    Cod_Comp VARCHAR(20) NULL,
+    Descripcion VARCHAR(100) NULL,
+    Cantidad_Descol INT NULL,
+    Kilo_Descol DECIMAL(14,3) NULL,
+    Reproceso DECIMAL(14,3) NULL,
+    Motivo VARCHAR(255) NULL,
+    Id_Programa INT NULL,
+    Id_Producto INT NULL,
+    Turno VARCHAR(40) NULL,
+    UNIQUE KEY UQ_CVDET_REGISTRO (Id_ControlRegistro),
+    CONSTRAINT FK_CVDET_CONTROL FOREIGN KEY (Id_ControlViga) REFERENCES TBL_CONTROL_VIGA_DATOS (Id)
+);
+
+-- Rework program made by a quality control: the reprocessed quantity of each line.
+CREATE TABLE TBL_PROGRAMA_CONTROL_CALIDAD (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_Programa INT NOT NULL,
+    Nro_Programa DECIMAL(18,0) NOT NULL,
+    Fecha DATETIME NOT NULL
+);
+
+CREATE TABLE TBL_PROGRAMA_CONTROL_CALIDAD_DETALLE (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_PrgCC INT NOT NULL,
+    Id_ProgramaDetalle INT NOT NULL,
+    Cantidad INT NOT NULL,
+    UNIQUE KEY UQ_PRGCC_LINEA (Id_PrgCC, Id_ProgramaDetalle),
+    CONSTRAINT FK_PRGCCDET_PRGCC FOREIGN KEY (Id_PrgCC) REFERENCES TBL_PROGRAMA_CONTROL_CALIDAD (Id)
+);
+
+-- Reprocessing / rejection record of a program and client: 11 reasons (with quantity, kilos and product),
+-- 7 treatments, 3 follow-ups.
+CREATE TABLE TBL_REPROCESO_RECHAZADO (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_Programa INT NOT NULL,
+    Id_Cliente INT NOT NULL,
+    Motivo1 BIT(1) NOT NULL DEFAULT b'0', Motivo2 BIT(1) NOT NULL DEFAULT b'0', Motivo3 BIT(1) NOT NULL DEFAULT b'0',
+    Motivo4 BIT(1) NOT NULL DEFAULT b'0', Motivo5 BIT(1) NOT NULL DEFAULT b'0', Motivo6 BIT(1) NOT NULL DEFAULT b'0',
+    Motivo7 BIT(1) NOT NULL DEFAULT b'0', Motivo8 BIT(1) NOT NULL DEFAULT b'0', Motivo9 BIT(1) NOT NULL DEFAULT b'0',
+    Motivo10 BIT(1) NOT NULL DEFAULT b'0', Motivo11 BIT(1) NOT NULL DEFAULT b'0',
+    Cantidad1 INT NOT NULL DEFAULT 0, Cantidad2 INT NOT NULL DEFAULT 0, Cantidad3 INT NOT NULL DEFAULT 0,
+    Cantidad4 INT NOT NULL DEFAULT 0, Cantidad5 INT NOT NULL DEFAULT 0, Cantidad6 INT NOT NULL DEFAULT 0,
+    Cantidad7 INT NOT NULL DEFAULT 0, Cantidad8 INT NOT NULL DEFAULT 0, Cantidad9 INT NOT NULL DEFAULT 0,
+    Cantidad10 INT NOT NULL DEFAULT 0, Cantidad11 INT NOT NULL DEFAULT 0,
+    Kilo1 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo2 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo3 DECIMAL(14,3) NOT NULL DEFAULT 0,
+    Kilo4 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo5 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo6 DECIMAL(14,3) NOT NULL DEFAULT 0,
+    Kilo7 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo8 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo9 DECIMAL(14,3) NOT NULL DEFAULT 0,
+    Kilo10 DECIMAL(14,3) NOT NULL DEFAULT 0, Kilo11 DECIMAL(14,3) NOT NULL DEFAULT 0,
+    Id_Producto1 INT NOT NULL DEFAULT 0, Id_Producto2 INT NOT NULL DEFAULT 0, Id_Producto3 INT NOT NULL DEFAULT 0,
+    Id_Producto4 INT NOT NULL DEFAULT 0, Id_Producto5 INT NOT NULL DEFAULT 0, Id_Producto6 INT NOT NULL DEFAULT 0,
+    Id_Producto7 INT NOT NULL DEFAULT 0, Id_Producto8 INT NOT NULL DEFAULT 0, Id_Producto9 INT NOT NULL DEFAULT 0,
+    Id_Producto10 INT NOT NULL DEFAULT 0, Id_Producto11 INT NOT NULL DEFAULT 0,
+    Producto1 VARCHAR(100) NULL, Producto2 VARCHAR(100) NULL, Producto3 VARCHAR(100) NULL, Producto4 VARCHAR(100) NULL,
+    Producto5 VARCHAR(100) NULL, Producto6 VARCHAR(100) NULL, Producto7 VARCHAR(100) NULL, Producto8 VARCHAR(100) NULL,
+    Producto9 VARCHAR(100) NULL, Producto10 VARCHAR(100) NULL, Producto11 VARCHAR(100) NULL,
+    Tratamiento1 BIT(1) NOT NULL DEFAULT b'0', Tratamiento2 BIT(1) NOT NULL DEFAULT b'0',
+    Tratamiento3 BIT(1) NOT NULL DEFAULT b'0', Tratamiento4 BIT(1) NOT NULL DEFAULT b'0',
+    Tratamiento5 BIT(1) NOT NULL DEFAULT b'0', Tratamiento6 BIT(1) NOT NULL DEFAULT b'0',
+    Tratamiento7 BIT(1) NOT NULL DEFAULT b'0',
+    Trat_Descripcion VARCHAR(255) NULL,
+    Seguimiento1 BIT(1) NOT NULL DEFAULT b'0', Seguimiento2 BIT(1) NOT NULL DEFAULT b'0',
+    Seguimiento3 BIT(1) NOT NULL DEFAULT b'0',
+    Responsable VARCHAR(100) NULL,
+    Fecha DATETIME NULL,
+    Observaciones VARCHAR(255) NULL,
+    Fecha_Doc DATETIME NOT NULL,
+    Id_Usuario INT NULL,
+    Fecha_Mod DATETIME NULL,
+    KEY IX_REPRO_PROGRAMA (Id_Programa, Id_Cliente)
+);
+
+-- Auxiliary process: work of a client hung without a reception guide; later turned into guide + program.
+CREATE TABLE TBL_PROCESO_EXPRESS (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Doc_Ref INT NOT NULL,
+    Id_Cliente INT NOT NULL,
+    Id_Turno INT NULL,
+    Cantidad INT NOT NULL DEFAULT 0,
+    Fecha DATETIME NOT NULL,
+    Id_Guia INT NULL,
+    Id_Usuario INT NULL,
+    Fecha_Mod DATETIME NULL,
+    UNIQUE KEY UQ_PROC_CLIENTE_DOC (Id_Cliente, Doc_Ref),
+    KEY IX_PROC_FECHA (Fecha)
+);
+
+CREATE TABLE TBL_PROCESO_EXPRESS_DETALLE (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Id_ProcesoExpress INT NOT NULL,
+    Id_Producto INT NOT NULL,
+    Cod_Comp VARCHAR(20) NULL,
+    Descripcion VARCHAR(100) NULL,
+    Cant_Colgado INT NOT NULL,
+    Id_Viga INT NOT NULL,
+    Id_UsuarioModCol INT NULL,
+    FechaModCol DATETIME NOT NULL,
+    Cant_Descolgado INT NULL,
+    Kilo DECIMAL(14,3) NULL,
+    Reproceso INT NOT NULL DEFAULT 0,
+    Motivo VARCHAR(255) NULL,
+    Id_TurnoDescol INT NULL,
+    Id_UsuarioModDesCol INT NULL,
+    FechaModDesCol DATETIME NULL,
+    Id_GuiaDet INT NULL,
+    KEY IX_PROCDET_PROC (Id_ProcesoExpress),
+    CONSTRAINT FK_PROCDET_PROC FOREIGN KEY (Id_ProcesoExpress) REFERENCES TBL_PROCESO_EXPRESS (Id)
+);
+
+-- Report scratch tables: filled by one call, read by the report adapter on another connection.
+CREATE TABLE TBL_TMP_CONTROL_CALIDAD (
+    Nro_Programa DECIMAL(18,0) NOT NULL,
+    Id INT NOT NULL,
+    COD_COMP VARCHAR(20) NULL,
+    DESCRIPCION VARCHAR(100) NULL,
+    CANTIDAD DECIMAL(18,0) NULL,
+    CantCol DECIMAL(18,0) NULL,
+    CantDescol DECIMAL(18,0) NULL,
+    Control_Calidad INT NULL,
+    Reproceso INT NULL,
+    KILOS_DESCOL DECIMAL(14,3) NULL,
+    Merma INT NULL,
+    Total_Control INT NULL,
+    Usuario VARCHAR(50) NULL,
+    MotivoMerma VARCHAR(100) NULL,
+    Nombre_Fantasia VARCHAR(100) NULL,
+    KEY IX_TMPCC_PRG (Nro_Programa)
+);
+
+CREATE TABLE TBL_TMP_INFORME_CONTROL_CALIDAD (
+    Id INT AUTO_INCREMENT PRIMARY KEY,
+    Nombre_Fantasia VARCHAR(100) NULL,
+    descripcion VARCHAR(100) NULL,
+    cantidad_descol INT NULL,
+    kilo_descol DOUBLE NULL,
+    Turno VARCHAR(40) NULL,
+    Sup_Turno VARCHAR(50) NULL,
+    E_Horno VARCHAR(50) NULL,
+    fecha VARCHAR(10) NULL,
+    inspector VARCHAR(50) NULL
+);
+
+-- Hang records with the names the grids and reports show.
+CREATE VIEW VW_COLGADO AS
+SELECT cv.*, e.NRO_PROGRAMA, e.FECHA AS Fecha_Programa, e.Turno AS Turno_Programa, d.DESCRIPCION, d.CANTIDAD,
+       v.Viga, v.Descripcion AS Area,
+       CONCAT(v.Viga, IF(IFNULL(v.Descripcion, '') = '', '', CONCAT(' - ', v.Descripcion))) AS Cadena,
+       g.NRO_GUIA, g.DOC_REFERENCIA, c.RAZON_SOCIAL, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Cliente,
+       COALESCE(td.Descripcion, '') AS TurnoDescol
+  FROM TBL_CONTROL_VIGA cv
+  JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = cv.Id_Programa
+  JOIN TBL_PROGRAMA_DETALLE d ON d.Id = cv.Id_ProgramaDet
+  LEFT JOIN TBL_VIGA v ON v.Id = cv.Id_Viga
+  LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = cv.Id_Guia
+  LEFT JOIN TBL_CLIENTES c ON c.Id = cv.Id_Cliente
+  LEFT JOIN TBL_TURNO td ON td.Id = cv.Id_TurnoDesColgado;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- helpers
+-- A WHERE text sent by the program (' Where a and b', '' or ' ') as ' AND (a and b)' after the base WHERE.
+CREATE FUNCTION fnProd_Y(p TEXT) RETURNS TEXT DETERMINISTIC
+BEGIN
+    DECLARE t TEXT DEFAULT TRIM(fnFiltro(p));
+    IF t = '' THEN RETURN ''; END IF;
+    RETURN CONCAT(' AND (', REGEXP_REPLACE(t, '(?i)^where\\s', ' '), ')');
+END$$
+
+-- fnFecha of a date text, NULL when unreadable ('a', '  /  /    '): in strict mode the bad value would
+-- otherwise stop the INSERT/UPDATE that uses it.
+CREATE FUNCTION fnProd_Fecha(p VARCHAR(40)) RETURNS DATETIME DETERMINISTIC
+BEGIN
+    DECLARE EXIT HANDLER FOR SQLEXCEPTION, SQLWARNING RETURN NULL;
+    RETURN fnFecha(LEFT(TRIM(p), 19));
+END$$
+
+-- A date box text as a date with the current time ('' or unreadable: now).
+CREATE FUNCTION fnProd_Hora(p VARCHAR(40)) RETURNS DATETIME NOT DETERMINISTIC
+BEGIN
+    DECLARE f DATETIME DEFAULT fnProd_Fecha(p);
+    IF f IS NULL THEN RETURN NOW(); END IF;
+    RETURN IF(TIME(f) = '00:00:00', TIMESTAMP(DATE(f), CURTIME()), f);
+END$$
+
+CREATE FUNCTION fnProd_Usuario(pId INT) RETURNS VARCHAR(50) READS SQL DATA
+BEGIN
+    RETURN IF(pId = -1, 'Administrador', (SELECT NombreUsuario FROM TBL_USUARIO WHERE Id = pId));
+END$$
+
+-- The program line that receives a hang of a product of a guide: the first with quantity still to hang.
+CREATE FUNCTION fnProd_Linea(pIdPrg INT, pIdProd INT, pIdGuia INT) RETURNS INT READS SQL DATA
+BEGIN
+    RETURN (SELECT Id FROM TBL_PROGRAMA_DETALLE
+             WHERE Id_Programa = pIdPrg AND Id_Producto = pIdProd AND (IFNULL(pIdGuia, 0) = 0 OR Id_Guia = pIdGuia)
+             ORDER BY CANTIDAD > CANT_COLGADO DESC, Id LIMIT 1);
+END$$
+
+-- Hung / unhung quantities and kilos of a program line, from its hang records.
+CREATE PROCEDURE prProd_Linea(IN pIdDet INT)
+BEGIN
+    UPDATE TBL_PROGRAMA_DETALLE d
+       SET d.CANT_COLGADO = (SELECT IFNULL(SUM(Cantidad_Col), 0) FROM TBL_CONTROL_VIGA WHERE Id_ProgramaDet = d.Id),
+           d.CANT_DESCOLGADO = (SELECT IFNULL(SUM(Cantidad_Descol), 0) FROM TBL_CONTROL_VIGA WHERE Id_ProgramaDet = d.Id),
+           d.KILOS_DESCOL = (SELECT IFNULL(SUM(Kilo_Descol), 0) FROM TBL_CONTROL_VIGA WHERE Id_ProgramaDet = d.Id)
+     WHERE d.Id = pIdDet;
+END$$
+
+-- ---------------------------------------------------------------- hanging (colgado)
+-- The lines of a program, twice in the same order: the screen keeps its hidden lists in step by position.
+-- Cant_Colgado = quantity still to hang.
+CREATE PROCEDURE paColgado_Sel(IN pNro BIGINT)
+BEGIN
+    DECLARE i INT DEFAULT 0;
+    WHILE i < 2 DO
+        SELECT d.Id_Guia AS Id, d.Id_Producto, d.DESCRIPCION AS Descripcion, d.COD_COMP AS Cod_Comp,
+               d.DESCRIPCION AS NomProducto, GREATEST(d.CANTIDAD - d.CANT_COLGADO, 0) AS Cant_Colgado
+          FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+         WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
+         ORDER BY d.LINEA, d.Id;
+        SET i = i + 1;
+    END WHILE;
+END$$
+
+CREATE PROCEDURE paColgadoCorregir_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT d.Id_Guia AS Id, d.Id_Producto, d.DESCRIPCION AS Descripcion, d.COD_COMP AS Cod_Comp,
+           d.DESCRIPCION AS NomProducto, GREATEST(d.CANTIDAD - d.CANT_COLGADO, 0) AS Cant_Colgado
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+     WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- Positional: 0 Id_Producto, 1 Id_Cliente, 2 Id_Programa; Cant_Colgado = still to hang. pIdProd 0 = any.
+CREATE PROCEDURE paColgadodatos_Sel(IN pNro BIGINT, IN pIdProd INT, IN pIdGuia INT)
+BEGIN
+    SELECT d.Id_Producto, COALESCE(g.Id_Cliente, d.Id_Cliente) AS Id_Cliente, d.Id_Programa,
+           GREATEST(SUM(d.CANTIDAD - d.CANT_COLGADO), 0) AS Cant_Colgado
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+     WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
+       AND (IFNULL(pIdProd, 0) = 0 OR d.Id_Producto = pIdProd) AND (IFNULL(pIdGuia, 0) = 0 OR d.Id_Guia = pIdGuia)
+     GROUP BY d.Id_Producto, COALESCE(g.Id_Cliente, d.Id_Cliente), d.Id_Programa;
+END$$
+
+-- Positional: 12 = Id_Turno (row colour).
+CREATE PROCEDURE paColgadoGrilla_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT Id, Viga, NRO_GUIA, NRO_PROGRAMA, Cod_Comp AS COD_COMP, Cliente AS Nombre_Fantasia,
+           COALESCE(Nom_Producto, DESCRIPCION) AS DESCRIPCION, Cantidad_Col, DOC_REFERENCIA, Id_Programa, Id_Viga,
+           Id_Producto, Id_TurnoColgado AS Id_Turno, Fecha_Col, ObservacionColgado, Id_Guia AS Id_GUIA
+      FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro ORDER BY Fecha_Col, Id;
+END$$
+
+-- Positional: 10 = Id_Turno.
+CREATE PROCEDURE paColgadoGrillaCorregir_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT Id, Viga, NRO_PROGRAMA, Cod_Comp AS COD_COMP, Cliente AS Nombre_Fantasia,
+           COALESCE(Nom_Producto, DESCRIPCION) AS DESCRIPCION, Cantidad_Col, Id_Programa, Id_Viga, Id_Producto,
+           Id_TurnoColgado AS Id_Turno, ObservacionColgado, Id_Guia AS Id_GUIA, NRO_GUIA, DOC_REFERENCIA, Fecha_Col
+      FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro ORDER BY Fecha_Col, Id;
+END$$
+
+-- Positional: 14 = shift of the hang (row colour). pTurno 0 = all shifts; pFecha: a date box text, else all.
+CREATE PROCEDURE paColgadoGrillaInforme_Sel(IN pNro BIGINT, IN pTurno INT, IN pFecha VARCHAR(30))
+BEGIN
+    SELECT Id, Viga, NRO_GUIA, NRO_PROGRAMA AS Nro_programa, Cod_Comp, Cliente AS Nombre_Fantasia,
+           COALESCE(Nom_Producto, DESCRIPCION) AS Descripcion, Cantidad_Col, DOC_REFERENCIA, Id_Programa, Id_Viga,
+           Id_Producto, Fecha_Col, ObservacionColgado, Id_TurnoColgado AS Id_turnoColgado, Id_Guia
+      FROM VW_COLGADO
+     WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
+       AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
+     ORDER BY Fecha_Col, Id;
+END$$
+
+-- 2, Id_Programa, Id_Viga, Id_Cliente, Id_Producto, Cantidad, Id_Turno, uid, Id_Guia, Cod_Comp, NomProducto,
+-- Fecha (dd/MM/yyyy), Observacion. The hang may pass the programmed quantity: alarm 1 reports it.
+CREATE PROCEDURE paColgado_Ins(IN pId INT, IN pIdPrg INT, IN pIdViga INT, IN pIdCli INT, IN pIdProd INT,
+    IN pCant INT, IN pTurno INT, IN pUid INT, IN pIdGuia INT, IN pCod VARCHAR(20), IN pNom VARCHAR(100),
+    IN pFecha VARCHAR(30), IN pObs VARCHAR(255))
+proc: BEGIN
+    DECLARE vDet, vNew INT;
+    SET vDet = fnProd_Linea(pIdPrg, pIdProd, pIdGuia);
+    IF vDet IS NULL OR IFNULL(pCant, 0) <= 0 OR NOT EXISTS (SELECT 1 FROM TBL_VIGA WHERE Id = pIdViga) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_CONTROL_VIGA (Id_Programa, Id_ProgramaDet, Id_Viga, Id_Cliente, Id_Producto, Id_Guia, Cod_Comp,
+           Nom_Producto, Cantidad_Col, Id_TurnoColgado, Fecha_Col, ObservacionColgado, Id_UsuarioCol, Fecha_Mod)
+    SELECT pIdPrg, d.Id, pIdViga, COALESCE(NULLIF(pIdCli, 0), g.Id_Cliente, d.Id_Cliente), pIdProd, d.Id_Guia,
+           COALESCE(NULLIF(pCod, ''), d.COD_COMP), COALESCE(NULLIF(pNom, ''), d.DESCRIPCION), pCant, pTurno,
+           fnProd_Hora(pFecha), pObs, pUid, NOW()
+      FROM TBL_PROGRAMA_DETALLE d LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia WHERE d.Id = vDet;
+    SET vNew = LAST_INSERT_ID();
+    CALL prProd_Linea(vDet);
+    SELECT vNew AS Resultado;
+END$$
+
+-- Id (hang record), Id_Programa, Id_Producto, Cantidad (new), Cantidad (old), uid, Cod, Descripcion, Id_Turno,
+-- Fecha, Observacion. A change of product moves the record to that product's line of the same guide.
+CREATE PROCEDURE paColgado_Upd(IN pId INT, IN pIdPrg INT, IN pIdProd INT, IN pCant INT, IN pCantAnt INT,
+    IN pUid INT, IN pCod VARCHAR(20), IN pNom VARCHAR(100), IN pTurno INT, IN pFecha VARCHAR(30), IN pObs VARCHAR(255))
+proc: BEGIN
+    DECLARE vOld, vDet, vGuia, vProd INT;
+    SELECT Id_ProgramaDet, Id_Guia, Id_Producto INTO vOld, vGuia, vProd FROM TBL_CONTROL_VIGA WHERE Id = pId;
+    SET vDet = IF(pIdProd = vProd, vOld, fnProd_Linea(pIdPrg, pIdProd, vGuia));
+    IF vOld IS NULL OR vDet IS NULL OR IFNULL(pCant, 0) <= 0 THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    UPDATE TBL_CONTROL_VIGA
+       SET Id_ProgramaDet = vDet, Id_Producto = pIdProd, Cantidad_Col = pCant, Cod_Comp = IFNULL(NULLIF(pCod, ''), Cod_Comp),
+           Nom_Producto = IFNULL(NULLIF(pNom, ''), Nom_Producto), Id_TurnoColgado = pTurno,
+           Fecha_Col = IF(DATE(fnProd_Fecha(pFecha)) = DATE(Fecha_Col), Fecha_Col, fnProd_Hora(pFecha)),
+           ObservacionColgado = pObs, Id_UsuarioCol = pUid, Fecha_Mod = NOW()
+     WHERE Id = pId;
+    CALL prProd_Linea(vOld);
+    IF vDet <> vOld THEN CALL prProd_Linea(vDet); END IF;
+    SELECT pId AS Resultado;
+END$$
+
+-- 0: no such record; -2: already unhung or in a production control.
+CREATE PROCEDURE paColgado_Del(IN pId INT)
+proc: BEGIN
+    DECLARE vDet INT;
+    SELECT Id_ProgramaDet INTO vDet FROM TBL_CONTROL_VIGA WHERE Id = pId;
+    IF vDet IS NULL THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    IF EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id = pId AND (Cantidad_Descol IS NOT NULL OR Id_ControlViga IS NOT NULL)) THEN
+        SELECT -2 AS Resultado; LEAVE proc;
+    END IF;
+    DELETE FROM TBL_CONTROL_VIGA WHERE Id = pId;
+    CALL prProd_Linea(vDet);
+    SELECT pId AS Resultado;
+END$$
+
+-- ---------------------------------------------------------------- unhanging (descolgado)
+CREATE PROCEDURE paDescolgado_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT DISTINCT Id_Viga AS Id, Cadena, Viga FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro ORDER BY Viga;
+END$$
+
+-- Positional: 7 Cantidad_DesCol, 9 Kilo_Descol (both NULL until unhung), 14 unhang shift (row colour).
+CREATE PROCEDURE paDesColgadoGrilla_Sel(IN pNro BIGINT, IN pIdViga INT)
+BEGIN
+    SELECT 0 AS Seleccionar, Id, Viga, NRO_PROGRAMA AS Nro_programa, Cod_Comp, Cliente AS Nombre_Fantasia,
+           COALESCE(Nom_Producto, DESCRIPCION) AS Descripcion, Cantidad_Descol AS Cantidad_DesCol,
+           Cantidad_Col AS Cant_Colgada, IF(Cantidad_Descol IS NULL, NULL, IFNULL(Kilo_Descol, 0)) AS Kilo_Descol,
+           Reproceso, Motivo, Id_Programa AS Id_Prg_Enc, Id_Producto, Id_TurnoDesColgado AS Id_turnoDesColgado,
+           Fecha_Col AS fecha_col, Fecha_Descol AS fecha_descol, ObservacionDescolgado
+      FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro AND Id_Viga = pIdViga ORDER BY Fecha_Col, Id;
+END$$
+
+-- Id, Cantidad_Descol, Kilo_Descol, uid, Reproceso, Motivo, Id_Programa, Id_Producto, Id_Turno, Id_Turno, Fecha,
+-- Observacion. The unhung quantity may pass the hung one: alarm 2 reports it. The reprocess is part of the
+-- unhung quantity. Returns the record's Id.
+CREATE PROCEDURE paDesColgado_Upd(IN pId INT, IN pCant INT, IN pKilo DECIMAL(14,3), IN pUid INT, IN pRepro INT,
+    IN pMotivo VARCHAR(255), IN pIdPrg INT, IN pIdProd INT, IN pTurno INT, IN pTurno2 INT, IN pFecha VARCHAR(30),
+    IN pObs VARCHAR(255))
+proc: BEGIN
+    DECLARE vDet INT;
+    SELECT Id_ProgramaDet INTO vDet FROM TBL_CONTROL_VIGA WHERE Id = pId;
+    IF vDet IS NULL OR pCant IS NULL OR pCant < 0 OR IFNULL(pKilo, 0) < 0 OR IFNULL(pRepro, 0) < 0
+       OR IFNULL(pRepro, 0) > pCant THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    UPDATE TBL_CONTROL_VIGA
+       SET Cantidad_Descol = pCant, Kilo_Descol = IFNULL(pKilo, 0), Reproceso = IFNULL(pRepro, 0),
+           Motivo = IF(IFNULL(pRepro, 0) = 0, NULL, pMotivo), Id_TurnoDesColgado = COALESCE(pTurno, pTurno2),
+           Fecha_Descol = IF(DATE(fnProd_Fecha(pFecha)) = DATE(Fecha_Descol), Fecha_Descol, fnProd_Hora(pFecha)),
+           ObservacionDescolgado = pObs, Id_UsuarioDescol = pUid, Fecha_Mod = NOW()
+     WHERE Id = pId;
+    CALL prProd_Linea(vDet);
+    SELECT pId AS Resultado;
+END$$
+
+-- The beams of a program line (Id = program-line Id; guide and product narrow it when the line is unknown).
+CREATE PROCEDURE paAyudaViga_Sel(IN pIdDet INT, IN pIdGuia INT, IN pIdProd INT)
+BEGIN
+    SELECT Viga, MAX(Cliente) AS nombre_fantasia, MAX(Cod_Comp) AS Cod_comp, MAX(DESCRIPCION) AS descripcion,
+           MAX(CANTIDAD) AS Cantidad, SUM(Cantidad_Col) AS cant_colgado, SUM(IFNULL(Cantidad_Descol, 0)) AS cant_descolgado,
+           SUM(IFNULL(Kilo_Descol, 0)) AS Kilo_Descol
+      FROM VW_COLGADO
+     WHERE Id_ProgramaDet = pIdDet AND (IFNULL(pIdGuia, 0) = 0 OR Id_Guia = pIdGuia)
+       AND (IFNULL(pIdProd, 0) = 0 OR Id_Producto = pIdProd)
+     GROUP BY Id_Viga, Viga ORDER BY Viga;
+END$$
+
+-- Alarms: the two quantities the screen compares after a save.
+-- 1 hung vs programmed (program Id, product, guide); 2 unhung vs hung (hang record); 3 controlled vs unhung
+-- (program line); 4 express unhung + reprocess vs hung (process line).
+CREATE PROCEDURE paAlarma_Sel(IN pId INT, IN pIdProd INT, IN pAlarma INT, IN pIdGuia INT)
+BEGIN
+    CASE pAlarma
+    WHEN 1 THEN
+        SELECT SUM(CANT_COLGADO) AS CANT_COLGADO, SUM(CANTIDAD) AS CANTIDAD FROM TBL_PROGRAMA_DETALLE
+         WHERE Id_Programa = pId AND Id_Producto = pIdProd AND (IFNULL(pIdGuia, 0) = 0 OR Id_Guia = pIdGuia)
+        HAVING COUNT(*) > 0;
+    WHEN 2 THEN
+        SELECT IFNULL(Cantidad_Descol, 0) AS Cantidad_Descol, Cantidad_Col AS Cantidad_col FROM TBL_CONTROL_VIGA WHERE Id = pId;
+    WHEN 3 THEN
+        SELECT Total_Control, CANT_DESCOLGADO FROM TBL_PROGRAMA_DETALLE WHERE Id = pId;
+    WHEN 4 THEN
+        SELECT IFNULL(Cant_Descolgado, 0) AS Cant_Descolgado, Reproceso, Cant_Colgado FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id = pId;
+    ELSE
+        SELECT 0 AS Alarma FROM DUAL WHERE FALSE;
+    END CASE;
+END$$
+
+-- Hang report of a program: pTurno 0 = all shifts; pFecha: a date box text, else ("a", "") all dates.
+CREATE PROCEDURE paConsColgado_rpt(IN pNro BIGINT, IN pTurno INT, IN pFecha VARCHAR(30))
+BEGIN
+    SELECT DESCRIPCION, Viga, Area, Fecha_Programa AS Fecha, Cantidad_Col, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
+           NRO_PROGRAMA, Fecha_Col AS fecha_col, DOC_REFERENCIA, ObservacionColgado
+      FROM VW_COLGADO
+     WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
+       AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
+     ORDER BY Viga, Fecha_Col, Id;
+END$$
+
+-- Unhang report of a program (unhung records only).
+CREATE PROCEDURE paConsDescolgado_rpt(IN pNro BIGINT)
+BEGIN
+    SELECT DESCRIPCION, Viga, Area, Fecha_Descol AS Fecha, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
+           CAST(Kilo_Descol AS DOUBLE) AS Kilo_Descol, Cantidad_Descol, NRO_PROGRAMA, DOC_REFERENCIA, ObservacionDescolgado
+      FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro AND Cantidad_Descol IS NOT NULL
+     ORDER BY Viga, Fecha_Descol, Id;
+END$$
+
+DELIMITER ;
