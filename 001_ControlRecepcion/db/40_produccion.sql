@@ -498,3 +498,167 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- production control (control de producción)
+CREATE PROCEDURE paControlProduccionMax_Sel()
+BEGIN
+    SELECT MAX(Id) AS N_Mayor FROM TBL_CONTROL_VIGA_DATOS;
+END$$
+
+CREATE PROCEDURE paAyudaControlProduccion_Sel()
+BEGIN
+    SELECT Id, Fecha, Turno, Programa FROM TBL_CONTROL_VIGA_DATOS ORDER BY Id DESC;
+END$$
+
+-- The unhung records of the programs in pProgramas ('n' or 'n,n,...') not yet in a control; pTurno (not sent
+-- by one caller, 0 = all) = the unhang shift. Positional: 7 Cantidad_DesCol, 8 Kilo_Descol, 9 Reproceso.
+-- pControl (internal): the records of that control instead, ticked.
+CREATE PROCEDURE paControlProduccion_Sel(IN pProgramas VARCHAR(255), IN pTurno INT)
+BEGIN
+    CALL prProd_ControlLineas(pProgramas, pTurno, NULL);
+END$$
+
+CREATE PROCEDURE prProd_ControlLineas(IN pProgramas VARCHAR(255), IN pTurno INT, IN pControl INT)
+BEGIN
+    SELECT IF(pControl IS NULL, CAST(NULL AS SIGNED), 1) AS Marcado, Id, Viga, NRO_PROGRAMA AS Nro_programa,
+           Cliente AS Nombre_Fantasia, IFNULL(Cod_Comp, '') AS Cod_Comp, IFNULL(COALESCE(Nom_Producto, DESCRIPCION), '') AS Descripcion,
+           Cantidad_Descol AS Cantidad_DesCol, Kilo_Descol, Reproceso, IFNULL(Motivo, '') AS Motivo,
+           Id_Programa AS Id_Prg_Enc, Id_Producto, TurnoDescol AS Turno
+      FROM VW_COLGADO
+     WHERE Cantidad_Descol > 0
+       AND IF(pControl IS NULL,
+              Id_ControlViga IS NULL AND FIND_IN_SET(CAST(NRO_PROGRAMA AS CHAR), REPLACE(IFNULL(pProgramas, ''), ' ', '')) > 0
+              AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoDesColgado = pTurno),
+              Id_ControlViga = pControl)
+     ORDER BY NRO_PROGRAMA, Viga, Id;
+END$$
+
+-- -1 when the shift is unknown or another control already covers that date and shift.
+CREATE FUNCTION fnProd_ControlTurno(pId INT, pFecha VARCHAR(30), pIdTurno INT) RETURNS INT READS SQL DATA
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_TURNO WHERE Id = pIdTurno)
+       OR EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA_DATOS WHERE Id_Turno = pIdTurno AND Id <> IFNULL(pId, 0)
+                     AND Fecha = DATE(fnProd_Fecha(pFecha))) THEN
+        RETURN -1;
+    END IF;
+    RETURN 0;
+END$$
+
+-- All measurements are texts. Returns the new control's Id (its number), -1 shift taken / unknown.
+CREATE PROCEDURE paControlProduccion_Ins(IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50), IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50),
+    IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50), IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50),
+    IN pAlt_Final VARCHAR(50), IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN
+    pN_Viga_Cargada VARCHAR(50), IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN
+    pAluminio VARCHAR(50), IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante
+    VARCHAR(50), IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50), IN
+    pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50), IN
+    pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT, IN
+    pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
+proc: BEGIN
+    IF fnProd_ControlTurno(0, pFecha, pIdTurno) < 0 THEN SELECT -1 AS Resultado; LEAVE proc; END IF;
+    INSERT INTO TBL_CONTROL_VIGA_DATOS
+       SET E_Colgado = pE_Colgado, E_Horno = pE_Horno, Gas_Inicio = pGas_Inicio, Sup_Turno = pSup_Turno,
+           Asis_Desc = pAsis_Desc, Kilogramo = pKilogramo, N_Lote = pN_Lote, Alt_Inicial = pAlt_Inicial,
+           Alt_Final = pAlt_Final, N_Inmer_Horno = pN_Inmer_Horno, Doble_Inmersion = pDoble_Inmersion,
+           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano, Aluminio =
+           pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico, Desengrasante = pDesengrasante,
+           Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco, Sal_Flux = pSal_Flux,
+           ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado, Total = pTotal,
+           Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno, Id_Turno = pIdTurno,
+           AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid, Fecha_Mod = NOW();
+    SELECT LAST_INSERT_ID() AS Resultado;
+END$$
+
+-- 'Id' (control number) then the same 33 values.
+CREATE PROCEDURE paControlProduccion_Upd(IN pId VARCHAR(20), IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50), IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50),
+    IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50), IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50),
+    IN pAlt_Final VARCHAR(50), IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN
+    pN_Viga_Cargada VARCHAR(50), IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN
+    pAluminio VARCHAR(50), IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante
+    VARCHAR(50), IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50), IN
+    pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50), IN
+    pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT, IN
+    pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
+proc: BEGIN
+    DECLARE vId INT DEFAULT (SELECT Id FROM TBL_CONTROL_VIGA_DATOS WHERE CAST(Id AS CHAR) = TRIM(pId));
+    IF vId IS NULL THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    IF fnProd_ControlTurno(vId, pFecha, pIdTurno) < 0 THEN SELECT -1 AS Resultado; LEAVE proc; END IF;
+    UPDATE TBL_CONTROL_VIGA_DATOS
+       SET E_Colgado = pE_Colgado, E_Horno = pE_Horno, Gas_Inicio = pGas_Inicio, Sup_Turno = pSup_Turno,
+           Asis_Desc = pAsis_Desc, Kilogramo = pKilogramo, N_Lote = pN_Lote, Alt_Inicial = pAlt_Inicial,
+           Alt_Final = pAlt_Final, N_Inmer_Horno = pN_Inmer_Horno, Doble_Inmersion = pDoble_Inmersion,
+           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano, Aluminio =
+           pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico, Desengrasante = pDesengrasante,
+           Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco, Sal_Flux = pSal_Flux,
+           ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado, Total = pTotal,
+           Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno, Id_Turno = pIdTurno,
+           AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid, Fecha_Mod = NOW()
+     WHERE Id = vId;
+    SELECT vId AS Resultado;
+END$$
+
+-- Viga, NRO_PROGRAMA, COD_COMP, DESCRIPCION, Cantidad_Descol, Kilo_Descol, Reproceso, Motivo, Id_Programa,
+-- Id_Producto, Turno, Id_ControlViga (control), Id (hang record): puts an unhung record in the control.
+-- 0: no such control / record, or the record is in another control.
+CREATE PROCEDURE paControlProduccionDet_Ins(IN pViga INT, IN pNro DECIMAL(18,0), IN pCod VARCHAR(20),
+    IN pDesc VARCHAR(100), IN pCant INT, IN pKilo DECIMAL(14,3), IN pRepro DECIMAL(14,3), IN pMotivo VARCHAR(255),
+    IN pIdPrg INT, IN pIdProd INT, IN pTurno VARCHAR(40), IN pIdControl INT, IN pId INT)
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA_DATOS WHERE Id = pIdControl)
+       OR NOT EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id = pId AND Cantidad_Descol IS NOT NULL
+                         AND IFNULL(Id_ControlViga, pIdControl) = pIdControl) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    DELETE FROM TBL_CONTROL_VIGA_DETALLE WHERE Id_ControlRegistro = pId;
+    INSERT INTO TBL_CONTROL_VIGA_DETALLE (Id_ControlViga, Id_ControlRegistro, Viga, Nro_Programa, Cod_Comp, Descripcion,
+           Cantidad_Descol, Kilo_Descol, Reproceso, Motivo, Id_Programa, Id_Producto, Turno)
+    SELECT pIdControl, pId, IFNULL(pViga, Viga), IFNULL(pNro, NRO_PROGRAMA), IFNULL(pCod, Cod_Comp),
+           IFNULL(pDesc, COALESCE(Nom_Producto, DESCRIPCION)), IFNULL(pCant, Cantidad_Descol), IFNULL(pKilo, Kilo_Descol),
+           IFNULL(pRepro, Reproceso), IFNULL(pMotivo, Motivo), IFNULL(pIdPrg, Id_Programa), IFNULL(pIdProd, Id_Producto),
+           IFNULL(pTurno, TurnoDescol)
+      FROM VW_COLGADO WHERE Id = pId;
+    UPDATE TBL_CONTROL_VIGA SET Id_ControlViga = pIdControl WHERE Id = pId;
+    SELECT Id AS Resultado FROM TBL_CONTROL_VIGA_DETALLE WHERE Id_ControlRegistro = pId;
+END$$
+
+-- Id (hang record): takes the record out of its control.
+CREATE PROCEDURE paControlProduccionDet_Upd(IN pId INT)
+BEGIN
+    DELETE FROM TBL_CONTROL_VIGA_DETALLE WHERE Id_ControlRegistro = pId;
+    UPDATE TBL_CONTROL_VIGA SET Id_ControlViga = NULL WHERE Id = pId AND Id_ControlViga IS NOT NULL;
+    SELECT IF(ROW_COUNT() > 0, pId, 0) AS Resultado;
+END$$
+
+-- 'IdControl': two sets, the control (none = new) and its records (ticked, columns of paControlProduccion_Sel).
+CREATE PROCEDURE paControlProduccionDet_Sel(IN pIdControl VARCHAR(20))
+BEGIN
+    DECLARE vId INT DEFAULT IFNULL((SELECT Id FROM TBL_CONTROL_VIGA_DATOS WHERE CAST(Id AS CHAR) = TRIM(pIdControl)), 0);
+    SELECT Id_Turno, DATE_FORMAT(Fecha, '%d/%m/%Y') AS Fecha, Programa, E_Colgado, E_Horno, Gas_Inicio, Sup_Turno,
+           Asis_Desc, Kilogramo, N_Lote, Alt_Inicial, Alt_Final, N_Inmer_Horno, Doble_Inmersion, N_Viga_Cargada, Tierra,
+           Mate, Estano, Aluminio, Plomo, Acido_Clorihidrico, Desengrasante, Cloruro_Zinc, Cloruro_Amoniaco, Sal_Flux,
+           ProcesoTurno, Reproceso, Rechazado, Total, Inspector
+      FROM TBL_CONTROL_VIGA_DATOS WHERE Id = vId;
+    CALL prProd_ControlLineas(NULL, NULL, vId);
+END$$
+
+-- Printed control: the control with each record it covers (one row without records).
+CREATE PROCEDURE paControlProduccion_rpt(IN pIdControl VARCHAR(20))
+BEGIN
+    SELECT h.Sal_Flux, h.Cloruro_Amoniaco, h.Cloruro_Zinc, h.Desengrasante, h.Acido_Clorihidrico, h.Plomo, h.Aluminio,
+           h.Estano, h.Mate, h.Tierra, h.N_Viga_Cargada, h.Doble_Inmersion, h.N_Inmer_Horno, h.Alt_Final, h.Alt_Inicial,
+           h.N_Lote, h.Kilogramo, h.Asis_Desc, h.Sup_Turno, h.Gas_Inicio, h.E_Horno, h.E_Colgado, h.ProcesoTurno,
+           h.Reproceso, h.Total, h.Id, h.Programa, h.Fecha, h.Turno, h.Id_Turno, h.AlturaIntermedia,
+           d.Viga AS viga, CAST(d.Nro_Programa AS SIGNED) AS nro_programa, d.Cod_Comp AS cod_comp,
+           d.Descripcion AS descripcion, d.Cantidad_Descol AS cantidad_descol, CAST(d.Kilo_Descol AS DOUBLE) AS kilo_descol,
+           c.RAZON_SOCIAL, h.Inspector, h.Observaciones, h.Rechazado
+      FROM TBL_CONTROL_VIGA_DATOS h
+      LEFT JOIN TBL_CONTROL_VIGA_DETALLE d ON d.Id_ControlViga = h.Id
+      LEFT JOIN TBL_CONTROL_VIGA cv ON cv.Id = d.Id_ControlRegistro
+      LEFT JOIN TBL_CLIENTES c ON c.Id = cv.Id_Cliente
+     WHERE CAST(h.Id AS CHAR) = TRIM(pIdControl)
+     ORDER BY d.Nro_Programa, d.Viga, d.Id;
+END$$
+
+DELIMITER ;
