@@ -662,3 +662,117 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- quality control and rework programs
+-- The open lines of a program (closed = dispatched: none left gives the screen's "guía despachada").
+-- ESTADO_GUIA (close) and Marca (in a rework program) are 0/1 numbers: the screen compares them with 1.
+CREATE PROCEDURE paControlCalidad_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT d.Id, e.NRO_PROGRAMA, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Cliente, d.COD_COMP,
+           d.DESCRIPCION, d.CANTIDAD, d.CANT_COLGADO AS CantCol, d.CANT_DESCOLGADO AS CantDescol, d.KILOS_DESCOL AS kilo,
+           d.Control_Calidad, d.Reproceso, d.Merma, d.Total_Control, CAST(d.ESTADO_GUIA AS SIGNED) AS ESTADO_GUIA,
+           d.Id_Producto AS Id_producto, d.MotivoMerma, IFNULL(d.Id_Guia, 0) AS Id_Guia, CAST(d.Marca AS SIGNED) AS Marca
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
+     WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0 AND d.ESTADO_GUIA = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- id (program line), ControlCalidad, reproceso, Total_Control, merma, Id_Guia, Estado (close: 0/1, True/False),
+-- Id_producto, uid, MotivoMerma, Marca, Idturno. The total must be control + reprocess + waste; the line
+-- closes only when the total covers the programmed quantity. Marca is set by the rework program, not here.
+CREATE PROCEDURE paControlCalidad_Upd(IN pId INT, IN pCC INT, IN pRepro INT, IN pTotal INT, IN pMerma INT,
+    IN pIdGuia INT, IN pEstado INT, IN pIdProd INT, IN pUid INT, IN pMotivoMerma VARCHAR(100), IN pMarca INT,
+    IN pIdTurno INT)
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE WHERE Id = pId) OR LEAST(pCC, pRepro, pMerma) < 0
+       OR pTotal <> pCC + pRepro + pMerma THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    UPDATE TBL_PROGRAMA_DETALLE
+       SET Control_Calidad = pCC, Reproceso = pRepro, Merma = pMerma, Total_Control = pTotal,
+           MotivoMerma = NULLIF(pMotivoMerma, ''), ESTADO_GUIA = (IFNULL(pEstado, 0) <> 0 AND pTotal >= CANTIDAD),
+           Id_TurnoCC = pIdTurno, Fecha_Control = NOW(), Id_UsuarioCC = pUid
+     WHERE Id = pId;
+    SELECT pId AS Resultado;
+END$$
+
+-- Nro_Programa: a new rework program for that program (its Id).
+CREATE PROCEDURE paProgramaControlCalidad_Ins(IN pNro BIGINT)
+proc: BEGIN
+    DECLARE vPrg INT DEFAULT (SELECT Id FROM TBL_PROGRAMA_ENCABEZADO WHERE NRO_PROGRAMA = pNro AND Borrado = 0);
+    IF vPrg IS NULL THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    INSERT INTO TBL_PROGRAMA_CONTROL_CALIDAD (Id_Programa, Nro_Programa, Fecha) VALUES (vPrg, pNro, NOW());
+    SELECT LAST_INSERT_ID() AS Resultado;
+END$$
+
+-- Id (program line), Id_Programa (rework program): the line's reprocessed quantity goes into the rework
+-- program and the line is marked. 0: nothing to rework, other program, or already there.
+CREATE PROCEDURE paProgramaDetControlCalidad_Ins(IN pIdDet INT, IN pIdPrgCC INT)
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_CONTROL_CALIDAD r ON r.Id_Programa = d.Id_Programa
+                    WHERE d.Id = pIdDet AND r.Id = pIdPrgCC AND d.Reproceso > 0)
+       OR EXISTS (SELECT 1 FROM TBL_PROGRAMA_CONTROL_CALIDAD_DETALLE WHERE Id_PrgCC = pIdPrgCC AND Id_ProgramaDetalle = pIdDet) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_PROGRAMA_CONTROL_CALIDAD_DETALLE (Id_PrgCC, Id_ProgramaDetalle, Cantidad)
+    SELECT pIdPrgCC, Id, Reproceso FROM TBL_PROGRAMA_DETALLE WHERE Id = pIdDet;
+    UPDATE TBL_PROGRAMA_DETALLE SET Marca = 1 WHERE Id = pIdDet;
+    SELECT LAST_INSERT_ID() AS Resultado;
+END$$
+
+-- The printed rework program (Id from paProgramaControlCalidad_Ins).
+CREATE PROCEDURE paProgramaControlcalidad_rpt(IN pId INT)
+BEGIN
+    SELECT 0 AS Seleccionar, d.DESCRIPCION AS DESCPRODUCTO, d.Prioridad AS PRIORIDAD, r.Nro_Programa AS NRO_PROGRAMA,
+           r.Fecha AS F_INICIO, r.Fecha AS F_TERMINO, COALESCE(t.Descripcion, te.Descripcion) AS DESCTURNO,
+           g.DOC_REFERENCIA, g.FECHA, g.NRO_GUIA, c.RAZON_SOCIAL, CAST(rd.Cantidad AS DECIMAL(18,0)) AS CANTIDAD,
+           d.Glosa
+      FROM TBL_PROGRAMA_CONTROL_CALIDAD r
+      JOIN TBL_PROGRAMA_CONTROL_CALIDAD_DETALLE rd ON rd.Id_PrgCC = r.Id
+      JOIN TBL_PROGRAMA_DETALLE d ON d.Id = rd.Id_ProgramaDetalle
+      JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_TURNO t ON t.Id = d.Id_TurnoCC
+      LEFT JOIN TBL_TURNO te ON te.Id = e.Turno
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
+     WHERE r.Id = pId
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- Scratch of a program's quality control as printed (replaces that program's earlier copy).
+CREATE PROCEDURE prProd_TmpControlCalidad(IN pNro BIGINT)
+BEGIN
+    DELETE FROM TBL_TMP_CONTROL_CALIDAD WHERE Nro_Programa = pNro;
+    INSERT INTO TBL_TMP_CONTROL_CALIDAD (Nro_Programa, Id, COD_COMP, DESCRIPCION, CANTIDAD, CantCol, CantDescol,
+           Control_Calidad, Reproceso, KILOS_DESCOL, Merma, Total_Control, Usuario, MotivoMerma, Nombre_Fantasia)
+    SELECT pNro, d.Id, d.COD_COMP, d.DESCRIPCION, d.CANTIDAD, d.CANT_COLGADO, d.CANT_DESCOLGADO, d.Control_Calidad,
+           d.Reproceso, d.KILOS_DESCOL, d.Merma, d.Total_Control, fnProd_Usuario(d.Id_UsuarioCC), d.MotivoMerma,
+           COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL)
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
+     WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- Nro_Programa: fills the scratch; the row count.
+CREATE PROCEDURE paControlCalidad_Tmp_rpt(IN pNro BIGINT)
+BEGIN
+    CALL prProd_TmpControlCalidad(pNro);
+    SELECT COUNT(*) AS Resultado FROM TBL_TMP_CONTROL_CALIDAD WHERE Nro_Programa = pNro;
+END$$
+
+-- Id = Nro_Programa: the program's quality control (refreshed, so a print without a save is current too).
+CREATE PROCEDURE paControlCalidad_rpt(IN pId BIGINT)
+BEGIN
+    CALL prProd_TmpControlCalidad(pId);
+    SELECT Id, COD_COMP, DESCRIPCION, CANTIDAD, CantCol, CantDescol, Control_Calidad, Reproceso, KILOS_DESCOL, Merma,
+           Total_Control, Usuario, MotivoMerma, Nombre_Fantasia
+      FROM TBL_TMP_CONTROL_CALIDAD WHERE Nro_Programa = pId ORDER BY Id;
+END$$
+
+DELIMITER ;
