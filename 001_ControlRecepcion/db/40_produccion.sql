@@ -776,3 +776,144 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- reprocessing / rejected (reprocesos)
+-- Clients of a program (Id_Encabezado = program Id).
+CREATE PROCEDURE paReproceso_Sel(IN pNro BIGINT)
+BEGIN
+    SELECT e.Id AS Id_Encabezado, c.Id, c.RAZON_SOCIAL
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+      JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
+     WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
+     GROUP BY e.Id, c.Id, c.RAZON_SOCIAL ORDER BY c.RAZON_SOCIAL;
+END$$
+
+-- Program Id, program number, client: two sets, the client's products in the program and its records
+-- (Id 0 first = new record).
+CREATE PROCEDURE paReprocesoRechazado_Sel(IN pIdPrg INT, IN pNro BIGINT, IN pIdCli INT)
+BEGIN
+    SELECT d.Id_Producto AS Id, MAX(d.DESCRIPCION) AS Producto
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+     WHERE (e.Id = pIdPrg OR e.NRO_PROGRAMA = pNro) AND COALESCE(g.Id_Cliente, d.Id_Cliente) = pIdCli
+     GROUP BY d.Id_Producto ORDER BY Producto;
+    SELECT 0 AS Id, 'Nuevo' AS Descripcion
+    UNION ALL
+    SELECT Id, CONCAT('N° ', Id, ' - ', DATE_FORMAT(Fecha_Doc, '%d/%m/%Y')) FROM TBL_REPROCESO_RECHAZADO
+     WHERE Id_Programa = pIdPrg AND Id_Cliente = pIdCli;
+END$$
+
+CREATE PROCEDURE paReprocesoCargar_Sel(IN pId INT)
+BEGIN
+    SELECT * FROM TBL_REPROCESO_RECHAZADO WHERE Id = pId;
+END$$
+
+-- Program Id, 11 x (reason 0/1, quantity), treatments 1-7, follow-ups 1-3, responsible, date (Date.ToString),
+-- uid, kilos 1-11, product Ids 1-11, product names 1-11, client, treatment text, observation (72).
+CREATE PROCEDURE paReprocesoRechazado_Ins(IN pIdPrg INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT, IN pM3 TINYINT, IN pC3 INT, IN pM4
+    TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT, IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN
+    pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT, IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11
+    INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT, IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7
+    TINYINT, IN pS1 TINYINT, IN pS2 TINYINT, IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN
+    pUid INT, IN pK1 DECIMAL(14,3), IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5
+    DECIMAL(14,3), IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3), IN
+    pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT, IN
+    pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100), IN pN2
+    VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100), IN pN7
+    VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100), IN
+    pIdCli INT, IN pTrat VARCHAR(255), IN pObs VARCHAR(255))
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Id = pIdPrg)
+       OR NOT EXISTS (SELECT 1 FROM TBL_CLIENTES WHERE Id = pIdCli) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_REPROCESO_RECHAZADO
+       SET Id_Programa = pIdPrg, Id_Cliente = pIdCli, Fecha_Doc = NOW(),
+           Motivo1 = IFNULL(pM1, 0) <> 0, Motivo2 = IFNULL(pM2, 0) <> 0, Motivo3 = IFNULL(pM3, 0) <> 0, Motivo4
+           = IFNULL(pM4, 0) <> 0, Motivo5 = IFNULL(pM5, 0) <> 0, Motivo6 = IFNULL(pM6, 0) <> 0, Motivo7 =
+           IFNULL(pM7, 0) <> 0, Motivo8 = IFNULL(pM8, 0) <> 0, Motivo9 = IFNULL(pM9, 0) <> 0, Motivo10 =
+           IFNULL(pM10, 0) <> 0, Motivo11 = IFNULL(pM11, 0) <> 0, Cantidad1 = IFNULL(pC1, 0), Cantidad2 =
+           IFNULL(pC2, 0), Cantidad3 = IFNULL(pC3, 0), Cantidad4 = IFNULL(pC4, 0), Cantidad5 = IFNULL(pC5, 0),
+           Cantidad6 = IFNULL(pC6, 0), Cantidad7 = IFNULL(pC7, 0), Cantidad8 = IFNULL(pC8, 0), Cantidad9 =
+           IFNULL(pC9, 0), Cantidad10 = IFNULL(pC10, 0), Cantidad11 = IFNULL(pC11, 0), Kilo1 = IFNULL(pK1, 0),
+           Kilo2 = IFNULL(pK2, 0), Kilo3 = IFNULL(pK3, 0), Kilo4 = IFNULL(pK4, 0), Kilo5 = IFNULL(pK5, 0), Kilo6
+           = IFNULL(pK6, 0), Kilo7 = IFNULL(pK7, 0), Kilo8 = IFNULL(pK8, 0), Kilo9 = IFNULL(pK9, 0), Kilo10 =
+           IFNULL(pK10, 0), Kilo11 = IFNULL(pK11, 0), Id_Producto1 = IFNULL(pP1, 0), Id_Producto2 = IFNULL(pP2,
+           0), Id_Producto3 = IFNULL(pP3, 0), Id_Producto4 = IFNULL(pP4, 0), Id_Producto5 = IFNULL(pP5, 0),
+           Id_Producto6 = IFNULL(pP6, 0), Id_Producto7 = IFNULL(pP7, 0), Id_Producto8 = IFNULL(pP8, 0),
+           Id_Producto9 = IFNULL(pP9, 0), Id_Producto10 = IFNULL(pP10, 0), Id_Producto11 = IFNULL(pP11, 0),
+           Producto1 = pN1, Producto2 = pN2, Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6,
+           Producto7 = pN7, Producto8 = pN8, Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1
+           = IFNULL(pT1, 0) <> 0, Tratamiento2 = IFNULL(pT2, 0) <> 0, Tratamiento3 = IFNULL(pT3, 0) <> 0,
+           Tratamiento4 = IFNULL(pT4, 0) <> 0, Tratamiento5 = IFNULL(pT5, 0) <> 0, Tratamiento6 = IFNULL(pT6, 0)
+           <> 0, Tratamiento7 = IFNULL(pT7, 0) <> 0, Seguimiento1 = IFNULL(pS1, 0) <> 0, Seguimiento2 =
+           IFNULL(pS2, 0) <> 0, Seguimiento3 = IFNULL(pS3, 0) <> 0, Trat_Descripcion = IFNULL(pTrat, ''),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()), Observaciones =
+           IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW();
+    SELECT LAST_INSERT_ID() AS Resultado;
+END$$
+
+-- Record Id, then the list of paReprocesoRechazado_Ins without the client (71).
+CREATE PROCEDURE paReprocesoRechazado_Upd(IN pId INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT, IN pM3 TINYINT, IN pC3 INT, IN pM4
+    TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT, IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN
+    pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT, IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11
+    INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT, IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7
+    TINYINT, IN pS1 TINYINT, IN pS2 TINYINT, IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN
+    pUid INT, IN pK1 DECIMAL(14,3), IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5
+    DECIMAL(14,3), IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3), IN
+    pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT, IN
+    pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100), IN pN2
+    VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100), IN pN7
+    VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100), IN pTrat
+    VARCHAR(255), IN pObs VARCHAR(255))
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_REPROCESO_RECHAZADO WHERE Id = pId) THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    UPDATE TBL_REPROCESO_RECHAZADO
+       SET Motivo1 = IFNULL(pM1, 0) <> 0, Motivo2 = IFNULL(pM2, 0) <> 0, Motivo3 = IFNULL(pM3, 0) <> 0, Motivo4
+           = IFNULL(pM4, 0) <> 0, Motivo5 = IFNULL(pM5, 0) <> 0, Motivo6 = IFNULL(pM6, 0) <> 0, Motivo7 =
+           IFNULL(pM7, 0) <> 0, Motivo8 = IFNULL(pM8, 0) <> 0, Motivo9 = IFNULL(pM9, 0) <> 0, Motivo10 =
+           IFNULL(pM10, 0) <> 0, Motivo11 = IFNULL(pM11, 0) <> 0, Cantidad1 = IFNULL(pC1, 0), Cantidad2 =
+           IFNULL(pC2, 0), Cantidad3 = IFNULL(pC3, 0), Cantidad4 = IFNULL(pC4, 0), Cantidad5 = IFNULL(pC5, 0),
+           Cantidad6 = IFNULL(pC6, 0), Cantidad7 = IFNULL(pC7, 0), Cantidad8 = IFNULL(pC8, 0), Cantidad9 =
+           IFNULL(pC9, 0), Cantidad10 = IFNULL(pC10, 0), Cantidad11 = IFNULL(pC11, 0), Kilo1 = IFNULL(pK1, 0),
+           Kilo2 = IFNULL(pK2, 0), Kilo3 = IFNULL(pK3, 0), Kilo4 = IFNULL(pK4, 0), Kilo5 = IFNULL(pK5, 0), Kilo6
+           = IFNULL(pK6, 0), Kilo7 = IFNULL(pK7, 0), Kilo8 = IFNULL(pK8, 0), Kilo9 = IFNULL(pK9, 0), Kilo10 =
+           IFNULL(pK10, 0), Kilo11 = IFNULL(pK11, 0), Id_Producto1 = IFNULL(pP1, 0), Id_Producto2 = IFNULL(pP2,
+           0), Id_Producto3 = IFNULL(pP3, 0), Id_Producto4 = IFNULL(pP4, 0), Id_Producto5 = IFNULL(pP5, 0),
+           Id_Producto6 = IFNULL(pP6, 0), Id_Producto7 = IFNULL(pP7, 0), Id_Producto8 = IFNULL(pP8, 0),
+           Id_Producto9 = IFNULL(pP9, 0), Id_Producto10 = IFNULL(pP10, 0), Id_Producto11 = IFNULL(pP11, 0),
+           Producto1 = pN1, Producto2 = pN2, Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6,
+           Producto7 = pN7, Producto8 = pN8, Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1
+           = IFNULL(pT1, 0) <> 0, Tratamiento2 = IFNULL(pT2, 0) <> 0, Tratamiento3 = IFNULL(pT3, 0) <> 0,
+           Tratamiento4 = IFNULL(pT4, 0) <> 0, Tratamiento5 = IFNULL(pT5, 0) <> 0, Tratamiento6 = IFNULL(pT6, 0)
+           <> 0, Tratamiento7 = IFNULL(pT7, 0) <> 0, Seguimiento1 = IFNULL(pS1, 0) <> 0, Seguimiento2 =
+           IFNULL(pS2, 0) <> 0, Seguimiento3 = IFNULL(pS3, 0) <> 0, Trat_Descripcion = IFNULL(pTrat, ''),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()), Observaciones =
+           IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW()
+     WHERE Id = pId;
+    SELECT pId AS Resultado;
+END$$
+
+CREATE PROCEDURE paReproceso_Rpt(IN pId INT)
+BEGIN
+    SELECT r.Id AS id, Id_Programa, r.Fecha, Fecha_Doc, Responsable, Motivo1 AS motivo1, Motivo2 AS motivo2,
+           Motivo3 AS motivo3, Motivo4 AS motivo4, Motivo5 AS motivo5, Motivo6 AS motivo6, Motivo7 AS motivo7,
+           Motivo8 AS motivo8, Motivo9 AS motivo9, Motivo10 AS motivo10, Motivo11 AS motivo11, Cantidad1,
+           Cantidad2, Cantidad3, Cantidad4, Cantidad5, Cantidad6, Cantidad7, Cantidad8, Cantidad9, Cantidad10,
+           Cantidad11, CAST(Kilo1 AS DOUBLE) AS Kilo1, CAST(Kilo2 AS DOUBLE) AS Kilo2, CAST(Kilo3 AS DOUBLE) AS
+           Kilo3, CAST(Kilo4 AS DOUBLE) AS Kilo4, CAST(Kilo5 AS DOUBLE) AS Kilo5, CAST(Kilo6 AS DOUBLE) AS
+           Kilo6, CAST(Kilo7 AS DOUBLE) AS Kilo7, CAST(Kilo8 AS DOUBLE) AS Kilo8, CAST(Kilo9 AS DOUBLE) AS
+           Kilo9, CAST(Kilo10 AS DOUBLE) AS Kilo10, CAST(Kilo11 AS DOUBLE) AS Kilo11, Producto1, Producto2,
+           Producto3, Producto4, Producto5, Producto6, Producto7, Producto8, Producto9, Producto10, Producto11,
+           IF(Tratamiento7, Trat_Descripcion, '') AS motivoOtros, Tratamiento1, Tratamiento2, Tratamiento3,
+           Tratamiento4, Tratamiento5, Tratamiento6, Tratamiento7, Trat_Descripcion, Seguimiento1, Seguimiento2,
+           Seguimiento3, Observaciones, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS
+           Nombre_Fantasia
+      FROM TBL_REPROCESO_RECHAZADO r LEFT JOIN TBL_CLIENTES c ON c.Id = r.Id_Cliente
+     WHERE r.Id = pId;
+END$$
+
+DELIMITER ;
