@@ -917,3 +917,249 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- auxiliary (express) process
+-- Code or RUT of the client, DocRef: the lines of that process. Positional: 7 ProcExpress = process Id.
+CREATE PROCEDURE paProcAuxColgado_Sel(IN pRut VARCHAR(20), IN pDocRef INT)
+BEGIN
+    SELECT dt.Id, dt.Id_Producto, dt.Cod_Comp, dt.Descripcion, dt.Cant_Colgado AS Cantidad, dt.Id_Viga, v.Viga,
+           p.Id AS ProcExpress
+      FROM TBL_PROCESO_EXPRESS p JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
+      JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
+      LEFT JOIN TBL_VIGA v ON v.Id = dt.Id_Viga
+     WHERE (c.CODIGO = TRIM(pRut) OR c.RUT = TRIM(pRut)) AND p.Doc_Ref = pDocRef
+     ORDER BY dt.Id;
+END$$
+
+CREATE PROCEDURE prProd_ProcesoCantidad(IN pIdProc INT)
+BEGIN
+    UPDATE TBL_PROCESO_EXPRESS p
+       SET p.Cantidad = (SELECT IFNULL(SUM(Cant_Colgado), 0) FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_ProcesoExpress = p.Id)
+     WHERE p.Id = pIdProc;
+END$$
+
+-- 2, DocRef, Id_Cliente, Id_Turno, Cantidad, uid: the process Id; 0 the client already has that DocRef;
+-- -1 unknown client.
+CREATE PROCEDURE paProceso_Ins(IN pId INT, IN pDocRef INT, IN pIdCli INT, IN pTurno INT, IN pCant INT, IN pUid INT)
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_CLIENTES WHERE Id = pIdCli) OR pDocRef IS NULL THEN
+        SELECT -1 AS Resultado; LEAVE proc;
+    END IF;
+    IF EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id_Cliente = pIdCli AND Doc_Ref = pDocRef) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_PROCESO_EXPRESS (Doc_Ref, Id_Cliente, Id_Turno, Cantidad, Fecha, Id_Usuario, Fecha_Mod)
+    VALUES (pDocRef, pIdCli, pTurno, IFNULL(pCant, 0), NOW(), pUid, NOW());
+    SELECT LAST_INSERT_ID() AS Resultado;
+END$$
+
+-- Id_Proceso, Id_Producto, Cantidad, Id_Viga, uid, Cod_Comp, Descripcion: a line hung on a beam. Returns the
+-- process Id (the screen sends it on as the process of its next line), 0 refused.
+CREATE PROCEDURE paProcesoDet_Ins(IN pIdProc INT, IN pIdProd INT, IN pCant INT, IN pIdViga INT, IN pUid INT,
+    IN pCod VARCHAR(20), IN pDesc VARCHAR(100))
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id = pIdProc) OR IFNULL(pCant, 0) <= 0
+       OR NOT EXISTS (SELECT 1 FROM TBL_VIGA WHERE Id = pIdViga) OR NOT EXISTS (SELECT 1 FROM TBL_PRODUCTOS WHERE Id = pIdProd) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_PROCESO_EXPRESS_DETALLE (Id_ProcesoExpress, Id_Producto, Cod_Comp, Descripcion, Cant_Colgado, Id_Viga,
+           Id_UsuarioModCol, FechaModCol)
+    SELECT pIdProc, Id, IFNULL(NULLIF(pCod, ''), COD_COMP), IFNULL(NULLIF(pDesc, ''), DESCRIPCION), pCant, pIdViga, pUid, NOW()
+      FROM TBL_PRODUCTOS WHERE Id = pIdProd;
+    CALL prProd_ProcesoCantidad(pIdProc);
+    SELECT pIdProc AS Resultado;
+END$$
+
+-- Id (line), Id_Producto, Cant_Colgado, Id_Viga, uid, Cod_Compuesto, Descripcion. 0: already in a guide.
+CREATE PROCEDURE paProcesoDetColgado_Upd(IN pId INT, IN pIdProd INT, IN pCant INT, IN pIdViga INT, IN pUid INT,
+    IN pCod VARCHAR(20), IN pDesc VARCHAR(100))
+proc: BEGIN
+    DECLARE vProc INT DEFAULT (SELECT Id_ProcesoExpress FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id = pId AND Id_GuiaDet IS NULL);
+    IF vProc IS NULL OR IFNULL(pCant, 0) <= 0 THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    UPDATE TBL_PROCESO_EXPRESS_DETALLE
+       SET Id_Producto = pIdProd, Cant_Colgado = pCant, Id_Viga = pIdViga, Cod_Comp = IFNULL(NULLIF(pCod, ''), Cod_Comp),
+           Descripcion = IFNULL(NULLIF(pDesc, ''), Descripcion), Id_UsuarioModCol = pUid, FechaModCol = NOW()
+     WHERE Id = pId;
+    CALL prProd_ProcesoCantidad(vProc);
+    SELECT pId AS Resultado;
+END$$
+
+-- 2 deleted; 0 refused (the line is unhung or already in a guide).
+CREATE PROCEDURE paProcesoDetColgado_Del(IN pId INT)
+proc: BEGIN
+    DECLARE vProc INT DEFAULT (SELECT Id_ProcesoExpress FROM TBL_PROCESO_EXPRESS_DETALLE
+                                WHERE Id = pId AND Id_GuiaDet IS NULL AND Cant_Descolgado IS NULL);
+    IF vProc IS NULL THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    DELETE FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id = pId;
+    CALL prProd_ProcesoCantidad(vProc);
+    SELECT 2 AS Resultado;
+END$$
+
+-- 'yyyyMMdd': beams with lines of that day's processes still to turn into guides.
+CREATE PROCEDURE paProcDescolgado_Sel(IN pFecha VARCHAR(30))
+BEGIN
+    SELECT DISTINCT v.Id, v.Viga
+      FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
+      JOIN TBL_VIGA v ON v.Id = dt.Id_Viga
+     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_GuiaDet IS NULL
+     ORDER BY v.Viga;
+END$$
+
+-- 'yyyyMMdd', Id_Viga. Positional: 0 Id, 3 Cant_Descolgado and 4 KILO (NULL until unhung), 5 reproceso, 6 Motivo.
+CREATE PROCEDURE paProcDescolgadoGrid_Sel(IN pFecha VARCHAR(30), IN pIdViga INT)
+BEGIN
+    SELECT dt.Id, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia, dt.Descripcion,
+           dt.Cant_Descolgado, dt.Kilo AS KILO, dt.Reproceso AS reproceso, dt.Motivo
+      FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
+      JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
+     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_Viga = pIdViga AND dt.Id_GuiaDet IS NULL
+     ORDER BY p.Id, dt.Id;
+END$$
+
+-- id (line), Cant_Descolgado, uid, Kilo, Reproceso, Motivo, Id_Turno: the line unhung. Unhung + reprocess may
+-- pass the hung quantity: alarm 4 reports it. 0: unknown line, already in a guide, or negative values.
+CREATE PROCEDURE paProceso_Upd(IN pId INT, IN pCant INT, IN pUid INT, IN pKilo DECIMAL(14,3), IN pRepro INT,
+    IN pMotivo VARCHAR(255), IN pTurno INT)
+proc: BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id = pId AND Id_GuiaDet IS NULL)
+       OR pCant IS NULL OR LEAST(pCant, IFNULL(pKilo, 0), IFNULL(pRepro, 0)) < 0 THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    UPDATE TBL_PROCESO_EXPRESS_DETALLE
+       SET Cant_Descolgado = pCant, Kilo = IFNULL(pKilo, 0), Reproceso = IFNULL(pRepro, 0),
+           Motivo = IF(IFNULL(pRepro, 0) = 0, NULL, pMotivo), Id_TurnoDescol = pTurno, Id_UsuarioModDesCol = pUid,
+           FechaModDesCol = NOW()
+     WHERE Id = pId;
+    SELECT pId AS Resultado;
+END$$
+
+-- 'yyyyMMdd': that day's process lines still to turn into guides, in process order. Positional (0-16).
+-- The dates go as 'yyyy-MM-dd HH:mm:ss' texts: the screen sends them back to paProcColgado_Ins.
+CREATE PROCEDURE paProcGenGuiaGrid_Sel(IN pFecha VARCHAR(30))
+BEGIN
+    SELECT dt.Id, p.Id AS Id_Proc, p.Doc_Ref, dt.Descripcion, dt.Cant_Colgado, dt.Id_Viga, dt.Id_Producto, p.Id_Turno,
+           p.Id_Cliente, dt.Cant_Descolgado AS Cant_DesColgado, dt.Kilo AS Cant_Kilos, IFNULL(dt.Id_UsuarioModCol, 0) AS Id_UsuarioModCol,
+           DATE_FORMAT(dt.FechaModCol, '%Y-%m-%d %H:%i:%s') AS FechaModCol, dt.Id_UsuarioModDesCol,
+           DATE_FORMAT(dt.FechaModDesCol, '%Y-%m-%d %H:%i:%s') AS FechaModDesCol, dt.Reproceso, dt.Motivo
+      FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
+     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_GuiaDet IS NULL
+     ORDER BY p.Id, dt.Id;
+END$$
+
+-- 'yyyyMMdd': that day's processes with lines still to turn into guides.
+CREATE PROCEDURE paProcGenGuiaDetGrid_Sel(IN pFecha VARCHAR(30))
+BEGIN
+    SELECT p.Id, 0 AS Seleccionar, p.Fecha, p.Doc_Ref, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia
+      FROM TBL_PROCESO_EXPRESS p JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
+     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha))
+       AND EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_ProcesoExpress = p.Id AND Id_GuiaDet IS NULL)
+     ORDER BY p.Id;
+END$$
+
+-- id (process), uid: the process's reception guide (made once; later calls return it). 0: unknown process.
+CREATE PROCEDURE paProcesoGuia_Ins(IN pIdProc INT, IN pUid INT)
+proc: BEGIN
+    DECLARE vGuia INT DEFAULT (SELECT g.Id FROM TBL_PROCESO_EXPRESS p JOIN TBL_GUIA_ENCABEZADO g ON g.Id = p.Id_Guia WHERE p.Id = pIdProc);
+    IF vGuia IS NULL AND EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id = pIdProc) THEN
+        INSERT INTO TBL_GUIA_ENCABEZADO (NRO_GUIA, DOC_REFERENCIA, FECHA, FEC_COMPROMISO, Id_Cliente, GLOSA, TOTAL,
+               ESTADO_GUIA, Id_Usuario, Fecha_Mod)
+        SELECT (SELECT IFNULL(MAX(NRO_GUIA), 0) + 1 FROM TBL_GUIA_ENCABEZADO), Doc_Ref, DATE(Fecha), DATE(Fecha), Id_Cliente,
+               CONCAT('Proceso auxiliar ', Id), Cantidad, 3, pUid, NOW()
+          FROM TBL_PROCESO_EXPRESS WHERE Id = pIdProc;
+        SET vGuia = LAST_INSERT_ID();
+        UPDATE TBL_PROCESO_EXPRESS SET Id_Guia = vGuia WHERE Id = pIdProc;
+    END IF;
+    SELECT IFNULL(vGuia, 0) AS Resultado;
+END$$
+
+-- id (process), Id_Guia, uid: a guide line for each process line not yet in it. Returns the first of the
+-- process's guide lines still without a program line (else its first line); 0: guide not the process's.
+CREATE PROCEDURE paProcesoGuiaDet_Ins(IN pIdProc INT, IN pIdGuia INT, IN pUid INT)
+proc: BEGIN
+    DECLARE vDet INT;
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id = pIdProc AND Id_Guia = pIdGuia) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    lineas: LOOP
+        SET vDet = (SELECT MIN(Id) FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_ProcesoExpress = pIdProc AND Id_GuiaDet IS NULL);
+        IF vDet IS NULL THEN LEAVE lineas; END IF;
+        INSERT INTO TBL_GUIA_DETALLE (Id_Guia, Id_Cliente, LINEA, Id_Producto, COD_COMP, DESCRIPCION, CANTIDAD, SERVICIO,
+               ESTADO_GUIA, Id_Usuario, Fecha_Mod)
+        SELECT pIdGuia, p.Id_Cliente, (SELECT IFNULL(MAX(LINEA), 0) + 1 FROM TBL_GUIA_DETALLE WHERE Id_Guia = pIdGuia),
+               dt.Id_Producto, dt.Cod_Comp, dt.Descripcion, dt.Cant_Colgado,
+               (SELECT Descripcion FROM TBL_SERVICIO ORDER BY Servicio LIMIT 1), 3, pUid, NOW()
+          FROM TBL_PROCESO_EXPRESS_DETALLE dt JOIN TBL_PROCESO_EXPRESS p ON p.Id = dt.Id_ProcesoExpress WHERE dt.Id = vDet;
+        UPDATE TBL_PROCESO_EXPRESS_DETALLE SET Id_GuiaDet = LAST_INSERT_ID() WHERE Id = vDet;
+    END LOOP lineas;
+    UPDATE TBL_GUIA_ENCABEZADO g
+       SET g.TOTAL = (SELECT IFNULL(SUM(CANTIDAD), 0) FROM TBL_GUIA_DETALLE WHERE Id_Guia = g.Id AND Borrado = 0)
+     WHERE g.Id = pIdGuia;
+    SELECT IFNULL(MIN(IF(d.Id IS NULL, dt.Id_GuiaDet, NULL)), IFNULL(MIN(dt.Id_GuiaDet), 0)) AS Resultado
+      FROM TBL_PROCESO_EXPRESS_DETALLE dt LEFT JOIN TBL_PROGRAMA_DETALLE d ON d.Id_GuiaDet = dt.Id_GuiaDet
+     WHERE dt.Id_ProcesoExpress = pIdProc;
+END$$
+
+-- id (= guide Id), uid: the program of that guide's lines (made once, number = last + 1, the process's shift).
+CREATE PROCEDURE paProcesoPrograma_Ins(IN pIdGuia INT, IN pUid INT)
+proc: BEGIN
+    DECLARE vPrg INT DEFAULT (SELECT MIN(Id_Programa) FROM TBL_PROGRAMA_DETALLE WHERE Id_Guia = pIdGuia);
+    IF vPrg IS NULL AND EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pIdGuia) THEN
+        INSERT INTO TBL_PROGRAMA_ENCABEZADO (NRO_PROGRAMA, FECHA, F_INICIO, F_TERMINO, Turno, Id_Usuario, Fecha_Mod)
+        SELECT (SELECT IFNULL(MAX(NRO_PROGRAMA), 0) + 1 FROM TBL_PROGRAMA_ENCABEZADO), g.FECHA, g.FECHA, g.FEC_COMPROMISO,
+               (SELECT MAX(Id_Turno) FROM TBL_PROCESO_EXPRESS WHERE Id_Guia = g.Id), pUid, NOW()
+          FROM TBL_GUIA_ENCABEZADO g WHERE g.Id = pIdGuia;
+        SET vPrg = LAST_INSERT_ID();
+    END IF;
+    SELECT IFNULL(vPrg, 0) AS Resultado;
+END$$
+
+-- id (process; one caller sends another column), Id_Prog, Id_GuiaDet, uid: every line of that guide line's
+-- guide not yet programmed goes into the program (express priority); returns the program line of Id_GuiaDet.
+CREATE PROCEDURE paProcesoProgramaDet_Ins(IN pIdProc INT, IN pIdPrg INT, IN pIdGuiaDet INT, IN pUid INT)
+proc: BEGIN
+    DECLARE vGuia INT DEFAULT (SELECT Id_Guia FROM TBL_GUIA_DETALLE WHERE Id = pIdGuiaDet);
+    IF vGuia IS NULL OR NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Id = pIdPrg) THEN
+        SELECT 0 AS Resultado; LEAVE proc;
+    END IF;
+    INSERT INTO TBL_PROGRAMA_DETALLE (Id_Programa, Id_Guia, Id_GuiaDet, Id_Cliente, Id_Producto, LINEA, COD_COMP,
+           DESCRIPCION, CANTIDAD, CantidadCoinciden, Prioridad, Fecha_Programa, Id_Usuario, Fecha_Mod)
+    SELECT pIdPrg, gd.Id_Guia, gd.Id, g.Id_Cliente, gd.Id_Producto,
+           (SELECT IFNULL(MAX(LINEA), 0) FROM TBL_PROGRAMA_DETALLE WHERE Id_Programa = pIdPrg)
+               + ROW_NUMBER() OVER (ORDER BY gd.LINEA, gd.Id),
+           gd.COD_COMP, gd.DESCRIPCION, gd.CANTIDAD, 1, 2, g.FEC_COMPROMISO, pUid, NOW()
+      FROM TBL_GUIA_DETALLE gd JOIN TBL_GUIA_ENCABEZADO g ON g.Id = gd.Id_Guia
+     WHERE gd.Id_Guia = vGuia AND gd.Borrado = 0
+       AND NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE d WHERE d.Id_GuiaDet = gd.Id);
+    UPDATE TBL_GUIA_DETALLE SET ESTADO_GUIA = 2, CANT_PROGRAMADA = CANTIDAD WHERE Id_Guia = vGuia AND Borrado = 0;
+    UPDATE TBL_GUIA_ENCABEZADO SET ESTADO_GUIA = 2 WHERE Id = vGuia;
+    SELECT IFNULL(MIN(Id), 0) AS Resultado FROM TBL_PROGRAMA_DETALLE WHERE Id_GuiaDet = pIdGuiaDet;
+END$$
+
+-- id (2), Id_Programa, Id_Viga, Id_Cliente, Id_Producto, Cantidad_Col, Id_Turno, uid, Cantidad_Descol, kilos,
+-- Id_Guia, Id_UsuarioCol, FechaCol, Id_UsuarioDescol, FechaDescol, Totalkilos, Reproceso, Motivo: the hang
+-- record of an express line on its program line (unhung too when the line was; 0 unhung = not unhung).
+CREATE PROCEDURE paProcColgado_Ins(IN pId INT, IN pIdPrg INT, IN pIdViga INT, IN pIdCli INT, IN pIdProd INT,
+    IN pCantCol INT, IN pTurno INT, IN pUid INT, IN pCantDes INT, IN pKilos DECIMAL(14,3), IN pIdGuia INT,
+    IN pUidCol INT, IN pFechaCol VARCHAR(30), IN pUidDes INT, IN pFechaDes VARCHAR(30), IN pTotKilos DECIMAL(14,3),
+    IN pRepro INT, IN pMotivo VARCHAR(255))
+proc: BEGIN
+    DECLARE vDet, vNew INT;
+    DECLARE vDes BOOLEAN DEFAULT IFNULL(pCantDes, 0) > 0 OR IFNULL(pTotKilos, 0) > 0;
+    SET vDet = fnProd_Linea(pIdPrg, pIdProd, pIdGuia);
+    IF vDet IS NULL OR IFNULL(pCantCol, 0) <= 0 THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
+    INSERT INTO TBL_CONTROL_VIGA (Id_Programa, Id_ProgramaDet, Id_Viga, Id_Cliente, Id_Producto, Id_Guia, Cod_Comp,
+           Nom_Producto, Cantidad_Col, Id_TurnoColgado, Fecha_Col, Id_UsuarioCol, Cantidad_Descol, Kilo_Descol, Reproceso,
+           Motivo, Id_TurnoDesColgado, Fecha_Descol, Id_UsuarioDescol, Fecha_Mod)
+    SELECT pIdPrg, d.Id, pIdViga, IFNULL(NULLIF(pIdCli, 0), d.Id_Cliente), pIdProd, d.Id_Guia, d.COD_COMP, d.DESCRIPCION,
+           pCantCol, pTurno, IFNULL(fnProd_Fecha(pFechaCol), NOW()), pUidCol, IF(vDes, IFNULL(pCantDes, 0), NULL),
+           IF(vDes, IFNULL(pTotKilos, pKilos), NULL), IFNULL(pRepro, 0), NULLIF(pMotivo, ''), IF(vDes, pTurno, NULL),
+           IF(vDes, IFNULL(fnProd_Fecha(pFechaDes), NOW()), NULL), IF(vDes, pUidDes, NULL), NOW()
+      FROM TBL_PROGRAMA_DETALLE d WHERE d.Id = vDet;
+    SET vNew = LAST_INSERT_ID();
+    CALL prProd_Linea(vDet);
+    SELECT vNew AS Resultado;
+END$$
+
+DELIMITER ;
