@@ -240,12 +240,14 @@ BEGIN
     RETURN CONCAT(' AND (', REGEXP_REPLACE(t, '(?i)^where\\s', ' '), ')');
 END$$
 
--- fnFecha of a date text, NULL when unreadable ('a', '  /  /    '): in strict mode the bad value would
--- otherwise stop the INSERT/UPDATE that uses it.
+-- fnFecha of a date text, NULL when unreadable ('a', '  /  /    ') or not a whole date ('0' = no date): in
+-- strict mode a bad value would otherwise stop the INSERT/UPDATE that uses it.
 CREATE FUNCTION fnProd_Fecha(p VARCHAR(40)) RETURNS DATETIME DETERMINISTIC
 BEGIN
+    DECLARE f DATETIME;
     DECLARE EXIT HANDLER FOR SQLEXCEPTION, SQLWARNING RETURN NULL;
-    RETURN fnFecha(LEFT(TRIM(p), 19));
+    SET f = fnFecha(LEFT(TRIM(p), 19));
+    RETURN IF(MONTH(f) = 0 OR DAYOFMONTH(f) = 0, NULL, f);
 END$$
 
 -- A date box text as a date with the current time ('' or unreadable: now).
@@ -1160,6 +1162,179 @@ proc: BEGIN
     SET vNew = LAST_INSERT_ID();
     CALL prProd_Linea(vDet);
     SELECT vNew AS Resultado;
+END$$
+
+DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- listings and reports with a WHERE text
+-- Runs pSelect + pFrom (whose WHERE is open) + the program's WHERE text + pOrden.
+CREATE PROCEDURE prProd_Consulta(IN pSelect TEXT, IN pFrom TEXT, IN pFiltro TEXT, IN pOrden TEXT)
+BEGIN
+    SET @prProdSql = CONCAT(pSelect, ' ', pFrom, fnProd_Y(pFiltro), ' ', pOrden);
+    PREPARE st FROM @prProdSql;
+    EXECUTE st;
+    DEALLOCATE PREPARE st;
+END$$
+
+-- Process lines with client, beam, and the guide and program made from them (the names the WHERE texts use).
+CREATE FUNCTION fnProd_DeProceso() RETURNS TEXT DETERMINISTIC
+RETURN 'FROM TBL_PROCESO_EXPRESS
+  JOIN TBL_PROCESO_EXPRESS_DETALLE ON TBL_PROCESO_EXPRESS_DETALLE.Id_ProcesoExpress = TBL_PROCESO_EXPRESS.Id
+  JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_PROCESO_EXPRESS.Id_Cliente
+  LEFT JOIN TBL_VIGA ON TBL_VIGA.Id = TBL_PROCESO_EXPRESS_DETALLE.Id_Viga
+  LEFT JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_PROCESO_EXPRESS.Id_Guia
+  LEFT JOIN TBL_PROGRAMA_DETALLE ON TBL_PROGRAMA_DETALLE.Id_GuiaDet = TBL_PROCESO_EXPRESS_DETALLE.Id_GuiaDet
+  LEFT JOIN TBL_PROGRAMA_ENCABEZADO ON TBL_PROGRAMA_ENCABEZADO.Id = TBL_PROGRAMA_DETALLE.Id_Programa
+ WHERE 1 = 1'$$
+
+-- Program lines with their guide line, guide, client and product.
+CREATE FUNCTION fnProd_DeProgramas() RETURNS TEXT DETERMINISTIC
+RETURN 'FROM TBL_PROGRAMA_DETALLE
+  JOIN TBL_PROGRAMA_ENCABEZADO ON TBL_PROGRAMA_ENCABEZADO.Id = TBL_PROGRAMA_DETALLE.Id_Programa
+  JOIN TBL_GUIA_DETALLE ON TBL_GUIA_DETALLE.Id = TBL_PROGRAMA_DETALLE.Id_GuiaDet
+  JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_GUIA_DETALLE.Id_Guia
+  JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente
+  LEFT JOIN TBL_PRODUCTOS ON TBL_PRODUCTOS.Id = TBL_PROGRAMA_DETALLE.Id_Producto
+ WHERE TBL_PROGRAMA_ENCABEZADO.Borrado = 0 AND TBL_GUIA_ENCABEZADO.Anulada = 0'$$
+
+-- Production controls with the records they cover.
+CREATE FUNCTION fnProd_DeControles() RETURNS TEXT DETERMINISTIC
+RETURN 'FROM TBL_CONTROL_VIGA_DATOS
+  JOIN TBL_CONTROL_VIGA_DETALLE ON TBL_CONTROL_VIGA_DETALLE.Id_ControlViga = TBL_CONTROL_VIGA_DATOS.Id
+  LEFT JOIN TBL_CONTROL_VIGA ON TBL_CONTROL_VIGA.Id = TBL_CONTROL_VIGA_DETALLE.Id_ControlRegistro
+  LEFT JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_CONTROL_VIGA.Id_Cliente
+ WHERE 1 = 1'$$
+
+-- Processes and the guides/programs made from them ("Informe resumido").
+CREATE PROCEDURE paInformeGenerarProceso_Sel(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Cliente,
+            TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion AS DESCRIPCION,
+            TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
+            TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado', fnProd_DeProceso(), pFiltro,
+        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+CREATE PROCEDURE paInformeGenerarProceso_Rpt(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
+            TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado, TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
+            TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion', fnProd_DeProceso(), pFiltro,
+        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+-- Process lines hung, with the user who hung them.
+CREATE PROCEDURE paInformeProcesoColgado_Sel(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Cliente,
+            TBL_PROCESO_EXPRESS_DETALLE.Descripcion AS DESCRIPCION, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
+            TBL_VIGA.Viga, fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol) AS NombreUsuario',
+        fnProd_DeProceso(), pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+CREATE PROCEDURE paInformeProcesoColgado_Rpt(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
+            TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
+            TBL_VIGA.Viga, fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol) AS NombreUsuario',
+        fnProd_DeProceso(), pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+-- Process lines unhung, with the user who unhung them.
+CREATE PROCEDURE paInformeProcesoDesColgado_Sel(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Cliente,
+            TBL_PROCESO_EXPRESS_DETALLE.Descripcion AS DESCRIPCION, TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado,
+            TBL_PROCESO_EXPRESS_DETALLE.Kilo, TBL_VIGA.Viga,
+            fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol) AS NombreUsuario',
+        CONCAT(fnProd_DeProceso(), ' AND TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado IS NOT NULL'), pFiltro,
+        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+CREATE PROCEDURE paInformeProcesoDesColgado_Rpt(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
+            TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado,
+            CAST(TBL_PROCESO_EXPRESS_DETALLE.Kilo AS DOUBLE) AS Kilo, TBL_VIGA.Viga,
+            fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol) AS NombreUsuario',
+        CONCAT(fnProd_DeProceso(), ' AND TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado IS NOT NULL'), pFiltro,
+        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+END$$
+
+-- Program lines against their guide lines: received, programmed, hung, unhung and the differences.
+CREATE PROCEDURE paInformeProduccion_Rpt(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT TBL_GUIA_ENCABEZADO.FECHA, TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA,
+            TBL_PROGRAMA_DETALLE.DESCRIPCION, TBL_GUIA_ENCABEZADO.DOC_REFERENCIA,
+            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Nombre_Fantasia,
+            IFNULL(TBL_PRODUCTOS.DESCRIPCION, TBL_PROGRAMA_DETALLE.DESCRIPCION) AS NomProducto,
+            TBL_GUIA_DETALLE.CANTIDAD AS Cant_Rec, TBL_PROGRAMA_DETALLE.CANTIDAD, TBL_PROGRAMA_DETALLE.CANT_COLGADO,
+            TBL_PROGRAMA_DETALLE.CANTIDAD - TBL_PROGRAMA_DETALLE.CANT_COLGADO AS DifColgada,
+            TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO, TBL_PROGRAMA_DETALLE.KILOS_DESCOL,
+            TBL_PROGRAMA_DETALLE.CANT_COLGADO - TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO AS DifDescol',
+        fnProd_DeProgramas(), pFiltro,
+        'ORDER BY TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROGRAMA_DETALLE.LINEA');
+END$$
+
+CREATE PROCEDURE paInformeProduccion_Sel(IN pFiltro TEXT)
+BEGIN
+    CALL paInformeProduccion_Rpt(pFiltro);
+END$$
+
+-- Production-control records as the quality-control report shows them.
+CREATE PROCEDURE paInformeControlCalidad_Sel(IN pFiltro TEXT)
+BEGIN
+    CALL prProd_Consulta('SELECT COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Nombre_Fantasia,
+            TBL_CONTROL_VIGA_DETALLE.Descripcion AS descripcion, TBL_CONTROL_VIGA_DETALLE.Cantidad_Descol AS cantidad_descol,
+            TBL_CONTROL_VIGA_DETALLE.Kilo_Descol AS kilo_descol, TBL_CONTROL_VIGA_DATOS.Turno, TBL_CONTROL_VIGA_DATOS.Sup_Turno,
+            TBL_CONTROL_VIGA_DATOS.E_Horno, TBL_CONTROL_VIGA_DATOS.Inspector, TBL_CONTROL_VIGA_DATOS.Fecha AS FECHA',
+        fnProd_DeControles(), pFiltro, 'ORDER BY TBL_CONTROL_VIGA_DATOS.Fecha, TBL_CONTROL_VIGA_DATOS.Id, TBL_CONTROL_VIGA_DETALLE.Id');
+END$$
+
+-- Same WHERE text: refills the report's scratch; the row count.
+CREATE PROCEDURE paInformeControlCalidad_ins(IN pFiltro TEXT)
+BEGIN
+    DELETE FROM TBL_TMP_INFORME_CONTROL_CALIDAD;
+    CALL prProd_Consulta('INSERT INTO TBL_TMP_INFORME_CONTROL_CALIDAD (Nombre_Fantasia, descripcion, cantidad_descol,
+            kilo_descol, Turno, Sup_Turno, E_Horno, fecha, inspector)
+        SELECT COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL),
+            TBL_CONTROL_VIGA_DETALLE.Descripcion, TBL_CONTROL_VIGA_DETALLE.Cantidad_Descol, TBL_CONTROL_VIGA_DETALLE.Kilo_Descol,
+            TBL_CONTROL_VIGA_DATOS.Turno, TBL_CONTROL_VIGA_DATOS.Sup_Turno, TBL_CONTROL_VIGA_DATOS.E_Horno,
+            DATE_FORMAT(TBL_CONTROL_VIGA_DATOS.Fecha, ''%d/%m/%Y''), TBL_CONTROL_VIGA_DATOS.Inspector',
+        fnProd_DeControles(), pFiltro, 'ORDER BY TBL_CONTROL_VIGA_DATOS.Fecha, TBL_CONTROL_VIGA_DATOS.Id, TBL_CONTROL_VIGA_DETALLE.Id');
+    SELECT COUNT(*) AS Resultado FROM TBL_TMP_INFORME_CONTROL_CALIDAD;
+END$$
+
+CREATE PROCEDURE paInformeControlCalidad_Rpt()
+BEGIN
+    SELECT Nombre_Fantasia, descripcion, cantidad_descol, kilo_descol, Turno, Sup_Turno, E_Horno, fecha, inspector
+      FROM TBL_TMP_INFORME_CONTROL_CALIDAD ORDER BY Id;
+END$$
+
+-- Programmed vs hung: program numbers from-to (0 = open), program dates 'yyyyMMdd' ("0" = open),
+-- diferencia 1 = only lines whose hung quantity differs from the programmed one.
+CREATE PROCEDURE paProgramaColgado_Rpt(IN pIni DECIMAL(18,0), IN pFin DECIMAL(18,0), IN pDesde VARCHAR(30),
+    IN pHasta VARCHAR(30), IN pDif INT)
+BEGIN
+    SELECT e.NRO_PROGRAMA, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia, d.DESCRIPCION,
+           g.NRO_GUIA, d.CANTIDAD, d.CANT_COLGADO, d.CANTIDAD - d.CANT_COLGADO AS Diferencia, e.FECHA AS Fecha,
+           g.DOC_REFERENCIA
+      FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
+     WHERE e.Borrado = 0 AND (IFNULL(pIni, 0) = 0 OR e.NRO_PROGRAMA >= pIni) AND (IFNULL(pFin, 0) = 0 OR e.NRO_PROGRAMA <= pFin)
+       AND (fnProd_Fecha(pDesde) IS NULL OR DATE(e.FECHA) >= fnProd_Fecha(pDesde))
+       AND (fnProd_Fecha(pHasta) IS NULL OR DATE(e.FECHA) <= fnProd_Fecha(pHasta))
+       AND (IFNULL(pDif, 0) = 0 OR d.CANTIDAD <> d.CANT_COLGADO)
+     ORDER BY e.NRO_PROGRAMA, d.LINEA, d.Id;
 END$$
 
 DELIMITER ;
