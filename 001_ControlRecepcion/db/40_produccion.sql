@@ -1338,3 +1338,38 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ---------------------------------------------------------------- production follow-up (Evtanor..sp_Produccion)
+-- @Cliente (RUT, "0"/"" = all), @RecepcionIni/@RecepcionFin (guide dates, inclusive), @ProgramaIni/@ProgramaFin,
+-- estado (0 with finished material = quality-controlled quantity, 1 without, 2 all), guia (1 a row per guide
+-- line, 0 a row per client, program and product). Received, programmed, hung, unhung and controlled, with dates.
+CREATE PROCEDURE sp_Produccion(IN pCliente VARCHAR(20), IN pRecIni VARCHAR(40), IN pRecFin VARCHAR(40),
+    IN pPrgIni BIGINT, IN pPrgFin BIGINT, IN pEstado INT, IN pGuia INT)
+BEGIN
+    DECLARE vIni DATE DEFAULT DATE(fnProd_Fecha(pRecIni));
+    DECLARE vFin DATE DEFAULT DATE(fnProd_Fecha(pRecFin));
+    SELECT c.RUT, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS cliente, MIN(g.NRO_GUIA) AS NRO_GUIA,
+           e.NRO_PROGRAMA, d.DESCRIPCION, MIN(g.FECHA) AS recep_fecha, SUM(gd.CANTIDAD) AS recep_cant,
+           e.FECHA AS programa_fecha, SUM(d.CANTIDAD) AS programa_cant, MAX(h.FechaCol) AS colgado_fecha,
+           SUM(d.CANT_COLGADO) AS colgado_cant, MAX(h.FechaDescol) AS descolgado_fecha,
+           SUM(d.CANT_DESCOLGADO) AS descolgado_cant, SUM(d.KILOS_DESCOL) AS descolgado_kg,
+           MAX(d.Fecha_Control) AS calidad_fecha, SUM(d.Control_Calidad) AS calidad_cant, SUM(d.Total_Control) AS Total_Control
+      FROM TBL_PROGRAMA_DETALLE d
+      JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
+      JOIN TBL_GUIA_DETALLE gd ON gd.Id = d.Id_GuiaDet
+      JOIN TBL_GUIA_ENCABEZADO g ON g.Id = gd.Id_Guia
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      LEFT JOIN (SELECT Id_ProgramaDet, MAX(Fecha_Col) AS FechaCol, MAX(Fecha_Descol) AS FechaDescol
+                   FROM TBL_CONTROL_VIGA GROUP BY Id_ProgramaDet) h ON h.Id_ProgramaDet = d.Id
+     WHERE e.Borrado = 0 AND g.Anulada = 0
+       AND (IFNULL(TRIM(pCliente), '') IN ('', '0') OR c.RUT = REPLACE(TRIM(pCliente), '.', ''))
+       AND (vIni IS NULL OR DATE(g.FECHA) >= vIni) AND (vFin IS NULL OR DATE(g.FECHA) <= vFin)
+       AND (pPrgIni IS NULL OR e.NRO_PROGRAMA >= pPrgIni) AND (pPrgFin IS NULL OR e.NRO_PROGRAMA <= pPrgFin)
+     GROUP BY c.Id, c.RUT, cliente, e.Id, e.NRO_PROGRAMA, e.FECHA, d.Id_Producto, d.DESCRIPCION, IF(pGuia = 1, d.Id, 0)
+    HAVING IFNULL(pEstado, 2) = 2 OR (pEstado = 0) = (SUM(d.Control_Calidad) > 0)
+     ORDER BY cliente, e.NRO_PROGRAMA, NRO_GUIA, d.DESCRIPCION;
+END$$
+
+DELIMITER ;
