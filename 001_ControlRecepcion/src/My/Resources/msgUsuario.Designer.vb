@@ -48,6 +48,12 @@ Namespace My.Resources
             End Set
         End Property
         
+        Friend Shared ReadOnly Property a() As String
+            Get
+                Return ResourceManager.GetString("a", resourceCulture)
+            End Get
+        End Property
+        
         Friend Shared ReadOnly Property msgConfirmar() As String
             Get
                 Return ResourceManager.GetString("msgConfirmar", resourceCulture)

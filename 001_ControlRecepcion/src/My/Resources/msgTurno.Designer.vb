@@ -1,0 +1,87 @@
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+    
+    '''<summary>
+    '''  Clase de recurso fuertemente tipado, para buscar cadenas traducidas, etc.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Class msgTurno
+        
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+        
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+        
+        <Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+        Friend Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<summary>
+        '''  Devuelve la instancia de ResourceManager almacenada en caché utilizada por esta clase.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Control_Recepcion.msgTurno", GetType(msgTurno).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Invalida la propiedad CurrentUICulture del subproceso actual para todas las
+        '''  búsquedas de recursos mediante esta clase de recurso fuertemente tipado.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
+        Friend Shared ReadOnly Property msgHoraInicio() As String
+            Get
+                Return ResourceManager.GetString("msgHoraInicio", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property msgHoraTermino() As String
+            Get
+                Return ResourceManager.GetString("msgHoraTermino", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property msgHoraTurno() As String
+            Get
+                Return ResourceManager.GetString("msgHoraTurno", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property msgNombreTurno() As String
+            Get
+                Return ResourceManager.GetString("msgNombreTurno", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property msgTituloGrpModificar() As String
+            Get
+                Return ResourceManager.GetString("msgTituloGrpModificar", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property msgTituloGrpNuevo() As String
+            Get
+                Return ResourceManager.GetString("msgTituloGrpNuevo", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace
