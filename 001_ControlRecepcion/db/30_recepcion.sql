@@ -141,3 +141,489 @@ CREATE TABLE TBL_TMP_CONS_OT (
     DOC_REFERENCIA DECIMAL(18,0) NULL,
     Precio DECIMAL(18,0) NULL
 );
+
+DELIMITER $$
+
+-- ============================================================ guide state upkeep (used here and by 40_produccion)
+-- Recomputes for one guide: each line's programmed quantity (CANT_PROGRAMADA = sum of its lines in programs
+-- not deleted) and state, the header state, TOTAL (sum of active lines) and Pendiente (some active line
+-- still has quantity to program). Call it after inserting/changing/removing program lines of a guide.
+CREATE PROCEDURE paGuiaEstado_Act(IN pIdGuia INT)
+BEGIN
+    DECLARE vAnulada INT DEFAULT 0;
+    SELECT Anulada + 0 INTO vAnulada FROM TBL_GUIA_ENCABEZADO WHERE Id = pIdGuia;
+    UPDATE TBL_GUIA_DETALLE d
+       SET d.CANT_PROGRAMADA = (SELECT COALESCE(SUM(pd.CANTIDAD), 0)
+                                  FROM TBL_PROGRAMA_DETALLE pd
+                                  JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+                                 WHERE pd.Id_GuiaDet = d.Id),
+           d.ESTADO_GUIA = CASE WHEN vAnulada = 1 THEN 4
+                                WHEN d.CANT_PROGRAMADA = 0 THEN 3
+                                WHEN d.CANT_PROGRAMADA >= d.CANTIDAD THEN 2
+                                ELSE 1 END
+     WHERE d.Id_Guia = pIdGuia;
+    UPDATE TBL_GUIA_ENCABEZADO g
+       SET g.TOTAL = COALESCE((SELECT SUM(d.CANTIDAD) FROM TBL_GUIA_DETALLE d
+                                WHERE d.Id_Guia = g.Id AND d.Borrado = 0), g.TOTAL),
+           g.ESTADO_GUIA = CASE
+               WHEN g.Anulada = 1 THEN 4
+               WHEN NOT EXISTS (SELECT 1 FROM TBL_GUIA_DETALLE d
+                                 WHERE d.Id_Guia = g.Id AND d.Borrado = 0 AND d.CANT_PROGRAMADA > 0) THEN 3
+               WHEN EXISTS (SELECT 1 FROM TBL_GUIA_DETALLE d
+                             WHERE d.Id_Guia = g.Id AND d.Borrado = 0 AND d.CANT_PROGRAMADA < d.CANTIDAD) THEN 1
+               ELSE 2 END,
+           g.Pendiente = IF(g.Anulada = 0 AND EXISTS (SELECT 1 FROM TBL_GUIA_DETALLE d
+                             WHERE d.Id_Guia = g.Id AND d.Borrado = 0 AND d.CANT_PROGRAMADA < d.CANTIDAD), b'1', b'0')
+     WHERE g.Id = pIdGuia;
+END$$
+
+-- Quantity of a guide line not yet in a program (0 for a deleted/rejected line or a voided guide).
+CREATE FUNCTION fnGuiaDetPendiente(pIdGuiaDet INT) RETURNS DECIMAL(18,0) READS SQL DATA
+BEGIN
+    DECLARE v DECIMAL(18,0);
+    SELECT d.CANTIDAD - COALESCE((SELECT SUM(pd.CANTIDAD) FROM TBL_PROGRAMA_DETALLE pd
+                                   JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+                                  WHERE pd.Id_GuiaDet = d.Id), 0)
+      INTO v
+      FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+     WHERE d.Id = pIdGuiaDet AND d.Borrado = 0 AND g.Anulada = 0;
+    RETURN COALESCE(v, 0);
+END$$
+
+-- State text of ESTADO_GUIA.
+CREATE FUNCTION fnEstadoGuia(p INT) RETURNS VARCHAR(30) DETERMINISTIC
+    RETURN ELT(p, 'Programada Incompleta', 'Programada Completa', 'Sin Programar', 'Anulada')$$
+
+-- ============================================================ reception guides (db.md 2.C)
+CREATE PROCEDURE paGuiaValorMaximo_Sel()
+BEGIN
+    SELECT MAX(NRO_GUIA) AS n_mayor FROM TBL_GUIA_ENCABEZADO;
+END$$
+
+-- Two result sets always: header, lines (not deleted/rejected). Id 0 or -1 gives both empty.
+CREATE PROCEDURE paGuiaCargar_Sel(IN pId INT)
+BEGIN
+    SELECT g.Id, c.RAZON_SOCIAL, g.TOTAL, c.RUT, g.DOC_REFERENCIA, g.GLOSA AS Glosa, g.NRO_GUIA, g.FECHA,
+           g.FEC_COMPROMISO, g.Pendiente, g.Id_Cliente,
+           (SELECT MIN(pd.Id_Programa) FROM TBL_PROGRAMA_DETALLE pd
+              JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+             WHERE pd.Id_Guia = g.Id) AS Id_Prg
+      FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+     WHERE g.Id = pId;
+    SELECT d.Id, d.COD_COMP, d.Id_Producto, d.DESCRIPCION AS Descripcion, d.CANTIDAD AS Cantidad,
+           d.SERVICIO AS servicio
+      FROM TBL_GUIA_DETALLE d
+     WHERE d.Id_Guia = pId AND d.Borrado = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- >0 new guide Id; 0 the guide number exists. Pendiente is kept by paGuiaEstado_Act.
+CREATE PROCEDURE paGuia_Ins(IN pId INT, IN pGlosa VARCHAR(255), IN pFecComp VARCHAR(30), IN pDocRef DECIMAL(18,0),
+    IN pIdCliente INT, IN pFecha VARCHAR(30), IN pNroGuia DECIMAL(18,0), IN pCantidad INT, IN pUid INT, IN pPendiente INT)
+BEGIN
+    IF EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE NRO_GUIA = pNroGuia) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        INSERT INTO TBL_GUIA_ENCABEZADO (NRO_GUIA, DOC_REFERENCIA, FECHA, FEC_COMPROMISO, Id_Cliente, GLOSA, TOTAL,
+                                         ESTADO_GUIA, Pendiente, Id_Usuario, Fecha_Mod)
+        VALUES (pNroGuia, pDocRef, fnFecha(pFecha), fnFecha(pFecComp), pIdCliente, pGlosa, COALESCE(pCantidad, 0),
+                3, b'1', pUid, NOW());
+        SELECT LAST_INSERT_ID() AS Resultado;
+    END IF;
+END$$
+
+-- >0 guide Id; 0 the number belongs to another guide; -1 missing or voided guide.
+CREATE PROCEDURE paGuia_Upd(IN pId INT, IN pGlosa VARCHAR(255), IN pFecComp VARCHAR(30), IN pDocRef DECIMAL(18,0),
+    IN pIdCliente INT, IN pFecha VARCHAR(30), IN pNroGuia DECIMAL(18,0), IN pCantidad INT, IN pUid INT, IN pPendiente INT)
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pId AND Anulada = 0) THEN
+        SELECT -1 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE NRO_GUIA = pNroGuia AND Id <> pId) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        UPDATE TBL_GUIA_ENCABEZADO
+           SET NRO_GUIA = pNroGuia, DOC_REFERENCIA = pDocRef, FECHA = fnFecha(pFecha), FEC_COMPROMISO = fnFecha(pFecComp),
+               Id_Cliente = pIdCliente, GLOSA = pGlosa, TOTAL = COALESCE(pCantidad, TOTAL), Id_Usuario = pUid, Fecha_Mod = NOW()
+         WHERE Id = pId;
+        CALL paGuiaEstado_Act(pId);
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+CREATE PROCEDURE paGuiaDetalle_Ins(IN pId INT, IN pIdCliente INT, IN pIdGuia INT, IN pLinea INT, IN pIdProducto INT,
+    IN pCantidad DECIMAL(18,0), IN pUid INT, IN pCodigo VARCHAR(20), IN pProducto VARCHAR(100), IN pServicio VARCHAR(40))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pIdGuia AND Anulada = 0) OR COALESCE(pCantidad, 0) <= 0 THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        INSERT INTO TBL_GUIA_DETALLE (Id_Guia, Id_Cliente, LINEA, Id_Producto, COD_COMP, DESCRIPCION, CANTIDAD, SERVICIO,
+                                      ESTADO_GUIA, Id_Usuario, Fecha_Mod)
+        VALUES (pIdGuia, pIdCliente, pLinea, pIdProducto, pCodigo, pProducto, pCantidad, pServicio, 3, pUid, NOW());
+        SELECT LAST_INSERT_ID() INTO @paGuiaDet_Id;
+        CALL paGuiaEstado_Act(pIdGuia);
+        SELECT @paGuiaDet_Id AS Resultado;
+    END IF;
+END$$
+
+-- Refused (0) when the new quantity is below what is already programmed for the line.
+CREATE PROCEDURE paGuiaDetalle_Upd(IN pId INT, IN pIdProducto INT, IN pCantidad DECIMAL(18,0), IN pUid INT,
+    IN pCodigo VARCHAR(20), IN pProducto VARCHAR(100), IN pServicio VARCHAR(40))
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    SELECT Id_Guia INTO vGuia FROM TBL_GUIA_DETALLE WHERE Id = pId AND Borrado = 0;
+    IF vGuia IS NULL OR COALESCE(pCantidad, 0) <= 0
+       OR pCantidad < (SELECT CANTIDAD - fnGuiaDetPendiente(Id) FROM TBL_GUIA_DETALLE WHERE Id = pId) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        UPDATE TBL_GUIA_DETALLE
+           SET Id_Producto = pIdProducto, CANTIDAD = pCantidad, COD_COMP = pCodigo, DESCRIPCION = pProducto,
+               SERVICIO = pServicio, Id_Usuario = pUid, Fecha_Mod = NOW()
+         WHERE Id = pId;
+        CALL paGuiaEstado_Act(vGuia);
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Borrado 1: manual delete, refused once the line is in a program. Borrado 2: line rejected on a
+-- programmed guide; its program lines go too, refused once something of it is hung.
+-- Returns 1 done, 2 refused.
+CREATE PROCEDURE paGuiaCargar_Del(IN pId INT, IN pBorrado INT)
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    SELECT Id_Guia INTO vGuia FROM TBL_GUIA_DETALLE WHERE Id = pId AND Borrado = 0;
+    IF vGuia IS NULL OR pBorrado NOT IN (1, 2) THEN
+        SELECT 2 AS Resultado;
+    ELSEIF pBorrado = 1 AND EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE pd
+                                      JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+                                     WHERE pd.Id_GuiaDet = pId) THEN
+        SELECT 2 AS Resultado;
+    ELSEIF pBorrado = 2 AND EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE
+                                     WHERE Id_GuiaDet = pId AND (CANT_COLGADO > 0 OR CANT_DESCOLGADO > 0)) THEN
+        SELECT 2 AS Resultado;
+    ELSE
+        DELETE FROM TBL_PROGRAMA_DETALLE WHERE Id_GuiaDet = pId;
+        DELETE FROM TBL_ORDEN_TRABAJO_DETALLE WHERE Id_GuiaDet = pId;
+        UPDATE TBL_GUIA_DETALLE SET Borrado = pBorrado, Fecha_Mod = NOW() WHERE Id = pId;
+        CALL paGuiaEstado_Act(vGuia);
+        SELECT 1 AS Resultado;
+    END IF;
+END$$
+
+-- Voids a guide: >0 done (also when already void); -1 refused (it has a work order or programmed lines);
+-- 0 no such guide.
+CREATE PROCEDURE paGuiaAnulada_Del(IN pId INT, IN pUid INT)
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pId) THEN
+        SELECT 0 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pId AND Anulada = 1) THEN
+        SELECT pId AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id_GUIA = pId)
+        OR EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE pd
+                     JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+                    WHERE pd.Id_Guia = pId) THEN
+        SELECT -1 AS Resultado;
+    ELSE
+        UPDATE TBL_GUIA_ENCABEZADO SET Anulada = b'1', Id_Usuario = pUid, Fecha_Mod = NOW() WHERE Id = pId;
+        CALL paGuiaEstado_Act(pId);
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Guide query: filter 'Where ...' in SQL Server syntax or ''. Voided guides are left out.
+-- Pendiente = quantity still to program.
+CREATE PROCEDURE paGuiaCons_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_GUIA_ENCABEZADO.Id, TBL_CLIENTES.RUT AS Rut, TBL_CLIENTES.RAZON_SOCIAL AS Razon_Social, ',
+        'TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_GUIA_ENCABEZADO.FECHA AS Fecha, TBL_GUIA_ENCABEZADO.DOC_REFERENCIA, ',
+        'TBL_GUIA_ENCABEZADO.FEC_COMPROMISO AS Fec_Compromiso, fnEstadoGuia(TBL_GUIA_ENCABEZADO.ESTADO_GUIA) AS Estado, ',
+        'TBL_GUIA_ENCABEZADO.TOTAL AS Total, ',
+        'CAST((SELECT COALESCE(SUM(d.CANTIDAD - d.CANT_PROGRAMADA), 0) FROM TBL_GUIA_DETALLE d ',
+        'WHERE d.Id_Guia = TBL_GUIA_ENCABEZADO.Id AND d.Borrado = 0) AS DECIMAL(18,0)) AS Pendiente ',
+        'FROM TBL_GUIA_ENCABEZADO INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 ',
+        fnFiltro(pFiltro), ' ORDER BY TBL_GUIA_ENCABEZADO.NRO_GUIA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- Filler of the guide-query report (only in a function the program never calls): the report reads the
+-- tables itself, so this returns how many guides the filter gives.
+CREATE PROCEDURE paGuiaConsRpt_Ins(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT COUNT(*) INTO @paCuenta FROM TBL_GUIA_ENCABEZADO INNER JOIN TBL_CLIENTES ',
+        'ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente AND TBL_GUIA_ENCABEZADO.Anulada = 0 ', fnFiltro(pFiltro));
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+    SELECT @paCuenta AS Resultado;
+END$$
+
+-- Guide help: 0 NRO_GUIA, 1 Nombre_Fantasia, 2 DOC_REFERENCIA. Filter may be missing (NULL).
+CREATE PROCEDURE paAyudaGuia_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_CLIENTES.Nombre_Fantasia, TBL_GUIA_ENCABEZADO.DOC_REFERENCIA ',
+        'FROM TBL_GUIA_ENCABEZADO INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 ',
+        fnFiltro(pFiltro), ' ORDER BY TBL_GUIA_ENCABEZADO.NRO_GUIA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+DELIMITER ;
+
+DELIMITER $$
+
+-- ============================================================ guide reports (db.md 2.K)
+-- Filters: RUT bounds without check digit, guide numbers, 'yyyyMMdd' dates; 0, '0' or '' = open.
+CREATE PROCEDURE paGuiaCons_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(50), IN pGuiaInicio INT, IN pGuiaFin INT,
+    IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
+    IN pEstado INT)
+BEGIN
+    SELECT c.RUT, c.RAZON_SOCIAL, g.NRO_GUIA, g.FECHA, g.DOC_REFERENCIA, g.FEC_COMPROMISO, g.TOTAL,
+           fnEstadoGuia(g.ESTADO_GUIA) AS Estado,
+           CAST((SELECT COALESCE(SUM(d.CANTIDAD - d.CANT_PROGRAMADA), 0) FROM TBL_GUIA_DETALLE d
+                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR) AS Pendiente,
+           (SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
+             WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS Servicio
+      FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+     WHERE g.Anulada = 0
+       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
+       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) <= pRutHasta)
+       AND (COALESCE(pGuiaInicio, 0) = 0 OR g.NRO_GUIA >= pGuiaInicio)
+       AND (COALESCE(pGuiaFin, 0) = 0 OR g.NRO_GUIA <= pGuiaFin)
+       AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)
+       AND (COALESCE(pFechaFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') <= pFechaFinal)
+       AND (COALESCE(pFechaComInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') >= pFechaComInicio)
+       AND (COALESCE(pFechaComFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') <= pFechaComFinal)
+       AND (COALESCE(pEstado, 0) = 0 OR g.ESTADO_GUIA = pEstado)
+     ORDER BY g.NRO_GUIA;
+END$$
+
+-- Printed guide(s) with their lines; same filters as paGuiaCons_rpt.
+CREATE PROCEDURE paGuiaCargar_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(50), IN pGuiaInicio INT, IN pGuiaFin INT,
+    IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
+    IN pEstado INT)
+BEGIN
+    SELECT g.NRO_GUIA, g.FECHA, g.FEC_COMPROMISO, g.DOC_REFERENCIA, c.RUT, c.RAZON_SOCIAL, g.GLOSA AS Glosa, g.TOTAL,
+           d.LINEA, d.COD_COMP, d.DESCRIPCION, d.CANTIDAD, d.SERVICIO AS servicio
+      FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      JOIN TBL_GUIA_DETALLE d ON d.Id_Guia = g.Id AND d.Borrado = 0
+     WHERE g.Anulada = 0
+       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
+       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) <= pRutHasta)
+       AND (COALESCE(pGuiaInicio, 0) = 0 OR g.NRO_GUIA >= pGuiaInicio)
+       AND (COALESCE(pGuiaFin, 0) = 0 OR g.NRO_GUIA <= pGuiaFin)
+       AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)
+       AND (COALESCE(pFechaFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') <= pFechaFinal)
+       AND (COALESCE(pFechaComInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') >= pFechaComInicio)
+       AND (COALESCE(pFechaComFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') <= pFechaComFinal)
+       AND (COALESCE(pEstado, 0) = 0 OR g.ESTADO_GUIA = pEstado)
+     ORDER BY g.NRO_GUIA, d.LINEA, d.Id;
+END$$
+
+-- ============================================================ work orders (db.md 2.D)
+CREATE PROCEDURE paOTMaximo_Sel()
+BEGIN
+    SELECT MAX(Nro_Orden) AS n_mayor FROM TBL_ORDEN_TRABAJO;
+END$$
+
+-- By guide NUMBER (voided guides are not found): header with the client's data, then the guide lines.
+CREATE PROCEDURE paOrdenTrabajo_Sel(IN pNroGuia DECIMAL(18,0))
+BEGIN
+    SELECT c.RAZON_SOCIAL, g.TOTAL, c.RUT, g.NRO_GUIA, c.DIRECCION, c.TELEFONO, c.CONTACTO, g.FECHA, g.FEC_COMPROMISO,
+           c.P_NORMAL AS P_Normal, c.P_EXPRESS AS P_Express, g.DOC_REFERENCIA, g.GLOSA, g.Id
+      FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+     WHERE g.NRO_GUIA = pNroGuia AND g.Anulada = 0;
+    SELECT d.Id, d.CANTIDAD, d.COD_COMP, d.DESCRIPCION, 0 AS Precio
+      FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
+     WHERE g.NRO_GUIA = pNroGuia AND g.Anulada = 0 AND d.Borrado = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- By OT Id: header, then the OT lines (Id = OT-line Id).
+CREATE PROCEDURE paOrdenTrabajoCons_Sel(IN pId INT)
+BEGIN
+    SELECT c.RAZON_SOCIAL, g.TOTAL, c.RUT, g.NRO_GUIA, o.Nro_Orden AS NRO_Orden, c.DIRECCION, c.TELEFONO, c.CONTACTO,
+           g.FECHA, g.FEC_COMPROMISO, c.P_NORMAL AS P_Normal, c.P_EXPRESS AS P_Express, o.Facturar, o.FacturarRut,
+           o.TipoServicio, o.Contado, o.Documentado, o.CtaCte, o.Despachar, o.Valor_Flete, o.DireccionFlete,
+           o.Observacion, o.ValorAd1, o.ValorAd2, o.ValorAd3, o.Id_Vendedor, g.DOC_REFERENCIA, o.Id
+      FROM TBL_ORDEN_TRABAJO o JOIN TBL_GUIA_ENCABEZADO g ON g.Id = o.Id_GUIA
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+     WHERE o.Id = pId;
+    SELECT od.Id, d.CANTIDAD, d.COD_COMP, d.DESCRIPCION, od.Precio
+      FROM TBL_ORDEN_TRABAJO_DETALLE od JOIN TBL_GUIA_DETALLE d ON d.Id = od.Id_GuiaDet
+     WHERE od.Id_OT = pId AND d.Borrado = 0
+     ORDER BY d.LINEA, d.Id;
+END$$
+
+-- >0 new OT Id (number = highest + 1); 0 the guide already has an OT; -1 no such guide or guide voided.
+CREATE PROCEDURE paOrdenTrabajo_ins(IN pId INT, IN pIdGuia INT, IN pFacturar VARCHAR(100), IN pFacturarRut VARCHAR(12),
+    IN pTipoServicio SMALLINT, IN pContado VARCHAR(50), IN pDocumentado VARCHAR(50), IN pCtaCte VARCHAR(50),
+    IN pDespachar SMALLINT, IN pValorFlete INT, IN pDireccionFlete VARCHAR(150), IN pObservacion VARCHAR(255),
+    IN pValorAd1 INT, IN pValorAd2 INT, IN pValorAd3 INT, IN pUid INT, IN pIdVendedor INT)
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_GUIA_ENCABEZADO WHERE Id = pIdGuia AND Anulada = 0) THEN
+        SELECT -1 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id_GUIA = pIdGuia) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        INSERT INTO TBL_ORDEN_TRABAJO (Nro_Orden, Id_GUIA, FechaOT, Facturar, FacturarRut, TipoServicio, Contado, Documentado,
+               CtaCte, Despachar, Valor_Flete, DireccionFlete, Observacion, ValorAd1, ValorAd2, ValorAd3, Id_Vendedor,
+               Id_Usuario, Fecha_Mod)
+        SELECT COALESCE(MAX(Nro_Orden), 0) + 1, pIdGuia, NOW(), pFacturar, pFacturarRut, COALESCE(pTipoServicio, 0),
+               pContado, pDocumentado, pCtaCte, COALESCE(pDespachar, 0), COALESCE(pValorFlete, 0), pDireccionFlete,
+               pObservacion, COALESCE(pValorAd1, 0), COALESCE(pValorAd2, 0), COALESCE(pValorAd3, 0), pIdVendedor, pUid, NOW()
+          FROM TBL_ORDEN_TRABAJO;
+        SELECT LAST_INSERT_ID() AS Resultado;
+    END IF;
+END$$
+
+-- >0 OT Id; 0 no such OT. The service type is also the priority of the OT's lines.
+CREATE PROCEDURE paOrdenTrabajo_Upd(IN pId INT, IN pFacturar VARCHAR(100), IN pFacturarRut VARCHAR(12),
+    IN pTipoServicio SMALLINT, IN pContado VARCHAR(50), IN pDocumentado VARCHAR(50), IN pCtaCte VARCHAR(50),
+    IN pDespachar SMALLINT, IN pValorFlete INT, IN pDireccionFlete VARCHAR(150), IN pObservacion VARCHAR(255),
+    IN pValorAd1 INT, IN pValorAd2 INT, IN pValorAd3 INT, IN pUid INT, IN pIdVendedor INT)
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id = pId) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        UPDATE TBL_ORDEN_TRABAJO
+           SET Facturar = pFacturar, FacturarRut = pFacturarRut, TipoServicio = COALESCE(pTipoServicio, 0),
+               Contado = pContado, Documentado = pDocumentado, CtaCte = pCtaCte, Despachar = COALESCE(pDespachar, 0),
+               Valor_Flete = COALESCE(pValorFlete, 0), DireccionFlete = pDireccionFlete, Observacion = pObservacion,
+               ValorAd1 = COALESCE(pValorAd1, 0), ValorAd2 = COALESCE(pValorAd2, 0), ValorAd3 = COALESCE(pValorAd3, 0),
+               Id_Vendedor = pIdVendedor, Id_Usuario = pUid, Fecha_Mod = NOW()
+         WHERE Id = pId;
+        UPDATE TBL_ORDEN_TRABAJO_DETALLE SET Prioridad = COALESCE(pTipoServicio, 0) WHERE Id_OT = pId;
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- One priced guide line of an OT (a second call for the same line updates it).
+CREATE PROCEDURE paOrdenTrabajoDet_ins(IN pIdGuiaDet INT, IN pIdOT INT, IN pPrecio INT, IN pPrioridad SMALLINT, IN pUid INT)
+BEGIN
+    DECLARE vId INT DEFAULT NULL;
+    IF NOT EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id = pIdOT)
+       OR NOT EXISTS (SELECT 1 FROM TBL_GUIA_DETALLE d JOIN TBL_ORDEN_TRABAJO o ON o.Id_GUIA = d.Id_Guia
+                       WHERE d.Id = pIdGuiaDet AND o.Id = pIdOT AND d.Borrado = 0) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        SELECT Id INTO vId FROM TBL_ORDEN_TRABAJO_DETALLE WHERE Id_OT = pIdOT AND Id_GuiaDet = pIdGuiaDet LIMIT 1;
+        IF vId IS NULL THEN
+            INSERT INTO TBL_ORDEN_TRABAJO_DETALLE (Id_OT, Id_GuiaDet, Precio, Prioridad, Id_Usuario, Fecha_Mod)
+            VALUES (pIdOT, pIdGuiaDet, COALESCE(pPrecio, 0), COALESCE(pPrioridad, 0), pUid, NOW());
+            SET vId = LAST_INSERT_ID();
+        ELSE
+            UPDATE TBL_ORDEN_TRABAJO_DETALLE SET Precio = COALESCE(pPrecio, 0), Prioridad = COALESCE(pPrioridad, 0),
+                   Id_Usuario = pUid, Fecha_Mod = NOW() WHERE Id = vId;
+        END IF;
+        SELECT vId AS Resultado;
+    END IF;
+END$$
+
+CREATE PROCEDURE paOrdenTrabajoDet_Upd(IN pId INT, IN pPrecio INT, IN pUid INT)
+BEGIN
+    UPDATE TBL_ORDEN_TRABAJO_DETALLE SET Precio = COALESCE(pPrecio, 0), Id_Usuario = pUid, Fecha_Mod = NOW() WHERE Id = pId;
+    SELECT IF(EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO_DETALLE WHERE Id = pId), pId, 0) AS Resultado;
+END$$
+
+-- OT help: 0 ID (OT Id), 1 NRO_GUIA (shows the OT number), 2 Nombre_Fantasia, 3 DOC_REFERENCIA.
+CREATE PROCEDURE paAyudaOT_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_ORDEN_TRABAJO.Id AS ID, TBL_ORDEN_TRABAJO.Nro_Orden AS NRO_GUIA, TBL_CLIENTES.Nombre_Fantasia, ',
+        'TBL_GUIA_ENCABEZADO.DOC_REFERENCIA ',
+        'FROM TBL_ORDEN_TRABAJO INNER JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_ORDEN_TRABAJO.Id_GUIA ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 ',
+        'INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        fnFiltro(pFiltro), ' ORDER BY TBL_ORDEN_TRABAJO.Nro_Orden');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- OT query, one row per OT line: OT numbers as text ('' = open), estado = service index + 1 (0 = all),
+-- OT dates 'yyyyMMdd' inclusive.
+CREATE PROCEDURE paConsOT_Sel(IN pOTDesde VARCHAR(20), IN pOTHasta VARCHAR(20), IN pEstado INT,
+    IN pFechaDesde VARCHAR(10), IN pFechaHasta VARCHAR(10))
+BEGIN
+    SELECT o.Id, o.Nro_Orden, c.RAZON_SOCIAL AS Razon_Social, o.FechaOT AS Fecha, g.NRO_GUIA, d.DESCRIPCION,
+           g.DOC_REFERENCIA, od.Precio
+      FROM TBL_ORDEN_TRABAJO o JOIN TBL_GUIA_ENCABEZADO g ON g.Id = o.Id_GUIA AND g.Anulada = 0
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      JOIN TBL_ORDEN_TRABAJO_DETALLE od ON od.Id_OT = o.Id
+      JOIN TBL_GUIA_DETALLE d ON d.Id = od.Id_GuiaDet AND d.Borrado = 0
+     WHERE (TRIM(COALESCE(pOTDesde, '')) = '' OR o.Nro_Orden >= CAST(pOTDesde AS SIGNED))
+       AND (TRIM(COALESCE(pOTHasta, '')) = '' OR o.Nro_Orden <= CAST(pOTHasta AS SIGNED))
+       AND (COALESCE(pEstado, 0) = 0 OR o.TipoServicio = pEstado - 1)
+       AND (COALESCE(pFechaDesde, '') IN ('', '0') OR DATE_FORMAT(o.FechaOT, '%Y%m%d') >= pFechaDesde)
+       AND (COALESCE(pFechaHasta, '') IN ('', '0') OR DATE_FORMAT(o.FechaOT, '%Y%m%d') <= pFechaHasta)
+     ORDER BY o.Nro_Orden, d.LINEA, d.Id;
+END$$
+
+-- Refills the report scratch with the rows paConsOT_Sel gives for the same filters; returns their count.
+CREATE PROCEDURE paConsOT_rpt_ins(IN pOTDesde VARCHAR(20), IN pOTHasta VARCHAR(20), IN pEstado INT,
+    IN pFechaDesde VARCHAR(10), IN pFechaHasta VARCHAR(10))
+BEGIN
+    DELETE FROM TBL_TMP_CONS_OT;
+    INSERT INTO TBL_TMP_CONS_OT (Nro_Orden, RAZON_SOCIAL, Fecha, NRO_GUIA, DESCRIPCION, DOC_REFERENCIA, Precio)
+    SELECT o.Nro_Orden, c.RAZON_SOCIAL, o.FechaOT, g.NRO_GUIA, d.DESCRIPCION, g.DOC_REFERENCIA, od.Precio
+      FROM TBL_ORDEN_TRABAJO o JOIN TBL_GUIA_ENCABEZADO g ON g.Id = o.Id_GUIA AND g.Anulada = 0
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      JOIN TBL_ORDEN_TRABAJO_DETALLE od ON od.Id_OT = o.Id
+      JOIN TBL_GUIA_DETALLE d ON d.Id = od.Id_GuiaDet AND d.Borrado = 0
+     WHERE (TRIM(COALESCE(pOTDesde, '')) = '' OR o.Nro_Orden >= CAST(pOTDesde AS SIGNED))
+       AND (TRIM(COALESCE(pOTHasta, '')) = '' OR o.Nro_Orden <= CAST(pOTHasta AS SIGNED))
+       AND (COALESCE(pEstado, 0) = 0 OR o.TipoServicio = pEstado - 1)
+       AND (COALESCE(pFechaDesde, '') IN ('', '0') OR DATE_FORMAT(o.FechaOT, '%Y%m%d') >= pFechaDesde)
+       AND (COALESCE(pFechaHasta, '') IN ('', '0') OR DATE_FORMAT(o.FechaOT, '%Y%m%d') <= pFechaHasta)
+     ORDER BY o.Nro_Orden, d.LINEA, d.Id;
+    SELECT ROW_COUNT() AS Resultado;
+END$$
+
+CREATE PROCEDURE paConsOT_rpt()
+BEGIN
+    SELECT Nro_Orden, RAZON_SOCIAL, Fecha, NRO_GUIA, DESCRIPCION, DOC_REFERENCIA, Precio FROM TBL_TMP_CONS_OT ORDER BY Id;
+END$$
+
+-- Voids an OT (removed, so its guide is offered for a new OT): >0 done; -1 refused, the guide is already in
+-- a program; 0 no such OT.
+CREATE PROCEDURE paConsOT_Del(IN pId INT, IN pUid INT)
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    SELECT Id_GUIA INTO vGuia FROM TBL_ORDEN_TRABAJO WHERE Id = pId;
+    IF vGuia IS NULL THEN
+        SELECT 0 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE pd
+                     JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+                    WHERE pd.Id_Guia = vGuia) THEN
+        SELECT -1 AS Resultado;
+    ELSE
+        DELETE FROM TBL_ORDEN_TRABAJO_DETALLE WHERE Id_OT = pId;
+        DELETE FROM TBL_ORDEN_TRABAJO WHERE Id = pId;
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Work order print: filter ' WHERE ...' in SQL Server syntax on TBL_GUIA_ENCABEZADO; one row per OT line.
+CREATE PROCEDURE paOrdenTrabajo_Rpt(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_GUIA_ENCABEZADO.FECHA, TBL_CLIENTES.RUT, TBL_CLIENTES.RAZON_SOCIAL, ',
+        'TBL_GUIA_ENCABEZADO.FEC_COMPROMISO, TBL_GUIA_ENCABEZADO.TOTAL, TBL_CLIENTES.DIRECCION, TBL_CLIENTES.TELEFONO, ',
+        'TBL_CLIENTES.CONTACTO, TBL_ORDEN_TRABAJO.Nro_Orden, TBL_ORDEN_TRABAJO.FechaOT, TBL_ORDEN_TRABAJO.Facturar, ',
+        'TBL_ORDEN_TRABAJO.FacturarRut, TBL_ORDEN_TRABAJO.TipoServicio, TBL_ORDEN_TRABAJO.Contado, ',
+        'TBL_ORDEN_TRABAJO.Documentado, TBL_ORDEN_TRABAJO.CtaCte, TBL_ORDEN_TRABAJO.Despachar, ',
+        'TBL_ORDEN_TRABAJO.Valor_Flete, TBL_ORDEN_TRABAJO.DireccionFlete, TBL_ORDEN_TRABAJO.Observacion, ',
+        'TBL_ORDEN_TRABAJO.ValorAd1, TBL_ORDEN_TRABAJO.ValorAd2, TBL_ORDEN_TRABAJO.ValorAd3, ',
+        'TBL_ORDEN_TRABAJO_DETALLE.Precio, TBL_GUIA_DETALLE.DESCRIPCION, TBL_CLIENTES.FAX, TBL_GUIA_DETALLE.CANTIDAD, ',
+        'TBL_VENDEDOR.Descripcion AS Vendedor ',
+        'FROM TBL_ORDEN_TRABAJO INNER JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_ORDEN_TRABAJO.Id_GUIA ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 ',
+        'INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        'INNER JOIN TBL_ORDEN_TRABAJO_DETALLE ON TBL_ORDEN_TRABAJO_DETALLE.Id_OT = TBL_ORDEN_TRABAJO.Id ',
+        'INNER JOIN TBL_GUIA_DETALLE ON TBL_GUIA_DETALLE.Id = TBL_ORDEN_TRABAJO_DETALLE.Id_GuiaDet ',
+        'AND TBL_GUIA_DETALLE.Borrado = 0 ',
+        'LEFT JOIN TBL_VENDEDOR ON TBL_VENDEDOR.Id = TBL_ORDEN_TRABAJO.Id_Vendedor ',
+        fnFiltro(pFiltro), ' ORDER BY TBL_ORDEN_TRABAJO.Nro_Orden, TBL_GUIA_DETALLE.LINEA, TBL_GUIA_DETALLE.Id');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+DELIMITER ;
