@@ -627,3 +627,243 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ============================================================ invoicing data (db.md 2.M)
+-- Client by code or RUT (exactly one row expected).
+CREATE PROCEDURE paFacturaDatosCliente_Sel(IN pCodRut VARCHAR(20))
+BEGIN
+    SELECT c.RAZON_SOCIAL, c.DIRECCION AS direccion, cm.Comuna, c.Giro, cv.Descripcion AS venta,
+           v.Descripcion AS vandedor, c.Id, COALESCE(c.COND_VENTA, 0) AS COND_VENTA, COALESCE(v.Codigo, 0) AS cod_Vendedor
+      FROM TBL_CLIENTES c
+      LEFT JOIN TBL_COMUNA cm ON cm.Id = c.COMUNA
+      LEFT JOIN TBL_COND_VENTA cv ON cv.Id = c.COND_VENTA
+      LEFT JOIN TBL_VENDEDOR v ON v.Id = c.VENDEDOR
+     WHERE c.Eliminado = 0 AND (c.CODIGO = TRIM(pCodRut) OR c.RUT = TRIM(pCodRut));
+END$$
+
+-- Billable lines of a client: the priced lines of the work orders of its guides (not voided).
+-- Id_PrgDetalle = OT-line Id, Id_servicio = OT service index (0 Normal, 1 Preferencial, 2 Express).
+CREATE PROCEDURE paFacturaDetalle_Sel(IN pIdCliente INT)
+BEGIN
+    SELECT 0 AS marca, d.CANTIDAD AS Cantidad, g.NRO_GUIA, d.COD_COMP, d.DESCRIPCION AS Descripcion, od.Precio,
+           CAST(d.CANTIDAD * od.Precio AS DECIMAL(18,0)) AS Total, d.SERVICIO AS Servicio, od.Id AS Id_PrgDetalle,
+           od.Prioridad AS Id_servicio
+      FROM TBL_ORDEN_TRABAJO o JOIN TBL_GUIA_ENCABEZADO g ON g.Id = o.Id_GUIA AND g.Anulada = 0
+      JOIN TBL_ORDEN_TRABAJO_DETALLE od ON od.Id_OT = o.Id
+      JOIN TBL_GUIA_DETALLE d ON d.Id = od.Id_GuiaDet AND d.Borrado = 0
+     WHERE g.Id_Cliente = pIdCliente AND od.Precio <> 0
+     ORDER BY g.NRO_GUIA, d.LINEA, d.Id;
+END$$
+
+-- ============================================================ programs (db.md 2.E)
+-- Two result sets: the guide lines with quantity still to program of the guides dated in the range
+-- ('yyyyMMdd', inclusive), and the last program number (Nro, NULL when none).
+CREATE PROCEDURE paPrograma_Sel(IN pFechaInicio VARCHAR(10), IN pFechaTermino VARCHAR(10))
+BEGIN
+    SELECT g.Id, CAST(NULL AS SIGNED) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, d.LINEA AS Linea,
+           d.COD_COMP, d.DESCRIPCION AS Descripcion, g.DOC_REFERENCIA, g.FEC_COMPROMISO,
+           fnGuiaDetPendiente(d.Id) AS TOTAL_Prg, g.Id_Cliente, d.Id_Producto, d.CANTIDAD AS TOTAL_Guia,
+           COALESCE(ELT(COALESCE(od.Prioridad, o.TipoServicio) + 1, 'N', 'P', 'E'), '') AS Prioridad,
+           d.Id AS Id_Det, '' AS Comentario, d.SERVICIO AS Servicio
+      FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      LEFT JOIN TBL_ORDEN_TRABAJO o ON o.Id_GUIA = g.Id
+      LEFT JOIN TBL_ORDEN_TRABAJO_DETALLE od ON od.Id_OT = o.Id AND od.Id_GuiaDet = d.Id
+     WHERE d.Borrado = 0
+       AND DATE_FORMAT(g.FECHA, '%Y%m%d') BETWEEN pFechaInicio AND pFechaTermino
+       AND fnGuiaDetPendiente(d.Id) > 0
+     ORDER BY g.FECHA, g.NRO_GUIA, d.LINEA, d.Id;
+    SELECT MAX(NRO_PROGRAMA) AS Nro FROM TBL_PROGRAMA_ENCABEZADO;
+END$$
+
+-- >0 new program Id; 0 the number exists.
+CREATE PROCEDURE paPrograma_Ins(IN pId INT, IN pNroPrograma DECIMAL(18,0), IN pFInicio VARCHAR(30), IN pFTermino VARCHAR(30),
+    IN pTurno INT, IN pUid INT, IN pFecha VARCHAR(30))
+BEGIN
+    IF EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE NRO_PROGRAMA = pNroPrograma) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        INSERT INTO TBL_PROGRAMA_ENCABEZADO (NRO_PROGRAMA, FECHA, F_INICIO, F_TERMINO, Turno, Id_Usuario, Fecha_Mod)
+        VALUES (pNroPrograma, fnFecha(pFecha), fnFecha(pFInicio), fnFecha(pFTermino), pTurno, pUid, NOW());
+        SELECT LAST_INSERT_ID() AS Resultado;
+    END IF;
+END$$
+
+-- One ticked guide line into a program: >0 program-line Id; 0 refused (no such program/line, or the quantity
+-- is not between 1 and what the line still has to program). Keeps the guide's state.
+CREATE PROCEDURE paProgramaDet_Ins(IN pId INT, IN pIdPrograma INT, IN pIdGuiaDet INT, IN pIdCliente INT, IN pIdProducto INT,
+    IN pCantidad DECIMAL(18,0), IN pLinea INT, IN pFechaPrograma VARCHAR(30), IN pUid INT, IN pCantidadCoinciden INT,
+    IN pPrioridad SMALLINT, IN pIdGuia INT, IN pCodComp VARCHAR(20), IN pDescripcion VARCHAR(100), IN pComentario VARCHAR(50))
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    SELECT Id_Guia INTO vGuia FROM TBL_GUIA_DETALLE WHERE Id = pIdGuiaDet;
+    IF vGuia IS NULL OR NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Id = pIdPrograma AND Borrado = 0)
+       OR COALESCE(pCantidad, 0) <= 0 OR pCantidad > fnGuiaDetPendiente(pIdGuiaDet) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        INSERT INTO TBL_PROGRAMA_DETALLE (Id_Programa, Id_Guia, Id_GuiaDet, Id_Cliente, Id_Producto, LINEA, COD_COMP,
+               DESCRIPCION, CANTIDAD, CantidadCoinciden, Prioridad, Fecha_Programa, Glosa, Id_Usuario, Fecha_Mod)
+        VALUES (pIdPrograma, vGuia, pIdGuiaDet, pIdCliente, pIdProducto, pLinea, pCodComp, pDescripcion, pCantidad,
+                IF(pCantidadCoinciden = 1, b'1', b'0'), COALESCE(pPrioridad, -1), fnFecha(pFechaPrograma), pComentario,
+                pUid, NOW());
+        SELECT LAST_INSERT_ID() INTO @paPrgDet_Id;
+        CALL paGuiaEstado_Act(vGuia);
+        SELECT @paPrgDet_Id AS Resultado;
+    END IF;
+END$$
+
+-- Lines of a program by NUMBER, read by position: 13 holds the program header Id, 14 the shift Id,
+-- 17 the program date.
+CREATE PROCEDURE paConsPrograma_Sel(IN pNroPrograma DECIMAL(18,0))
+BEGIN
+    SELECT pd.Id, CAST(0 AS SIGNED) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, pd.LINEA AS Linea,
+           pd.COD_COMP, pd.DESCRIPCION AS Descripcion, g.DOC_REFERENCIA, pd.Fecha_Programa AS FEC_COMPROMISO,
+           pd.CANTIDAD AS TOTAL, pd.Id_Cliente, pd.Id_Producto, pe.Id AS Id_ProgDet, pe.Turno, pd.CANT_COLGADO,
+           COALESCE(pd.Glosa, '') AS Glosa, pe.FECHA AS Fecha_Prg, d.SERVICIO AS Servicio
+      FROM TBL_PROGRAMA_ENCABEZADO pe JOIN TBL_PROGRAMA_DETALLE pd ON pd.Id_Programa = pe.Id
+      LEFT JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = pd.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = pd.Id_Cliente
+     WHERE pe.NRO_PROGRAMA = pNroPrograma AND pe.Borrado = 0
+     ORDER BY g.NRO_GUIA, pd.LINEA, pd.Id;
+END$$
+
+-- Shift and date of a program: >0 program Id; 0 no such program.
+CREATE PROCEDURE paPrograma_Upd(IN pId INT, IN pTurno INT, IN pUid INT, IN pFecha VARCHAR(30))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Id = pId AND Borrado = 0) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        UPDATE TBL_PROGRAMA_ENCABEZADO SET Turno = pTurno, FECHA = COALESCE(fnFecha(pFecha), FECHA), Id_Usuario = pUid,
+               Fecha_Mod = NOW() WHERE Id = pId;
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Operacion 1 removes a program line (id): >0 done; -1 refused, something of it is already hung; 0 not found.
+-- The guide line gets its quantity back as pending.
+CREATE PROCEDURE paConsPrograma_Upd(IN pId INT, IN pNroPrograma DECIMAL(18,0), IN pNroGuia DECIMAL(18,0), IN pLinea INT,
+    IN pUid INT, IN pOperacion INT)
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    SELECT pd.Id_Guia INTO vGuia FROM TBL_PROGRAMA_DETALLE pd
+      JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+     WHERE pd.Id = pId;
+    IF vGuia IS NULL OR pOperacion <> 1 THEN
+        SELECT 0 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE WHERE Id = pId AND (CANT_COLGADO > 0 OR CANT_DESCOLGADO > 0)) THEN
+        SELECT -1 AS Resultado;
+    ELSE
+        DELETE FROM TBL_PROGRAMA_DETALLE WHERE Id = pId;
+        CALL paGuiaEstado_Act(vGuia);
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Corrects a program line: quantity (not below what is hung, not above what the guide line allows),
+-- commitment date and comment. The caller sends 0 for Linea/CantidadCoinciden and the quantity again in
+-- the Id_Guia slot; those three are not used. >0 line Id; 0 refused.
+CREATE PROCEDURE paProgramaDet_Upd(IN pId INT, IN pCantidad DECIMAL(18,0), IN pLinea INT, IN pUid INT,
+    IN pCantidadCoinciden INT, IN pIdGuia INT, IN pGlosa VARCHAR(50), IN pFecha VARCHAR(30))
+BEGIN
+    DECLARE vGuia INT DEFAULT NULL;
+    DECLARE vGuiaDet INT DEFAULT NULL;
+    DECLARE vCantidad DECIMAL(18,0);
+    DECLARE vColgado DECIMAL(18,0);
+    SELECT pd.Id_Guia, pd.Id_GuiaDet, pd.CANTIDAD, pd.CANT_COLGADO INTO vGuia, vGuiaDet, vCantidad, vColgado
+      FROM TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+     WHERE pd.Id = pId;
+    IF vGuia IS NULL OR COALESCE(pCantidad, 0) <= 0 OR pCantidad < vColgado
+       OR pCantidad > vCantidad + fnGuiaDetPendiente(vGuiaDet) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        UPDATE TBL_PROGRAMA_DETALLE pd JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
+           SET pd.CANTIDAD = pCantidad, pd.CantidadCoinciden = IF(pCantidad = d.CANTIDAD, b'1', b'0'),
+               pd.Fecha_Programa = COALESCE(fnFecha(pFecha), pd.Fecha_Programa), pd.Glosa = pGlosa,
+               pd.Id_Usuario = pUid, pd.Fecha_Mod = NOW()
+         WHERE pd.Id = pId;
+        CALL paGuiaEstado_Act(vGuia);
+        SELECT pId AS Resultado;
+    END IF;
+END$$
+
+-- Deletes a program by NUMBER: >0 done (its lines go, the guides get their quantities back);
+-- -1 no program with that number; -2 already deleted; 0 refused, something is hung.
+CREATE PROCEDURE paProgramaDel_Del(IN pNroPrograma DECIMAL(18,0), IN pUid INT)
+BEGIN
+    DECLARE vId INT DEFAULT NULL;
+    DECLARE vBorrado INT DEFAULT 0;
+    SELECT Id, Borrado + 0 INTO vId, vBorrado FROM TBL_PROGRAMA_ENCABEZADO WHERE NRO_PROGRAMA = pNroPrograma;
+    IF vId IS NULL THEN
+        SELECT -1 AS Resultado;
+    ELSEIF vBorrado = 1 THEN
+        SELECT -2 AS Resultado;
+    ELSEIF EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE WHERE Id_Programa = vId AND (CANT_COLGADO > 0 OR CANT_DESCOLGADO > 0)) THEN
+        SELECT 0 AS Resultado;
+    ELSE
+        CREATE TEMPORARY TABLE IF NOT EXISTS tmpPrgGuias (Id_Guia INT);
+        DELETE FROM tmpPrgGuias;
+        INSERT INTO tmpPrgGuias SELECT DISTINCT Id_Guia FROM TBL_PROGRAMA_DETALLE WHERE Id_Programa = vId;
+        DELETE FROM TBL_PROGRAMA_DETALLE WHERE Id_Programa = vId;
+        UPDATE TBL_PROGRAMA_ENCABEZADO SET Borrado = b'1', Id_Usuario = pUid, Fecha_Mod = NOW() WHERE Id = vId;
+        BEGIN
+            DECLARE vFin INT DEFAULT 0;
+            DECLARE vGuia INT;
+            DECLARE cur CURSOR FOR SELECT Id_Guia FROM tmpPrgGuias;
+            DECLARE CONTINUE HANDLER FOR NOT FOUND SET vFin = 1;
+            OPEN cur;
+            lazo: LOOP
+                FETCH cur INTO vGuia;
+                IF vFin = 1 THEN LEAVE lazo; END IF;
+                CALL paGuiaEstado_Act(vGuia);
+            END LOOP;
+            CLOSE cur;
+        END;
+        DROP TEMPORARY TABLE tmpPrgGuias;
+        SELECT vId AS Resultado;
+    END IF;
+END$$
+
+-- Program help: filter 'Where Nro_Programa>=N and CONVERT(CHAR(10),Fecha,112) <= ...'.
+CREATE PROCEDURE paAyudaPrograma_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT('SELECT NRO_PROGRAMA, Fecha FROM (SELECT NRO_PROGRAMA, FECHA AS Fecha ',
+        'FROM TBL_PROGRAMA_ENCABEZADO WHERE Borrado = 0) AS t ', fnFiltro(pFiltro), ' ORDER BY NRO_PROGRAMA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- Programmed vs hung: filter on TBL_PROGRAMA_ENCABEZADO (number, date); difrencia 1 = only lines not fully hung.
+CREATE PROCEDURE paProgramaColgado_Sel(IN pFiltro TEXT, IN pDiferencia INT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT * FROM (SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_CLIENTES.Nombre_Fantasia, ',
+        'TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROGRAMA_DETALLE.DESCRIPCION AS Descripcion, TBL_PROGRAMA_DETALLE.CANTIDAD, ',
+        'TBL_PROGRAMA_DETALLE.CANT_COLGADO, TBL_PROGRAMA_DETALLE.CANTIDAD - TBL_PROGRAMA_DETALLE.CANT_COLGADO AS DIFERENCIA, ',
+        'TBL_PROGRAMA_ENCABEZADO.FECHA AS Fecha, TBL_GUIA_ENCABEZADO.DOC_REFERENCIA ',
+        'FROM TBL_PROGRAMA_ENCABEZADO INNER JOIN TBL_PROGRAMA_DETALLE ',
+        'ON TBL_PROGRAMA_DETALLE.Id_Programa = TBL_PROGRAMA_ENCABEZADO.Id AND TBL_PROGRAMA_ENCABEZADO.Borrado = 0 ',
+        'INNER JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_PROGRAMA_DETALLE.Id_Guia ',
+        'INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_PROGRAMA_DETALLE.Id_Cliente ',
+        fnFiltro(pFiltro), ') AS t WHERE ', IF(COALESCE(pDiferencia, 0) = 1, 'DIFERENCIA <> 0', '1 = 1'),
+        ' ORDER BY NRO_PROGRAMA, NRO_GUIA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- Program print by number (text or int).
+CREATE PROCEDURE paConsPrograma_rpt(IN pNroPrograma VARCHAR(30))
+BEGIN
+    SELECT d.SERVICIO AS servicio, CAST(0 AS SIGNED) AS Seleccionar, pd.DESCRIPCION AS DESCPRODUCTO,
+           CAST(pd.Prioridad AS SIGNED) AS PRIORIDAD, pe.NRO_PROGRAMA, pe.F_INICIO, pe.F_TERMINO, t.Descripcion AS DESCTURNO,
+           g.DOC_REFERENCIA, pe.FECHA, g.NRO_GUIA, c.RAZON_SOCIAL, pd.CANTIDAD, pd.Glosa
+      FROM TBL_PROGRAMA_ENCABEZADO pe JOIN TBL_PROGRAMA_DETALLE pd ON pd.Id_Programa = pe.Id
+      LEFT JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
+      LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = pd.Id_Guia
+      LEFT JOIN TBL_CLIENTES c ON c.Id = pd.Id_Cliente
+      LEFT JOIN TBL_TURNO t ON t.Id = pe.Turno
+     WHERE pe.NRO_PROGRAMA = CAST(TRIM(pNroPrograma) AS DECIMAL(18,0)) AND pe.Borrado = 0
+     ORDER BY g.NRO_GUIA, pd.LINEA, pd.Id;
+END$$
+
+DELIMITER ;
