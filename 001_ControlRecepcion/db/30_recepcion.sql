@@ -867,3 +867,102 @@ BEGIN
 END$$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- ============================================================ control listings (db.md 2.J, 2.K)
+-- By guide: each guide line (not deleted, guide not voided) with the program lines it is in
+-- (NRO_PROGRAMA NULL when in none). Filter 'Where ...' in SQL Server syntax or ''.
+CREATE PROCEDURE paListControlCons_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_GUIA_ENCABEZADO.Id_Cliente, ',
+        'TBL_CLIENTES.RAZON_SOCIAL AS Razon_Social, TBL_GUIA_ENCABEZADO.Id, TBL_GUIA_ENCABEZADO.NRO_GUIA, ',
+        'TBL_GUIA_ENCABEZADO.DOC_REFERENCIA, TBL_GUIA_DETALLE.DESCRIPCION, TBL_GUIA_ENCABEZADO.FECHA AS Fecha, ',
+        'TBL_GUIA_DETALLE.CANTIDAD AS Cantidad, COALESCE(TBL_PROGRAMA_DETALLE.CANTIDAD, 0) AS CantidadPrg, ',
+        'TBL_GUIA_ENCABEZADO.FEC_COMPROMISO AS Fec_Compromiso, fnEstadoGuia(TBL_GUIA_DETALLE.ESTADO_GUIA) AS Estado, ',
+        'TBL_GUIA_DETALLE.SERVICIO AS Servicio ',
+        'FROM TBL_GUIA_DETALLE INNER JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_GUIA_DETALLE.Id_Guia ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 AND TBL_GUIA_DETALLE.Borrado = 0 ',
+        'INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        'LEFT JOIN (TBL_PROGRAMA_DETALLE INNER JOIN TBL_PROGRAMA_ENCABEZADO ',
+        'ON TBL_PROGRAMA_ENCABEZADO.Id = TBL_PROGRAMA_DETALLE.Id_Programa AND TBL_PROGRAMA_ENCABEZADO.Borrado = 0) ',
+        'ON TBL_PROGRAMA_DETALLE.Id_GuiaDet = TBL_GUIA_DETALLE.Id ',
+        fnFiltro(pFiltro),
+        ' ORDER BY TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_GUIA_DETALLE.LINEA, TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- By program: each program line (program not deleted, guide not voided); Fec_Compromiso = the line's
+-- commitment date (Fecha_Programa).
+CREATE PROCEDURE paListControlConsPrg_Sel(IN pFiltro TEXT)
+BEGIN
+    SET @paSql = CONCAT(
+        'SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_GUIA_ENCABEZADO.Id_Cliente, ',
+        'TBL_CLIENTES.RAZON_SOCIAL AS Razon_Social, TBL_GUIA_ENCABEZADO.Id, TBL_GUIA_ENCABEZADO.NRO_GUIA, ',
+        'TBL_GUIA_ENCABEZADO.DOC_REFERENCIA, TBL_GUIA_DETALLE.DESCRIPCION, TBL_GUIA_ENCABEZADO.FECHA AS Fecha, ',
+        'TBL_GUIA_DETALLE.CANTIDAD AS Cantidad, TBL_PROGRAMA_DETALLE.CANTIDAD AS CantidadPrg, ',
+        'TBL_PROGRAMA_DETALLE.Fecha_Programa AS Fec_Compromiso, fnEstadoGuia(TBL_GUIA_DETALLE.ESTADO_GUIA) AS Estado, ',
+        'TBL_GUIA_DETALLE.SERVICIO AS Servicio ',
+        'FROM TBL_PROGRAMA_DETALLE INNER JOIN TBL_PROGRAMA_ENCABEZADO ',
+        'ON TBL_PROGRAMA_ENCABEZADO.Id = TBL_PROGRAMA_DETALLE.Id_Programa AND TBL_PROGRAMA_ENCABEZADO.Borrado = 0 ',
+        'INNER JOIN TBL_GUIA_DETALLE ON TBL_GUIA_DETALLE.Id = TBL_PROGRAMA_DETALLE.Id_GuiaDet ',
+        'INNER JOIN TBL_GUIA_ENCABEZADO ON TBL_GUIA_ENCABEZADO.Id = TBL_GUIA_DETALLE.Id_Guia ',
+        'AND TBL_GUIA_ENCABEZADO.Anulada = 0 ',
+        'INNER JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_GUIA_ENCABEZADO.Id_Cliente ',
+        fnFiltro(pFiltro),
+        ' ORDER BY TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROGRAMA_DETALLE.LINEA');
+    PREPARE paSt FROM @paSql; EXECUTE paSt; DEALLOCATE PREPARE paSt;
+END$$
+
+-- Printed listing by guide: guide numbers, client name part (Nombre_Fantasia), 'yyyyMMdd' issue and commitment
+-- dates, line state; PrgNulo 1 = only lines in no program. 0, '0' or '' = open.
+CREATE PROCEDURE paListControlCons_rpt(IN pGuiaInicio INT, IN pGuiaFin INT, IN pCliente VARCHAR(1000),
+    IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
+    IN pEstado INT, IN pPrgNulo INT)
+BEGIN
+    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
+           d.DESCRIPCION, g.FECHA, d.CANTIDAD, COALESCE(pd.CANTIDAD, 0) AS CantidadPrg, g.FEC_COMPROMISO,
+           fnEstadoGuia(d.ESTADO_GUIA) AS Estado, d.SERVICIO AS servicio
+      FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+      LEFT JOIN (TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0)
+             ON pd.Id_GuiaDet = d.Id
+     WHERE d.Borrado = 0
+       AND (COALESCE(pGuiaInicio, 0) = 0 OR g.NRO_GUIA >= pGuiaInicio)
+       AND (COALESCE(pGuiaFin, 0) = 0 OR g.NRO_GUIA <= pGuiaFin)
+       AND (COALESCE(pCliente, '0') IN ('0', '') OR c.Nombre_Fantasia LIKE CONCAT('%', pCliente, '%'))
+       AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)
+       AND (COALESCE(pFechaFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') <= pFechaFinal)
+       AND (COALESCE(pFechaComInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') >= pFechaComInicio)
+       AND (COALESCE(pFechaComFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FEC_COMPROMISO, '%Y%m%d') <= pFechaComFinal)
+       AND (COALESCE(pEstado, 0) = 0 OR d.ESTADO_GUIA = pEstado)
+       AND (COALESCE(pPrgNulo, 0) = 0 OR pe.NRO_PROGRAMA IS NULL)
+     ORDER BY g.NRO_GUIA, d.LINEA, pe.NRO_PROGRAMA;
+END$$
+
+-- Printed listing by program: the first two bounds are program numbers, the commitment dates are the
+-- program lines' Fecha_Programa.
+CREATE PROCEDURE paListControlConsProg_rpt(IN pPrgInicio INT, IN pPrgFin INT, IN pCliente VARCHAR(1000),
+    IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
+    IN pEstado INT)
+BEGIN
+    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
+           d.DESCRIPCION, g.FECHA, d.CANTIDAD, pd.CANTIDAD AS CantidadPrg, pd.Fecha_Programa AS FEC_COMPROMISO,
+           fnEstadoGuia(d.ESTADO_GUIA) AS Estado
+      FROM TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
+      JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
+      JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
+      JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
+     WHERE (COALESCE(pPrgInicio, 0) = 0 OR pe.NRO_PROGRAMA >= pPrgInicio)
+       AND (COALESCE(pPrgFin, 0) = 0 OR pe.NRO_PROGRAMA <= pPrgFin)
+       AND (COALESCE(pCliente, '0') IN ('0', '') OR c.Nombre_Fantasia LIKE CONCAT('%', pCliente, '%'))
+       AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)
+       AND (COALESCE(pFechaFinal, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') <= pFechaFinal)
+       AND (COALESCE(pFechaComInicio, '0') IN ('0', '') OR DATE_FORMAT(pd.Fecha_Programa, '%Y%m%d') >= pFechaComInicio)
+       AND (COALESCE(pFechaComFinal, '0') IN ('0', '') OR DATE_FORMAT(pd.Fecha_Programa, '%Y%m%d') <= pFechaComFinal)
+       AND (COALESCE(pEstado, 0) = 0 OR d.ESTADO_GUIA = pEstado)
+     ORDER BY pe.NRO_PROGRAMA, g.NRO_GUIA, pd.LINEA;
+END$$
+
+DELIMITER ;
