@@ -382,8 +382,8 @@ BEGIN
            fnEstadoGuia(g.ESTADO_GUIA) AS Estado,
            CAST((SELECT COALESCE(SUM(d.CANTIDAD - d.CANT_PROGRAMADA), 0) FROM TBL_GUIA_DETALLE d
                   WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR) AS Pendiente,
-           (SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
-             WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS Servicio
+           CAST((SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
+                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR(255)) AS Servicio
       FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
      WHERE g.Anulada = 0
        AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
