@@ -30,7 +30,7 @@ for f in 001_ControlRecepcion/db/*.sql; do mysql --default-character-set=utf8mb4
 dotnet build ControlRecepcion.slnx -nologo -v q
 
 # SQL Server stand-in
-if [ -f stubs/SqlServer/SqlServer.vbproj ] && ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
+if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
     mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 1433 >/tmp/sqlserver.log 2>&1 &
     trap 'kill $! 2>/dev/null || true' EXIT
     for _ in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 1; done
