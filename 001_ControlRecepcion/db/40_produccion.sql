@@ -1095,9 +1095,7 @@ proc: BEGIN
           FROM TBL_PROCESO_EXPRESS_DETALLE dt JOIN TBL_PROCESO_EXPRESS p ON p.Id = dt.Id_ProcesoExpress WHERE dt.Id = vDet;
         UPDATE TBL_PROCESO_EXPRESS_DETALLE SET Id_GuiaDet = LAST_INSERT_ID() WHERE Id = vDet;
     END LOOP lineas;
-    UPDATE TBL_GUIA_ENCABEZADO g
-       SET g.TOTAL = (SELECT IFNULL(SUM(CANTIDAD), 0) FROM TBL_GUIA_DETALLE WHERE Id_Guia = g.Id AND Borrado = 0)
-     WHERE g.Id = pIdGuia;
+    CALL paGuiaEstado_Act(pIdGuia);
     SELECT IFNULL(MIN(IF(d.Id IS NULL, dt.Id_GuiaDet, NULL)), IFNULL(MIN(dt.Id_GuiaDet), 0)) AS Resultado
       FROM TBL_PROCESO_EXPRESS_DETALLE dt LEFT JOIN TBL_PROGRAMA_DETALLE d ON d.Id_GuiaDet = dt.Id_GuiaDet
      WHERE dt.Id_ProcesoExpress = pIdProc;
@@ -1134,8 +1132,7 @@ proc: BEGIN
       FROM TBL_GUIA_DETALLE gd JOIN TBL_GUIA_ENCABEZADO g ON g.Id = gd.Id_Guia
      WHERE gd.Id_Guia = vGuia AND gd.Borrado = 0
        AND NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_DETALLE d WHERE d.Id_GuiaDet = gd.Id);
-    UPDATE TBL_GUIA_DETALLE SET ESTADO_GUIA = 2, CANT_PROGRAMADA = CANTIDAD WHERE Id_Guia = vGuia AND Borrado = 0;
-    UPDATE TBL_GUIA_ENCABEZADO SET ESTADO_GUIA = 2 WHERE Id = vGuia;
+    CALL paGuiaEstado_Act(vGuia);
     SELECT IFNULL(MIN(Id), 0) AS Resultado FROM TBL_PROGRAMA_DETALLE WHERE Id_GuiaDet = pIdGuiaDet;
 END$$
 
