@@ -250,11 +250,13 @@ BEGIN
     RETURN IF(MONTH(f) = 0 OR DAYOFMONTH(f) = 0, NULL, f);
 END$$
 
--- A date box text as a date with the current time ('' or unreadable: now).
-CREATE FUNCTION fnProd_Hora(p VARCHAR(40)) RETURNS DATETIME NOT DETERMINISTIC
+-- The date typed in a date box for a record stamped pActual (NULL: new): the same day or an unreadable text
+-- keeps pActual (or now), another day gets the current time.
+CREATE FUNCTION fnProd_Hora(p VARCHAR(40), pActual DATETIME) RETURNS DATETIME NOT DETERMINISTIC
 BEGIN
     DECLARE f DATETIME DEFAULT fnProd_Fecha(p);
-    IF f IS NULL THEN RETURN NOW(); END IF;
+    IF f IS NULL THEN RETURN IFNULL(pActual, NOW()); END IF;
+    IF DATE(f) = DATE(pActual) THEN RETURN pActual; END IF;
     RETURN IF(TIME(f) = '00:00:00', TIMESTAMP(DATE(f), CURTIME()), f);
 END$$
 
@@ -363,7 +365,7 @@ proc: BEGIN
            Nom_Producto, Cantidad_Col, Id_TurnoColgado, Fecha_Col, ObservacionColgado, Id_UsuarioCol, Fecha_Mod)
     SELECT pIdPrg, d.Id, pIdViga, COALESCE(NULLIF(pIdCli, 0), g.Id_Cliente, d.Id_Cliente), pIdProd, d.Id_Guia,
            COALESCE(NULLIF(pCod, ''), d.COD_COMP), COALESCE(NULLIF(pNom, ''), d.DESCRIPCION), pCant, pTurno,
-           fnProd_Hora(pFecha), pObs, pUid, NOW()
+           fnProd_Hora(pFecha, NULL), pObs, pUid, NOW()
       FROM TBL_PROGRAMA_DETALLE d LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia WHERE d.Id = vDet;
     SET vNew = LAST_INSERT_ID();
     CALL prProd_Linea(vDet);
@@ -384,7 +386,7 @@ proc: BEGIN
     UPDATE TBL_CONTROL_VIGA
        SET Id_ProgramaDet = vDet, Id_Producto = pIdProd, Cantidad_Col = pCant, Cod_Comp = IFNULL(NULLIF(pCod, ''), Cod_Comp),
            Nom_Producto = IFNULL(NULLIF(pNom, ''), Nom_Producto), Id_TurnoColgado = pTurno,
-           Fecha_Col = IF(DATE(fnProd_Fecha(pFecha)) = DATE(Fecha_Col), Fecha_Col, fnProd_Hora(pFecha)),
+           Fecha_Col = fnProd_Hora(pFecha, Fecha_Col),
            ObservacionColgado = pObs, Id_UsuarioCol = pUid, Fecha_Mod = NOW()
      WHERE Id = pId;
     CALL prProd_Linea(vOld);
@@ -439,7 +441,7 @@ proc: BEGIN
     UPDATE TBL_CONTROL_VIGA
        SET Cantidad_Descol = pCant, Kilo_Descol = IFNULL(pKilo, 0), Reproceso = IFNULL(pRepro, 0),
            Motivo = IF(IFNULL(pRepro, 0) = 0, NULL, pMotivo), Id_TurnoDesColgado = COALESCE(pTurno, pTurno2),
-           Fecha_Descol = IF(DATE(fnProd_Fecha(pFecha)) = DATE(Fecha_Descol), Fecha_Descol, fnProd_Hora(pFecha)),
+           Fecha_Descol = fnProd_Hora(pFecha, Fecha_Descol),
            ObservacionDescolgado = pObs, Id_UsuarioDescol = pUid, Fecha_Mod = NOW()
      WHERE Id = pId;
     CALL prProd_Linea(vDet);
