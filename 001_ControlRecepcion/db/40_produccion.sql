@@ -284,21 +284,8 @@ BEGIN
 END$$
 
 -- ---------------------------------------------------------------- hanging (colgado)
--- The lines of a program, twice in the same order: the screen keeps its hidden lists in step by position.
--- Cant_Colgado = quantity still to hang.
-CREATE PROCEDURE paColgado_Sel(IN pNro BIGINT)
-BEGIN
-    DECLARE i INT DEFAULT 0;
-    WHILE i < 2 DO
-        SELECT d.Id_Guia AS Id, d.Id_Producto, d.DESCRIPCION AS Descripcion, d.COD_COMP AS Cod_Comp,
-               d.DESCRIPCION AS NomProducto, GREATEST(d.CANTIDAD - d.CANT_COLGADO, 0) AS Cant_Colgado
-          FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
-         WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
-         ORDER BY d.LINEA, d.Id;
-        SET i = i + 1;
-    END WHILE;
-END$$
-
+-- The lines of a program (Cant_Colgado = quantity still to hang), with all lines so an edited record's
+-- product is there.
 CREATE PROCEDURE paColgadoCorregir_Sel(IN pNro BIGINT)
 BEGIN
     SELECT d.Id_Guia AS Id, d.Id_Producto, d.DESCRIPCION AS Descripcion, d.COD_COMP AS Cod_Comp,
@@ -306,6 +293,13 @@ BEGIN
       FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
      WHERE e.NRO_PROGRAMA = pNro AND e.Borrado = 0
      ORDER BY d.LINEA, d.Id;
+END$$
+
+-- The same list twice: the screen keeps its hidden lists in step with the visible one by position.
+CREATE PROCEDURE paColgado_Sel(IN pNro BIGINT)
+BEGIN
+    CALL paColgadoCorregir_Sel(pNro);
+    CALL paColgadoCorregir_Sel(pNro);
 END$$
 
 -- Positional: 0 Id_Producto, 1 Id_Cliente, 2 Id_Programa; Cant_Colgado = still to hang. pIdProd 0 = any.
@@ -501,9 +495,6 @@ BEGIN
      ORDER BY Viga, Fecha_Descol, Id;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- production control (control de producción)
 CREATE PROCEDURE paControlProduccionMax_Sel()
@@ -551,40 +542,43 @@ BEGIN
 END$$
 
 -- All measurements are texts. Returns the new control's Id (its number), -1 shift taken / unknown.
-CREATE PROCEDURE paControlProduccion_Ins(IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50), IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50),
-    IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50), IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50),
-    IN pAlt_Final VARCHAR(50), IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN
-    pN_Viga_Cargada VARCHAR(50), IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN
-    pAluminio VARCHAR(50), IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante
-    VARCHAR(50), IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50), IN
-    pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50), IN
-    pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT, IN
-    pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
+CREATE PROCEDURE paControlProduccion_Ins(IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50),
+    IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50), IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50),
+    IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50), IN pAlt_Final VARCHAR(50),
+    IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN pN_Viga_Cargada VARCHAR(50),
+    IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN pAluminio VARCHAR(50),
+    IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante VARCHAR(50),
+    IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50),
+    IN pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50),
+    IN pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT,
+    IN pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
 proc: BEGIN
     IF fnProd_ControlTurno(0, pFecha, pIdTurno) < 0 THEN SELECT -1 AS Resultado; LEAVE proc; END IF;
     INSERT INTO TBL_CONTROL_VIGA_DATOS
        SET E_Colgado = pE_Colgado, E_Horno = pE_Horno, Gas_Inicio = pGas_Inicio, Sup_Turno = pSup_Turno,
            Asis_Desc = pAsis_Desc, Kilogramo = pKilogramo, N_Lote = pN_Lote, Alt_Inicial = pAlt_Inicial,
            Alt_Final = pAlt_Final, N_Inmer_Horno = pN_Inmer_Horno, Doble_Inmersion = pDoble_Inmersion,
-           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano, Aluminio =
-           pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico, Desengrasante = pDesengrasante,
-           Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco, Sal_Flux = pSal_Flux,
-           ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado, Total = pTotal,
-           Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno, Id_Turno = pIdTurno,
-           AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid, Fecha_Mod = NOW();
+           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano,
+           Aluminio = pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico,
+           Desengrasante = pDesengrasante, Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco,
+           Sal_Flux = pSal_Flux, ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado,
+           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno,
+           Id_Turno = pIdTurno, AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid,
+           Fecha_Mod = NOW();
     SELECT LAST_INSERT_ID() AS Resultado;
 END$$
 
 -- 'Id' (control number) then the same 33 values.
-CREATE PROCEDURE paControlProduccion_Upd(IN pId VARCHAR(20), IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50), IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50),
-    IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50), IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50),
-    IN pAlt_Final VARCHAR(50), IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN
-    pN_Viga_Cargada VARCHAR(50), IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN
-    pAluminio VARCHAR(50), IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante
-    VARCHAR(50), IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50), IN
-    pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50), IN
-    pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT, IN
-    pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
+CREATE PROCEDURE paControlProduccion_Upd(IN pId VARCHAR(20), IN pE_Colgado VARCHAR(50), IN pE_Horno VARCHAR(50),
+    IN pGas_Inicio VARCHAR(50), IN pSup_Turno VARCHAR(50), IN pAsis_Desc VARCHAR(50), IN pKilogramo VARCHAR(50),
+    IN pN_Lote VARCHAR(50), IN pAlt_Inicial VARCHAR(50), IN pAlt_Final VARCHAR(50),
+    IN pN_Inmer_Horno VARCHAR(50), IN pDoble_Inmersion VARCHAR(50), IN pN_Viga_Cargada VARCHAR(50),
+    IN pTierra VARCHAR(50), IN pMate VARCHAR(50), IN pEstano VARCHAR(50), IN pAluminio VARCHAR(50),
+    IN pPlomo VARCHAR(50), IN pAcido_Clorihidrico VARCHAR(50), IN pDesengrasante VARCHAR(50),
+    IN pCloruro_Zinc VARCHAR(50), IN pCloruro_Amoniaco VARCHAR(50), IN pSal_Flux VARCHAR(50),
+    IN pProcesoTurno VARCHAR(50), IN pReproceso VARCHAR(50), IN pRechazado VARCHAR(50), IN pTotal VARCHAR(50),
+    IN pUid INT, IN pPrograma VARCHAR(100), IN pFecha VARCHAR(30), IN pTurno VARCHAR(40), IN pIdTurno INT,
+    IN pAlturaIntermedia VARCHAR(50), IN pInspector VARCHAR(50))
 proc: BEGIN
     DECLARE vId INT DEFAULT (SELECT Id FROM TBL_CONTROL_VIGA_DATOS WHERE CAST(Id AS CHAR) = TRIM(pId));
     IF vId IS NULL THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
@@ -593,12 +587,13 @@ proc: BEGIN
        SET E_Colgado = pE_Colgado, E_Horno = pE_Horno, Gas_Inicio = pGas_Inicio, Sup_Turno = pSup_Turno,
            Asis_Desc = pAsis_Desc, Kilogramo = pKilogramo, N_Lote = pN_Lote, Alt_Inicial = pAlt_Inicial,
            Alt_Final = pAlt_Final, N_Inmer_Horno = pN_Inmer_Horno, Doble_Inmersion = pDoble_Inmersion,
-           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano, Aluminio =
-           pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico, Desengrasante = pDesengrasante,
-           Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco, Sal_Flux = pSal_Flux,
-           ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado, Total = pTotal,
-           Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno, Id_Turno = pIdTurno,
-           AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid, Fecha_Mod = NOW()
+           N_Viga_Cargada = pN_Viga_Cargada, Tierra = pTierra, Mate = pMate, Estano = pEstano,
+           Aluminio = pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico,
+           Desengrasante = pDesengrasante, Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco,
+           Sal_Flux = pSal_Flux, ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado,
+           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno,
+           Id_Turno = pIdTurno, AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid,
+           Fecha_Mod = NOW()
      WHERE Id = vId;
     SELECT vId AS Resultado;
 END$$
@@ -665,9 +660,6 @@ BEGIN
      ORDER BY d.Nro_Programa, d.Viga, d.Id;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- quality control and rework programs
 -- The open lines of a program (closed = dispatched: none left gives the screen's "guía despachada").
@@ -779,9 +771,6 @@ BEGIN
       FROM TBL_TMP_CONTROL_CALIDAD WHERE Nro_Programa = pId ORDER BY Id;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- reprocessing / rejected (reprocesos)
 -- Clients of a program (Id_Encabezado = program Id).
@@ -817,18 +806,19 @@ END$$
 
 -- Program Id, 11 x (reason 0/1, quantity), treatments 1-7, follow-ups 1-3, responsible, date (Date.ToString),
 -- uid, kilos 1-11, product Ids 1-11, product names 1-11, client, treatment text, observation (72).
-CREATE PROCEDURE paReprocesoRechazado_Ins(IN pIdPrg INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT, IN pM3 TINYINT, IN pC3 INT, IN pM4
-    TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT, IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN
-    pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT, IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11
-    INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT, IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7
-    TINYINT, IN pS1 TINYINT, IN pS2 TINYINT, IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN
-    pUid INT, IN pK1 DECIMAL(14,3), IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5
-    DECIMAL(14,3), IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3), IN
-    pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT, IN
-    pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100), IN pN2
-    VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100), IN pN7
-    VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100), IN
-    pIdCli INT, IN pTrat VARCHAR(255), IN pObs VARCHAR(255))
+CREATE PROCEDURE paReprocesoRechazado_Ins(IN pIdPrg INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT,
+    IN pM3 TINYINT, IN pC3 INT, IN pM4 TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT,
+    IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT,
+    IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11 INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT,
+    IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7 TINYINT, IN pS1 TINYINT, IN pS2 TINYINT,
+    IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN pUid INT, IN pK1 DECIMAL(14,3),
+    IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5 DECIMAL(14,3),
+    IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3),
+    IN pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT,
+    IN pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100),
+    IN pN2 VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100),
+    IN pN7 VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100),
+    IN pIdCli INT, IN pTrat VARCHAR(255), IN pObs VARCHAR(255))
 proc: BEGIN
     IF NOT EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Id = pIdPrg)
        OR NOT EXISTS (SELECT 1 FROM TBL_CLIENTES WHERE Id = pIdCli) THEN
@@ -836,67 +826,54 @@ proc: BEGIN
     END IF;
     INSERT INTO TBL_REPROCESO_RECHAZADO
        SET Id_Programa = pIdPrg, Id_Cliente = pIdCli, Fecha_Doc = NOW(),
-           Motivo1 = IFNULL(pM1, 0) <> 0, Motivo2 = IFNULL(pM2, 0) <> 0, Motivo3 = IFNULL(pM3, 0) <> 0, Motivo4
-           = IFNULL(pM4, 0) <> 0, Motivo5 = IFNULL(pM5, 0) <> 0, Motivo6 = IFNULL(pM6, 0) <> 0, Motivo7 =
-           IFNULL(pM7, 0) <> 0, Motivo8 = IFNULL(pM8, 0) <> 0, Motivo9 = IFNULL(pM9, 0) <> 0, Motivo10 =
-           IFNULL(pM10, 0) <> 0, Motivo11 = IFNULL(pM11, 0) <> 0, Cantidad1 = IFNULL(pC1, 0), Cantidad2 =
-           IFNULL(pC2, 0), Cantidad3 = IFNULL(pC3, 0), Cantidad4 = IFNULL(pC4, 0), Cantidad5 = IFNULL(pC5, 0),
-           Cantidad6 = IFNULL(pC6, 0), Cantidad7 = IFNULL(pC7, 0), Cantidad8 = IFNULL(pC8, 0), Cantidad9 =
-           IFNULL(pC9, 0), Cantidad10 = IFNULL(pC10, 0), Cantidad11 = IFNULL(pC11, 0), Kilo1 = IFNULL(pK1, 0),
-           Kilo2 = IFNULL(pK2, 0), Kilo3 = IFNULL(pK3, 0), Kilo4 = IFNULL(pK4, 0), Kilo5 = IFNULL(pK5, 0), Kilo6
-           = IFNULL(pK6, 0), Kilo7 = IFNULL(pK7, 0), Kilo8 = IFNULL(pK8, 0), Kilo9 = IFNULL(pK9, 0), Kilo10 =
-           IFNULL(pK10, 0), Kilo11 = IFNULL(pK11, 0), Id_Producto1 = IFNULL(pP1, 0), Id_Producto2 = IFNULL(pP2,
-           0), Id_Producto3 = IFNULL(pP3, 0), Id_Producto4 = IFNULL(pP4, 0), Id_Producto5 = IFNULL(pP5, 0),
-           Id_Producto6 = IFNULL(pP6, 0), Id_Producto7 = IFNULL(pP7, 0), Id_Producto8 = IFNULL(pP8, 0),
-           Id_Producto9 = IFNULL(pP9, 0), Id_Producto10 = IFNULL(pP10, 0), Id_Producto11 = IFNULL(pP11, 0),
-           Producto1 = pN1, Producto2 = pN2, Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6,
-           Producto7 = pN7, Producto8 = pN8, Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1
-           = IFNULL(pT1, 0) <> 0, Tratamiento2 = IFNULL(pT2, 0) <> 0, Tratamiento3 = IFNULL(pT3, 0) <> 0,
-           Tratamiento4 = IFNULL(pT4, 0) <> 0, Tratamiento5 = IFNULL(pT5, 0) <> 0, Tratamiento6 = IFNULL(pT6, 0)
-           <> 0, Tratamiento7 = IFNULL(pT7, 0) <> 0, Seguimiento1 = IFNULL(pS1, 0) <> 0, Seguimiento2 =
-           IFNULL(pS2, 0) <> 0, Seguimiento3 = IFNULL(pS3, 0) <> 0, Trat_Descripcion = IFNULL(pTrat, ''),
-           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()), Observaciones =
-           IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW();
+           Motivo1 = pM1, Motivo2 = pM2, Motivo3 = pM3, Motivo4 = pM4, Motivo5 = pM5, Motivo6 = pM6,
+           Motivo7 = pM7, Motivo8 = pM8, Motivo9 = pM9, Motivo10 = pM10, Motivo11 = pM11, Cantidad1 = pC1,
+           Cantidad2 = pC2, Cantidad3 = pC3, Cantidad4 = pC4, Cantidad5 = pC5, Cantidad6 = pC6, Cantidad7 = pC7,
+           Cantidad8 = pC8, Cantidad9 = pC9, Cantidad10 = pC10, Cantidad11 = pC11, Kilo1 = pK1, Kilo2 = pK2,
+           Kilo3 = pK3, Kilo4 = pK4, Kilo5 = pK5, Kilo6 = pK6, Kilo7 = pK7, Kilo8 = pK8, Kilo9 = pK9,
+           Kilo10 = pK10, Kilo11 = pK11, Id_Producto1 = pP1, Id_Producto2 = pP2, Id_Producto3 = pP3,
+           Id_Producto4 = pP4, Id_Producto5 = pP5, Id_Producto6 = pP6, Id_Producto7 = pP7, Id_Producto8 = pP8,
+           Id_Producto9 = pP9, Id_Producto10 = pP10, Id_Producto11 = pP11, Producto1 = pN1, Producto2 = pN2,
+           Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6, Producto7 = pN7, Producto8 = pN8,
+           Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1 = pT1, Tratamiento2 = pT2,
+           Tratamiento3 = pT3, Tratamiento4 = pT4, Tratamiento5 = pT5, Tratamiento6 = pT6, Tratamiento7 = pT7,
+           Seguimiento1 = pS1, Seguimiento2 = pS2, Seguimiento3 = pS3, Trat_Descripcion = IFNULL(pTrat, ''),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()),
+           Observaciones = IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW();
     SELECT LAST_INSERT_ID() AS Resultado;
 END$$
 
 -- Record Id, then the list of paReprocesoRechazado_Ins without the client (71).
-CREATE PROCEDURE paReprocesoRechazado_Upd(IN pId INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT, IN pM3 TINYINT, IN pC3 INT, IN pM4
-    TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT, IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN
-    pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT, IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11
-    INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT, IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7
-    TINYINT, IN pS1 TINYINT, IN pS2 TINYINT, IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN
-    pUid INT, IN pK1 DECIMAL(14,3), IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5
-    DECIMAL(14,3), IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3), IN
-    pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT, IN
-    pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100), IN pN2
-    VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100), IN pN7
-    VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100), IN pTrat
-    VARCHAR(255), IN pObs VARCHAR(255))
+CREATE PROCEDURE paReprocesoRechazado_Upd(IN pId INT, IN pM1 TINYINT, IN pC1 INT, IN pM2 TINYINT, IN pC2 INT,
+    IN pM3 TINYINT, IN pC3 INT, IN pM4 TINYINT, IN pC4 INT, IN pM5 TINYINT, IN pC5 INT, IN pM6 TINYINT,
+    IN pC6 INT, IN pM7 TINYINT, IN pC7 INT, IN pM8 TINYINT, IN pC8 INT, IN pM9 TINYINT, IN pC9 INT,
+    IN pM10 TINYINT, IN pC10 INT, IN pM11 TINYINT, IN pC11 INT, IN pT1 TINYINT, IN pT2 TINYINT, IN pT3 TINYINT,
+    IN pT4 TINYINT, IN pT5 TINYINT, IN pT6 TINYINT, IN pT7 TINYINT, IN pS1 TINYINT, IN pS2 TINYINT,
+    IN pS3 TINYINT, IN pResp VARCHAR(100), IN pFecha VARCHAR(30), IN pUid INT, IN pK1 DECIMAL(14,3),
+    IN pK2 DECIMAL(14,3), IN pK3 DECIMAL(14,3), IN pK4 DECIMAL(14,3), IN pK5 DECIMAL(14,3),
+    IN pK6 DECIMAL(14,3), IN pK7 DECIMAL(14,3), IN pK8 DECIMAL(14,3), IN pK9 DECIMAL(14,3),
+    IN pK10 DECIMAL(14,3), IN pK11 DECIMAL(14,3), IN pP1 INT, IN pP2 INT, IN pP3 INT, IN pP4 INT, IN pP5 INT,
+    IN pP6 INT, IN pP7 INT, IN pP8 INT, IN pP9 INT, IN pP10 INT, IN pP11 INT, IN pN1 VARCHAR(100),
+    IN pN2 VARCHAR(100), IN pN3 VARCHAR(100), IN pN4 VARCHAR(100), IN pN5 VARCHAR(100), IN pN6 VARCHAR(100),
+    IN pN7 VARCHAR(100), IN pN8 VARCHAR(100), IN pN9 VARCHAR(100), IN pN10 VARCHAR(100), IN pN11 VARCHAR(100),
+    IN pTrat VARCHAR(255), IN pObs VARCHAR(255))
 proc: BEGIN
     IF NOT EXISTS (SELECT 1 FROM TBL_REPROCESO_RECHAZADO WHERE Id = pId) THEN SELECT 0 AS Resultado; LEAVE proc; END IF;
     UPDATE TBL_REPROCESO_RECHAZADO
-       SET Motivo1 = IFNULL(pM1, 0) <> 0, Motivo2 = IFNULL(pM2, 0) <> 0, Motivo3 = IFNULL(pM3, 0) <> 0, Motivo4
-           = IFNULL(pM4, 0) <> 0, Motivo5 = IFNULL(pM5, 0) <> 0, Motivo6 = IFNULL(pM6, 0) <> 0, Motivo7 =
-           IFNULL(pM7, 0) <> 0, Motivo8 = IFNULL(pM8, 0) <> 0, Motivo9 = IFNULL(pM9, 0) <> 0, Motivo10 =
-           IFNULL(pM10, 0) <> 0, Motivo11 = IFNULL(pM11, 0) <> 0, Cantidad1 = IFNULL(pC1, 0), Cantidad2 =
-           IFNULL(pC2, 0), Cantidad3 = IFNULL(pC3, 0), Cantidad4 = IFNULL(pC4, 0), Cantidad5 = IFNULL(pC5, 0),
-           Cantidad6 = IFNULL(pC6, 0), Cantidad7 = IFNULL(pC7, 0), Cantidad8 = IFNULL(pC8, 0), Cantidad9 =
-           IFNULL(pC9, 0), Cantidad10 = IFNULL(pC10, 0), Cantidad11 = IFNULL(pC11, 0), Kilo1 = IFNULL(pK1, 0),
-           Kilo2 = IFNULL(pK2, 0), Kilo3 = IFNULL(pK3, 0), Kilo4 = IFNULL(pK4, 0), Kilo5 = IFNULL(pK5, 0), Kilo6
-           = IFNULL(pK6, 0), Kilo7 = IFNULL(pK7, 0), Kilo8 = IFNULL(pK8, 0), Kilo9 = IFNULL(pK9, 0), Kilo10 =
-           IFNULL(pK10, 0), Kilo11 = IFNULL(pK11, 0), Id_Producto1 = IFNULL(pP1, 0), Id_Producto2 = IFNULL(pP2,
-           0), Id_Producto3 = IFNULL(pP3, 0), Id_Producto4 = IFNULL(pP4, 0), Id_Producto5 = IFNULL(pP5, 0),
-           Id_Producto6 = IFNULL(pP6, 0), Id_Producto7 = IFNULL(pP7, 0), Id_Producto8 = IFNULL(pP8, 0),
-           Id_Producto9 = IFNULL(pP9, 0), Id_Producto10 = IFNULL(pP10, 0), Id_Producto11 = IFNULL(pP11, 0),
-           Producto1 = pN1, Producto2 = pN2, Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6,
-           Producto7 = pN7, Producto8 = pN8, Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1
-           = IFNULL(pT1, 0) <> 0, Tratamiento2 = IFNULL(pT2, 0) <> 0, Tratamiento3 = IFNULL(pT3, 0) <> 0,
-           Tratamiento4 = IFNULL(pT4, 0) <> 0, Tratamiento5 = IFNULL(pT5, 0) <> 0, Tratamiento6 = IFNULL(pT6, 0)
-           <> 0, Tratamiento7 = IFNULL(pT7, 0) <> 0, Seguimiento1 = IFNULL(pS1, 0) <> 0, Seguimiento2 =
-           IFNULL(pS2, 0) <> 0, Seguimiento3 = IFNULL(pS3, 0) <> 0, Trat_Descripcion = IFNULL(pTrat, ''),
-           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()), Observaciones =
-           IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW()
+       SET Motivo1 = pM1, Motivo2 = pM2, Motivo3 = pM3, Motivo4 = pM4, Motivo5 = pM5, Motivo6 = pM6,
+           Motivo7 = pM7, Motivo8 = pM8, Motivo9 = pM9, Motivo10 = pM10, Motivo11 = pM11, Cantidad1 = pC1,
+           Cantidad2 = pC2, Cantidad3 = pC3, Cantidad4 = pC4, Cantidad5 = pC5, Cantidad6 = pC6, Cantidad7 = pC7,
+           Cantidad8 = pC8, Cantidad9 = pC9, Cantidad10 = pC10, Cantidad11 = pC11, Kilo1 = pK1, Kilo2 = pK2,
+           Kilo3 = pK3, Kilo4 = pK4, Kilo5 = pK5, Kilo6 = pK6, Kilo7 = pK7, Kilo8 = pK8, Kilo9 = pK9,
+           Kilo10 = pK10, Kilo11 = pK11, Id_Producto1 = pP1, Id_Producto2 = pP2, Id_Producto3 = pP3,
+           Id_Producto4 = pP4, Id_Producto5 = pP5, Id_Producto6 = pP6, Id_Producto7 = pP7, Id_Producto8 = pP8,
+           Id_Producto9 = pP9, Id_Producto10 = pP10, Id_Producto11 = pP11, Producto1 = pN1, Producto2 = pN2,
+           Producto3 = pN3, Producto4 = pN4, Producto5 = pN5, Producto6 = pN6, Producto7 = pN7, Producto8 = pN8,
+           Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1 = pT1, Tratamiento2 = pT2,
+           Tratamiento3 = pT3, Tratamiento4 = pT4, Tratamiento5 = pT5, Tratamiento6 = pT6, Tratamiento7 = pT7,
+           Seguimiento1 = pS1, Seguimiento2 = pS2, Seguimiento3 = pS3, Trat_Descripcion = IFNULL(pTrat, ''),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()),
+           Observaciones = IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW()
      WHERE Id = pId;
     SELECT pId AS Resultado;
 END$$
@@ -920,9 +897,6 @@ BEGIN
      WHERE r.Id = pId;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- auxiliary (express) process
 -- Code or RUT of the client, DocRef: the lines of that process. Positional: 7 ProcExpress = process Id.
@@ -1163,9 +1137,6 @@ proc: BEGIN
     SELECT vNew AS Resultado;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- listings and reports with a WHERE text
 -- Runs pSelect + pFrom (whose WHERE is open) + the program's WHERE text + pOrden.
@@ -1336,9 +1307,6 @@ BEGIN
      ORDER BY e.NRO_PROGRAMA, d.LINEA, d.Id;
 END$$
 
-DELIMITER ;
-
-DELIMITER $$
 
 -- ---------------------------------------------------------------- production follow-up (Evtanor..sp_Produccion)
 -- @Cliente (RUT, "0"/"" = all), @RecepcionIni/@RecepcionFin (guide dates, inclusive), @ProgramaIni/@ProgramaFin,
