@@ -442,7 +442,7 @@ proc: BEGIN
     SELECT pId AS Resultado;
 END$$
 
--- The beams of a program line (Id = program-line Id; guide and product narrow it when the line is unknown).
+-- The beams of a program line (Id = program-line Id; the guide and product, when sent, must match).
 CREATE PROCEDURE paAyudaViga_Sel(IN pIdDet INT, IN pIdGuia INT, IN pIdProd INT)
 BEGIN
     SELECT Viga, MAX(Cliente) AS nombre_fantasia, MAX(Cod_Comp) AS Cod_comp, MAX(DESCRIPCION) AS descripcion,
@@ -494,7 +494,6 @@ BEGIN
       FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro AND Cantidad_Descol IS NOT NULL
      ORDER BY Viga, Fecha_Descol, Id;
 END$$
-
 
 -- ---------------------------------------------------------------- production control (control de producción)
 CREATE PROCEDURE paControlProduccionMax_Sel()
@@ -660,7 +659,6 @@ BEGIN
      ORDER BY d.Nro_Programa, d.Viga, d.Id;
 END$$
 
-
 -- ---------------------------------------------------------------- quality control and rework programs
 -- The open lines of a program (closed = dispatched: none left gives the screen's "guía despachada").
 -- ESTADO_GUIA (close) and Marca (in a rework program) are 0/1 numbers: the screen compares them with 1.
@@ -770,7 +768,6 @@ BEGIN
            Total_Control, Usuario, MotivoMerma, Nombre_Fantasia
       FROM TBL_TMP_CONTROL_CALIDAD WHERE Nro_Programa = pId ORDER BY Id;
 END$$
-
 
 -- ---------------------------------------------------------------- reprocessing / rejected (reprocesos)
 -- Clients of a program (Id_Encabezado = program Id).
@@ -896,7 +893,6 @@ BEGIN
       FROM TBL_REPROCESO_RECHAZADO r LEFT JOIN TBL_CLIENTES c ON c.Id = r.Id_Cliente
      WHERE r.Id = pId;
 END$$
-
 
 -- ---------------------------------------------------------------- auxiliary (express) process
 -- Code or RUT of the client, DocRef: the lines of that process. Positional: 7 ProcExpress = process Id.
@@ -1137,7 +1133,6 @@ proc: BEGIN
     SELECT vNew AS Resultado;
 END$$
 
-
 -- ---------------------------------------------------------------- listings and reports with a WHERE text
 -- Runs pSelect + pFrom (whose WHERE is open) + the program's WHERE text + pOrden.
 CREATE PROCEDURE prProd_Consulta(IN pSelect TEXT, IN pFrom TEXT, IN pFiltro TEXT, IN pOrden TEXT)
@@ -1306,7 +1301,6 @@ BEGIN
        AND (IFNULL(pDif, 0) = 0 OR d.CANTIDAD <> d.CANT_COLGADO)
      ORDER BY e.NRO_PROGRAMA, d.LINEA, d.Id;
 END$$
-
 
 -- ---------------------------------------------------------------- production follow-up (Evtanor..sp_Produccion)
 -- @Cliente (RUT, "0"/"" = all), @RecepcionIni/@RecepcionFin (guide dates, inclusive), @ProgramaIni/@ProgramaFin,
