@@ -5,7 +5,7 @@ DELIMITER $$
 
 -- A date that arrives as text in one of the shapes the program sends:
 -- 'yyyyMMdd' (filters), 'dd/MM/yyyy' (date boxes), 'dd-MM-yyyy H:mm:ss' (Date.ToString, es-CL),
--- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL or '' gives NULL.
+-- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL, '' or any other text gives NULL.
 CREATE FUNCTION fnFecha(p VARCHAR(30)) RETURNS DATETIME DETERMINISTIC
 BEGIN
     DECLARE t VARCHAR(30) DEFAULT TRIM(p);
@@ -17,7 +17,10 @@ BEGIN
     IF t REGEXP '^[0-9]{1,2}-[0-9]{1,2}-[0-9]{4}' THEN
         RETURN COALESCE(STR_TO_DATE(t, '%d-%m-%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d-%m-%Y'));
     END IF;
-    RETURN COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
+    IF t REGEXP '^[0-9]{4}-[0-9]{1,2}-[0-9]{1,2}' THEN
+        RETURN COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
+    END IF;
+    RETURN NULL;
 END$$
 
 -- A WHERE text built by the program in SQL Server syntax, made MariaDB syntax before PREPARE.
