@@ -163,7 +163,9 @@ Public Class Frm_ProgramaColg
     End Sub
 
     Private Sub Frm_ProgramaColg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Keys typed in a date box reach its inner text box (its first control), not the box itself.
+        AddHandler dtpFechaDesde.Controls(0).KeyDown, AddressOf dtpFechaDesde_KeyDown
+        AddHandler dtpFechaHasta.Controls(0).KeyDown, AddressOf dtpFechaHasta_KeyDown
     End Sub
 
     'tamaño minimo del form 
