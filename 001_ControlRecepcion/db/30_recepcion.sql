@@ -379,11 +379,9 @@ CREATE PROCEDURE paGuiaCons_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(5
     IN pEstado INT)
 BEGIN
     SELECT c.RUT, c.RAZON_SOCIAL, g.NRO_GUIA, g.FECHA, g.DOC_REFERENCIA, g.FEC_COMPROMISO, g.TOTAL,
-           fnEstadoGuia(g.ESTADO_GUIA) AS Estado,
-           CAST((SELECT COALESCE(SUM(d.CANTIDAD - d.CANT_PROGRAMADA), 0) FROM TBL_GUIA_DETALLE d
-                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR) AS Pendiente,
-           CAST((SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
-                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR(255)) AS Servicio
+           CAST(g.ESTADO_GUIA AS CHAR(2)) AS Estado, CAST(g.Pendiente + 0 AS CHAR(2)) AS Pendiente,
+           LEFT((SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
+                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0), 20) AS Servicio
       FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
      WHERE g.Anulada = 0
        AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
@@ -580,7 +578,8 @@ END$$
 
 CREATE PROCEDURE paConsOT_rpt()
 BEGIN
-    SELECT Nro_Orden, RAZON_SOCIAL, Fecha, NRO_GUIA, DESCRIPCION, DOC_REFERENCIA, Precio FROM TBL_TMP_CONS_OT ORDER BY Id;
+    SELECT Nro_Orden, LEFT(RAZON_SOCIAL, 50) AS RAZON_SOCIAL, Fecha, NRO_GUIA, LEFT(DESCRIPCION, 50) AS DESCRIPCION,
+           DOC_REFERENCIA, Precio FROM TBL_TMP_CONS_OT ORDER BY Id;
 END$$
 
 -- Voids an OT (removed, so its guide is offered for a new OT): >0 done; -1 refused, the guide is already in
@@ -608,9 +607,10 @@ BEGIN
     SET @paSql = CONCAT(
         'SELECT TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_GUIA_ENCABEZADO.FECHA, TBL_CLIENTES.RUT, TBL_CLIENTES.RAZON_SOCIAL, ',
         'TBL_GUIA_ENCABEZADO.FEC_COMPROMISO, TBL_GUIA_ENCABEZADO.TOTAL, TBL_CLIENTES.DIRECCION, TBL_CLIENTES.TELEFONO, ',
-        'TBL_CLIENTES.CONTACTO, TBL_ORDEN_TRABAJO.Nro_Orden, TBL_ORDEN_TRABAJO.FechaOT, TBL_ORDEN_TRABAJO.Facturar, ',
-        'TBL_ORDEN_TRABAJO.FacturarRut, TBL_ORDEN_TRABAJO.TipoServicio, TBL_ORDEN_TRABAJO.Contado, ',
-        'TBL_ORDEN_TRABAJO.Documentado, TBL_ORDEN_TRABAJO.CtaCte, TBL_ORDEN_TRABAJO.Despachar, ',
+        'TBL_CLIENTES.CONTACTO, TBL_ORDEN_TRABAJO.Nro_Orden, TBL_ORDEN_TRABAJO.FechaOT, ',
+        'LEFT(TBL_ORDEN_TRABAJO.Facturar, 50) AS Facturar, TBL_ORDEN_TRABAJO.FacturarRut, TBL_ORDEN_TRABAJO.TipoServicio, ',
+        'LEFT(TBL_ORDEN_TRABAJO.Contado, 20) AS Contado, LEFT(TBL_ORDEN_TRABAJO.Documentado, 20) AS Documentado, ',
+        'LEFT(TBL_ORDEN_TRABAJO.CtaCte, 20) AS CtaCte, TBL_ORDEN_TRABAJO.Despachar, ',
         'TBL_ORDEN_TRABAJO.Valor_Flete, TBL_ORDEN_TRABAJO.DireccionFlete, TBL_ORDEN_TRABAJO.Observacion, ',
         'TBL_ORDEN_TRABAJO.ValorAd1, TBL_ORDEN_TRABAJO.ValorAd2, TBL_ORDEN_TRABAJO.ValorAd3, ',
         'TBL_ORDEN_TRABAJO_DETALLE.Precio, TBL_GUIA_DETALLE.DESCRIPCION, TBL_CLIENTES.FAX, TBL_GUIA_DETALLE.CANTIDAD, ',
@@ -923,7 +923,7 @@ CREATE PROCEDURE paListControlCons_rpt(IN pGuiaInicio INT, IN pGuiaFin INT, IN p
 BEGIN
     SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
            d.DESCRIPCION, g.FECHA, d.CANTIDAD, COALESCE(pd.CANTIDAD, 0) AS CantidadPrg, g.FEC_COMPROMISO,
-           fnEstadoGuia(d.ESTADO_GUIA) AS Estado, d.SERVICIO AS servicio
+           CAST(d.ESTADO_GUIA AS CHAR(2)) AS Estado, LEFT(d.SERVICIO, 20) AS servicio
       FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
       JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
       LEFT JOIN (TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0)
@@ -949,7 +949,7 @@ CREATE PROCEDURE paListControlConsProg_rpt(IN pPrgInicio INT, IN pPrgFin INT, IN
 BEGIN
     SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
            d.DESCRIPCION, g.FECHA, d.CANTIDAD, pd.CANTIDAD AS CantidadPrg, pd.Fecha_Programa AS FEC_COMPROMISO,
-           fnEstadoGuia(d.ESTADO_GUIA) AS Estado
+           CAST(d.ESTADO_GUIA AS CHAR(2)) AS Estado
       FROM TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
       JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
       JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0

@@ -478,8 +478,9 @@ END$$
 -- Hang report of a program: pTurno 0 = all shifts; pFecha: a date box text, else ("a", "") all dates.
 CREATE PROCEDURE paConsColgado_rpt(IN pNro BIGINT, IN pTurno INT, IN pFecha VARCHAR(30))
 BEGIN
-    SELECT DESCRIPCION, Viga, Area, Fecha_Programa AS Fecha, Cantidad_Col, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
-           NRO_PROGRAMA, Fecha_Col AS fecha_col, DOC_REFERENCIA, ObservacionColgado
+    SELECT DESCRIPCION, Viga, LEFT(Area, 15) AS Area, Fecha_Programa AS Fecha, Cantidad_Col, Nom_Producto,
+           LEFT(Cliente, 15) AS RAZON_SOCIAL, NRO_GUIA, NRO_PROGRAMA, Fecha_Col AS fecha_col, DOC_REFERENCIA,
+           LEFT(ObservacionColgado, 20) AS ObservacionColgado
       FROM VW_COLGADO
      WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
        AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
@@ -489,8 +490,9 @@ END$$
 -- Unhang report of a program (unhung records only).
 CREATE PROCEDURE paConsDescolgado_rpt(IN pNro BIGINT)
 BEGIN
-    SELECT DESCRIPCION, Viga, Area, Fecha_Descol AS Fecha, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
-           CAST(Kilo_Descol AS DOUBLE) AS Kilo_Descol, Cantidad_Descol, NRO_PROGRAMA, DOC_REFERENCIA, ObservacionDescolgado
+    SELECT DESCRIPCION, Viga, LEFT(Area, 15) AS Area, Fecha_Descol AS Fecha, Nom_Producto, LEFT(Cliente, 15) AS RAZON_SOCIAL,
+           NRO_GUIA, CAST(Kilo_Descol AS DOUBLE) AS Kilo_Descol, Cantidad_Descol, NRO_PROGRAMA, DOC_REFERENCIA,
+           LEFT(ObservacionDescolgado, 20) AS ObservacionDescolgado
       FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro AND Cantidad_Descol IS NOT NULL
      ORDER BY Viga, Fecha_Descol, Id;
 END$$
@@ -650,7 +652,8 @@ BEGIN
            h.Reproceso, h.Total, h.Id, h.Programa, h.Fecha, h.Turno, h.Id_Turno, h.AlturaIntermedia,
            d.Viga AS viga, CAST(d.Nro_Programa AS SIGNED) AS nro_programa, d.Cod_Comp AS cod_comp,
            d.Descripcion AS descripcion, d.Cantidad_Descol AS cantidad_descol, CAST(d.Kilo_Descol AS DOUBLE) AS kilo_descol,
-           c.RAZON_SOCIAL, h.Inspector, h.Observaciones, h.Rechazado
+           LEFT(COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL), 15) AS RAZON_SOCIAL,
+           LEFT(h.Inspector, 20) AS Inspector, h.Observaciones, h.Rechazado
       FROM TBL_CONTROL_VIGA_DATOS h
       LEFT JOIN TBL_CONTROL_VIGA_DETALLE d ON d.Id_ControlViga = h.Id
       LEFT JOIN TBL_CONTROL_VIGA cv ON cv.Id = d.Id_ControlRegistro
@@ -877,7 +880,7 @@ END$$
 
 CREATE PROCEDURE paReproceso_Rpt(IN pId INT)
 BEGIN
-    SELECT r.Id AS id, Id_Programa, r.Fecha, Fecha_Doc, Responsable, Motivo1 AS motivo1, Motivo2 AS motivo2,
+    SELECT r.Id AS id, Id_Programa, r.Fecha, Fecha_Doc, LEFT(Responsable, 20) AS Responsable, Motivo1 AS motivo1, Motivo2 AS motivo2,
            Motivo3 AS motivo3, Motivo4 AS motivo4, Motivo5 AS motivo5, Motivo6 AS motivo6, Motivo7 AS motivo7,
            Motivo8 AS motivo8, Motivo9 AS motivo9, Motivo10 AS motivo10, Motivo11 AS motivo11, Cantidad1,
            Cantidad2, Cantidad3, Cantidad4, Cantidad5, Cantidad6, Cantidad7, Cantidad8, Cantidad9, Cantidad10,
@@ -886,7 +889,7 @@ BEGIN
            Kilo6, CAST(Kilo7 AS DOUBLE) AS Kilo7, CAST(Kilo8 AS DOUBLE) AS Kilo8, CAST(Kilo9 AS DOUBLE) AS
            Kilo9, CAST(Kilo10 AS DOUBLE) AS Kilo10, CAST(Kilo11 AS DOUBLE) AS Kilo11, Producto1, Producto2,
            Producto3, Producto4, Producto5, Producto6, Producto7, Producto8, Producto9, Producto10, Producto11,
-           IF(Tratamiento7, Trat_Descripcion, '') AS motivoOtros, Tratamiento1, Tratamiento2, Tratamiento3,
+           LEFT(IF(Tratamiento7, Trat_Descripcion, ''), 20) AS motivoOtros, Tratamiento1, Tratamiento2, Tratamiento3,
            Tratamiento4, Tratamiento5, Tratamiento6, Tratamiento7, Trat_Descripcion, Seguimiento1, Seguimiento2,
            Seguimiento3, Observaciones, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS
            Nombre_Fantasia
@@ -1188,7 +1191,7 @@ BEGIN
     CALL prProd_Consulta('SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
             TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado, TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
             COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
-            TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion', fnProd_DeProceso(), pFiltro,
+            IFNULL(TBL_GUIA_ENCABEZADO.NRO_GUIA, 0) AS NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion', fnProd_DeProceso(), pFiltro,
         'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
 
@@ -1207,7 +1210,7 @@ BEGIN
     CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
             COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
             TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
-            TBL_VIGA.Viga, fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol) AS NombreUsuario',
+            TBL_VIGA.Viga, LEFT(IFNULL(fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol), ''''), 10) AS NombreUsuario',
         fnProd_DeProceso(), pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
 
@@ -1229,7 +1232,7 @@ BEGIN
             COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
             TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado,
             CAST(TBL_PROCESO_EXPRESS_DETALLE.Kilo AS DOUBLE) AS Kilo, TBL_VIGA.Viga,
-            fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol) AS NombreUsuario',
+            LEFT(IFNULL(fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol), ''''), 10) AS NombreUsuario',
         CONCAT(fnProd_DeProceso(), ' AND TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado IS NOT NULL'), pFiltro,
         'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
@@ -1280,7 +1283,8 @@ END$$
 
 CREATE PROCEDURE paInformeControlCalidad_Rpt()
 BEGIN
-    SELECT Nombre_Fantasia, descripcion, cantidad_descol, kilo_descol, Turno, Sup_Turno, E_Horno, fecha, inspector
+    SELECT Nombre_Fantasia, descripcion, cantidad_descol, kilo_descol, LEFT(Turno, 15) AS Turno, Sup_Turno, E_Horno, fecha,
+           LEFT(inspector, 20) AS inspector
       FROM TBL_TMP_INFORME_CONTROL_CALIDAD ORDER BY Id;
 END$$
 
