@@ -194,6 +194,10 @@ END$$
 CREATE FUNCTION fnEstadoGuia(p INT) RETURNS VARCHAR(30) DETERMINISTIC
     RETURN ELT(p, 'Programada Incompleta', 'Programada Completa', 'Sin Programar', 'Anulada')$$
 
+-- Two-letter code of ESTADO_GUIA, as the printed listings hold it.
+CREATE FUNCTION fnEstadoGuiaCod(p INT) RETURNS VARCHAR(2) DETERMINISTIC
+    RETURN ELT(p, 'PI', 'PC', 'SP', 'AN')$$
+
 -- ============================================================ reception guides (db.md 2.C)
 CREATE PROCEDURE paGuiaValorMaximo_Sel()
 BEGIN
@@ -374,16 +378,15 @@ DELIMITER $$
 
 -- ============================================================ guide reports (db.md 2.K)
 -- Filters: RUT bounds without check digit, guide numbers, 'yyyyMMdd' dates; 0, '0' or '' = open.
+-- The printed columns fit the report's typed table: state code and Si/No pending (2), services (20).
 CREATE PROCEDURE paGuiaCons_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(50), IN pGuiaInicio INT, IN pGuiaFin INT,
     IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
     IN pEstado INT)
 BEGIN
     SELECT c.RUT, c.RAZON_SOCIAL, g.NRO_GUIA, g.FECHA, g.DOC_REFERENCIA, g.FEC_COMPROMISO, g.TOTAL,
-           fnEstadoGuia(g.ESTADO_GUIA) AS Estado,
-           CAST((SELECT COALESCE(SUM(d.CANTIDAD - d.CANT_PROGRAMADA), 0) FROM TBL_GUIA_DETALLE d
-                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR) AS Pendiente,
-           CAST((SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
-                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0) AS CHAR(255)) AS Servicio
+           fnEstadoGuiaCod(g.ESTADO_GUIA) AS Estado, IF(g.Pendiente = 1, 'Si', 'No') AS Pendiente,
+           LEFT((SELECT GROUP_CONCAT(DISTINCT d.SERVICIO ORDER BY d.SERVICIO SEPARATOR ', ') FROM TBL_GUIA_DETALLE d
+                  WHERE d.Id_Guia = g.Id AND d.Borrado = 0), 20) AS Servicio
       FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
      WHERE g.Anulada = 0
        AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
@@ -916,14 +919,15 @@ BEGIN
 END$$
 
 -- Printed listing by guide: guide numbers, client name part (Nombre_Fantasia), 'yyyyMMdd' issue and commitment
--- dates, line state; PrgNulo 1 = only lines in no program. 0, '0' or '' = open.
+-- dates, line state; PrgNulo 1 = only lines in no program. 0, '0' or '' = open. Fantasy name (15), state
+-- code (2) and service (20) fit the report's typed table.
 CREATE PROCEDURE paListControlCons_rpt(IN pGuiaInicio INT, IN pGuiaFin INT, IN pCliente VARCHAR(1000),
     IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
     IN pEstado INT, IN pPrgNulo INT)
 BEGIN
-    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
-           d.DESCRIPCION, g.FECHA, d.CANTIDAD, COALESCE(pd.CANTIDAD, 0) AS CantidadPrg, g.FEC_COMPROMISO,
-           fnEstadoGuia(d.ESTADO_GUIA) AS Estado, d.SERVICIO AS servicio
+    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, LEFT(c.Nombre_Fantasia, 15) AS Nombre_Fantasia, g.Id, g.NRO_GUIA,
+           g.DOC_REFERENCIA, d.DESCRIPCION, g.FECHA, d.CANTIDAD, COALESCE(pd.CANTIDAD, 0) AS CantidadPrg, g.FEC_COMPROMISO,
+           fnEstadoGuiaCod(d.ESTADO_GUIA) AS Estado, LEFT(d.SERVICIO, 20) AS servicio
       FROM TBL_GUIA_DETALLE d JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
       JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
       LEFT JOIN (TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0)
@@ -942,14 +946,14 @@ BEGIN
 END$$
 
 -- Printed listing by program: the first two bounds are program numbers, the commitment dates are the
--- program lines' Fecha_Programa.
+-- program lines' Fecha_Programa. Id is the program line's (unique in the report's typed table).
 CREATE PROCEDURE paListControlConsProg_rpt(IN pPrgInicio INT, IN pPrgFin INT, IN pCliente VARCHAR(1000),
     IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
     IN pEstado INT)
 BEGIN
-    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, c.Nombre_Fantasia, g.Id, g.NRO_GUIA, g.DOC_REFERENCIA,
-           d.DESCRIPCION, g.FECHA, d.CANTIDAD, pd.CANTIDAD AS CantidadPrg, pd.Fecha_Programa AS FEC_COMPROMISO,
-           fnEstadoGuia(d.ESTADO_GUIA) AS Estado
+    SELECT pe.NRO_PROGRAMA, g.Id_Cliente, c.RAZON_SOCIAL, LEFT(c.Nombre_Fantasia, 15) AS Nombre_Fantasia, pd.Id, g.NRO_GUIA,
+           g.DOC_REFERENCIA, d.DESCRIPCION, g.FECHA, d.CANTIDAD, pd.CANTIDAD AS CantidadPrg,
+           pd.Fecha_Programa AS FEC_COMPROMISO, fnEstadoGuiaCod(d.ESTADO_GUIA) AS Estado
       FROM TBL_PROGRAMA_DETALLE pd JOIN TBL_PROGRAMA_ENCABEZADO pe ON pe.Id = pd.Id_Programa AND pe.Borrado = 0
       JOIN TBL_GUIA_DETALLE d ON d.Id = pd.Id_GuiaDet
       JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia AND g.Anulada = 0
