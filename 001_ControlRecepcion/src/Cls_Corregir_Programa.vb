@@ -81,8 +81,8 @@ Public Class Cls_Corregir_Programa
         Id = 0
         Seleccionar = 1
         FECHA = 2
-        Nombre_Fantasia = 3
-        NRO_GUIA = 4
+        Nombre_Fantasia = 4
+        NRO_GUIA = 3
         LINEA = 5
         ''' <summary>
         ''' With no value given, COD_COMP takes the previous value plus one, which is 6.
