@@ -1,0 +1,176 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+Imports Control_Recepcion
+Imports Control_Recepcion.dtsODBCTableAdapters
+
+''' <summary>
+''' Data for the reception tests, made with the program's own procedures: a customer with one product
+''' per line and a guide dated today, numbered as the entry screen proposes it.
+''' </summary>
+Friend Module Recepcion
+
+    Private ReadOnly azar As New Random()
+
+    Friend Class Guia
+        Public Id, Nro, IdCliente As Integer
+        Public CodCliente, Rut As String
+        Public Det As New List(Of Integer)
+        Public Prod As New List(Of Integer)
+    End Class
+
+    Friend Function Hoy() As String
+        Return Format(Date.Now, "yyyyMMdd")
+    End Function
+
+    Friend Function NuevaGuia(ByVal db As CLS_BaseDatos, ByVal ParamArray cantidades() As Integer) As Guia
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
+        Dim g As New Guia
+        Dim n As Integer = azar.Next(100000, 999999)
+        g.CodCliente = n.ToString : g.Rut = "7" & n & "-1"
+        g.IdCliente = db.InsCliente(g.CodCliente, 2, g.Rut, "Cliente " & n, "Calle 1", 0, 0, "", "", "", "", "", "", 0, 0, 1500, 2500, False, "", "F" & n, "", 0, "")
+        Assert.True(g.IdCliente > 0)
+        Dim m As Object = db.SelGuiaValorMaximo().Tables(0).Rows(0)("n_mayor")
+        g.Nro = If(IsDBNull(m), 0, CInt(m)) + 1
+        g.Id = db.InsGuia(g.Nro, n, Date.Now.AddDays(3), Date.Now, g.IdCliente, 2, "Prueba", cantidades.Sum, "0")
+        Assert.True(g.Id > 0)
+        For i As Integer = 0 To cantidades.Length - 1
+            Dim cod As String = g.CodCliente & Format(i + 1, "0000")
+            g.Prod.Add(db.InsProductos(g.IdCliente, "Producto " & (i + 1), 2, i + 1, cod))
+            db.InsGuiaDetalle(g.Id, i + 1, g.Prod(i), cantidades(i), g.IdCliente, 2, cod, "Producto " & (i + 1), "Galvanizado")
+        Next
+        For Each r As DataRow In db.SelGuiaCargar(g.Id).Tables(1).Rows
+            g.Det.Add(CInt(r("Id")))
+        Next
+        Return g
+    End Function
+
+    ''' <summary>The guide-number part of a WHERE text as the query and listing screens build it.</summary>
+    Friend Function FiltroGuia(ByVal g As Guia) As String
+        Return " 'Where (TBL_GUIA_ENCABEZADO.NRO_GUIA >= " & g.Nro & ")And (TBL_GUIA_ENCABEZADO.NRO_GUIA <= " & g.Nro & ")'"
+    End Function
+
+    ''' <summary>The screen a controller drives (its WithEvents objform) and one of its controls.</summary>
+    Friend Function Control(ByVal controlador As Object, ByVal nombre As String) As Control
+        Dim frm As Form = controlador.GetType().GetField("_objform", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(controlador)
+        Return frm.Controls.Find(nombre, True)(0)
+    End Function
+
+    Friend Function Dueno() As Form
+        Dim f As New Form
+        f.Show()
+        Return f
+    End Function
+
+End Module
+
+''' <summary>Reception jobs: guide entry, guide query and voiding, work orders, invoicing data.</summary>
+Public Class RecepcionTests
+
+    <Fact>
+    Public Sub GuiaSeIngresaImprimeYSeHallaPorClienteNumeroYFechas()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 10, 5)
+        Dim ds = db.SelGuiaCargar(g.Id)
+        Assert.Equal(15, CInt(ds.Tables(0).Rows(0)("TOTAL")))
+        Assert.True(IsDBNull(ds.Tables(0).Rows(0)("Id_Prg")))
+        Assert.Equal({"Galvanizado", "Galvanizado"}, ds.Tables(1).Rows.Cast(Of DataRow).Select(Function(r) r("servicio").ToString).ToArray)
+        ' Same number again: 0, "ya existe".
+        Assert.Equal(0, db.InsGuia(g.Nro, 1, Date.Now, Date.Now, g.IdCliente, 2, "", 1, "0"))
+        ' Printed from the entry screen (Cls_Ingreso_Guia.imprimir).
+        Dim guia As New dtsODBC.paGuiaCargar_rptDataTable
+        Call New paGuiaCargar_rptTableAdapter().Fill(guia, "0", "0", g.Nro, g.Nro, "0", "0", "0", "0", 0)
+        Assert.Equal(2, guia.Rows.Count)
+
+        ' Query by customer RUT range, guide range and issue dates, as Cls_ConsIngreso_Guia.FormarFiltro builds it.
+        Dim rut As String = g.Rut.Substring(0, g.Rut.Length - 2)
+        Dim filtro As String = " 'Where (Substring(Rut,1,len(Rut)-2) >= ''" & rut & "'') And (Substring(Rut,1,len(Rut)-2) <= ''" & rut & "'')" &
+            "And (TBL_GUIA_ENCABEZADO.NRO_GUIA >= " & g.Nro & ")And (TBL_GUIA_ENCABEZADO.NRO_GUIA <= " & g.Nro & ")" &
+            "And (CONVERT(CHAR(10),TBL_GUIA_ENCABEZADO.FECHA,112) >= ''" & Hoy() & "'')And (CONVERT(CHAR(10),TBL_GUIA_ENCABEZADO.FECHA,112) <= ''" & Hoy() & "'')'"
+        Dim q = db.SelConsGuia(filtro).Tables(0)
+        Assert.Equal(g.Id, CInt(q.Rows.Cast(Of DataRow).Single()("Id")))
+        Assert.Equal("Sin Programar", q.Rows(0)("Estado"))
+        Assert.Equal(0, db.SelConsGuia(filtro.Replace(Hoy(), Format(Date.Now.AddDays(1), "yyyyMMdd"))).Tables(0).Rows.Count)
+        Dim resumen As New dtsODBC.paGuiaCons_rptDataTable
+        Call New paGuiaCons_rptTableAdapter().Fill(resumen, rut, rut, g.Nro, g.Nro, Hoy(), Hoy(), "0", "0", 0)
+        Assert.Equal("SP", resumen.Rows.Cast(Of dtsODBC.paGuiaCons_rptRow).Single().Estado)
+
+        ' The query screen lists it with the columns its ConfigurarGrilla sets up (under Mono a grid with a
+        ' new-row line cut them short, and the screen crashed the program once guides existed).
+        Dim cons As New Cls_ConsIngreso_Guia(Dueno())
+        Dim grilla As DataGridView = Control(cons, "dtgPrincipal")
+        Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_ConsIngreso_Guia.ColGrid.Id).Value) = g.Id)
+        Assert.Equal("Pend.", grilla.Columns(9).HeaderText)
+    End Sub
+
+    <Fact>
+    Public Sub GuiaAnuladaSaleDeConsultaListadosYAyudas()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 4)
+        Assert.Equal(1, db.SelConsListado(FiltroGuia(g)).Tables(0).Rows.Count)
+        Assert.True(db.DelGuiaAnulada(g.Id) > 0)
+        Assert.Equal(0, db.SelConsGuia(FiltroGuia(g)).Tables(0).Rows.Count)
+        Assert.Equal(0, db.SelConsListado(FiltroGuia(g)).Tables(0).Rows.Count)
+        Assert.DoesNotContain(db.Seleccion("AyudaGuia", {" 'Where   Nro_Guia>=" & g.Nro & " and Nombre_Fantasia Like ''%%'''"}, 0).Tables(0).Rows.Cast(Of DataRow),
+                              Function(r) CInt(r("NRO_GUIA")) = g.Nro)
+        Assert.DoesNotContain(db.SelPrograma(Hoy(), Hoy()).Tables(0).Rows.Cast(Of DataRow), Function(r) CInt(r("Id")) = g.Id)
+        ' A voided guide takes no work order and no new lines.
+        Assert.Equal(-1, db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0))
+        Assert.Equal(0, db.InsGuiaDetalle(g.Id, 2, g.Prod(0), 1, g.IdCliente, 2, "", "", ""))
+    End Sub
+
+    <Fact>
+    Public Sub OrdenDeTrabajoSeValorizaListaEImprimeYSuGuiaNoSeOfreceOtraVez()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 10, 5)
+        Dim ayudaOT As String() = {" 'Where   (NOT (TBL_GUIA_ENCABEZADO.Id IN (SELECT Id_GUIA FROM TBL_ORDEN_TRABAJO)))  and  Nro_Guia>=" & g.Nro & " and Nombre_Fantasia Like ''%%'''"}
+        Assert.Contains(db.Seleccion("AyudaGuia", ayudaOT, 0).Tables(0).Rows.Cast(Of DataRow), Function(r) CInt(r("NRO_GUIA")) = g.Nro)
+
+        ' Cls_Orden_Trabajo: the guide by its number, then the order and its priced lines.
+        Dim ds = db.SelOrdenTrabajo(g.Nro)
+        Assert.Equal(g.Id, CInt(ds.Tables(0).Rows(0)("Id")))
+        Assert.Equal(1500, CInt(ds.Tables(0).Rows(0)("P_Normal")))
+        Dim idOT As Integer = db.InsOT(2, g.Id, "Prueba", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0)
+        Assert.True(idOT > 0)
+        Dim precios As Integer() = {1500, 2000}
+        For i As Integer = 0 To 1
+            db.InsOT_Detalle(CInt(ds.Tables(1).Rows(i)("Id")), idOT, precios(i), 0)
+        Next
+        Dim ot = db.SelOrdenTrabajoCons(idOT)
+        Dim nroOT As String = ot.Tables(0).Rows(0)("NRO_Orden").ToString
+        Assert.Equal(precios, ot.Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
+        Dim imp As New dtsODBC.paOrdenTrabajo_RptDataTable
+        Call New paOrdenTrabajo_RptTableAdapter().Fill(imp, " WHERE  TBL_GUIA_ENCABEZADO.NRO_GUIA = " & g.Nro)
+        Assert.Equal(2, imp.Rows.Count)
+
+        ' The OT query (Cls_ConsOT) lists it and prints the list through its scratch table.
+        Dim cons = db.SelConsOT(nroOT, nroOT, 0, Hoy(), Hoy()).Tables(0)
+        Assert.Equal(precios, cons.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
+        Assert.Equal(0, db.SelConsOT(nroOT, nroOT, 2, Hoy(), Hoy()).Tables(0).Rows.Count)
+        Assert.Equal(2, db.InsCons_OT_(nroOT, nroOT, "0", Hoy(), Hoy()))
+        Dim lista As New dtsODBC.paConsOT_rptDataTable
+        Call New paConsOT_rptTableAdapter().Fill(lista)
+        Assert.Equal(2, lista.Rows.Count)
+
+        ' One order per guide: it is no longer offered, a second one is refused and the guide stays unvoided.
+        Assert.DoesNotContain(db.Seleccion("AyudaGuia", ayudaOT, 0).Tables(0).Rows.Cast(Of DataRow), Function(r) CInt(r("NRO_GUIA")) = g.Nro)
+        Assert.Equal(0, db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0))
+        Assert.Equal(-1, db.DelGuiaAnulada(g.Id))
+    End Sub
+
+    <Fact>
+    Public Sub FacturacionCargaElClienteYSusLineasValorizadas()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 10, 5)
+        Dim idOT As Integer = db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0)
+        db.InsOT_Detalle(g.Det(0), idOT, 1500, 0)
+        ' As Cls_Ingreso_Factura.CargarCliente and CargarGrilla ask: one customer row, then its priced lines.
+        Dim cli = db.Seleccion("FacturaDatosCliente", {"'" & g.CodCliente & "'"}, 0).Tables(0)
+        Assert.Equal(g.IdCliente, CInt(cli.Rows.Cast(Of DataRow).Single()("Id")))
+        Dim det = db.Seleccion("FacturaDetalle", {g.IdCliente.ToString}, 0).Tables(0)
+        Dim fila = det.Rows.Cast(Of DataRow).Single()
+        Assert.Equal(g.Nro, CInt(fila("NRO_GUIA")))
+        Assert.Equal(15000, CInt(fila("Total")))
+    End Sub
+
+End Class
