@@ -478,8 +478,9 @@ END$$
 -- Hang report of a program: pTurno 0 = all shifts; pFecha: a date box text, else ("a", "") all dates.
 CREATE PROCEDURE paConsColgado_rpt(IN pNro BIGINT, IN pTurno INT, IN pFecha VARCHAR(30))
 BEGIN
-    SELECT DESCRIPCION, Viga, Area, Fecha_Programa AS Fecha, Cantidad_Col, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
-           NRO_PROGRAMA, Fecha_Col AS fecha_col, DOC_REFERENCIA, ObservacionColgado
+    SELECT DESCRIPCION, Viga, LEFT(Area, 15) AS Area, Fecha_Programa AS Fecha, Cantidad_Col, Nom_Producto,
+           LEFT(Cliente, 15) AS RAZON_SOCIAL, NRO_GUIA, NRO_PROGRAMA, Fecha_Col AS fecha_col, DOC_REFERENCIA,
+           LEFT(ObservacionColgado, 20) AS ObservacionColgado
       FROM VW_COLGADO
      WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
        AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
@@ -489,8 +490,9 @@ END$$
 -- Unhang report of a program (unhung records only).
 CREATE PROCEDURE paConsDescolgado_rpt(IN pNro BIGINT)
 BEGIN
-    SELECT DESCRIPCION, Viga, Area, Fecha_Descol AS Fecha, Nom_Producto, RAZON_SOCIAL, NRO_GUIA,
-           CAST(Kilo_Descol AS DOUBLE) AS Kilo_Descol, Cantidad_Descol, NRO_PROGRAMA, DOC_REFERENCIA, ObservacionDescolgado
+    SELECT DESCRIPCION, Viga, LEFT(Area, 15) AS Area, Fecha_Descol AS Fecha, Nom_Producto, LEFT(Cliente, 15) AS RAZON_SOCIAL,
+           NRO_GUIA, CAST(Kilo_Descol AS DOUBLE) AS Kilo_Descol, Cantidad_Descol, NRO_PROGRAMA, DOC_REFERENCIA,
+           LEFT(ObservacionDescolgado, 20) AS ObservacionDescolgado
       FROM VW_COLGADO WHERE NRO_PROGRAMA = pNro AND Cantidad_Descol IS NOT NULL
      ORDER BY Viga, Fecha_Descol, Id;
 END$$
@@ -647,10 +649,11 @@ BEGIN
     SELECT h.Sal_Flux, h.Cloruro_Amoniaco, h.Cloruro_Zinc, h.Desengrasante, h.Acido_Clorihidrico, h.Plomo, h.Aluminio,
            h.Estano, h.Mate, h.Tierra, h.N_Viga_Cargada, h.Doble_Inmersion, h.N_Inmer_Horno, h.Alt_Final, h.Alt_Inicial,
            h.N_Lote, h.Kilogramo, h.Asis_Desc, h.Sup_Turno, h.Gas_Inicio, h.E_Horno, h.E_Colgado, h.ProcesoTurno,
-           h.Reproceso, h.Total, h.Id, h.Programa, h.Fecha, h.Turno, h.Id_Turno, h.AlturaIntermedia,
+           h.Reproceso, h.Total, COALESCE(d.Id, h.Id) AS Id, h.Programa, h.Fecha, h.Turno, h.Id_Turno, h.AlturaIntermedia,
            d.Viga AS viga, CAST(d.Nro_Programa AS SIGNED) AS nro_programa, d.Cod_Comp AS cod_comp,
            d.Descripcion AS descripcion, d.Cantidad_Descol AS cantidad_descol, CAST(d.Kilo_Descol AS DOUBLE) AS kilo_descol,
-           c.RAZON_SOCIAL, h.Inspector, h.Observaciones, h.Rechazado
+           LEFT(COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL), 15) AS RAZON_SOCIAL, LEFT(h.Inspector, 20) AS Inspector,
+           h.Observaciones, h.Rechazado
       FROM TBL_CONTROL_VIGA_DATOS h
       LEFT JOIN TBL_CONTROL_VIGA_DETALLE d ON d.Id_ControlViga = h.Id
       LEFT JOIN TBL_CONTROL_VIGA cv ON cv.Id = d.Id_ControlRegistro
@@ -877,7 +880,7 @@ END$$
 
 CREATE PROCEDURE paReproceso_Rpt(IN pId INT)
 BEGIN
-    SELECT r.Id AS id, Id_Programa, r.Fecha, Fecha_Doc, Responsable, Motivo1 AS motivo1, Motivo2 AS motivo2,
+    SELECT r.Id AS id, Id_Programa, r.Fecha, Fecha_Doc, LEFT(Responsable, 20) AS Responsable, Motivo1 AS motivo1, Motivo2 AS motivo2,
            Motivo3 AS motivo3, Motivo4 AS motivo4, Motivo5 AS motivo5, Motivo6 AS motivo6, Motivo7 AS motivo7,
            Motivo8 AS motivo8, Motivo9 AS motivo9, Motivo10 AS motivo10, Motivo11 AS motivo11, Cantidad1,
            Cantidad2, Cantidad3, Cantidad4, Cantidad5, Cantidad6, Cantidad7, Cantidad8, Cantidad9, Cantidad10,
@@ -886,10 +889,10 @@ BEGIN
            Kilo6, CAST(Kilo7 AS DOUBLE) AS Kilo7, CAST(Kilo8 AS DOUBLE) AS Kilo8, CAST(Kilo9 AS DOUBLE) AS
            Kilo9, CAST(Kilo10 AS DOUBLE) AS Kilo10, CAST(Kilo11 AS DOUBLE) AS Kilo11, Producto1, Producto2,
            Producto3, Producto4, Producto5, Producto6, Producto7, Producto8, Producto9, Producto10, Producto11,
-           IF(Tratamiento7, Trat_Descripcion, '') AS motivoOtros, Tratamiento1, Tratamiento2, Tratamiento3,
-           Tratamiento4, Tratamiento5, Tratamiento6, Tratamiento7, Trat_Descripcion, Seguimiento1, Seguimiento2,
-           Seguimiento3, Observaciones, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS
-           Nombre_Fantasia
+           LEFT(IF(Tratamiento7, Trat_Descripcion, ''), 20) AS motivoOtros, Tratamiento1, Tratamiento2, Tratamiento3,
+           Tratamiento4, Tratamiento5, Tratamiento6, Tratamiento7, LEFT(Trat_Descripcion, 50) AS Trat_Descripcion,
+           Seguimiento1, Seguimiento2, Seguimiento3, LEFT(Observaciones, 100) AS Observaciones,
+           LEFT(COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL), 15) AS Nombre_Fantasia
       FROM TBL_REPROCESO_RECHAZADO r LEFT JOIN TBL_CLIENTES c ON c.Id = r.Id_Cliente
      WHERE r.Id = pId;
 END$$
@@ -1172,24 +1175,25 @@ RETURN 'FROM TBL_CONTROL_VIGA_DATOS
   LEFT JOIN TBL_CLIENTES ON TBL_CLIENTES.Id = TBL_CONTROL_VIGA.Id_Cliente
  WHERE 1 = 1'$$
 
--- Processes and the guides/programs made from them ("Informe resumido").
+-- Processes and the guides/programs made from them ("Informe resumido"): only processes already turned into a guide.
 CREATE PROCEDURE paInformeGenerarProceso_Sel(IN pFiltro TEXT)
 BEGIN
     CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
             COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS Cliente,
             TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion AS DESCRIPCION,
             TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
-            TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado', fnProd_DeProceso(), pFiltro,
-        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+            TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado', CONCAT(fnProd_DeProceso(), ' AND TBL_GUIA_ENCABEZADO.Id IS NOT NULL'),
+        pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
 
 CREATE PROCEDURE paInformeGenerarProceso_Rpt(IN pFiltro TEXT)
 BEGIN
     CALL prProd_Consulta('SELECT TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
             TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado, TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
-            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
-            TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion', fnProd_DeProceso(), pFiltro,
-        'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
+            LEFT(COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL), 15) AS cliente,
+            TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_PROCESO_EXPRESS_DETALLE.Descripcion',
+        CONCAT(fnProd_DeProceso(), ' AND TBL_GUIA_ENCABEZADO.Id IS NOT NULL'),
+        pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
 
 -- Process lines hung, with the user who hung them.
@@ -1205,9 +1209,9 @@ END$$
 CREATE PROCEDURE paInformeProcesoColgado_Rpt(IN pFiltro TEXT)
 BEGIN
     CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
-            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
+            LEFT(COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL), 15) AS cliente,
             TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Colgado,
-            TBL_VIGA.Viga, fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol) AS NombreUsuario',
+            TBL_VIGA.Viga, IFNULL(LEFT(fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModCol), 10), '''') AS NombreUsuario',
         fnProd_DeProceso(), pFiltro, 'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
 
@@ -1226,10 +1230,10 @@ END$$
 CREATE PROCEDURE paInformeProcesoDesColgado_Rpt(IN pFiltro TEXT)
 BEGIN
     CALL prProd_Consulta('SELECT TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Doc_Ref,
-            COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL) AS cliente,
+            LEFT(COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL), 15) AS cliente,
             TBL_PROCESO_EXPRESS_DETALLE.Descripcion, TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado,
             CAST(TBL_PROCESO_EXPRESS_DETALLE.Kilo AS DOUBLE) AS Kilo, TBL_VIGA.Viga,
-            fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol) AS NombreUsuario',
+            IFNULL(LEFT(fnProd_Usuario(TBL_PROCESO_EXPRESS_DETALLE.Id_UsuarioModDesCol), 10), '''') AS NombreUsuario',
         CONCAT(fnProd_DeProceso(), ' AND TBL_PROCESO_EXPRESS_DETALLE.Cant_Descolgado IS NOT NULL'), pFiltro,
         'ORDER BY TBL_PROCESO_EXPRESS.Fecha, TBL_PROCESO_EXPRESS.Id, TBL_PROCESO_EXPRESS_DETALLE.Id');
 END$$
@@ -1272,8 +1276,8 @@ BEGIN
             kilo_descol, Turno, Sup_Turno, E_Horno, fecha, inspector)
         SELECT COALESCE(NULLIF(TBL_CLIENTES.Nombre_Fantasia, ''''), TBL_CLIENTES.RAZON_SOCIAL),
             TBL_CONTROL_VIGA_DETALLE.Descripcion, TBL_CONTROL_VIGA_DETALLE.Cantidad_Descol, TBL_CONTROL_VIGA_DETALLE.Kilo_Descol,
-            TBL_CONTROL_VIGA_DATOS.Turno, TBL_CONTROL_VIGA_DATOS.Sup_Turno, TBL_CONTROL_VIGA_DATOS.E_Horno,
-            DATE_FORMAT(TBL_CONTROL_VIGA_DATOS.Fecha, ''%d/%m/%Y''), TBL_CONTROL_VIGA_DATOS.Inspector',
+            LEFT(TBL_CONTROL_VIGA_DATOS.Turno, 15), TBL_CONTROL_VIGA_DATOS.Sup_Turno, TBL_CONTROL_VIGA_DATOS.E_Horno,
+            DATE_FORMAT(TBL_CONTROL_VIGA_DATOS.Fecha, ''%d/%m/%Y''), LEFT(TBL_CONTROL_VIGA_DATOS.Inspector, 20)',
         fnProd_DeControles(), pFiltro, 'ORDER BY TBL_CONTROL_VIGA_DATOS.Fecha, TBL_CONTROL_VIGA_DATOS.Id, TBL_CONTROL_VIGA_DETALLE.Id');
     SELECT COUNT(*) AS Resultado FROM TBL_TMP_INFORME_CONTROL_CALIDAD;
 END$$
