@@ -407,8 +407,8 @@ Public Class Cls_Control_Produccion
                                     ParametrosD(2) = "'" + .dtgPrincipal.Item(ColGrid.COD_COMP, i).Value + "'"
                                     ParametrosD(3) = "'" + .dtgPrincipal.Item(ColGrid.DESCRIPCION, i).Value + "'"
                                     ParametrosD(4) = .dtgPrincipal.Item(ColGrid.Cantidad_Descol, i).Value
-                                    ParametrosD(5) = CDec(.dtgPrincipal.Item(ColGrid.Kilo_Descol, i).Value)
-                                    ParametrosD(6) = CDec(.dtgPrincipal.Item(ColGrid.Reproceso, i).Value)
+                                    ParametrosD(5) = CDec(.dtgPrincipal.Item(ColGrid.Kilo_Descol, i).Value).ToString.Replace(",", ".")
+                                    ParametrosD(6) = CDec(.dtgPrincipal.Item(ColGrid.Reproceso, i).Value).ToString.Replace(",", ".")
                                     ParametrosD(7) = "'" + .dtgPrincipal.Item(ColGrid.Motivo, i).Value + "'"
                                     ParametrosD(8) = .dtgPrincipal.Item(ColGrid.Id_Programa, i).Value
                                     ParametrosD(9) = .dtgPrincipal.Item(ColGrid.Id_Producto, i).Value

@@ -338,8 +338,8 @@ Public Class Cls_Control_Produccion_Agregar
                                 ' CDec throws on a DBNull Kilo or Reproceso cell. The catch then
                                 ' shows the message, and rows already passed to
                                 ' AgregarActualizarDatos are not undone here.
-                                ArgDet(5) = CDec(.dtgPrincipal(8, i).Value)
-                                ArgDet(6) = CDec(.dtgPrincipal(9, i).Value)
+                                ArgDet(5) = CDec(.dtgPrincipal(8, i).Value).ToString.Replace(",", ".")
+                                ArgDet(6) = CDec(.dtgPrincipal(9, i).Value).ToString.Replace(",", ".")
                                 ArgDet(7) = Comillas(.dtgPrincipal(10, i).Value)
                                 ArgDet(8) = .dtgPrincipal(11, i).Value
                                 ArgDet(9) = .dtgPrincipal(12, i).Value

@@ -662,7 +662,7 @@ Public Class Cls_Ingreso_Descolgado
                         Dim prm(11) As String
                         prm(0) = .dtgPrincipal(1, i).Value
                         prm(1) = .dtgPrincipal(7, i).Value
-                        prm(2) = .dtgPrincipal(9, i).Value
+                        prm(2) = Replace(.dtgPrincipal(9, i).Value.ToString, ",", ".")
                         prm(3) = Id_Usuario.ToString
                         prm(4) = .dtgPrincipal(10, i).Value
                         prm(5) = "'" & Replace(Convert.ToString(IIf(Not IsDBNull(.dtgPrincipal(11, i).Value), .dtgPrincipal(11, i).Value, "")), "'", "''") & "'"
