@@ -601,7 +601,7 @@ Public Class Cls_Ingreso_ProcColgado
                         For i = 0 To .dtgPrincipal.RowCount - 2
                             ' An empty column 7 marks a line not yet stored, which is inserted. A
                             ' filled one is updated in place using the Id in column 0.
-                            If .dtgPrincipal.Rows(i).Cells(7).Value Is Nothing Then
+                            If .dtgPrincipal.Rows(i).Cells(7).Value Is Nothing OrElse IsDBNull(.dtgPrincipal.Rows(i).Cells(7).Value) Then
                                 If .dtgPrincipal.Item(4, i).Value.ToString <> "" Then
                                     strCampos = New String(6) {}
                                     strCampos(0) = cuentaIdAux
