@@ -132,9 +132,9 @@ Public Class Frm_Control_Calidad
     ''' </summary>
     Private Sub dtgPrincipal_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgPrincipal.CellValueChanged
 
-        If dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.Reproceso Or _
-            dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.Merma Or _
-            dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.Control_Calidad _
+        If e.ColumnIndex = ColGrid.Reproceso Or _
+            e.ColumnIndex = ColGrid.Merma Or _
+            e.ColumnIndex = ColGrid.Control_Calidad _
         Then
 
             RaiseEvent evtTotalCantidad(e.ColumnIndex, e.RowIndex)
