@@ -1012,8 +1012,13 @@ Public Class Frm_Reprocesos
     ''' Like the client list, this fires on selection changes made in code as well as by the user.
     ''' </summary>
     Private Sub ddlReproceso_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlReproceso.SelectedIndexChanged
+        ' Loading rebinds this list; under Mono the rebinding raises this event again.
+        If bolCargandoReproceso Then Exit Sub
+        bolCargandoReproceso = True
         RaiseEvent evtCargarReproceso()
+        bolCargandoReproceso = False
     End Sub
+    Private bolCargandoReproceso As Boolean
 
     Private Sub ddlProducto1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ddlProducto1.KeyDown
         Select Case e.KeyValue
