@@ -1,0 +1,277 @@
+Imports System.Reflection
+Imports Control_Recepcion
+Imports Control_Recepcion.dtsODBCTableAdapters
+
+''' <summary>
+''' A client (long name, short fantasy name as the client screen allows), two products, a guide with two
+''' lines (100 and 50) and a program with both lines, made through the program's own procedures.
+''' </summary>
+Friend Class Planta
+    Public IdCliente, IdProd1, IdProd2, IdGuia, NroGuia, IdPrograma, NroPrograma, IdDet1, IdDet2 As Integer
+    Public IdViga1, IdViga2, Viga1 As Integer
+    Public Codigo, Rut As String
+
+    Friend Shared Function Nueva(ByVal bd As CLS_BaseDatos) As Planta
+        Dim p As New Planta
+        Dim n As Integer = 100000 + (Guid.NewGuid.GetHashCode And &HFFFFF) Mod 800000
+        p.Codigo = n.ToString
+        p.Rut = "7" & n.ToString & "-K"
+        p.IdCliente = bd.InsCliente(p.Codigo, 2, p.Rut, "Galvanizados del Pacifico Ltda " & n, "Calle 1", 0, 0, "", "", "", "", "", "", 0, 0, 100, 200, False, "", "Galv" & n, "", 0, "")
+        p.IdProd1 = bd.InsProductos(p.IdCliente, "Perfil L 50", 2, 1, "0")
+        p.IdProd2 = bd.InsProductos(p.IdCliente, "Plancha 3mm", 2, 2, "0")
+        Dim mayor As Object = bd.SelViga.Tables(0).Compute("MAX(Viga)", "")
+        p.Viga1 = If(IsDBNull(mayor), 0, CInt(mayor)) + 1
+        p.IdViga1 = bd.InsViga(p.Viga1, 2, "Area norte de la planta")
+        p.IdViga2 = bd.InsViga(p.Viga1 + 1, 2, "Area sur")
+        Dim dr As DataRow = bd.SelGuiaValorMaximo.Tables(0).Rows(0)
+        p.NroGuia = If(IsDBNull(dr(0)), 0, CInt(dr(0))) + 1
+        p.IdGuia = bd.InsGuia(p.NroGuia, 555, New Date(2019, 3, 20), New Date(2019, 3, 15), p.IdCliente, 2, "guía de prueba", 150, "0")
+        Dim gd1 As Integer = bd.InsGuiaDetalle(p.IdGuia, 1, p.IdProd1, 100, p.IdCliente, 2, p.Codigo & "0001", "Perfil L 50", "Galvanizado")
+        Dim gd2 As Integer = bd.InsGuiaDetalle(p.IdGuia, 2, p.IdProd2, 50, p.IdCliente, 2, p.Codigo & "0002", "Plancha 3mm", "Galvanizado")
+        dr = bd.SelPrograma("20190315", "20190315").Tables(1).Rows(0)
+        p.NroPrograma = If(IsDBNull(dr("Nro")), 0, CInt(dr("Nro"))) + 1
+        p.IdPrograma = bd.InsPrograma(2, p.NroPrograma, New Date(2019, 3, 15), New Date(2019, 3, 20), 1, "15/03/2019")
+        p.IdDet1 = bd.InsProgramaDet(2, p.IdPrograma, gd1, p.IdCliente, p.IdProd1, 100, 1, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0001", "Perfil L 50", "")
+        p.IdDet2 = bd.InsProgramaDet(2, p.IdPrograma, gd2, p.IdCliente, p.IdProd2, 50, 2, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0002", "Plancha 3mm", "")
+        Assert.True(p.IdDet2 > 0, "the scenario could not be created")
+        Return p
+    End Function
+
+    ''' <summary>A hang as Cls_Ingreso_Colgado.Grabar sends it (a new record): the record's Id.</summary>
+    Friend Function Colgar(ByVal bd As CLS_BaseDatos, ByVal idViga As Integer, ByVal idProd As Integer, ByVal cantidad As Integer) As Integer
+        Dim cod As String = Codigo & If(idProd = IdProd1, "0001", "0002")
+        Return bd.AgregarActualizarDatos("Colgado", New String() {"2", IdPrograma, idViga, IdCliente, idProd, cantidad, "3", "-1",
+            IdGuia, "'" & cod & "'", "'x'", "'15/12/2019'", "''"}, 12, True)
+    End Function
+
+    ''' <summary>An unhang as Cls_Ingreso_Descolgado.grabar sends it, kilos with a decimal point.</summary>
+    Friend Function Descolgar(ByVal bd As CLS_BaseDatos, ByVal idRegistro As Integer, ByVal idProd As Integer, ByVal cantidad As Integer, ByVal kilos As String, ByVal reproceso As Integer) As Integer
+        Return bd.AgregarActualizarDatos("DesColgado", New String() {idRegistro, cantidad, kilos, "-1", reproceso, "'Mancha'",
+            IdPrograma, idProd, "3", "3", "'15/12/2019'", "'obs'"}, 11, False)
+    End Function
+
+    ''' <summary>A control of a form (its WithEvents field).</summary>
+    Friend Shared Function Campo(ByVal frm As Form, ByVal nombre As String) As Object
+        Return frm.GetType.GetField("_" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+    End Function
+
+    Friend Shared Function Tabla(ByVal ds As DataSet) As DataTable
+        Assert.NotNull(ds)
+        Return ds.Tables(0)
+    End Function
+End Class
+
+''' <summary>Hanging, unhanging, production control and the auxiliary process, with their reports.</summary>
+Public Class ProduccionTests
+
+    <Fact>
+    Public Sub ColgadoYDescolgadoConKilosYSuInforme()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim ds = bd.Seleccion("Colgado", New String() {p.NroPrograma}, 0)
+        Assert.Equal(2, ds.Tables(1).Rows.Count)
+        Dim fila = Planta.Tabla(bd.Seleccion("Colgadodatos", New String() {p.NroPrograma, p.IdProd1, p.IdGuia}, 2)).Rows(0)
+        Assert.Equal(p.IdPrograma, CInt(fila(2)))
+        Assert.Equal(100, CInt(fila("Cant_Colgado")))
+
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        Assert.True(r1 > 0)
+        Assert.True(p.Colgar(bd, p.IdViga2, p.IdProd1, 50) > 0)
+        Assert.Equal(2, Planta.Tabla(bd.Seleccion("ColgadoGrilla", New String() {p.NroPrograma}, 0)).Rows.Count)
+        Assert.Equal(r1, p.Descolgar(bd, r1, p.IdProd1, 58, "120.5", 2))
+        Dim grilla = Planta.Tabla(bd.Seleccion("DesColgadoGrilla", New String() {p.NroPrograma, p.IdViga1}, 1))
+        Assert.Equal(58, CInt(grilla.Rows(0)(7)))
+        Assert.Equal(120.5D, CDec(grilla.Rows(0)(9)))
+
+        Dim dts As New dtsODBC
+        Call New paConsColgado_rptTableAdapter().Fill(dts.paConsColgado_rpt, p.NroPrograma, 0, "a")
+        Assert.Equal(2, dts.paConsColgado_rpt.Rows.Count)
+        Assert.Equal("Galv" & p.Codigo, dts.paConsColgado_rpt(0).RAZON_SOCIAL)
+        Call New paConsDescolgado_rptTableAdapter().Fill(dts.paConsDescolgado_rpt, p.NroPrograma)
+        Assert.Equal(1, dts.paConsDescolgado_rpt.Rows.Count)
+        Assert.Equal(120.5, dts.paConsDescolgado_rpt(0).Kilo_Descol)
+    End Sub
+
+    ''' <summary>Quantities past their bound are stored; paAlarma_Sel gives the screens both sides.</summary>
+    <Fact>
+    Public Sub AlarmasDeColgadoYDescolgado()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        Dim a = Planta.Tabla(bd.SelAlarma(1, p.IdPrograma, p.IdProd1, p.IdGuia)).Rows(0)
+        Assert.Equal({60, 100}, {CInt(a("CANT_COLGADO")), CInt(a("CANTIDAD"))})
+        p.Colgar(bd, p.IdViga2, p.IdProd1, 50)
+        a = Planta.Tabla(bd.SelAlarma(1, p.IdPrograma, p.IdProd1, p.IdGuia)).Rows(0)
+        Assert.Equal({110, 100}, {CInt(a("CANT_COLGADO")), CInt(a("CANTIDAD"))})
+        p.Descolgar(bd, r1, p.IdProd1, 62, "100", 0)
+        a = Planta.Tabla(bd.SelAlarma(2, r1, 0, 0)).Rows(0)
+        Assert.Equal({62, 60}, {CInt(a("Cantidad_Descol")), CInt(a("Cantidad_col"))})
+    End Sub
+
+    <Fact>
+    Public Sub ColgadoSeCorrigeYNoSeBorraDescolgado()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd2, 30)
+        Dim r2 = p.Colgar(bd, p.IdViga2, p.IdProd2, 20)
+        Assert.Equal(0, p.Colgar(bd, p.IdViga1, p.IdProd2, 0))
+        ' Cls_Corregir_Colgado.Grabar: Id, program, product, new and old quantity, uid, code, name, shift, date, note.
+        Assert.Equal(r2, bd.AgregarActualizarDatos("Colgado", New String() {r2, p.IdPrograma, p.IdProd2, "25", "20", "-1", "'c'", "'d'", "1", "'15/12/2019'", "''"}, 10, False))
+        p.Descolgar(bd, r1, p.IdProd2, 30, "40", 0)
+        Assert.Equal(-2, bd.DelColgado(r1))
+        Assert.Equal(r2, bd.DelColgado(r2))
+        Dim linea = Planta.Tabla(bd.SelControlCalidad(p.NroPrograma)).Select("Id = " & p.IdDet2)(0)
+        Assert.Equal({30, 30}, {CInt(linea("CantCol")), CInt(linea("CantDescol"))})
+    End Sub
+
+    <Fact>
+    Public Sub ControlDeProduccionDeUnTurnoYSuInforme()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 40)
+        Dim r2 = p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
+        p.Descolgar(bd, r1, p.IdProd1, 40, "150.25", 0)
+        p.Descolgar(bd, r2, p.IdProd2, 50, "80", 0)
+        Dim lineas = Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1))
+        Assert.Equal(2, lineas.Rows.Count)
+
+        ' Cls_Control_Produccion.grabar: 26 measurements, uid, programs, date, shift text and Id, height, inspector.
+        Dim dia As Date = New Date(2019, 1, 1).AddDays(p.NroPrograma Mod 3000)
+        Dim fecha As String = String.Format("'{0:dd}/{0:MM}/{0:yyyy}'", dia)
+        Dim q(32) As String
+        For i As Integer = 0 To 25 : q(i) = "'" & i & "'" : Next
+        q(26) = "-1" : q(27) = "'" & p.NroPrograma & "'" : q(28) = fecha : q(29) = "'Noche'" : q(30) = "3" : q(31) = "'5'"
+        q(32) = "'Inspectora Turno Nocturno'"
+        Dim idControl = bd.AgregarActualizarDatos("ControlProduccion", q, 32, True)
+        Assert.True(idControl > 0)
+        Assert.Equal(-1, bd.AgregarActualizarDatos("ControlProduccion", q, 32, True))
+        For Each r As DataRow In lineas.Rows
+            Dim d() As String = {r("Viga"), r("Nro_programa"), "'" & r("Cod_Comp") & "'", "'" & r("Descripcion") & "'", r("Cantidad_DesCol"),
+                CDec(r("Kilo_Descol")).ToString.Replace(",", "."), r("Reproceso"), "''", r("Id_Prg_Enc"), r("Id_Producto"), "'Noche'", idControl, r("Id")}
+            Assert.True(bd.AgregarActualizarDatos("ControlProduccionDet", d, 12, True) > 0)
+        Next
+        Assert.Equal(0, Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1)).Rows.Count)
+        Dim cargado = bd.Seleccion("ControlProduccionDet", New String() {"'" & idControl & "'"}, 0)
+        Assert.Equal("'" & cargado.Tables(0).Rows(0)("Fecha") & "'", fecha)
+        Assert.Equal(2, cargado.Tables(1).Rows.Count)
+
+        Dim dts As New dtsODBC
+        Call New paControlProduccion_rptTableAdapter().Fill(dts.paControlProduccion_rpt, idControl.ToString)
+        Assert.Equal(2, dts.paControlProduccion_rpt.Rows.Count)
+        Assert.Equal(230.25, CDbl(dts.paControlProduccion_rpt.Compute("SUM(kilo_descol)", "")))
+        Assert.Equal(r2, bd.AgregarActualizarDatos("ControlProduccionDet", New String() {r2}, 0, False))
+        Assert.Equal(1, Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1)).Rows.Count)
+
+        ' Cls_InformeControlCalidad: the grid and the printed report by shift (the WHERE text as the screen builds it).
+        Dim filtro As String = String.Format(" 'Where (convert(CHAR(10),TBL_CONTROL_VIGA_DATOS.Fecha,112) >= ''{0:yyyyMMdd}'') and " &
+            "(convert(CHAR(10),TBL_CONTROL_VIGA_DATOS.Fecha,112) <= ''{0:yyyyMMdd}'') And (TBL_CONTROL_VIGA_DATOS.Id_Turno=3)'", dia)
+        Assert.Equal(1, Planta.Tabla(bd.SelInformeControlCalidad(filtro)).Rows.Count)
+        Assert.Equal(1, bd.insTmpInformeControlcalidad(filtro))
+        Call New paInformeControlCalidad_RptTableAdapter().Fill(dts.paInformeControlCalidad_Rpt)
+        Assert.Equal("Inspectora Turno Noc", dts.paInformeControlCalidad_Rpt(0).inspector)
+    End Sub
+
+    <Fact>
+    Public Sub InformeDeProduccionConDiferencias()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 100)
+        p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
+        p.Descolgar(bd, r1, p.IdProd1, 90, "300", 0)
+        Dim dif As String = "(TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA >= " & p.NroPrograma & ")And (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA <= " &
+            p.NroPrograma & ")And ((TBL_PROGRAMA_DETALLE.CANTIDAD <> " &
+            "TBL_GUIA_DETALLE.CANTIDAD) or (TBL_PROGRAMA_DETALLE.CANT_COLGADO <> TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO))"
+        Dim filas = Planta.Tabla(bd.SelInformeProd(" 'Where " & dif.Replace("'", "''") & "'"))
+        Assert.Equal(2, filas.Rows.Count)
+        Dim dts As New dtsODBC
+        Call New paInformeProduccion_RptTableAdapter().Fill(dts.paInformeProduccion_Rpt, " Where " & dif & " And (TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO > 0)")
+        Dim f = dts.paInformeProduccion_Rpt(0)
+        Assert.Equal({100D, 90D, 10D, 300D}, {f.CANT_COLGADO, f.CANT_DESCOLGADO, f.DifDescol, f.KILOS_DESCOL})
+    End Sub
+
+    ''' <summary>Frm_GenerarInformeProduccion: the grid through SqlClient (sp_Produccion) and the Crystal print.</summary>
+    <Fact>
+    Public Sub InformeDeProduccionPorClienteYPrograma()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 100)
+        p.Descolgar(bd, r1, p.IdProd1, 100, "250", 0)
+        Dim frm As New Frm_GenerarInformeProduccion
+        Try
+            frm.Show()
+            Dim campo = Function(n As String) Planta.Campo(frm, n)
+            campo("tbxPorCliente").Text = p.Rut
+            campo("tbxFechaRecepcionDesde").Value = New Date(2019, 3, 1)
+            CType(campo("RadioButton3"), RadioButton).Checked = True
+            For Each m As String In {"Genera_Grid", "Imprimir"}
+                frm.GetType.GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Next
+            Dim grilla As DataTable = CType(campo("dtgPrincipal"), DataGridView).DataSource
+            Assert.Equal(2, grilla.Rows.Count)
+            Dim f = grilla.Select("DESCRIPCION = 'Perfil L 50'")(0)
+            Assert.Equal({100, 100, 100, 100}, {CInt(f("recep_cant")), CInt(f("programa_cant")), CInt(f("colgado_cant")), CInt(f("descolgado_cant"))})
+            Assert.Equal(250, CInt(f("descolgado_kg")))
+            Dim vista = Application.OpenForms.OfType(Of FrmCrystalReport).Last
+            Dim informe = Planta.Campo(vista, "crvInforme").ReportSource
+            Assert.Equal(p.Rut, informe.DataDefinition.ParameterFields("@Cliente").CurrentValues(0).Value)
+            Assert.Equal(2, informe.DataDefinition.ParameterFields("@Estado").CurrentValues(0).Value)
+            vista.Close()
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Auxiliary process: hung without a guide, unhung, turned into a guide and program, and its reports.</summary>
+    <Fact>
+    Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim idProc = bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True)
+        Assert.True(idProc > 0)
+        Assert.Equal(0, bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True))
+        For Each l In {New String() {p.IdProd1, "20", p.IdViga1, "'" & p.Codigo & "0001'", "'Perfil L 50'"}, New String() {p.IdProd2, "10", p.IdViga2, "''", "''"}}
+            Assert.Equal(idProc, bd.AgregarActualizarDatos("ProcesoDet", New String() {idProc, l(0), l(1), l(2), "-1", l(3), l(4)}, 6, True))
+        Next
+        Dim lineas = Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711))
+        Assert.Equal(2, lineas.Rows.Count)
+        Dim l1 = CInt(lineas.Rows(0)("Id")), l2 = CInt(lineas.Rows(1)("Id"))
+        Assert.Equal(l2, bd.UpdProcesoColgadoDet(l2, p.IdProd2, 12, p.IdViga2, "", ""))
+
+        ' Cls_Ingreso_ProcDescolgado: unhang with kilos; alarm 4 compares unhung + reprocess with hung.
+        Dim hoy As String = Format(Date.Now, "yyyyMMdd")
+        Assert.True(Planta.Tabla(bd.SelProcDescolgadoVigaGrilla(hoy, p.IdViga1)).Select("Id = " & l1).Length = 1)
+        Assert.Equal(l1, bd.UpdProceso(18, l1, 40.75D, 1, "Raya", 1))
+        Dim a = Planta.Tabla(bd.SelAlarma(4, l1, 0, 0)).Rows(0)
+        Assert.Equal({18, 1, 20}, {CInt(a("Cant_Descolgado")), CInt(a("Reproceso")), CInt(a("Cant_Colgado"))})
+        Assert.Equal(0, bd.DelProcesoColgadoDet(l1))
+
+        ' Cls_Ingreso_ProcGuia.grabar, for this process's rows of the day.
+        Dim idPrg As Integer = 0
+        For Each r As DataRow In Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc)
+            Dim idGuia = bd.InsProcGuia(r(1))
+            Dim idGuiaDet = bd.InsProcGuiaDet(r(1), idGuia)
+            If idPrg = 0 Then idPrg = bd.InsProcPrograma(idGuia)
+            Assert.True(bd.InsProcProgramaDet(r(1), idPrg, idGuiaDet) > 0)
+            Assert.True(bd.InsProcColgado(2, idPrg, r(5), r(8), r(6), r(4), r(7), If(IsDBNull(r(9)), 0, r(9)), If(IsDBNull(r(10)), 0D, r(10)),
+                idGuia, r(11), r(12), r(11), If(IsDBNull(r(14)), Date.Now.ToString, r(14)), If(IsDBNull(r(10)), 0D, r(10)), r(15), If(IsDBNull(r(16)), "", r(16))) > 0)
+        Next
+        Assert.Equal(0, Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc).Length)
+        Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
+        Dim resumen = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
+        Assert.Equal(2, resumen.Rows.Count)
+        Dim nroPrg = CInt(resumen.Rows(0)("NRO_PROGRAMA"))
+        Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg))
+        Assert.Equal({20, 18}, {CInt(prg.Rows(0)("CantCol")), CInt(prg.Rows(0)("CantDescol"))})
+
+        Dim dts As New dtsODBC
+        Call New paInformeGenerarProceso_RptTableAdapter().Fill(dts.paInformeGenerarProceso_Rpt, " Where " & filtro)
+        Assert.Equal(nroPrg, CInt(dts.paInformeGenerarProceso_Rpt(0).NRO_PROGRAMA))
+        Call New paInformeProcesoColgado_RptTableAdapter().Fill(dts.paInformeProcesoColgado_Rpt, " Where " & filtro)
+        Assert.Equal(32, CInt(dts.paInformeProcesoColgado_Rpt.Compute("SUM(Cant_Colgado)", "")))
+        Call New paInformeProcesoDesColgado_RptTableAdapter().Fill(dts.paInformeProcesoDesColgado_Rpt, " Where " & filtro)
+        Assert.Equal(40.75, dts.paInformeProcesoDesColgado_Rpt(0).Kilo)
+        Assert.Equal(2, Planta.Tabla(bd.SelInformeProcCOlgado(" 'Where " & filtro.Replace("'", "''") & "'")).Rows.Count)
+        Assert.Equal(1, Planta.Tabla(bd.SelInformeProcDesColgado(" 'Where " & filtro.Replace("'", "''") & "'")).Rows.Count)
+    End Sub
+
+End Class
