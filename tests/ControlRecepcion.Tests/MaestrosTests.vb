@@ -1,0 +1,264 @@
+Imports System.Reflection
+Imports Control_Recepcion
+
+''' <summary>
+''' Master data: regions, cities, communes, collectors, payment and sale terms, salespeople, beams,
+''' customers and products; their searches, pickers and prints; the SqlClient customer lookup.
+''' </summary>
+Public Class MaestrosTests
+
+    Private Const NoPublico As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    ''' <summary>A number no other test uses, of 8 digits like a customer code (the product search cuts longer ones as RUTs).</summary>
+    Private Shared Function N() As Integer
+        Return 10000000 + (Guid.NewGuid.GetHashCode And &HFFFFFFF) Mod 89999999
+    End Function
+
+    ''' <summary>A customer as the customer screen saves it (fields within the screen's lengths); returns its Id.</summary>
+    Private Shared Function Cliente(ByVal db As CLS_BaseDatos, ByVal codigo As Integer, Optional ByVal cobrador As Integer = 0,
+                                    Optional ByVal vendedor As Integer = 0, Optional ByVal condVenta As Integer = 0,
+                                    Optional ByVal bloqueado As Boolean = False) As Integer
+        Return db.InsCliente(codigo, 2, codigo & "-1", "CLIENTE " & codigo, "CALLE", 0, 0, "22", "", "", "", "", "",
+                             cobrador, vendedor, 100, 200, bloqueado, "", "F" & codigo, "", condVenta, "GIRO")
+    End Function
+
+    Private Shared Function Hay(ByVal tbl As DataTable, ByVal valor As Object) As Boolean
+        Return tbl.Rows.Cast(Of DataRow).Any(Function(r) r.ItemArray.Any(Function(v) v.ToString = valor.ToString))
+    End Function
+
+    <Fact>
+    Public Sub RegionCiudadYComunaSeMantienenYNoSeBorranEnUso()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Assert.Equal(id, db.InsRegion("R" & id, id))
+        Assert.Equal(0, db.InsRegion("R" & id, N()))
+        Assert.Equal(0, db.InsRegion("OTRA" & id, id))
+        Assert.Equal(id, db.UpdRegion("RE" & id, id))
+        Assert.Equal("RE" & id, db.Seleccion("Region", New String() {""}, -1).Tables(0).Select("Id = " & id)(0)("Region"))
+
+        Dim idCiudad = db.InsCiudad("C" & id, id)
+        Assert.Equal(0, db.InsCiudad("C" & id, id))
+        Assert.Equal(idCiudad, db.UpdCiudad("CE" & id, idCiudad))
+        Assert.True(Hay(db.SelCiudad(id).Tables(0), "CE" & id))
+        Dim idComuna = db.InsComuna("CO" & id, idCiudad)
+        Assert.Equal(idComuna, db.UpdComuna("COE" & id, idComuna))
+        Assert.True(Hay(db.SelComuna(idCiudad).Tables(0), "COE" & id))
+
+        ' A region with cities and a city with communes are not deleted.
+        Assert.Equal(-1, db.DelRegion(id))
+        Assert.Equal(-1, db.DelCiudad(idCiudad))
+        Assert.True(db.DelComuna(idComuna) > 0)
+        Assert.True(db.DelCiudad(idCiudad) > 0)
+        Assert.True(db.DelRegion(id) > 0)
+        Assert.False(Hay(db.Seleccion("Region", New String() {""}, -1).Tables(0), "RE" & id))
+    End Sub
+
+    <Fact>
+    Public Sub CobradorCondicionesYVendedorSeMantienenYNoSeBorranSiUnClienteLosUsa()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idCobrador = db.InsCobrador("COB" & id, 2)
+        Assert.Equal(0, db.InsCobrador("COB" & id, 2))
+        Assert.Equal(idCobrador, db.UpdCobrador("COBE" & id, idCobrador))
+        Assert.True(Hay(db.SelCobrador(1).Tables(0), "COBE" & id))
+        Assert.True(Hay(db.SelCobrador(2).Tables(0), "COBE" & id))
+
+        Dim idPago = db.InsCondPago("PAGO" & id, 2)
+        Assert.Equal(0, db.InsCondPago("PAGO" & id, 2))
+        Assert.Equal(idPago, db.UpdCondPago("PAGOE" & id, idPago))
+        Assert.True(Hay(db.SelCondPago.Tables(0), "PAGOE" & id))
+        Assert.True(db.DelCondpago(idPago) > 0)
+        Assert.False(Hay(db.SelCondPago.Tables(0), "PAGOE" & id))
+
+        Dim idVenta = db.InsCondVenta("VENTA" & id, 2)
+        Assert.Equal(0, db.InsCondVenta("VENTA" & id, 2))
+        Assert.Equal(idVenta, db.UpdCondVenta("VENTAE" & id, idVenta))
+        Assert.True(Hay(db.SelCondVenta.Tables(0), "VENTAE" & id))
+
+        ' Salespeople: the code is unique (-1), the help filters by code and name.
+        Dim idVendedor = db.InsVendedor("VEN" & id, 2, id, 3)
+        Assert.Equal(-1, db.InsVendedor("OTRO" & id, 2, id, 3))
+        Assert.Equal(idVendedor, db.UpdVendedor("VENE" & id, idVendedor, id, 4))
+        Dim drw = db.SelVendedor(1).Tables(0).Select("Id = " & idVendedor)(0)
+        Assert.Equal(id, CInt(drw("Codigo")))
+        Assert.Equal(4.0, CDbl(drw("Porcentaje")))
+        Assert.True(Hay(db.SelVendedor(2).Tables(0), "VENE" & id))
+        Dim ayuda = db.SelAyudaVendedor(" 'Where Codigo>=" & id & " and Descripcion like ''%VENE" & id & "%'''").Tables(0)
+        Assert.Equal(1, ayuda.Rows.Count)
+        Assert.Equal(id, CInt(ayuda.Rows(0)(0)))
+
+        Dim idCliente = Cliente(db, id, idCobrador, idVendedor, idVenta)
+        Assert.Equal(-1, db.DelCobrador(idCobrador))
+        Assert.Equal(-1, db.DelCondVenta(idVenta))
+        Assert.Equal(-1, db.DelVendedor(idVendedor))
+        Assert.Equal(idCliente, db.UpdCliente(id, idCliente, id & "-1", "CLIENTE", "CALLE", 0, 0, "", "", "", "", "", "", 0, 0, 0, 0,
+                                              False, "", "FANTASIA", "", 0, ""))
+        Assert.True(db.DelCobrador(idCobrador) > 0)
+        Assert.True(db.DelCondVenta(idVenta) > 0)
+        Assert.True(db.DelVendedor(idVendedor) > 0)
+        Assert.False(Hay(db.SelVendedor(1).Tables(0), "VENE" & id))
+    End Sub
+
+    <Fact>
+    Public Sub VigaSeMantieneConNumeroUnico()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idViga = db.InsViga(id, 2, "GRANDE")
+        Assert.Equal(0, db.InsViga(id, 2, "OTRA"))
+        Assert.Equal(idViga, db.UpdViga(id, idViga, "MEDIANA"))
+        Assert.Equal(id & " - MEDIANA", db.SelViga.Tables(0).Select("Id = " & idViga)(0)("Cadena"))
+        Assert.True(db.DelViga(idViga) > 0)
+        Assert.Empty(db.SelViga.Tables(0).Select("Id = " & idViga))
+    End Sub
+
+    <Fact>
+    Public Sub ClienteSeAgregaFiltraEditaBorraYRestaura()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idVendedor = db.InsVendedor("VEN" & id, 2, id, 1)
+        Dim idCliente = Cliente(db, id, vendedor:=idVendedor)
+        Assert.True(idCliente > 0)
+        Assert.Equal(-2, db.InsCliente(id, 2, "9-9", "X", "", 0, 0, "", "", "", "", "", "", 0, 0, 0, 0, False, "", "X", "", 0, ""))
+        Assert.Equal(-2, db.InsCliente(N(), 2, id & "-1", "X", "", 0, 0, "", "", "", "", "", "", 0, 0, 0, 0, False, "", "X", "", 0, ""))
+        Assert.Equal(1, db.SelClienteValidarCodigo(id).Tables(0).Rows.Count)
+
+        ' Searches: by name, by RUT, blocked or not, salesperson code range.
+        Dim Buscar = Function(filtro As String, nombre As String, bloqueado As String, vendedor As String)
+                         Return db.SelCliente(filtro, nombre, bloqueado, vendedor).Tables(0).Select("Codigo = '" & id & "'").Length
+                     End Function
+        Assert.Equal(1, Buscar("", "CLIENTE " & id, "0", ""))
+        Assert.Equal(1, Buscar(id.ToString, "", "0", ""))
+        Assert.Equal(0, Buscar("", "CLIENTE " & id, "1", ""))
+        Assert.Equal(1, Buscar("", "", "0", " and TBL_VENDEDOR.Codigo >=" & id & " and TBL_VENDEDOR.Codigo <=" & id))
+        Assert.Equal(0, Buscar("", "", "0", " and TBL_VENDEDOR.Codigo >=" & (id + 1)))
+
+        Assert.Equal(idCliente, db.UpdCliente(id, idCliente, id & "-1", "NUEVO " & id, "CALLE", 0, 0, "", "", "", "", "", "",
+                                              0, idVendedor, 5, 6, True, "DEUDA", "FANTASIA", "", 0, ""))
+        Dim drw = db.SelClienteIngreso(idCliente).Tables(0).Rows(0)
+        Assert.Equal("NUEVO " & id, drw("RAZON_SOCIAL"))
+        Assert.True(CBool(drw("Bloqueado")))
+        Assert.Equal(1, Buscar("", "NUEVO " & id, "1", ""))
+
+        ' Deleted: out of the search; its code is offered for restoring (-1).
+        Assert.True(db.DelClienteEliminar(idCliente) > 0)
+        Assert.Equal(0, Buscar(id.ToString, "", "1", ""))
+        Assert.Equal(-1, Cliente(db, id))
+        Assert.True(db.DelClienteActualizaEliminar(id) > 0)
+        Assert.Equal(1, Buscar(id.ToString, "", "1", ""))
+    End Sub
+
+    <Fact>
+    Public Sub ProductoSeNumeraPorClienteSeFiltraEditaYBorra()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idCliente = Cliente(db, id)
+        Assert.True(IsDBNull(db.SelProductosClientes2(id).Tables(0).Rows(0)("N_Codigo")))
+        Dim idProducto = db.InsProductos(idCliente, "PERFIL " & id, 2, 1, id & "0001")
+        Assert.True(idProducto > 0)
+        Assert.Equal(0, db.InsProductos(idCliente, "OTRO", 2, 1, id & "0001"))
+        Assert.Equal(1, CInt(db.SelProductosClientes2(id).Tables(0).Rows(0)("N_Codigo")))
+
+        Dim tbl = db.SelProductos(id, "").Tables(0)
+        Assert.Equal(1, tbl.Rows.Count)
+        Assert.Equal(id & "0001", tbl.Rows(0)(4))
+        Assert.Equal(1, db.SelProductos("", "PERFIL " & id).Tables(0).Rows.Count)
+        Assert.Equal(0, db.SelProductos(id, "TUBO").Tables(0).Rows.Count)
+
+        Assert.Equal(idProducto, db.UpdProductos(idCliente, "TUBO " & id, idProducto, 1, id & "0001"))
+        Dim drw = db.SelProductosClientes(1, idProducto).Tables(0).Rows(0)
+        Assert.Equal("TUBO " & id, drw("Descripcion"))
+        Assert.Equal(idCliente, CInt(drw("Id")))
+        Assert.True(db.DelProductosEliminar(idProducto) > 0)
+        Assert.Equal(0, db.SelProductos(id, "").Tables(0).Rows.Count)
+    End Sub
+
+    ''' <summary>Types filtro in the search box caja (if any), runs the controller's print and returns the table its report shows.</summary>
+    Private Shared Function Imprimir(ByVal cls As Object, ByVal tabla As String, Optional ByVal caja As String = "",
+                                     Optional ByVal filtro As String = "") As DataTable
+        Dim frmMant = DirectCast(cls.GetType.GetProperty("objform", NoPublico).GetValue(cls, Nothing), Form)
+        Dim antes = Application.OpenForms.OfType(Of frmReportes).ToList
+        Try
+            If caja <> "" Then frmMant.Controls.Find(caja, True)(0).Text = filtro
+            cls.GetType.GetMethod("evtImprimir", NoPublico).Invoke(cls, Nothing)
+            Dim frm = Application.OpenForms.OfType(Of frmReportes).Except(antes).Single
+            frm.Close()
+            Return DirectCast(frm.dtsODBC, DataSet).Tables(tabla)
+        Finally
+            frmMant.Close()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub CadaImpresionMuestraSusFilas()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim usuario = "U" & id
+        db.InsUsuario(usuario, 2, New Cls_Utiles().GenerateHashMD5("CLAVE1"), "PRUEBA")
+        db.InsCobrador("COB" & id, 2)
+        db.InsVendedor("VEN" & id, 2, id, 2)
+        db.InsProductos(Cliente(db, id), "PERFIL", 2, 1, id & "0001")
+        Using owner As New Form
+            Assert.True(Hay(Imprimir(New Cls_Mantenedor_Usuario(owner), "paUsuario_Rpt"), usuario))
+            Assert.True(Hay(Imprimir(New Cls_Mantenedor_Cobrador(owner), "paCobradores_Rpt"), "COB" & id))
+            Assert.True(Hay(Imprimir(New Cls_Mantenedor_Vendedor(owner), "paVendedor_Rpt"), "VEN" & id))
+            Assert.True(Hay(Imprimir(New Cls_Mantenedor_ConsClientes(owner, ""), "paCliente_Rpt", "tbxRut", id), id))
+            Assert.True(Hay(Imprimir(New Cls_Mantenedor_ConsProductos(owner, ""), "paProductos_Rpt", "tbxCodigo", id), id & "0001"))
+        End Using
+    End Sub
+
+    ''' <summary>Double-clicks the grid row holding valor, as the user picks it.</summary>
+    Private Shared Sub Elegir(ByVal frm As Form, ByVal grilla As DataGridView, ByVal valor As Object)
+        Dim row = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) valor.ToString.Equals(c.Value?.ToString)))
+        frm.GetType.GetMethod("dgrPrincipal_CellDoubleClick", NoPublico).Invoke(frm, New Object() {grilla, New DataGridViewCellEventArgs(1, row.Index)})
+    End Sub
+
+    <Fact>
+    Public Sub SelectoresDevuelvenElClienteYElProductoElegidos()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idCliente = Cliente(db, id)
+        Dim idProducto = db.InsProductos(idCliente, "PERFIL " & id, 2, 1, id & "0001")
+
+        ' From the product screen the customer picker returns the code; from the guide, RUT and Id.
+        clsParametros.str_Rut = ""
+        AlElegir(Of Frm_Mantenedor_ConsClientes)(id)
+        Dim cls As New Cls_Mantenedor_ConsClientes(New Form With {.Name = Control_Recepcion.My.Resources.msgCliente.frmNombreFormulario}, id)
+        Assert.Equal(id.ToString, clsParametros.str_Rut)
+        AlElegir(Of Frm_Mantenedor_ConsClientes)(id)
+        cls = New Cls_Mantenedor_ConsClientes(New Form With {.Name = Control_Recepcion.My.Resources.msgCliente.frmNombreFormrioIG}, id)
+        Assert.Equal(id & "-1", clsParametros.str_Rut)
+        Assert.Equal(idCliente, clsParametros.Id_TrasId_Cliente)
+
+        ' From the guide the product picker lists the customer's products and returns the chosen one.
+        AlElegir(Of Frm_Mantenedor_ConsProductos)(id & "0001")
+        Dim clsP As New Cls_Mantenedor_ConsProductos(New Form With {.Name = Control_Recepcion.My.Resources.msgProductos.frmNombreFormularioIG}, id)
+        Assert.Equal(idProducto, clsParametros.Id_Producto)
+        Assert.Equal("PERFIL " & id, clsParametros.str_Descripcion)
+        Assert.Equal(id & "0001", clsParametros.str_CodCompuesto)
+    End Sub
+
+    Private Shared Sub AlElegir(Of T As Form)(ByVal valor As Object)
+        AdministracionTests.AlMostrar(Of T)(Sub(f) Elegir(f, DirectCast(f.Controls.Find("dgrPrincipal", True)(0), DataGridView), valor))
+    End Sub
+
+    <Fact>
+    Public Sub AyudaDeClientesListaPorSqlClientLosNoBloqueados()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        Dim idBloqueado = N()
+        Cliente(db, id)
+        Cliente(db, idBloqueado, bloqueado:=True)
+        codigocte = "0"
+        Using frm As New ayuClientesAll
+            frm.Show()
+            Dim tbl = DirectCast(frm.dgvAyuda.DataSource, DataTable)
+            Assert.True(Hay(tbl, id & "-1"))
+            Assert.False(Hay(tbl, idBloqueado & "-1"))
+            Dim row = frm.dgvAyuda.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = id & "-1")
+            GetType(ayuClientesAll).GetMethod("dgvAyuda_CellDoubleClick", NoPublico) _
+                .Invoke(frm, New Object() {frm.dgvAyuda, New DataGridViewCellEventArgs(0, row.Index)})
+        End Using
+        Assert.Equal(id & "-1", codigocte)
+    End Sub
+
+End Class
