@@ -277,7 +277,7 @@ Public Class Cls_Mantenedor_Clientes
                             .tbxCodigo.Text = drw("CODIGO").ToString
                             .tbxRut.Text = drw("RUT").ToString
                             .tbxRazonSocial.Text = drw("RAZON_SOCIAL").ToString
-                            .ddlRegion.SelectedValue = drw("Id_Region").ToString
+                            .ddlRegion.SelectedValue = drw("Id_Region")
                             .ddlCiudad.SelectedValue = drw("CIUDAD")
                             .ddlComuna.SelectedValue = drw("COMUNA")
                             .tbxTelefono.Text = drw("TELEFONO").ToString
