@@ -17,8 +17,9 @@ Public Class MaestrosTests
     ''' <summary>A customer as the customer screen saves it (fields within the screen's lengths); returns its Id.</summary>
     Private Shared Function Cliente(ByVal db As CLS_BaseDatos, ByVal codigo As Integer, Optional ByVal cobrador As Integer = 0,
                                     Optional ByVal vendedor As Integer = 0, Optional ByVal condVenta As Integer = 0,
-                                    Optional ByVal bloqueado As Boolean = False) As Integer
-        Return db.InsCliente(codigo, 2, codigo & "-1", "CLIENTE " & codigo, "CALLE", 0, 0, "22", "", "", "", "", "",
+                                    Optional ByVal bloqueado As Boolean = False, Optional ByVal comuna As Integer = 0,
+                                    Optional ByVal ciudad As Integer = 0) As Integer
+        Return db.InsCliente(codigo, 2, codigo & "-1", "CLIENTE " & codigo, "CALLE", comuna, ciudad, "22", "", "", "", "", "",
                              cobrador, vendedor, 100, 200, bloqueado, "", "F" & codigo, "", condVenta, "GIRO")
     End Function
 
@@ -145,6 +146,25 @@ Public Class MaestrosTests
         Assert.Equal(-1, Cliente(db, id))
         Assert.True(db.DelClienteActualizaEliminar(id) > 0)
         Assert.Equal(1, Buscar(id.ToString, "", "1", ""))
+    End Sub
+
+    <Fact>
+    Public Sub FichaDelClienteMuestraSuRegionCiudadYComuna()
+        Dim db = Bd.Datos()
+        Dim id = N()
+        db.InsRegion("R" & id, id)
+        Dim idCiudad = db.InsCiudad("C" & id, id)
+        Dim idComuna = db.InsComuna("CO" & id, idCiudad)
+        Dim idCliente = Cliente(db, id, comuna:=idComuna, ciudad:=idCiudad)
+        Dim valores As Object() = Nothing
+        AdministracionTests.AlMostrar(Of Frm_Mantenedor_Clientes)(
+            Sub(f)
+                valores = {f.ddlRegion.SelectedValue, f.ddlCiudad.SelectedValue, f.ddlComuna.SelectedValue}
+                GetType(Frm_Mantenedor_Clientes).GetField("bolCambio", NoPublico).SetValue(f, False)
+                f.Close()
+            End Sub)
+        Dim cls As New Cls_Mantenedor_Clientes(False, idCliente)
+        Assert.Equal(New Object() {id, idCiudad, idComuna}, valores)
     End Sub
 
     <Fact>
