@@ -20,7 +20,6 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Driver={FreeTDS};Server=127.0.0.1;Port=1433;Database=Evtanor;UID=sa;PWD=;TDS_Version=7.3")>  _
         Public ReadOnly Property dtsConexionODBC() As String
             Get
