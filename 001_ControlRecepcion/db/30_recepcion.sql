@@ -581,9 +581,11 @@ BEGIN
     SELECT ROW_COUNT() AS Resultado;
 END$$
 
+-- Name and description cut to the report's typed columns (50).
 CREATE PROCEDURE paConsOT_rpt()
 BEGIN
-    SELECT Nro_Orden, RAZON_SOCIAL, Fecha, NRO_GUIA, DESCRIPCION, DOC_REFERENCIA, Precio FROM TBL_TMP_CONS_OT ORDER BY Id;
+    SELECT Nro_Orden, LEFT(RAZON_SOCIAL, 50) AS RAZON_SOCIAL, Fecha, NRO_GUIA, LEFT(DESCRIPCION, 50) AS DESCRIPCION,
+           DOC_REFERENCIA, Precio FROM TBL_TMP_CONS_OT ORDER BY Id;
 END$$
 
 -- Voids an OT (removed, so its guide is offered for a new OT): >0 done; -1 refused, the guide is already in
@@ -605,15 +607,17 @@ BEGIN
     END IF;
 END$$
 
--- Work order print: filter ' WHERE ...' in SQL Server syntax on TBL_GUIA_ENCABEZADO; one row per OT line.
+-- Work order print: filter ' WHERE ...' in SQL Server syntax on TBL_GUIA_ENCABEZADO; one row per OT line. Billing name
+-- (50) and payment texts (20) cut to the report's typed columns; the screen takes longer ones.
 CREATE PROCEDURE paOrdenTrabajo_Rpt(IN pFiltro TEXT)
 BEGIN
     SET @paSql = CONCAT(
         'SELECT TBL_GUIA_ENCABEZADO.NRO_GUIA, TBL_GUIA_ENCABEZADO.FECHA, TBL_CLIENTES.RUT, TBL_CLIENTES.RAZON_SOCIAL, ',
         'TBL_GUIA_ENCABEZADO.FEC_COMPROMISO, TBL_GUIA_ENCABEZADO.TOTAL, TBL_CLIENTES.DIRECCION, TBL_CLIENTES.TELEFONO, ',
-        'TBL_CLIENTES.CONTACTO, TBL_ORDEN_TRABAJO.Nro_Orden, TBL_ORDEN_TRABAJO.FechaOT, TBL_ORDEN_TRABAJO.Facturar, ',
-        'TBL_ORDEN_TRABAJO.FacturarRut, TBL_ORDEN_TRABAJO.TipoServicio, TBL_ORDEN_TRABAJO.Contado, ',
-        'TBL_ORDEN_TRABAJO.Documentado, TBL_ORDEN_TRABAJO.CtaCte, TBL_ORDEN_TRABAJO.Despachar, ',
+        'TBL_CLIENTES.CONTACTO, TBL_ORDEN_TRABAJO.Nro_Orden, TBL_ORDEN_TRABAJO.FechaOT, ',
+        'LEFT(TBL_ORDEN_TRABAJO.Facturar, 50) AS Facturar, TBL_ORDEN_TRABAJO.FacturarRut, TBL_ORDEN_TRABAJO.TipoServicio, ',
+        'LEFT(TBL_ORDEN_TRABAJO.Contado, 20) AS Contado, LEFT(TBL_ORDEN_TRABAJO.Documentado, 20) AS Documentado, ',
+        'LEFT(TBL_ORDEN_TRABAJO.CtaCte, 20) AS CtaCte, TBL_ORDEN_TRABAJO.Despachar, ',
         'TBL_ORDEN_TRABAJO.Valor_Flete, TBL_ORDEN_TRABAJO.DireccionFlete, TBL_ORDEN_TRABAJO.Observacion, ',
         'TBL_ORDEN_TRABAJO.ValorAd1, TBL_ORDEN_TRABAJO.ValorAd2, TBL_ORDEN_TRABAJO.ValorAd3, ',
         'TBL_ORDEN_TRABAJO_DETALLE.Precio, TBL_GUIA_DETALLE.DESCRIPCION, TBL_CLIENTES.FAX, TBL_GUIA_DETALLE.CANTIDAD, ',
