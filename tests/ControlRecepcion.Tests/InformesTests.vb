@@ -68,11 +68,14 @@ Public Class InformesTests
         rechazo(35) = 83.5 : rechazo(46) = idProd : rechazo(57) = "Perfil Angulo 50x50x5 mm"
         rechazo(68) = idCliente : rechazo(69) = "Regalvanizado completo de la pieza" : rechazo(70) = "Se repite el proceso"
         Dim idRechazo As Integer = CallByName(datos, "InsReproceso", CallType.Method, rechazo)
-        ' An auxiliary process, hung and unhung.
+        ' An auxiliary process, hung and unhung, then its guide and program made as the screen by process does.
         Dim idProc As Integer = datos.AgregarActualizarDatos("Proceso", New String() {"2", n Mod 1000000, idCliente, "1", "40", "-1"}, 5, True)
         Assert.True(datos.AgregarActualizarDatos("ProcesoDet", New String() {idProc, idProd, "40", idViga, "-1", "'" & n & "0001'", "'Perfil Angulo 50x50x5 mm'"}, 6, True) > 0)
         Dim idProcDet As Integer = datos.SelProcGuia(Today.ToString("yyyyMMdd")).Tables(0).Select("Id_Proc = " & idProc)(0)("Id")
         Assert.True(datos.UpdProceso(40, idProcDet, 320.5D, 0, "", 1) > 0)
+        Dim idGuiaProc As Integer = datos.InsProcGuia(idProc)
+        Dim idDetProc As Integer = datos.InsProcGuiaDet(idProc, idGuiaProc)
+        Assert.True(datos.InsProcProgramaDet(idProc, datos.InsProcPrograma(idGuiaProc), idDetProc) > 0)
         ' The scratch tables two reports read are filled first, as their callers do.
         Assert.True(datos.InsCons_OT_(nroOT, nroOT, 0, "0", "0") > 0)
         Assert.True(datos.insTmpInformeControlcalidad(" 'Where (convert(CHAR(10),TBL_CONTROL_VIGA_DATOS.Fecha,112) = ''" & dia.ToString("yyyyMMdd") & "'')'") > 0)
