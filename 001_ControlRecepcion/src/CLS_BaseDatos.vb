@@ -885,7 +885,7 @@ Public Class CLS_BaseDatos
         Try
             With MyOdbc
                 .Connection = clsCarga.sqlConexion
-                .CommandText = "paVendedor_Ins " & 2 & ",'" & Texto(nombre) & "'," & Codigo.ToString & "," & Porc.ToString & "," & clsParametros.Id_Usuario.ToString
+                .CommandText = "paVendedor_Ins " & 2 & ",'" & Texto(nombre) & "'," & Codigo.ToString & "," & Porc.ToString.Replace(",", ".") & "," & clsParametros.Id_Usuario.ToString
             End With
             Return clsCarga.sqlCargaInt(MyOdbc)
         Catch ex As Exception
@@ -1283,7 +1283,7 @@ Public Class CLS_BaseDatos
         Try
             With MyOdbc
                 .Connection = clsCarga.sqlConexion
-                .CommandText = "paVendedor_Upd " & id.ToString & ",'" & Texto(nombre) & "','" & Codigo.ToString & "'," & Porc.ToString & "," & clsParametros.Id_Usuario.ToString
+                .CommandText = "paVendedor_Upd " & id.ToString & ",'" & Texto(nombre) & "','" & Codigo.ToString & "'," & Porc.ToString.Replace(",", ".") & "," & clsParametros.Id_Usuario.ToString
             End With
             Return clsCarga.sqlCargaInt(MyOdbc)
         Catch ex As Exception

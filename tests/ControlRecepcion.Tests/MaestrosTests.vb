@@ -76,13 +76,13 @@ Public Class MaestrosTests
         Assert.Equal(idVenta, db.UpdCondVenta("VENTAE" & id, idVenta))
         Assert.True(Hay(db.SelCondVenta.Tables(0), "VENTAE" & id))
 
-        ' Salespeople: the code is unique (-1), the help filters by code and name.
+        ' Salespeople: the code is unique (-1), a decimal percentage is kept, the help filters by code and name.
         Dim idVendedor = db.InsVendedor("VEN" & id, 2, id, 3)
         Assert.Equal(-1, db.InsVendedor("OTRO" & id, 2, id, 3))
-        Assert.Equal(idVendedor, db.UpdVendedor("VENE" & id, idVendedor, id, 4))
+        Assert.Equal(idVendedor, db.UpdVendedor("VENE" & id, idVendedor, id, 4.5))
         Dim drw = db.SelVendedor(1).Tables(0).Select("Id = " & idVendedor)(0)
         Assert.Equal(id, CInt(drw("Codigo")))
-        Assert.Equal(4.0, CDbl(drw("Porcentaje")))
+        Assert.Equal(4.5, CDbl(drw("Porcentaje")))
         Assert.True(Hay(db.SelVendedor(2).Tables(0), "VENE" & id))
         Dim ayuda = db.SelAyudaVendedor(" 'Where Codigo>=" & id & " and Descripcion like ''%VENE" & id & "%'''").Tables(0)
         Assert.Equal(1, ayuda.Rows.Count)
