@@ -5,22 +5,22 @@ DELIMITER $$
 
 -- A date that arrives as text in one of the shapes the program sends:
 -- 'yyyyMMdd' (filters), 'dd/MM/yyyy' (date boxes), 'dd-MM-yyyy H:mm:ss' (Date.ToString, es-CL),
--- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL, '' or any other text gives NULL.
-CREATE FUNCTION fnFecha(p VARCHAR(30)) RETURNS DATETIME DETERMINISTIC
+-- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL, '' or any other text, or no such day (31/02, 00/00), gives NULL.
+CREATE FUNCTION fnFecha(p VARCHAR(40)) RETURNS DATETIME DETERMINISTIC
 BEGIN
-    DECLARE t VARCHAR(30) DEFAULT TRIM(p);
-    IF t IS NULL OR t = '' THEN RETURN NULL; END IF;
-    IF t REGEXP '^[0-9]{8}$' THEN RETURN STR_TO_DATE(t, '%Y%m%d'); END IF;
-    IF t REGEXP '^[0-9]{1,2}/[0-9]{1,2}/[0-9]{4}' THEN
-        RETURN COALESCE(STR_TO_DATE(t, '%d/%m/%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d/%m/%Y'));
+    DECLARE t VARCHAR(40) DEFAULT TRIM(p);
+    DECLARE f DATETIME;
+    DECLARE EXIT HANDLER FOR SQLEXCEPTION RETURN NULL;
+    IF t REGEXP '^[0-9]{8}$' THEN
+        SET f = STR_TO_DATE(t, '%Y%m%d');
+    ELSEIF t REGEXP '^[0-9]{1,2}/[0-9]{1,2}/[0-9]{4}' THEN
+        SET f = COALESCE(STR_TO_DATE(t, '%d/%m/%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d/%m/%Y'));
+    ELSEIF t REGEXP '^[0-9]{1,2}-[0-9]{1,2}-[0-9]{4}' THEN
+        SET f = COALESCE(STR_TO_DATE(t, '%d-%m-%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d-%m-%Y'));
+    ELSEIF t REGEXP '^[0-9]{4}-[0-9]{1,2}-[0-9]{1,2}' THEN
+        SET f = COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
     END IF;
-    IF t REGEXP '^[0-9]{1,2}-[0-9]{1,2}-[0-9]{4}' THEN
-        RETURN COALESCE(STR_TO_DATE(t, '%d-%m-%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d-%m-%Y'));
-    END IF;
-    IF t REGEXP '^[0-9]{4}-[0-9]{1,2}-[0-9]{1,2}' THEN
-        RETURN COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
-    END IF;
-    RETURN NULL;
+    RETURN IF(MONTH(f) = 0 OR DAYOFMONTH(f) = 0, NULL, f);
 END$$
 
 -- A WHERE text built by the program in SQL Server syntax, made MariaDB syntax before PREPARE.

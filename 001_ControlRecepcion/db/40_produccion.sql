@@ -240,21 +240,11 @@ BEGIN
     RETURN CONCAT(' AND (', REGEXP_REPLACE(t, '(?i)^where\\s', ' '), ')');
 END$$
 
--- fnFecha of a date text, NULL when unreadable ('a', '  /  /    ') or not a whole date ('0' = no date): in
--- strict mode a bad value would otherwise stop the INSERT/UPDATE that uses it.
-CREATE FUNCTION fnProd_Fecha(p VARCHAR(40)) RETURNS DATETIME DETERMINISTIC
-BEGIN
-    DECLARE f DATETIME;
-    DECLARE EXIT HANDLER FOR SQLEXCEPTION, SQLWARNING RETURN NULL;
-    SET f = fnFecha(LEFT(TRIM(p), 19));
-    RETURN IF(MONTH(f) = 0 OR DAYOFMONTH(f) = 0, NULL, f);
-END$$
-
 -- The date typed in a date box for a record stamped pActual (NULL: new): the same day or an unreadable text
 -- keeps pActual (or now), another day gets the current time.
 CREATE FUNCTION fnProd_Hora(p VARCHAR(40), pActual DATETIME) RETURNS DATETIME NOT DETERMINISTIC
 BEGIN
-    DECLARE f DATETIME DEFAULT fnProd_Fecha(p);
+    DECLARE f DATETIME DEFAULT fnFecha(p);
     IF f IS NULL THEN RETURN IFNULL(pActual, NOW()); END IF;
     IF DATE(f) = DATE(pActual) THEN RETURN pActual; END IF;
     RETURN IF(TIME(f) = '00:00:00', TIMESTAMP(DATE(f), CURTIME()), f);
@@ -340,7 +330,7 @@ BEGIN
            Id_Producto, Fecha_Col, ObservacionColgado, Id_TurnoColgado AS Id_turnoColgado, Id_Guia
       FROM VW_COLGADO
      WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
-       AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
+       AND (fnFecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnFecha(pFecha)))
      ORDER BY Fecha_Col, Id;
 END$$
 
@@ -483,7 +473,7 @@ BEGIN
            LEFT(ObservacionColgado, 20) AS ObservacionColgado
       FROM VW_COLGADO
      WHERE NRO_PROGRAMA = pNro AND (IFNULL(pTurno, 0) = 0 OR Id_TurnoColgado = pTurno)
-       AND (fnProd_Fecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnProd_Fecha(pFecha)))
+       AND (fnFecha(pFecha) IS NULL OR DATE(Fecha_Col) = DATE(fnFecha(pFecha)))
      ORDER BY Viga, Fecha_Col, Id;
 END$$
 
@@ -536,7 +526,7 @@ CREATE FUNCTION fnProd_ControlTurno(pId INT, pFecha VARCHAR(30), pIdTurno INT) R
 BEGIN
     IF NOT EXISTS (SELECT 1 FROM TBL_TURNO WHERE Id = pIdTurno)
        OR EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA_DATOS WHERE Id_Turno = pIdTurno AND Id <> IFNULL(pId, 0)
-                     AND Fecha = DATE(fnProd_Fecha(pFecha))) THEN
+                     AND Fecha = DATE(fnFecha(pFecha))) THEN
         RETURN -1;
     END IF;
     RETURN 0;
@@ -563,7 +553,7 @@ proc: BEGIN
            Aluminio = pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico,
            Desengrasante = pDesengrasante, Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco,
            Sal_Flux = pSal_Flux, ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado,
-           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno,
+           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnFecha(pFecha)), Turno = pTurno,
            Id_Turno = pIdTurno, AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid,
            Fecha_Mod = NOW();
     SELECT LAST_INSERT_ID() AS Resultado;
@@ -592,7 +582,7 @@ proc: BEGIN
            Aluminio = pAluminio, Plomo = pPlomo, Acido_Clorihidrico = pAcido_Clorihidrico,
            Desengrasante = pDesengrasante, Cloruro_Zinc = pCloruro_Zinc, Cloruro_Amoniaco = pCloruro_Amoniaco,
            Sal_Flux = pSal_Flux, ProcesoTurno = pProcesoTurno, Reproceso = pReproceso, Rechazado = pRechazado,
-           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnProd_Fecha(pFecha)), Turno = pTurno,
+           Total = pTotal, Programa = pPrograma, Fecha = DATE(fnFecha(pFecha)), Turno = pTurno,
            Id_Turno = pIdTurno, AlturaIntermedia = pAlturaIntermedia, Inspector = pInspector, Id_Usuario = pUid,
            Fecha_Mod = NOW()
      WHERE Id = vId;
@@ -838,7 +828,7 @@ proc: BEGIN
            Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1 = pT1, Tratamiento2 = pT2,
            Tratamiento3 = pT3, Tratamiento4 = pT4, Tratamiento5 = pT5, Tratamiento6 = pT6, Tratamiento7 = pT7,
            Seguimiento1 = pS1, Seguimiento2 = pS2, Seguimiento3 = pS3, Trat_Descripcion = IFNULL(pTrat, ''),
-           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnFecha(pFecha), NOW()),
            Observaciones = IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW();
     SELECT LAST_INSERT_ID() AS Resultado;
 END$$
@@ -872,7 +862,7 @@ proc: BEGIN
            Producto9 = pN9, Producto10 = pN10, Producto11 = pN11, Tratamiento1 = pT1, Tratamiento2 = pT2,
            Tratamiento3 = pT3, Tratamiento4 = pT4, Tratamiento5 = pT5, Tratamiento6 = pT6, Tratamiento7 = pT7,
            Seguimiento1 = pS1, Seguimiento2 = pS2, Seguimiento3 = pS3, Trat_Descripcion = IFNULL(pTrat, ''),
-           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnProd_Fecha(pFecha), NOW()),
+           Responsable = IFNULL(pResp, ''), Fecha = IFNULL(fnFecha(pFecha), NOW()),
            Observaciones = IFNULL(pObs, ''), Id_Usuario = pUid, Fecha_Mod = NOW()
      WHERE Id = pId;
     SELECT pId AS Resultado;
@@ -980,7 +970,7 @@ BEGIN
     SELECT DISTINCT v.Id, v.Viga
       FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
       JOIN TBL_VIGA v ON v.Id = dt.Id_Viga
-     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_GuiaDet IS NULL
+     WHERE DATE(p.Fecha) = DATE(fnFecha(pFecha)) AND dt.Id_GuiaDet IS NULL
      ORDER BY v.Viga;
 END$$
 
@@ -991,7 +981,7 @@ BEGIN
            dt.Cant_Descolgado, dt.Kilo AS KILO, dt.Reproceso AS reproceso, dt.Motivo
       FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
       JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
-     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_Viga = pIdViga AND dt.Id_GuiaDet IS NULL
+     WHERE DATE(p.Fecha) = DATE(fnFecha(pFecha)) AND dt.Id_Viga = pIdViga AND dt.Id_GuiaDet IS NULL
      ORDER BY p.Id, dt.Id;
 END$$
 
@@ -1021,7 +1011,7 @@ BEGIN
            DATE_FORMAT(dt.FechaModCol, '%Y-%m-%d %H:%i:%s') AS FechaModCol, dt.Id_UsuarioModDesCol,
            DATE_FORMAT(dt.FechaModDesCol, '%Y-%m-%d %H:%i:%s') AS FechaModDesCol, dt.Reproceso, dt.Motivo
       FROM TBL_PROCESO_EXPRESS p JOIN TBL_PROCESO_EXPRESS_DETALLE dt ON dt.Id_ProcesoExpress = p.Id
-     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha)) AND dt.Id_GuiaDet IS NULL
+     WHERE DATE(p.Fecha) = DATE(fnFecha(pFecha)) AND dt.Id_GuiaDet IS NULL
      ORDER BY p.Id, dt.Id;
 END$$
 
@@ -1030,7 +1020,7 @@ CREATE PROCEDURE paProcGenGuiaDetGrid_Sel(IN pFecha VARCHAR(30))
 BEGIN
     SELECT p.Id, 0 AS Seleccionar, p.Fecha, p.Doc_Ref, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia
       FROM TBL_PROCESO_EXPRESS p JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
-     WHERE DATE(p.Fecha) = DATE(fnProd_Fecha(pFecha))
+     WHERE DATE(p.Fecha) = DATE(fnFecha(pFecha))
        AND EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_ProcesoExpress = p.Id AND Id_GuiaDet IS NULL)
      ORDER BY p.Id;
 END$$
@@ -1127,9 +1117,9 @@ proc: BEGIN
            Nom_Producto, Cantidad_Col, Id_TurnoColgado, Fecha_Col, Id_UsuarioCol, Cantidad_Descol, Kilo_Descol, Reproceso,
            Motivo, Id_TurnoDesColgado, Fecha_Descol, Id_UsuarioDescol, Fecha_Mod)
     SELECT pIdPrg, d.Id, pIdViga, IFNULL(NULLIF(pIdCli, 0), d.Id_Cliente), pIdProd, d.Id_Guia, d.COD_COMP, d.DESCRIPCION,
-           pCantCol, pTurno, IFNULL(fnProd_Fecha(pFechaCol), NOW()), pUidCol, IF(vDes, IFNULL(pCantDes, 0), NULL),
+           pCantCol, pTurno, IFNULL(fnFecha(pFechaCol), NOW()), pUidCol, IF(vDes, IFNULL(pCantDes, 0), NULL),
            IF(vDes, IFNULL(pTotKilos, pKilos), NULL), IFNULL(pRepro, 0), NULLIF(pMotivo, ''), IF(vDes, pTurno, NULL),
-           IF(vDes, IFNULL(fnProd_Fecha(pFechaDes), NOW()), NULL), IF(vDes, pUidDes, NULL), NOW()
+           IF(vDes, IFNULL(fnFecha(pFechaDes), NOW()), NULL), IF(vDes, pUidDes, NULL), NOW()
       FROM TBL_PROGRAMA_DETALLE d WHERE d.Id = vDet;
     SET vNew = LAST_INSERT_ID();
     CALL prProd_Linea(vDet);
@@ -1300,8 +1290,8 @@ BEGIN
       LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
       LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)
      WHERE e.Borrado = 0 AND (IFNULL(pIni, 0) = 0 OR e.NRO_PROGRAMA >= pIni) AND (IFNULL(pFin, 0) = 0 OR e.NRO_PROGRAMA <= pFin)
-       AND (fnProd_Fecha(pDesde) IS NULL OR DATE(e.FECHA) >= fnProd_Fecha(pDesde))
-       AND (fnProd_Fecha(pHasta) IS NULL OR DATE(e.FECHA) <= fnProd_Fecha(pHasta))
+       AND (fnFecha(pDesde) IS NULL OR DATE(e.FECHA) >= fnFecha(pDesde))
+       AND (fnFecha(pHasta) IS NULL OR DATE(e.FECHA) <= fnFecha(pHasta))
        AND (IFNULL(pDif, 0) = 0 OR d.CANTIDAD <> d.CANT_COLGADO)
      ORDER BY e.NRO_PROGRAMA, d.LINEA, d.Id;
 END$$
@@ -1313,8 +1303,8 @@ END$$
 CREATE PROCEDURE sp_Produccion(IN pCliente VARCHAR(20), IN pRecIni VARCHAR(40), IN pRecFin VARCHAR(40),
     IN pPrgIni BIGINT, IN pPrgFin BIGINT, IN pEstado INT, IN pGuia INT)
 BEGIN
-    DECLARE vIni DATE DEFAULT DATE(fnProd_Fecha(pRecIni));
-    DECLARE vFin DATE DEFAULT DATE(fnProd_Fecha(pRecFin));
+    DECLARE vIni DATE DEFAULT DATE(fnFecha(pRecIni));
+    DECLARE vFin DATE DEFAULT DATE(fnFecha(pRecFin));
     SELECT c.RUT, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS cliente, MIN(g.NRO_GUIA) AS NRO_GUIA,
            e.NRO_PROGRAMA, d.DESCRIPCION, MIN(g.FECHA) AS recep_fecha, SUM(gd.CANTIDAD) AS recep_cant,
            e.FECHA AS programa_fecha, SUM(d.CANTIDAD) AS programa_cant, MAX(h.FechaCol) AS colgado_fecha,
