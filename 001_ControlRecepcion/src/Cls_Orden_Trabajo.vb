@@ -528,7 +528,7 @@ Public Class Cls_Orden_Trabajo
                 Dim bolPrecio As Boolean = False
                 For i As Integer = 0 To .dtgPrincipal.RowCount - 1
                     ' The check stops at the first line with a zero or empty price.
-                    If .dtgPrincipal.Item(colGrid.Precio, i).Value = 0 Or .dtgPrincipal.Item(colGrid.Precio, i).Value = "" Then
+                    If .dtgPrincipal.Item(colGrid.Precio, i).Value.ToString = "" OrElse .dtgPrincipal.Item(colGrid.Precio, i).Value = 0 Then
                         .staLabel.Text = Mensajes.msgListo
                         bolPrecio = True
                         Exit For
