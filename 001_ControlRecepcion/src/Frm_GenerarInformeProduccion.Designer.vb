@@ -76,6 +76,7 @@ Partial Class Frm_GenerarInformeProduccion
         '
         'dtgPrincipal
         '
+        Me.dtgPrincipal.AllowUserToAddRows = False
         Me.dtgPrincipal.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
