@@ -245,7 +245,7 @@ Public Class Cls_Corregir_Programa
                             ' the two are equal, the whole quantity is already hung, so Total is
                             ' locked.
                             If dat(ColGrid.TOTAL) = dat(ColGrid.CantColgado) Then
-                                .dtgPrincipal(ColGrid.TOTAL, .dtgPrincipal.CurrentCell.RowIndex).ReadOnly = True
+                                .dtgPrincipal(ColGrid.TOTAL, idRow).ReadOnly = True
                                 ' BackColor is set on the column's default style, not on the cell.
                                 ' It therefore applies to every row, and the row handled last
                                 ' decides the colour for the whole column.
@@ -476,7 +476,7 @@ Public Class Cls_Corregir_Programa
                     .DataPropertyName = "TOTAL"
                     .HeaderText = "Total"   ' Aqui tengo el nombre de mi columna 
                     .Width = 50
-                    .ReadOnly = True
+                    .ReadOnly = False
                     .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     .Visible = True
                 End With
