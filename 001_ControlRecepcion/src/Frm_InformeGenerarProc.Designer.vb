@@ -112,7 +112,6 @@ Partial Class Frm_InformeGenerarProc
         '
         'dtgPrincipal
         '
-        Me.dtgPrincipal.AllowUserToAddRows = False
         Me.dtgPrincipal.AllowUserToResizeRows = False
         Me.dtgPrincipal.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
