@@ -183,6 +183,9 @@ Public Class Cls_Ingreso_Guia
     Private Sub evtBuscarProductos() Handles objform.evtBuscarProductos
         With objform
             Try
+                ' Under Mono a double-click puts the cell in edit mode, whose empty text would
+                ' overwrite the chosen product when the edit ends.
+                .dtgPrincipal.EndEdit()
 
                 If bolAgregar = True Then
 
@@ -563,8 +566,9 @@ Public Class Cls_Ingreso_Guia
                     For cont As Integer = 0 To int_Limite
 
                         ' A quantity of "0" counts as missing, so every line needs a non-zero
-                        ' amount as well as a code and a description.
-                        If (.dtgPrincipal.Item(5, cont).Value.ToString = "" Or .dtgPrincipal.Item(4, cont).Value.ToString = "" Or .dtgPrincipal.Item(2, cont).Value.ToString = "" Or .dtgPrincipal.Item(5, cont).Value.ToString = "0") AndAlso Not .dtgPrincipal.Rows(cont).IsNewRow Then
+                        ' amount as well as a code and a description. A row with no data behind it
+                        ' is no line: under Mono the bound new row leaves such blank rows.
+                        If .dtgPrincipal.Rows(cont).DataBoundItem IsNot Nothing AndAlso (.dtgPrincipal.Item(5, cont).Value.ToString = "" Or .dtgPrincipal.Item(4, cont).Value.ToString = "" Or .dtgPrincipal.Item(2, cont).Value.ToString = "" Or .dtgPrincipal.Item(5, cont).Value.ToString = "0") AndAlso Not .dtgPrincipal.Rows(cont).IsNewRow Then
                             .staLabel.Text = My.Resources.Mensajes.msgListo
                             bolCampoVacio = True
                             Exit For
@@ -802,7 +806,7 @@ Public Class Cls_Ingreso_Guia
                         End If
                         For Intlinea As Integer = 0 To intFilaGrilla
 
-                            If .dtgPrincipal.Item(5, Intlinea).Value.ToString <> "" Then
+                            If .dtgPrincipal.Item(5, Intlinea).Value & "" <> "" Then
                                 ' An Id of "0" marks a line that has not been stored yet, so it is
                                 ' inserted with position Intlinea + 1. Any other Id updates the
                                 ' existing line.

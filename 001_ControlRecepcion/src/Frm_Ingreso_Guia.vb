@@ -135,6 +135,9 @@ Public Class Frm_Ingreso_Guia
                             Else
                                 RaiseEvent evtTotalCantidad()
                                 If Saltar Then
+                                    ' Cleared before the move, as in Frm_Control_Calidad: under Mono
+                                    ' the move raises this event again for the same cell.
+                                    Saltar = False
                                     ColIndex = 2
                                     RowIndex = dtgPrincipal.CurrentCell.RowIndex
                                     ' On the last row RowIndex + 1 is out of range. Item throws,
