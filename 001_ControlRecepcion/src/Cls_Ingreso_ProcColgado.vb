@@ -602,7 +602,7 @@ Public Class Cls_Ingreso_ProcColgado
                             ' An empty column 7 marks a line not yet stored, which is inserted. A
                             ' filled one is updated in place using the Id in column 0.
                             If .dtgPrincipal.Rows(i).Cells(7).Value Is Nothing OrElse IsDBNull(.dtgPrincipal.Rows(i).Cells(7).Value) Then
-                                If .dtgPrincipal.Item(4, i).Value.ToString <> "" Then
+                                If .dtgPrincipal.Item(4, i).Value & "" <> "" Then
                                     strCampos = New String(6) {}
                                     strCampos(0) = cuentaIdAux
                                     strCampos(1) = .dtgPrincipal.Item(1, i).Value
@@ -617,7 +617,7 @@ Public Class Cls_Ingreso_ProcColgado
                                     cuentaIdAux = clsBaseDatos.AgregarActualizarDatos("ProcesoDet", strCampos, 6, True)
                                 End If
                             Else
-                                If .dtgPrincipal.Item(4, i).Value.ToString <> "" Then
+                                If .dtgPrincipal.Item(4, i).Value & "" <> "" Then
                                     cuentaId = clsBaseDatos.UpdProcesoColgadoDet(.dtgPrincipal.Item(0, i).Value, .dtgPrincipal.Item(1, i).Value, .dtgPrincipal.Item(4, i).Value, .dtgPrincipal.Item(5, i).Value, .dtgPrincipal.Item(2, i).Value, .dtgPrincipal.Item(3, i).Value)
                                 End If
                             End If

@@ -134,6 +134,9 @@ Public Class frm_Ingreso_ProcColgado
                     ' After a nonzero quantity is entered with Enter, the cursor goes straight to
                     ' the Viga column.
                     If Saltar Then
+                        ' Cleared before the move, as in Frm_Control_Calidad: under Mono the move
+                        ' raises this event again for the same cell.
+                        Saltar = False
                         Dim col As Integer = 6
                         Dim row As Integer = dtgPrincipal.CurrentCell.RowIndex
                         dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row)
