@@ -6,6 +6,19 @@ Imports Control_Recepcion
 ''' </summary>
 Public Class InformesTests
 
+    ''' <summary>
+    ''' The quality-control and production report screens list their rows under the headers their
+    ''' ConfigurarGrilla sets, with no new-row line.
+    ''' </summary>
+    <Fact>
+    Public Sub InformesDeCalidadYProduccionMuestranSusColumnas()
+        Bd.Datos()
+        For Each informe In {(CObj(New Cls_InformeControlCalidad(Dueno())), "Fecha"), (New Cls_InformeProduccion(Dueno()), "Difer.")}
+            Dim grilla As DataGridView = Control(informe.Item1, "dtgPrincipal")
+            Assert.Equal((informe.Item2, -1), (grilla.Columns(grilla.Columns.Count - 1).HeaderText, grilla.NewRowIndex))
+        Next
+    End Sub
+
     <Fact>
     Public Sub CadaAdaptadorLlenaSuTabla()
         Dim datos As CLS_BaseDatos = Bd.Datos()

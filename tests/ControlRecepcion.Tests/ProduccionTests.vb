@@ -200,25 +200,49 @@ Public Class ProduccionTests
         Try
             frm.Show()
             Dim campo = Function(n As String) Planta.Campo(frm, n)
+            Dim buscar = Sub() frm.GetType.GetMethod("Genera_Grid", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Dim vista As DataGridView = campo("dtgPrincipal")
+            ' A search with no result leaves the grid empty, and the next one shows all its rows.
             campo("tbxPorCliente").Text = p.Rut
+            buscar()
+            Assert.Equal(0, vista.Rows.Count)
             campo("tbxFechaRecepcionDesde").Value = New Date(2019, 3, 1)
             CType(campo("RadioButton3"), RadioButton).Checked = True
-            For Each m As String In {"Genera_Grid", "Imprimir"}
-                frm.GetType.GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-            Next
-            Dim grilla As DataTable = CType(campo("dtgPrincipal"), DataGridView).DataSource
-            Assert.Equal(2, grilla.Rows.Count)
+            buscar()
+            Assert.Equal(2, vista.Rows.Count)
+            frm.GetType.GetMethod("Imprimir", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Dim grilla As DataTable = vista.DataSource
             Dim f = grilla.Select("DESCRIPCION = 'Perfil L 50'")(0)
             Assert.Equal({100, 100, 100, 100}, {CInt(f("recep_cant")), CInt(f("programa_cant")), CInt(f("colgado_cant")), CInt(f("descolgado_cant"))})
             Assert.Equal(250, CInt(f("descolgado_kg")))
-            Dim vista = Application.OpenForms.OfType(Of FrmCrystalReport).Last
-            Dim informe = Planta.Campo(vista, "crvInforme").ReportSource
+            Dim visor = Application.OpenForms.OfType(Of FrmCrystalReport).Last
+            Dim informe = Planta.Campo(visor, "crvInforme").ReportSource
             Assert.Equal(p.Rut, informe.DataDefinition.ParameterFields("@Cliente").CurrentValues(0).Value)
             Assert.Equal(2, informe.DataDefinition.ParameterFields("@Estado").CurrentValues(0).Value)
-            vista.Close()
+            visor.Close()
         Finally
             frm.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The auxiliary hanging screen with two picked lines. Under Mono the bound grid leaves blank rows
+    ''' with nothing behind them, which are no lines.
+    ''' </summary>
+    <Fact>
+    Public Sub ProcesoAuxiliarColgadoEnSuPantallaSeGraba()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        ' The most lines a screen takes, as Sub Main loads it.
+        clsParametros.CantDetGuia = bd.Cargar_Parametros().Tables(0).Rows(0)("CantidadDetGuia")
+        Dim cls As New Cls_Ingreso_ProcColgado(Dueno(), True, p.Rut, 0)
+        Control(cls, "tbxDocRef").Text = "4812"
+        cls.GetType.GetMethod("evtFiltrar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        For Each l In {({p.IdProd1, 10}), ({p.IdProd2, 5})}
+            Linea(cls, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(0), l(1))
+        Next
+        Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()))
+        Assert.Equal({10, 5}, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4812)).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
     End Sub
 
     ''' <summary>Auxiliary process: hung without a guide, unhung, turned into a guide and program, and its reports.</summary>

@@ -48,6 +48,42 @@ Public Class ProgramasTests
         Assert.Equal({10D, 3D}, imp.Rows.Cast(Of dtsODBC.paConsPrograma_rptRow).Select(Function(r) r.CANTIDAD))
     End Sub
 
+    ''' <summary>The program screen saves nothing while no line is ticked.</summary>
+    <Fact>
+    Public Sub IngresoDeProgramaSinLineaMarcadaNoGraba()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 10, 5)
+        ' Opened as the menu opens it; its date box refuses today's date, so the program is dated 2019.
+        Dim cls As Cls_Ingreso_Programa = Nothing
+        Responder(Sub() cls = New Cls_Ingreso_Programa(Dueno(), True, 0, ""))
+        Control(cls, "dtpFechaPrograma").Controls(0).Text = "10/12/2019"
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.Id).Value) = g.Id)
+        Dim ultimo = db.SelPrograma(Hoy(), Hoy()).Tables(1).Rows(0)("Nro")
+        Assert.Equal({"Debe seleccionar al menos una línea del detalle.", "¿Desea imprimir?"}, Responder(Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()))
+        Assert.Equal(ultimo, db.SelPrograma(Hoy(), Hoy()).Tables(1).Rows(0)("Nro"))
+    End Sub
+
+    ''' <summary>The correction screen takes a new quantity only on lines still to hang, whichever row is current.</summary>
+    <Fact>
+    Public Sub CorreccionDejaCambiarSoloLaCantidadDeLineasPorColgar()
+        Dim db = Bd.Datos()
+        Dim p = Planta.Nueva(db)
+        p.Colgar(db, p.IdViga1, p.IdProd2, 50)
+        Dim cls As New Cls_Corregir_Programa(Dueno(), False)
+        Control(cls, "tbxNPrograma").Text = p.NroPrograma.ToString
+        GetType(Cls_Corregir_Programa).GetMethod("CargarPrograma", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Dim editable = Function(fila As Integer)
+                           grilla.CurrentCell = grilla(Cls_Corregir_Programa.ColGrid.TOTAL, fila)
+                           Dim si As Boolean = grilla.BeginEdit(True)
+                           grilla.CancelEdit()
+                           Return si
+                       End Function
+        ' Line 1 has 100 to hang; line 2 has its 50 hung.
+        Assert.Equal({True, False}, {editable(0), editable(1)})
+    End Sub
+
     <Fact>
     Public Sub CorreccionDeProgramaCambiaCantidadTurnoFechaYQuitaUnaLinea()
         Dim db = Bd.Datos()

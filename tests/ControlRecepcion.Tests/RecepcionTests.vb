@@ -52,8 +52,7 @@ Friend Module Recepcion
 
     ''' <summary>The screen a controller drives (its WithEvents objform) and one of its controls.</summary>
     Friend Function Control(ByVal controlador As Object, ByVal nombre As String) As Control
-        Dim frm As Form = controlador.GetType().GetField("_objform", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(controlador)
-        Return frm.Controls.Find(nombre, True)(0)
+        Return Ventana(controlador).Controls.Find(nombre, True)(0)
     End Function
 
     Friend Function Dueno() As Form
@@ -101,6 +100,32 @@ Public Class RecepcionTests
         Dim grilla As DataGridView = Control(cons, "dtgPrincipal")
         Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_ConsIngreso_Guia.ColGrid.Id).Value) = g.Id)
         Assert.Equal("Pend.", grilla.Columns(9).HeaderText)
+    End Sub
+
+    ''' <summary>
+    ''' A new guide entered in its screen with two picked lines. Under Mono the bound grid leaves blank
+    ''' rows with nothing behind them, which are no lines.
+    ''' </summary>
+    <Fact>
+    Public Sub GuiaNuevaEnSuPantallaSeGrabaUnaVezYSeImprime()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 1, 1)
+        Dim cls As New Cls_Ingreso_Guia(Dueno(), True, g.Rut, 0)
+        Control(cls, "tbxDocRef").Text = "4711"
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        For i As Integer = 0 To 1
+            Dim fila = Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(i), 10 - 5 * i)
+            grilla(Cls_Ingreso_Guia.ColGrid.servicio, fila).Value = "Galvanizado"
+        Next
+        Dim boton = Function(n As String) CType(Control(cls, n), Button)
+        Assert.Equal({"La guía se grabó correctamente."}, Responder(Sub() boton("btnGrabar").PerformClick()))
+        Assert.False(cls.Estado_Form)
+        Dim lineas = db.SelGuiaCargar(cls.Id_Guia).Tables(1).Rows.Cast(Of DataRow)
+        Assert.Equal({10, 5}, lineas.OrderBy(Function(r) g.Prod.IndexOf(CInt(r("Id_Producto")))).Select(Function(r) CInt(r("Cantidad"))))
+        ' Saved, it prints without asking to save again.
+        Dim informes As Integer = Application.OpenForms.OfType(Of frmReportes).Count
+        Assert.Empty(Responder(Sub() boton("btnImprimir").PerformClick()))
+        Assert.Equal(informes + 1, Application.OpenForms.OfType(Of frmReportes).Count)
     End Sub
 
     <Fact>
@@ -151,11 +176,44 @@ Public Class RecepcionTests
         Dim lista As New dtsODBC.paConsOT_rptDataTable
         Call New paConsOT_rptTableAdapter().Fill(lista)
         Assert.Equal(2, lista.Rows.Count)
+        ' Its screen prints the detailed orders of the guides it lists.
+        Dim consulta As New Cls_ConsOT(Dueno())
+        Control(consulta, "tbxNOrdenDesde").Text = nroOT
+        Control(consulta, "tbxNOrdenHasta").Text = nroOT
+        consulta.GetType.GetMethod("evtFiltrar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, Nothing)
+        Planta.Campo(Ventana(consulta), "ddlReporte").SelectedIndex = 1
+        consulta.GetType.GetMethod("evtImprimir", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, Nothing)
+        Assert.Equal(2, Application.OpenForms.OfType(Of frmReportes).Last.dtsODBC.paOrdenTrabajo_Rpt.Rows.Count)
 
         ' One order per guide: it is no longer offered, a second one is refused and the guide stays unvoided.
         Assert.DoesNotContain(db.Seleccion("AyudaGuia", ayudaOT, 0).Tables(0).Rows.Cast(Of DataRow), Function(r) CInt(r("NRO_GUIA")) = g.Nro)
         Assert.Equal(0, db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0))
         Assert.Equal(-1, db.DelGuiaAnulada(g.Id))
+    End Sub
+
+    ''' <summary>The work-order screen asks for each missing datum in turn and saves only then.</summary>
+    <Fact>
+    Public Sub OrdenDeTrabajoEnSuPantallaPideCadaDatoAntesDeGrabar()
+        Dim db = Bd.Datos()
+        Dim g = NuevaGuia(db, 10, 5)
+        Dim cls As New Cls_Orden_Trabajo(Dueno(), True, 0)
+        Control(cls, "tbxNGuia").Text = g.Nro.ToString
+        cls.GetType.GetMethod("evtBuscar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        Dim grabar = Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()
+        Assert.Equal({"Falta el precio en una o más líneas."}, Responder(grabar))
+        For Each r As DataGridViewRow In CType(Control(cls, "dtgPrincipal"), DataGridView).Rows
+            r.Cells(Cls_Orden_Trabajo.ColGrid.Precio).Value = 2000
+        Next
+        Assert.Equal({"Debe seleccionar el servicio."}, Responder(grabar))
+        CType(Control(cls, "ddlEstadoServicio"), ComboBox).SelectedIndex = 0
+        Assert.Equal({"Debe indicar el despacho."}, Responder(grabar))
+        CType(Control(cls, "ddlDespachar"), ComboBox).SelectedIndex = 1
+        Assert.Equal({"Debe ingresar la condición de venta (contado, documentado o cuenta corriente)."}, Responder(grabar))
+        Assert.Equal(0, cls.Id_OT)
+        Control(cls, "tbxContado").Text = "Efectivo"
+        Assert.Equal({"La orden de trabajo se grabó correctamente."}, Responder(grabar))
+        ' Normal service: each line at the client's normal price.
+        Assert.Equal({1500, 1500}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
     End Sub
 
     <Fact>
