@@ -8,7 +8,7 @@ Friend Module Dialogos
 
     ''' <summary>The window a controller drives (its WithEvents objform).</summary>
     Friend Function Ventana(ByVal controlador As Object) As Form
-        Return controlador.GetType().GetField("_objform", NoPublico).GetValue(controlador)
+        Return Planta.Campo(controlador, "objform")
     End Function
 
     ''' <summary>

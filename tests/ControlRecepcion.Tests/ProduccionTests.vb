@@ -50,8 +50,8 @@ Friend Class Planta
             IdPrograma, idProd, "3", "3", "'15/12/2019'", "'obs'"}, 11, False)
     End Function
 
-    ''' <summary>A control of a form (its WithEvents field).</summary>
-    Friend Shared Function Campo(ByVal frm As Form, ByVal nombre As String) As Object
+    ''' <summary>A control of a form, or the form of a controller (its WithEvents field).</summary>
+    Friend Shared Function Campo(ByVal frm As Object, ByVal nombre As String) As Object
         Return frm.GetType.GetField("_" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
     End Function
 
