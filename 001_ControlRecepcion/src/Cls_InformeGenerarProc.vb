@@ -146,7 +146,7 @@ Public Class Cls_InformeGenerarProc
         Dim filtro As String
         With objform
             filtro = ""
-            If .chkRangoCliente.Enabled Then
+            If .chkRangoCliente.Checked Then
                 If .tbxRutDesde.Text.Trim <> "" Then
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
                         filtro = "(Substring(Rut,1,len(Rut)-2) >= ''" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''''") & "'') "
@@ -183,7 +183,7 @@ Public Class Cls_InformeGenerarProc
         Dim filtro As String
         With objform
             filtro = ""
-            If .chkRangoCliente.Enabled Then
+            If .chkRangoCliente.Checked Then
                 If .tbxRutDesde.Text.Trim <> "" Then
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
                         filtro = "(Substring(Rut,1,len(Rut)-2) >= '" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''") & "') "

@@ -142,7 +142,7 @@ Public Class Cls_InformeProcColgado
         With objform
             Dim strFiltro As String = ""
 
-            If .chkRangoCliente.Enabled = True Then
+            If .chkRangoCliente.Checked = True Then
 
                 If .tbxRutDesde.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda
@@ -176,7 +176,7 @@ Public Class Cls_InformeProcColgado
         With objform
             Dim strFiltro As String = ""
 
-            If .chkRangoCliente.Enabled = True Then
+            If .chkRangoCliente.Checked = True Then
 
                 If .tbxRutDesde.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda

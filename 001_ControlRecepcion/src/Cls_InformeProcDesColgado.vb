@@ -151,9 +151,8 @@ Public Class Cls_InformeProcDesColgado
         FormarFiltro = ""
         'Rut
         With frm
-            ' The RUT range applies whenever the checkbox is enabled, whether or not it is
-            ' checked.
-            If .chkRangoCliente.Enabled Then
+            ' The RUT range applies only when its checkbox is ticked.
+            If .chkRangoCliente.Checked Then
                 ' The bounds are compared as text, not as numbers, so "9" sorts after "10000000".
                 If .tbxRutDesde.Text.Trim <> "" Then
                     ' The last two characters are dropped (the check digit and its separator),
@@ -200,7 +199,7 @@ Public Class Cls_InformeProcDesColgado
         FormarFiltroImprimir = ""
         'Rut
         With frm
-            If .chkRangoCliente.Enabled Then
+            If .chkRangoCliente.Checked Then
                 If .tbxRutDesde.Text.Trim <> "" Then
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
                         ' A typed quote is doubled once here, since this clause is not wrapped

@@ -19,6 +19,45 @@ Public Class InformesTests
         Next
     End Sub
 
+    ''' <summary>An auxiliary process of the client of p, hung, unhung, and turned into a guide and program.</summary>
+    Private Shared Sub ProcesoAuxiliar(ByVal bd As CLS_BaseDatos, ByVal p As Planta)
+        Dim idProc As Integer = bd.AgregarActualizarDatos("Proceso", New String() {"2", p.Codigo, p.IdCliente, "1", "10", "-1"}, 5, True)
+        bd.AgregarActualizarDatos("ProcesoDet", New String() {idProc, p.IdProd1, "10", p.IdViga1, "-1", "''", "''"}, 6, True)
+        bd.UpdProceso(10, bd.SelProcGuia(Hoy()).Tables(0).Select("Id_Proc = " & idProc)(0)("Id"), 25D, 0, "", 1)
+        Dim idGuia As Integer = bd.InsProcGuia(idProc)
+        Assert.True(bd.InsProcProgramaDet(idProc, bd.InsProcPrograma(idGuia), bd.InsProcGuiaDet(idProc, idGuia)) > 0)
+    End Sub
+
+    ''' <summary>
+    ''' The three auxiliary-process reports: the customer range narrows the search and the print while
+    ''' its box is ticked, and no longer once it is unticked.
+    ''' </summary>
+    <Fact>
+    Public Sub InformesDeProcesoAuxiliarFiltranPorClienteSoloConElRangoMarcado()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        ProcesoAuxiliar(bd, p)
+        ProcesoAuxiliar(bd, Planta.Nueva(bd))
+        For Each informe In {(CObj(New Cls_InformeProcColgado(Dueno())), "paInformeProcesoColgado_Rpt"),
+                             (New Cls_InformeProcDesColgado(Dueno()), "paInformeProcesoDesColgado_Rpt"),
+                             (New Cls_InformeGenerarProc(Dueno()), "paInformeGenerarProceso_Rpt")}
+            Dim cls = informe.Item1
+            Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+            Dim filas = Function(marcado As Boolean)
+                            CType(Control(cls, "chkRangoCliente"), CheckBox).Checked = marcado
+                            CType(Control(cls, "btnBusqueda"), Button).PerformClick()
+                            CType(Control(cls, "btnImprimir"), Button).PerformClick()
+                            Return (grilla.Rows.Count, Application.OpenForms.OfType(Of frmReportes).Last.dtsODBC.Tables(informe.Item2).Rows.Count)
+                        End Function
+            Control(cls, "tbxRutDesde").Text = p.Rut
+            Control(cls, "tbxRutHasta").Text = p.Rut
+            Dim cliente = filas(True)
+            Assert.True(cliente.Item1 > 0 AndAlso cliente.Item1 = cliente.Item2, informe.Item2)
+            Dim todas = filas(False)
+            Assert.True(todas.Item1 > cliente.Item1 AndAlso todas.Item2 > cliente.Item2, informe.Item2)
+        Next
+    End Sub
+
     <Fact>
     Public Sub CadaAdaptadorLlenaSuTabla()
         Dim datos As CLS_BaseDatos = Bd.Datos()
