@@ -348,6 +348,7 @@ Public Class Cls_Mantenedor_Usuario
             If clsParametros.Id_Usuario = -1 Then
                 bolModificar = True
                 bolNuevo = True
+                bolEliminar = True
             Else
                 dst = clsBaseDatos.Cargar_Permiso(intMenu)
                 If Not dst Is Nothing Then

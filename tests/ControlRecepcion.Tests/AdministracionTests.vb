@@ -83,8 +83,14 @@ Public Class AdministracionTests
         Dim idOtro = db.InsUsuario(otro, 2, utl.GenerateHashMD5("X1234"), "X")
         Assert.Equal(-2, db.UpdUsuario(otro, id, utl.GenerateHashMD5("X1234"), "X"))
 
-        ' Deleted: out of the list, cannot log in; its login offers re-activation (-1).
-        Assert.True(db.DelUsuario(id) > 0)
+        ' Deleted by the administrator in the users screen: out of the list, cannot log in; its login offers re-activation (-1).
+        Dim cls As New Cls_Mantenedor_Usuario(Recepcion.Dueno())
+        Dim grilla As DataGridView = Recepcion.Control(cls, "dgrPrincipal")
+        grilla.ClearSelection()
+        grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Selected = True
+        Dim eliminar As ToolStripButton = Planta.Campo(Ventana(cls), "btnEliminar")
+        Assert.True(eliminar.Enabled)
+        Responder(Sub() eliminar.PerformClick(), si:=True)
         Assert.Empty(db.SelUsuario.Tables(0).Select("Id = " & id))
         Assert.Equal(0, db.SelLogin(usuario, utl.GenerateHashMD5("CLAVE2")).Tables(0).Rows.Count)
         Assert.Equal(-1, db.InsUsuario(usuario, 2, utl.GenerateHashMD5("X1234"), "X"))

@@ -13,10 +13,10 @@ Friend Module Dialogos
 
     ''' <summary>
     ''' Runs accion and answers what it opens meanwhile: each message box is read and answered with its
-    ''' last button (OK, or No to a question), and the product lookup picks the product whose Id is
-    ''' elegido. Returns the texts of the messages in order.
+    ''' last button (OK, or No to a question), or its first (Yes) when si, and the product lookup picks
+    ''' the product whose Id is elegido. Returns the texts of the messages in order.
     ''' </summary>
-    Friend Function Responder(ByVal accion As Action, Optional ByVal elegido As Integer = 0) As List(Of String)
+    Friend Function Responder(ByVal accion As Action, Optional ByVal elegido As Integer = 0, Optional ByVal si As Boolean = False) As List(Of String)
         Dim textos As New List(Of String)
         Dim vistas As New List(Of Form)
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -28,7 +28,8 @@ Friend Module Dialogos
                                                vistas.Add(f)
                                                textos.Add(CStr(texto.GetValue(f)))
                                            End If
-                                           Dim boton = CType(f.GetType.GetField("buttons", NoPublico).GetValue(f), Button()).Last(Function(b) b IsNot Nothing)
+                                           Dim botones = CType(f.GetType.GetField("buttons", NoPublico).GetValue(f), Button()).Where(Function(b) b IsNot Nothing)
+                                           Dim boton = If(si, botones.First, botones.Last)
                                            f.BeginInvoke(New MethodInvoker(AddressOf boton.PerformClick))
                                        ElseIf TypeOf f Is Frm_Mantenedor_ConsProductos AndAlso Not vistas.Contains(f) Then
                                            vistas.Add(f)
