@@ -431,18 +431,14 @@ BEGIN
     END IF;
 END$$
 
--- -1 when a program, hang record, production control or express process uses the shift. Those tables
--- come from later files; a check whose table is not loaded is skipped.
+-- -1 when a program, hang record, production control or express process uses the shift.
 CREATE PROCEDURE paTurno_Del(IN pId INT)
 BEGIN
     DECLARE vUso INT DEFAULT 0;
-    BEGIN
-        DECLARE CONTINUE HANDLER FOR 1146, 1054 BEGIN END;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Turno = pId) INTO vUso;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id_TurnoColgado = pId OR Id_TurnoDesColgado = pId) INTO vUso;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA_DATOS WHERE Id_Turno = pId) INTO vUso;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id_Turno = pId) INTO vUso;
-    END;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROGRAMA_ENCABEZADO WHERE Turno = pId) INTO vUso;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id_TurnoColgado = pId OR Id_TurnoDesColgado = pId) INTO vUso;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA_DATOS WHERE Id_Turno = pId) INTO vUso;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS WHERE Id_Turno = pId) INTO vUso;
     IF vUso > 0 THEN
         SELECT -1 AS Resultado;
     ELSE

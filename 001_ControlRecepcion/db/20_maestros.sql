@@ -292,14 +292,11 @@ BEGIN
     END IF;
 END$$
 
--- Refused while a customer or a work order (30_recepcion.sql; skipped if not loaded) names the salesperson.
+-- Refused while a customer or a work order names the salesperson.
 CREATE PROCEDURE paVendedor_Del(IN pId INT)
 BEGIN
     DECLARE vUso INT DEFAULT EXISTS (SELECT 1 FROM TBL_CLIENTES WHERE VENDEDOR = pId);
-    BEGIN
-        DECLARE CONTINUE HANDLER FOR 1146, 1054 BEGIN END;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id_Vendedor = pId) INTO vUso;
-    END;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_ORDEN_TRABAJO WHERE Id_Vendedor = pId) INTO vUso;
     IF vUso > 0 THEN
         SELECT -1 AS Resultado;
     ELSE
@@ -349,15 +346,12 @@ BEGIN
     END IF;
 END$$
 
--- Refused while a hang record or an express-process line (40_produccion.sql; skipped if not loaded) uses the beam.
+-- Refused while a hang record or an express-process line uses the beam.
 CREATE PROCEDURE paViga_Del(IN pId INT)
 BEGIN
     DECLARE vUso INT DEFAULT 0;
-    BEGIN
-        DECLARE CONTINUE HANDLER FOR 1146, 1054 BEGIN END;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id_Viga = pId) INTO vUso;
-        SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_Viga = pId) INTO vUso;
-    END;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_CONTROL_VIGA WHERE Id_Viga = pId) INTO vUso;
+    SELECT vUso + EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_Viga = pId) INTO vUso;
     IF vUso > 0 THEN
         SELECT -1 AS Resultado;
     ELSE
