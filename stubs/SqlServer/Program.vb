@@ -2,8 +2,8 @@
 ' clients (System.Data.SqlClient and the FreeTDS ODBC driver) on 127.0.0.1 and hands every statement
 ' to MariaDB through ODBC. It does only SQL Server's own part (procedure calls, name prefixes,
 ' parameter markers, return status, typed results, errors); data and answers all come from MariaDB.
-' Start: mono SqlServer.exe [port] [MariaDB ODBC connection string]; without arguments the settings
-' Port and MariaDB of SqlServer.exe.config are used.
+' Start: mono SqlServer.exe [port] [MariaDB ODBC connection string]; what the command line leaves out
+' comes from the settings Port and MariaDB of SqlServer.exe.config (App.config).
 Imports System.Configuration
 Imports System.Net
 Imports System.Net.Sockets
@@ -19,7 +19,6 @@ Module Program
         If args.Length > 0 Then port = args(0)
         If args.Length > 1 Then MariaDB = args(1)
         If port = "" Then port = "1433"
-        If MariaDB = "" Then MariaDB = "Driver={MariaDB Unicode};Server=localhost;Database=Evtanor;User=evtanor;Password=evtanor;Option=67108864"
 
         Dim listener As New TcpListener(IPAddress.Loopback, CInt(port))
         listener.Start()

@@ -1,6 +1,7 @@
 ' Part of the SQL Server stand-in: one client connection. Reads TDS messages (pre-login, login,
 ' language batch, RPC, attention), runs the statements on its own MariaDB ODBC connection and writes
-' the answer as TDS tokens. Byte layouts follow the published TDS specification [MS-TDS].
+' the answer as TDS tokens. Byte layouts follow the published TDS specification [MS-TDS] from TDS 7.2 on
+' (the clients here log in with 7.3 and 7.4).
 Imports System.Data.Odbc
 Imports System.IO
 Imports System.Net.Sockets
@@ -98,12 +99,6 @@ Public Class Session
         Loop Until off >= data.Length
     End Sub
 
-    ' Offset of the statement after ALL_HEADERS (sent from TDS 7.2 on).
-    Private Function Headers(ByVal m As Byte()) As Integer
-        If version >> 24 >= &H72 Then Return BitConverter.ToInt32(m, 0)
-        Return 0
-    End Function
-
     Private Sub PreLogin()
         ' VERSION, ENCRYPTION (not supported), INSTOPT, THREADID, MARS
         Dim options As Byte()() = {New Byte() {11, 0, 11, 184, 0, 0}, New Byte() {2}, New Byte() {0}, New Byte() {0, 0, 0, 0}, New Byte() {0}}
@@ -145,14 +140,15 @@ Public Class Session
     End Sub
 
     Private Sub Batch(ByVal m As Byte())
-        Dim p As Integer = Headers(m)
+        ' the statement follows ALL_HEADERS, whose first four bytes are its length
+        Dim p As Integer = BitConverter.ToInt32(m, 0)
         Dim isProc As Boolean
         Dim sql As String = tsql.Translate(Encoding.Unicode.GetString(m, p, m.Length - p), isProc, Nothing)
         Execute(sql, New List(Of Object), isProc, False)
     End Sub
 
     Private Sub Rpc(ByVal m As Byte())
-        Dim p As Integer = Headers(m)
+        Dim p As Integer = BitConverter.ToInt32(m, 0)
         Dim name As String
         Dim n As Integer = BitConverter.ToUInt16(m, p)
         If n = &HFFFF Then
@@ -236,7 +232,7 @@ Public Class Session
         For i As Integer = 0 To n - 1
             Dim t As Type = rd.GetFieldType(i)
             Dim info As DataRow = schema.Rows(i)
-            If version >> 24 >= &H72 Then w.Write(0) Else w.Write(CUShort(0))
+            w.Write(0)
             w.Write(CUShort(1))
             Select Case Type.GetTypeCode(t)
                 Case TypeCode.Boolean : types(i) = &H68 : sizes(i) = 1
@@ -265,7 +261,7 @@ Public Class Session
                 Case &HE7
                     ' nvarchar(4000), or nvarchar(max) for longer columns
                     Dim size As Integer = If(IsDBNull(info("ColumnSize")), 0, CInt(info("ColumnSize")))
-                    sizes(i) = If((size <= 0 OrElse size > 4000) AndAlso version >> 24 >= &H72, -1, 8000)
+                    sizes(i) = If(size <= 0 OrElse size > 4000, -1, 8000)
                     w.Write(CUShort(If(sizes(i) < 0, &HFFFF, 8000))) : w.Write(Collation)
                 Case Else
                     w.Write(CByte(sizes(i)))
@@ -349,9 +345,9 @@ Public Class Session
         Select Case type
             Case &H30, &H32 : n = 1
             Case &H34 : n = 2
-            Case &H38, &H3A, &H3B, &H7A : n = 4
-            Case &H7F, &H3D, &H3E, &H3C : n = 8
-            Case &H26, &H68, &H6D, &H6F, &H6E
+            Case &H38, &H3B : n = 4
+            Case &H7F, &H3D, &H3E : n = 8
+            Case &H26, &H68, &H6D, &H6F
                 n = m(p + 1)
                 p += 2
             Case &H6A, &H6C
@@ -399,13 +395,6 @@ Public Class Session
                     p += n
                 End If
                 Return If(unicode, Encoding.Unicode, Encoding.GetEncoding(1252)).GetString(bytes.ToArray())
-            Case &H63, &H23
-                ' ntext / text: maximum length and collation, then a four-byte length (-1 = NULL)
-                n = BitConverter.ToInt32(m, p + 9)
-                p += 13
-                If n < 0 Then Return DBNull.Value
-                p += n
-                Return If(type = &H63, Encoding.Unicode, Encoding.GetEncoding(1252)).GetString(m, p - n, n)
             Case Else
                 Throw New NotSupportedException("Unsupported parameter type 0x" & type.ToString("X2"))
         End Select
@@ -425,13 +414,9 @@ Public Class Session
             Case &H3B, &H3E, &H6D
                 If n = 4 Then Return BitConverter.ToSingle(m, at)
                 Return BitConverter.ToDouble(m, at)
-            Case &H3A, &H3D, &H6F
-                If n = 4 Then Return BaseDate.AddDays(BitConverter.ToUInt16(m, at)).AddMinutes(BitConverter.ToUInt16(m, at + 2))
-                Return BaseDate.AddDays(BitConverter.ToInt32(m, at)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(m, at + 4) / 0.3))
             Case Else
-                ' money: four or eight bytes (high half first) in ten-thousandths
-                If n = 4 Then Return BitConverter.ToInt32(m, at) / 10000D
-                Return (CLng(BitConverter.ToInt32(m, at)) << 32 Or BitConverter.ToUInt32(m, at + 4)) / 10000D
+                ' datetime: days since 1900-01-01, then three-hundredths of a second since midnight
+                Return BaseDate.AddDays(BitConverter.ToInt32(m, at)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(m, at + 4) / 0.3))
         End Select
     End Function
 
@@ -454,7 +439,7 @@ Public Class Session
         w.Write(token)
         w.Write(CUShort(status))
         w.Write(CUShort(0))
-        If version >> 24 >= &H72 Then w.Write(count) Else w.Write(CInt(count))
+        w.Write(count)
     End Sub
 
     ' ERROR token: number 50000, state 1, class 16, the message (MariaDB's without the ODBC driver's
@@ -466,12 +451,12 @@ Public Class Session
         If message.Length > 4000 Then message = message.Substring(0, 4000)
         Dim server As String = "SqlServer"
         w.Write(CByte(&HAA))
-        w.Write(CUShort(10 + (message.Length + server.Length) * 2 + If(version >> 24 >= &H72, 4, 2)))
+        w.Write(CUShort(14 + (message.Length + server.Length) * 2))
         w.Write(50000) : w.Write(CByte(1)) : w.Write(CByte(16))
         w.Write(CUShort(message.Length)) : w.Write(Encoding.Unicode.GetBytes(message))
         WriteB(server)
         WriteB("")
-        If version >> 24 >= &H72 Then w.Write(1) Else w.Write(CUShort(1))
+        w.Write(1)
         Console.WriteLine("error: " & message)
     End Sub
 
