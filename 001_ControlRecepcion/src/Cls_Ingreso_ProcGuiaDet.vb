@@ -205,9 +205,11 @@ Public Class Cls_Ingreso_ProcGuiaDet
         If Validar_Campo_vacio() = False Then
             Try
                 With objform
-                    ' Every grid row is saved in turn, whether or not its checkbox is set. Each
-                    ' later insert runs only when the one before it returned an id above zero.
+                    ' Only the rows ticked in column 1 (Seleccionar) are saved; the edited value
+                    ' counts a tick still being edited. Each later insert runs only when the one
+                    ' before it returned an id above zero.
                     For Fila = 0 To .dtgPrincipal.RowCount - 1
+                        If Not CBool(.dtgPrincipal.Item(1, Fila).EditedFormattedValue) Then Continue For
                         ' ColGrid members are read as column positions in dtgPrincipal, so
                         ' reordering the columns in ConfigurarGrilla changes which cell is read.
                         intResultadoP = clsBaseDatos.InsProcGuia(.dtgPrincipal.Item(ColGrid.Id, Fila).Value)
