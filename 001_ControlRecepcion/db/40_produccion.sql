@@ -628,7 +628,7 @@ BEGIN
     SELECT Id_Turno, DATE_FORMAT(Fecha, '%d/%m/%Y') AS Fecha, Programa, E_Colgado, E_Horno, Gas_Inicio, Sup_Turno,
            Asis_Desc, Kilogramo, N_Lote, Alt_Inicial, Alt_Final, N_Inmer_Horno, Doble_Inmersion, N_Viga_Cargada, Tierra,
            Mate, Estano, Aluminio, Plomo, Acido_Clorihidrico, Desengrasante, Cloruro_Zinc, Cloruro_Amoniaco, Sal_Flux,
-           ProcesoTurno, Reproceso, Rechazado, Total, Inspector
+           ProcesoTurno, Reproceso, Rechazado, Total, Inspector, AlturaIntermedia
       FROM TBL_CONTROL_VIGA_DATOS WHERE Id = vId;
     CALL prProd_ControlLineas(NULL, NULL, vId);
 END$$

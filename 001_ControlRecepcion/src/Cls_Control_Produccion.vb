@@ -228,7 +228,7 @@ Public Class Cls_Control_Produccion
         End With
     End Sub
 
-    Private Sub evtLimpiar() Handles objform.evtLimpiar
+    Private Sub evtLimpiar() Handles objform.evtLimpiar, objform.evtNuevo
         Me.limpiarFormulario()
     End Sub
 
@@ -705,6 +705,7 @@ Public Class Cls_Control_Produccion
             .tbxAcidoClori.Text = 0
             .tbxAlturaFinal.Text = 0
             .tbxAlturaInicial.Text = 0
+            .tbxAlturaIntermedia.Text = 0
             .tbxAluminio.Text = 0
             .tbxAsisDescolgado.Clear()
             .tbxCloruroAmoniaco.Text = 0
@@ -793,6 +794,9 @@ Public Class Cls_Control_Produccion
                             End If
                             If Not IsDBNull(dr("Alt_Final")) Then
                                 .tbxAlturaFinal.Text = dr("Alt_Final")
+                            End If
+                            If Not IsDBNull(dr("AlturaIntermedia")) Then
+                                .tbxAlturaIntermedia.Text = dr("AlturaIntermedia")
                             End If
                             If Not IsDBNull(dr("N_Inmer_Horno")) Then
                                 .tbxNInmerHorno.Text = dr("N_Inmer_Horno")
