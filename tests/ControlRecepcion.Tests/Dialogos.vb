@@ -75,4 +75,17 @@ Friend Module Dialogos
         Return fila
     End Function
 
+    ''' <summary>
+    ''' Clicks the cell as the mouse does (the grid takes the focus; down, up, click), e.g. to tick a
+    ''' check box; under Mono the tick stays an edit until the cell or the grid is left.
+    ''' </summary>
+    Friend Sub Clic(ByVal grilla As DataGridView, ByVal col As Integer, ByVal fila As Integer)
+        grilla.Focus()
+        Dim r = grilla.GetCellDisplayRectangle(col, fila, False)
+        Dim raton As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each paso In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(paso, NoPublico).Invoke(grilla, New Object() {raton})
+        Next
+    End Sub
+
 End Module

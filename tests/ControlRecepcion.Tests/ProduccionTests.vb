@@ -124,51 +124,113 @@ Public Class ProduccionTests
         Assert.Equal({30, 30}, {CInt(linea("CantCol")), CInt(linea("CantDescol"))})
     End Sub
 
+    ''' <summary>
+    ''' The production-control screen as the main window opens it, in the plant's culture: a shift's unhung
+    ''' lines of a program, one ticked and saved with the measurements, the other added through Agregar,
+    ''' both with decimal kilos; Nuevo clears the screen for the next control; the control reloaded by its
+    ''' number shows its Alt. Intermedia and keeps it when saved again; its print and the quality report.
+    ''' </summary>
     <Fact>
     Public Sub ControlDeProduccionDeUnTurnoYSuInforme()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 40)
         Dim r2 = p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
         p.Descolgar(bd, r1, p.IdProd1, 40, "150.25", 0)
-        p.Descolgar(bd, r2, p.IdProd2, 50, "80", 0)
-        Dim lineas = Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1))
-        Assert.Equal(2, lineas.Rows.Count)
+        p.Descolgar(bd, r2, p.IdProd2, 50, "80.5", 0)
+        ' A date of its own for the night shift (the date box takes none after 2019).
+        Dim dia As Date = New Date(2000, 1, 1).AddDays(p.NroPrograma Mod 7300)
+        Dim cls As New Cls_Control_Produccion(Dueno())
+        Dim frm As Frm_Control_Produccion = Ventana(cls)
+        Dim tecla = Sub(caja As String) frm.GetType.GetMethod(caja & "_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {frm, New KeyEventArgs(Keys.Enter)})
+        Dim fila = Function(id As Integer) frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(1).Value) = id).Index
+        Dim guardado As String = "La operación se realizó correctamente."
+        frm.tbxFecha.Controls(0).Text = Format(dia, "dd/MM/yyyy")
+        frm.ddlTurno.SelectedValue = 3
+        frm.tbxNPrograma.Text = p.NroPrograma
+        Assert.Empty(Responder(Sub() tecla("tbxNPrograma")))
+        Assert.Equal(2, frm.dtgPrincipal.Rows.Count)
+        Clic(frm.dtgPrincipal, 0, fila(r1))
+        frm.tbxAlturaIntermedia.Text = "3,5"
+        frm.txtInspector.Text = "Inspectora Turno Nocturno"
+        Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
+        Dim idControl = CInt(frm.tbxControl.Text)
+        Assert.Equal({r1}, frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)))
 
-        ' Cls_Control_Produccion.grabar: 26 measurements, uid, programs, date, shift text and Id, height, inspector.
-        Dim dia As Date = New Date(2019, 1, 1).AddDays(p.NroPrograma Mod 3000)
-        Dim fecha As String = String.Format("'{0:dd}/{0:MM}/{0:yyyy}'", dia)
-        Dim q(32) As String
-        For i As Integer = 0 To 25 : q(i) = "'" & i & "'" : Next
-        q(26) = "-1" : q(27) = "'" & p.NroPrograma & "'" : q(28) = fecha : q(29) = "'Noche'" : q(30) = "3" : q(31) = "'5'"
-        q(32) = "'Inspectora Turno Nocturno'"
-        Dim idControl = bd.AgregarActualizarDatos("ControlProduccion", q, 32, True)
-        Assert.True(idControl > 0)
-        Assert.Equal(-1, bd.AgregarActualizarDatos("ControlProduccion", q, 32, True))
-        For Each r As DataRow In lineas.Rows
-            Dim d() As String = {r("Viga"), r("Nro_programa"), "'" & r("Cod_Comp") & "'", "'" & r("Descripcion") & "'", r("Cantidad_DesCol"),
-                CDec(r("Kilo_Descol")).ToString.Replace(",", "."), r("Reproceso"), "''", r("Id_Prg_Enc"), r("Id_Producto"), "'Noche'", idControl, r("Id")}
-            Assert.True(bd.AgregarActualizarDatos("ControlProduccionDet", d, 12, True) > 0)
+        ' Agregar lists the program's lines still out of a control; the one ticked joins this control.
+        AdministracionTests.AlMostrar(Of Frm_Control_Produccion_Agregar)(
+            Sub(f)
+                Assert.Equal(1, f.dtgPrincipal.Rows.Count)
+                Clic(f.dtgPrincipal, 0, 0)
+                ' The mouse on Grabar takes the focus from the grid, which ends the tick's edit.
+                f.btnGrabar.Focus()
+                Assert.Equal({guardado}, Responder(Sub() f.btnGrabar.PerformClick()))
+            End Sub)
+        frm.btnAgregar.PerformClick()
+        Assert.Equal({r1, r2}, frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)).OrderBy(Function(x) x))
+
+        ' Nuevo: an empty screen with the next number.
+        Assert.Empty(Responder(Sub() CType(Planta.Campo(frm, "btnNuevo"), ToolStripButton).PerformClick()))
+        Assert.True(CInt(frm.tbxControl.Text) > idControl)
+        Assert.Equal({"", "0", "", "0"}, {frm.tbxNPrograma.Text, frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
+        Assert.False(frm.tbxNPrograma.ReadOnly)
+
+        ' The control reloaded by its number (Enter), saved again, printed.
+        frm.tbxControl.Text = idControl
+        Assert.Empty(Responder(Sub() tecla("tbxControl")))
+        Assert.Equal({"3,5", "Inspectora Turno Nocturno", "2"}, {frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
+        Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
+        Assert.Equal({"¿Desea guardar los datos?"}, Responder(Sub() frm.btnImprimir.PerformClick()))
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Dim impreso = visor.dtsODBC.paControlProduccion_rpt
+        Assert.Equal(230.75, CDbl(impreso.Compute("SUM(kilo_descol)", "")))
+        Assert.Equal({"3,5", "3,5"}, impreso.Select(Function(r) r.AlturaIntermedia))
+        visor.Close()
+        frm.Close()
+
+        ' The quality report of that date and shift, on screen and printed.
+        Dim informe As New Cls_InformeControlCalidad(Dueno())
+        CType(Control(informe, "chkRangoFecRecepcion"), CheckBox).Checked = True
+        CType(Control(informe, "dtpDesdeFecRecepcion"), DateTimePicker).Value = dia
+        CType(Control(informe, "dtpHastaFecRecepcion"), DateTimePicker).Value = dia
+        CType(Control(informe, "chkRangoTurno"), CheckBox).Checked = True
+        CType(Control(informe, "ddlTurno"), ComboBox).SelectedValue = 3
+        CType(Control(informe, "btnBusqueda"), Button).PerformClick()
+        Assert.Equal(2, CType(Control(informe, "dtgPrincipal"), DataGridView).Rows.Count)
+        CType(Control(informe, "btnImprimir"), Button).PerformClick()
+        visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal("Inspectora Turno Noc", visor.dtsODBC.paInformeControlCalidad_Rpt(0).inspector)
+        visor.Close()
+        Ventana(informe).Close()
+    End Sub
+
+    ''' <summary>GP detalle makes the guide and program of the ticked process only.</summary>
+    <Fact>
+    Public Sub GuiaYProgramaPorProcesoSoloDelMarcado()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        Dim procs As New List(Of Integer)
+        For Each doc In {"8101", "8102"}
+            procs.Add(bd.AgregarActualizarDatos("Proceso", New String() {"2", doc, p.IdCliente, "1", "10", "-1"}, 5, True))
+            Assert.Equal(procs.Last, bd.AgregarActualizarDatos("ProcesoDet", New String() {procs.Last, p.IdProd1, "10", p.IdViga1, "-1", "''", "''"}, 6, True))
         Next
-        Assert.Equal(0, Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1)).Rows.Count)
-        Dim cargado = bd.Seleccion("ControlProduccionDet", New String() {"'" & idControl & "'"}, 0)
-        Assert.Equal("'" & cargado.Tables(0).Rows(0)("Fecha") & "'", fecha)
-        Assert.Equal(2, cargado.Tables(1).Rows.Count)
-
-        Dim dts As New dtsODBC
-        Call New paControlProduccion_rptTableAdapter().Fill(dts.paControlProduccion_rpt, idControl.ToString)
-        Assert.Equal(2, dts.paControlProduccion_rpt.Rows.Count)
-        Assert.Equal(230.25, CDbl(dts.paControlProduccion_rpt.Compute("SUM(kilo_descol)", "")))
-        Assert.Equal(r2, bd.AgregarActualizarDatos("ControlProduccionDet", New String() {r2}, 0, False))
-        Assert.Equal(1, Planta.Tabla(bd.Seleccion("ControlProduccion", New String() {"'" & p.NroPrograma & "'", "3"}, 1)).Rows.Count)
-
-        ' Cls_InformeControlCalidad: the grid and the printed report by shift (the WHERE text as the screen builds it).
-        Dim filtro As String = String.Format(" 'Where (convert(CHAR(10),TBL_CONTROL_VIGA_DATOS.Fecha,112) >= ''{0:yyyyMMdd}'') and " &
-            "(convert(CHAR(10),TBL_CONTROL_VIGA_DATOS.Fecha,112) <= ''{0:yyyyMMdd}'') And (TBL_CONTROL_VIGA_DATOS.Id_Turno=3)'", dia)
-        Assert.Equal(1, Planta.Tabla(bd.SelInformeControlCalidad(filtro)).Rows.Count)
-        Assert.Equal(1, bd.insTmpInformeControlcalidad(filtro))
-        Call New paInformeControlCalidad_RptTableAdapter().Fill(dts.paInformeControlCalidad_Rpt)
-        Assert.Equal("Inspectora Turno Noc", dts.paInformeControlCalidad_Rpt(0).inspector)
+        Dim listados As New List(Of Integer)
+        AdministracionTests.AlMostrar(Of Frm_Ingreso_ProcGuiaDet)(
+            Sub(f)
+                Clic(f.dtgPrincipal, 1, f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = procs(0)).Index)
+                f.btnGrabar.Focus()
+                f.btnGrabar.PerformClick()
+                listados.AddRange(f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
+                f.Close()
+            End Sub)
+        Dim cls As New Cls_Ingreso_ProcGuiaDet(Dueno(), True)
+        Assert.DoesNotContain(procs(0), listados)
+        Assert.Contains(procs(1), listados)
+        Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
+        Dim hechas = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
+        Assert.Equal("8101", Assert.Single(hechas.Rows.Cast(Of DataRow)).Item("Doc_Ref").ToString)
+        Assert.False(IsDBNull(hechas.Rows(0)("NRO_PROGRAMA")))
     End Sub
 
     <Fact>
