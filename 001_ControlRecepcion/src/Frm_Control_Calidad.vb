@@ -127,8 +127,9 @@ Public Class Frm_Control_Calidad
     End Sub
 
     ''' <summary>
-    ''' This checks CurrentCell rather than e.ColumnIndex, so a value set by code only jumps if that
-    ''' cell is the current one.
+    ''' Only a change in one of the three quantity cells (e.ColumnIndex) recomputes the row's total; the
+    ''' total the controller then writes raises this event again and is left alone. Where Enter jumps
+    ''' next follows the current cell's column.
     ''' </summary>
     Private Sub dtgPrincipal_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgPrincipal.CellValueChanged
 

@@ -34,6 +34,7 @@ Public Class Frm_Reprocesos
 
     'Declaración de Objetos
     Dim clsUtiles As New Cls_Utiles
+    Private bolCargandoReproceso As Boolean
 #Region "Botones"
     ''' <summary>
     ''' Only raises the event; reading, checking and storing the rows is left to the handler.
@@ -1018,7 +1019,6 @@ Public Class Frm_Reprocesos
         RaiseEvent evtCargarReproceso()
         bolCargandoReproceso = False
     End Sub
-    Private bolCargandoReproceso As Boolean
 
     Private Sub ddlProducto1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ddlProducto1.KeyDown
         Select Case e.KeyValue
