@@ -1,86 +1,128 @@
+Imports System.Reflection
 Imports Control_Recepcion
-Imports Control_Recepcion.dtsODBCTableAdapters
+Imports Col = Control_Recepcion.Cls_Control_Calidad.ColGrid
 
-''' <summary>Quality control (closing lines, rework program) and reprocessing records, with their reports.</summary>
+''' <summary>Quality control (closing lines, rework program) and reprocessing records, in their screens, with their reports.</summary>
 Public Class CalidadTests
 
-    ''' <summary>A program whose first line (100) is hung 102 and unhung 102, second line (50) hung and unhung 50.</summary>
+    Private Const NoPublico As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private Const Realizada As String = "La operación se realizó correctamente."
+
+    ''' <summary>A program whose first line (100) is hung 102 and unhung 102, second line (50) hung and unhung 40.</summary>
     Private Shared Function Descolgado(ByVal bd As CLS_BaseDatos) As Planta
         Dim p = Planta.Nueva(bd)
         p.Descolgar(bd, p.Colgar(bd, p.IdViga1, p.IdProd1, 102), p.IdProd1, 102, "200", 0)
-        p.Descolgar(bd, p.Colgar(bd, p.IdViga1, p.IdProd2, 50), p.IdProd2, 50, "80", 0)
+        p.Descolgar(bd, p.Colgar(bd, p.IdViga1, p.IdProd2, 40), p.IdProd2, 40, "80", 0)
         Return p
     End Function
 
-    ''' <summary>As Cls_Control_Calidad.guardar sends a line (close flag as the checkbox cell gives it).</summary>
-    Private Shared Function Controlar(ByVal bd As CLS_BaseDatos, ByVal p As Planta, ByVal idDet As Integer, ByVal idProd As Integer,
-                                      ByVal cc As Integer, ByVal repro As Integer, ByVal merma As Integer, ByVal total As Integer, ByVal cerrar As String) As Integer
-        Return bd.UpdControlCalidad(idDet, cc, repro, total, merma, p.IdGuia, cerrar, idProd, "", 1, 3)
-    End Function
+    ''' <summary>The program number typed in the screen's box and Enter pressed there.</summary>
+    Private Shared Sub Buscar(ByVal controlador As Object, ByVal caja As String, ByVal p As Planta)
+        Dim frm As Form = Ventana(controlador)
+        Control(controlador, caja).Text = p.NroPrograma.ToString
+        frm.GetType.GetMethod(caja & "_KeyPress", NoPublico).Invoke(frm, New Object() {Control(controlador, caja), New KeyPressEventArgs(ChrW(13))})
+    End Sub
 
+    ''' <summary>A quantity typed in a cell and Enter pressed (the form's ProcessCmdKey first, then the grid).</summary>
+    Private Shared Sub Teclear(ByVal frm As Form, ByVal grilla As DataGridView, ByVal col As Integer, ByVal fila As Integer, ByVal cantidad As Integer)
+        grilla.CurrentCell = grilla(col, fila)
+        grilla.BeginEdit(True)
+        grilla.EditingControl.Text = cantidad.ToString
+        frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
+        GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
+    End Sub
+
+    ''' <summary>
+    ''' The quality-control screen: the control quantities typed with Enter make each line's total (under
+    ''' Mono, which raises CellValueChanged for the total the screen writes, that must not recompute it),
+    ''' lines ticked to close, saved, reloaded and printed.
+    ''' </summary>
     <Fact>
     Public Sub ControlDeCalidadCierraLineasYHaceProgramaDeReproceso()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Descolgado(bd)
-        Dim lineas = Planta.Tabla(bd.SelControlCalidad(p.NroPrograma))
-        Assert.Equal(2, lineas.Rows.Count)
-        Assert.Equal(0, CInt(lineas.Rows(0)("Marca")))
+        Dim cls As New Cls_Control_Calidad(Dueno(), True)
+        Dim frm As Form = Ventana(cls)
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Dim boton = Function(n As String) CType(Control(cls, n), Button)
+        Dim cerrar = Sub(fila As Integer)
+                         ' The space bar ticks the current check box cell; the tick is committed when the cell is left.
+                         grilla.CurrentCell = grilla(Col.ESTADO_GUIA, fila)
+                         For Each tecla In {"OnKeyDown", "OnKeyUp"}
+                             GetType(Control).GetMethod(tecla, NoPublico).Invoke(grilla, New Object() {New KeyEventArgs(Keys.Space)})
+                         Next
+                         grilla.CurrentCell = grilla(Col.MotivoMerma, fila)
+                     End Sub
+        Buscar(cls, "tbxNPrograma", p)
+        Assert.Equal(2, grilla.RowCount)
 
-        Assert.Equal(0, Controlar(bd, p, p.IdDet1, p.IdProd1, 90, 6, 0, 102, "True"))
-        Assert.Equal(p.IdDet1, Controlar(bd, p, p.IdDet1, p.IdProd1, 96, 6, 0, 102, "True"))
-        Dim a = Planta.Tabla(bd.SelAlarma(3, p.IdDet1, p.IdProd1, 0)).Rows(0)
-        Assert.Equal({102, 102}, {CInt(a("Total_Control")), CInt(a("CANT_DESCOLGADO"))})
-        Dim idPrg = bd.insProgramaControlCalidad(p.NroPrograma)
-        Assert.True(idPrg > 0)
-        Assert.True(bd.insProgramaDetalleControlCalidad(p.IdDet1, idPrg) > 0)
-        Assert.Equal(0, bd.insProgramaDetalleControlCalidad(p.IdDet1, idPrg))
-        ' Closing a line needs the programmed quantity covered: 40 of 50 stays open.
-        Assert.Equal(p.IdDet2, Controlar(bd, p, p.IdDet2, p.IdProd2, 40, 0, 0, 40, "1"))
-        Assert.Equal(0, bd.insProgramaDetalleControlCalidad(p.IdDet2, idPrg))
+        ' Line 1: 96 good and 6 to rework cover the 102 unhung. Line 2: 40 good, all that was unhung of the 50 programmed.
+        Teclear(frm, grilla, Col.Control_Calidad, 0, 96)
+        Teclear(frm, grilla, Col.Reproceso, 0, 6)
+        cerrar(0)
+        Teclear(frm, grilla, Col.Control_Calidad, 1, 40)
+        cerrar(1)
+        Assert.Equal({102, 40}, {CInt(grilla(Col.Total_Control, 0).Value), CInt(grilla(Col.Total_Control, 1).Value)})
+        Dim informes As List(Of frmReportes) = Nothing
+        Assert.Equal({Realizada}, Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnGrabar").PerformClick())))
+        ' The rework program it shows takes line 1's 6.
+        Assert.Equal(6D, informes.Single.dtsODBC.paProgramaControlcalidad_rpt.Single.CANTIDAD)
 
-        lineas = Planta.Tabla(bd.SelControlCalidad(p.NroPrograma))
-        Assert.Equal(p.IdDet2, CInt(lineas.Rows.Cast(Of DataRow).Single()("Id")))
-        Assert.True(bd.InsTmpControlCalidad(p.NroPrograma) > 0)
-        Dim dts As New dtsODBC
-        Call New paProgramaControlcalidad_rptTableAdapter().Fill(dts.paProgramaControlcalidad_rpt, idPrg)
-        Assert.Equal(6D, dts.paProgramaControlcalidad_rpt.Single.CANTIDAD)
-        Call New paControlCalidad_rptTableAdapter().Fill(dts.paControlCalidad_rpt, p.NroPrograma)
-        Assert.Equal({96, 40}, dts.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))).ToArray)
+        ' Closing needs the programmed quantity covered: line 1 is closed, line 2 (40 of 50) stays open.
+        Buscar(cls, "tbxNPrograma", p)
+        Assert.Equal(p.IdDet2, CInt(grilla.Rows.Cast(Of DataGridViewRow).Single().Cells(Col.Id).Value))
+        ' Saved, it prints without asking.
+        Assert.Empty(Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnImprimir").PerformClick())))
+        Assert.Equal({96, 40}, informes.Single.dtsODBC.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))))
     End Sub
 
+    ''' <summary>
+    ''' The reprocessing screen: a record with reasons, treatments and follow-up saved, loaded back, changed
+    ''' and printed. Under Mono binding the record list raises its change event, and loading binds it again.
+    ''' </summary>
     <Fact>
     Public Sub ReprocesoGuardaMotivosYSeImprime()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Descolgado(bd)
-        Dim cli = Planta.Tabla(bd.SelReproceso(p.NroPrograma)).Rows(0)
-        Assert.Equal(p.IdCliente, CInt(cli("Id")))
-        Dim idPrg = CInt(cli("Id_Encabezado"))
-        Dim ds = bd.SelReprocesoRechazado(idPrg, p.NroPrograma, p.IdCliente)
-        Assert.Equal(2, ds.Tables(0).Rows.Count)
-        Assert.Equal(0, CInt(ds.Tables(1).Rows(0)("Id")))
+        Dim cls As New Cls_Reprocesos(Dueno())
+        Dim c = Function(n As String) Control(cls, n)
+        Dim marcar = Sub(n As String, si As Boolean) CType(c(n), CheckBox).Checked = si
+        Dim marcado = Function(n As String) CType(c(n), CheckBox).Checked
+        Dim lista = Function(n As String) CType(c(n), ComboBox)
+        Dim grabar = Sub() Assert.Equal({Realizada}, Responder(Sub() CType(c("btnGrabar"), Button).PerformClick()))
+        ' The program's client, its two products and a new record.
+        Buscar(cls, "tbxN_Programa", p)
+        Assert.Equal(p.IdCliente, CInt(lista("ddlrazonSocial").SelectedValue))
+        Assert.Equal(2, lista("ddlProducto1").Items.Count)
+        Assert.Equal(0, CInt(lista("ddlReproceso").SelectedValue))
 
-        ' Cls_Reprocesos.evtGrabar: reasons 1 and 11 with units, kilos and product; treatments 3 and 7; follow-up 1.
-        Dim id = bd.InsReproceso(idPrg, "1", 5, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "1", 3,
-            "0", "0", "1", "0", "0", "0", "1", "1", "0", "0", "Responsable de control de calidad", New Date(2019, 3, 16).ToString,
-            12.5D, 0, 0, 0, 0, 0, 0, 0, 0, 0, 7.25D, p.IdProd1, 0, 0, 0, 0, 0, 0, 0, 0, 0, p.IdProd2,
-            "Perfil L 50", "", "", "", "", "", "", "", "", "", "Plancha 3mm", p.IdCliente, "Granallado y nuevo baño", "Revisado en planta")
-        Assert.True(id > 0)
-        Assert.Equal(id, CInt(bd.SelReprocesoRechazado(idPrg, p.NroPrograma, p.IdCliente).Tables(1).Rows(1)("Id")))
-        Dim r = Planta.Tabla(bd.SelReprocesoCargar(id)).Rows(0)
-        Assert.Equal({True, False, True}, {CBool(r("Motivo1")), CBool(r("Motivo2")), CBool(r("Motivo11"))})
-        Assert.Equal({5D, 12.5D, 7.25D}, {CDec(r("Cantidad1")), CDec(r("Kilo1")), CDec(r("Kilo11"))})
-        Assert.Equal(p.IdProd2, CInt(r("Id_Producto11")))
+        ' Reasons 1 and 11 with units, kilos and product; treatments 3 and 7; follow-up 1.
+        marcar("chkItem1", True) : c("tbxCantidad1").Text = "5" : c("tbxKilo1").Text = "12.5" : lista("ddlProducto1").SelectedValue = p.IdProd1
+        marcar("chkItem11", True) : c("tbxCantidad11").Text = "3" : c("tbxKilo11").Text = "7.25" : lista("ddlProducto11").SelectedValue = p.IdProd2
+        marcar("chkTratamiento3", True) : marcar("chkTratamiento7", True) : c("tbxTratamiento").Text = "Granallado y nuevo baño"
+        marcar("chkSeguimiento1", True) : c("tbxResponsable").Text = "Responsable de control de calidad"
+        CType(c("dtpFechaResponsable"), DateTimePicker).Value = New Date(2019, 3, 16)
+        c("tbxObservacion").Text = "Revisado en planta"
+        grabar()
+        Assert.False(marcado("chkItem1"))
 
-        Assert.Equal(id, bd.UpdReproceso(id, "1", 6, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0, "0", 0,
-            "0", "0", "1", "0", "0", "0", "1", "1", "0", "0", "Responsable de control de calidad", New Date(2019, 3, 16).ToString,
-            14D, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, p.IdProd1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0,
-            "Perfil L 50", "", "", "", "", "", "", "", "", "", "", "Granallado y nuevo baño", "Otra observación"))
-        Dim dts As New dtsODBC
-        Call New paReproceso_RptTableAdapter().Fill(dts.paReproceso_Rpt, id)
-        Dim f = dts.paReproceso_Rpt.Single
-        Assert.Equal({6, 0}, {f.Cantidad1, f.Cantidad11})
-        Assert.Equal(14.0, f.Kilo1)
-        Assert.True(f.motivo1 And Not f.motivo11 And f.Tratamiento3 And f.Tratamiento7)
+        ' Listed after "Nuevo", and chosen it loads back.
+        Dim id = CInt(CType(lista("ddlReproceso").DataSource, DataTable).Rows(1)("Id"))
+        lista("ddlReproceso").SelectedValue = id
+        Assert.Equal({True, False, True, True}, {marcado("chkItem1"), marcado("chkItem2"), marcado("chkItem11"), marcado("chkTratamiento7")})
+        Assert.Equal({5D, 12.5D, 3D, 7.25D}, {CDec(c("tbxCantidad1").Text), CDec(c("tbxKilo1").Text), CDec(c("tbxCantidad11").Text), CDec(c("tbxKilo11").Text)})
+        Assert.Equal({p.IdProd1, p.IdProd2}, {CInt(lista("ddlProducto1").SelectedValue), CInt(lista("ddlProducto11").SelectedValue)})
+        Assert.Equal(New Date(2019, 3, 16), CType(c("dtpFechaResponsable"), DateTimePicker).Value.Date)
+
+        ' Changed: 6 units and 14 kilos for reason 1, reason 11 dropped; then chosen again and printed.
+        c("tbxCantidad1").Text = "6" : c("tbxKilo1").Text = "14" : marcar("chkItem11", False)
+        c("tbxObservacion").Text = "Otra observación"
+        grabar()
+        lista("ddlReproceso").SelectedValue = id
+        Dim f = Dialogos.Informes(Sub() CType(c("btnImprimir"), Button).PerformClick()).Single.dtsODBC.paReproceso_Rpt.Single
+        Assert.Equal({6, 14}, {f.Cantidad1, CInt(f.Kilo1)})
+        Assert.True(f.motivo1 And Not f.motivo11 And f.Tratamiento3 And f.Tratamiento7 And f.Seguimiento1)
+        Assert.Equal({"Perfil L 50", "", "Otra observación"}, {f.Producto1, f.Producto11, f.Observaciones})
         Assert.Equal({"Galv" & p.Codigo, "Responsable de contr"}, {f.Nombre_Fantasia, f.Responsable})
     End Sub
 

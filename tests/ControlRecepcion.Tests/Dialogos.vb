@@ -75,4 +75,29 @@ Friend Module Dialogos
         Return fila
     End Function
 
+    ''' <summary>
+    ''' Runs accion and returns the report windows it opened, in order; one shown modally is closed from
+    ''' inside its loop (its tables stay filled). Message boxes shown meanwhile are left to Responder.
+    ''' </summary>
+    Friend Function Informes(ByVal accion As Action) As List(Of frmReportes)
+        Dim antes As New List(Of frmReportes)(Application.OpenForms.OfType(Of frmReportes))
+        Dim vistos As New List(Of frmReportes)
+        Dim mirar = Sub()
+                        For Each f In Application.OpenForms.OfType(Of frmReportes).Where(Function(x) x.Visible AndAlso Not antes.Contains(x) AndAlso Not vistos.Contains(x)).ToList
+                            vistos.Add(f)
+                            If f.Modal Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                        Next
+                    End Sub
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub() mirar()
+        reloj.Start()
+        Try
+            accion()
+        Finally
+            reloj.Stop()
+        End Try
+        mirar()
+        Return vistos
+    End Function
+
 End Module
