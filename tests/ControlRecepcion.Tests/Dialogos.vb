@@ -75,4 +75,51 @@ Friend Module Dialogos
         Return fila
     End Function
 
+    ''' <summary>Raises an event of a controller's form (e.g. evtEditar for a grid's tick column) as the form raises it.</summary>
+    Friend Sub Evento(ByVal controlador As Object, ByVal nombre As String, ByVal ParamArray args() As Object)
+        Dim frm As Form = Ventana(controlador)
+        CType(frm.GetType.GetField(nombre & "Event", NoPublico).GetValue(frm), [Delegate]).DynamicInvoke(args)
+    End Sub
+
+    ''' <summary>
+    ''' Types texto into the cell (col, fila) of the screen's dtgPrincipal and presses Enter, as a user does.
+    ''' Returns the texts of the messages this shows, answered as Responder answers them.
+    ''' </summary>
+    Friend Function Escribir(ByVal controlador As Object, ByVal col As Integer, ByVal fila As Integer, ByVal texto As String) As List(Of String)
+        Dim frm As Form = Ventana(controlador)
+        Dim grilla = CType(frm.Controls.Find("dtgPrincipal", True)(0), DataGridView)
+        Return Responder(Sub()
+                             grilla.CurrentCell = grilla(col, fila)
+                             grilla.BeginEdit(True)
+                             grilla.EditingControl.Text = texto
+                             frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
+                             GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
+                         End Sub)
+    End Function
+
+    ''' <summary>As Responder, but each message box is answered with its first button (Yes to a question).</summary>
+    Friend Function ResponderSi(ByVal accion As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim vistas As New List(Of Form)
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList
+                                       Dim texto = f.GetType.GetField("msgbox_text", NoPublico)
+                                       If texto IsNot Nothing AndAlso Not vistas.Contains(f) Then
+                                           vistas.Add(f)
+                                           textos.Add(CStr(texto.GetValue(f)))
+                                           Dim boton = CType(f.GetType.GetField("buttons", NoPublico).GetValue(f), Button()).First(Function(b) b IsNot Nothing)
+                                           f.BeginInvoke(New MethodInvoker(AddressOf boton.PerformClick))
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        Try
+            accion()
+        Finally
+            reloj.Stop()
+        End Try
+        Return textos
+    End Function
+
 End Module

@@ -5,63 +5,70 @@ Imports Control_Recepcion.dtsODBCTableAdapters
 ''' <summary>Hanging programs made from pending guide lines, their correction and the control listings.</summary>
 Public Class ProgramasTests
 
-    Private Shared Function Pendientes(ByVal db As CLS_BaseDatos, ByVal g As Guia) As Dictionary(Of Integer, Integer)
-        Return db.SelPrograma(Hoy(), Hoy()).Tables(0).Rows.Cast(Of DataRow).Where(Function(r) CInt(r("Id")) = g.Id) _
-            .ToDictionary(Function(r) CInt(r("Id_Det")), Function(r) CInt(r("TOTAL_Prg")))
+    ''' <summary>What each line of a guide dated dia (yyyyMMdd) still has to program, by line number.</summary>
+    Private Shared Function Pendientes(ByVal db As CLS_BaseDatos, ByVal idGuia As Integer, ByVal dia As String) As Dictionary(Of Integer, Integer)
+        Return db.SelPrograma(dia, dia).Tables(0).Rows.Cast(Of DataRow).Where(Function(r) CInt(r("Id")) = idGuia) _
+            .ToDictionary(Function(r) CInt(r("Linea")), Function(r) CInt(r("TOTAL_Prg")))
+    End Function
+
+    ''' <summary>The correction screen as the menu opens it, the program loaded by typing its number and Enter.</summary>
+    Private Shared Function Corregir(ByVal nro As Integer) As Cls_Corregir_Programa
+        Dim cls As New Cls_Corregir_Programa(Dueno(), False)
+        Dim numero = Control(cls, "tbxNPrograma")
+        numero.Text = nro.ToString
+        GetType(Frm_Corregir_Programa).GetMethod("tbxNPrograma_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(Ventana(cls), New Object() {numero, New KeyPressEventArgs(ChrW(Keys.Return))})
+        Return cls
     End Function
 
     ''' <summary>
-    ''' A program numbered as Cls_Ingreso_Programa proposes it, with the given quantity of each guide line
-    ''' (0 = line not ticked), sent as its grabar sends the ticked grid rows. Returns {Id, number}.
+    ''' The program screen as the menu opens it: with no line ticked Guardar saves nothing; then the guide's two
+    ''' lines ticked, 3 of the second line's 5 typed, Guardar saves them under the proposed number and prints.
     ''' </summary>
-    Private Shared Function NuevoPrograma(ByVal db As CLS_BaseDatos, ByVal g As Guia, ByVal ParamArray cantidades() As Integer) As Integer()
-        Dim ds = db.SelPrograma(Hoy(), Hoy())
-        Dim m As Object = ds.Tables(1).Rows(0)("Nro")
-        Dim nro As Integer = If(IsDBNull(m), 0, CInt(m)) + 1
-        Dim id As Integer = db.InsPrograma(2, nro, Date.Now, Date.Now, 1, "10/12/2019")
-        Assert.True(id > 0)
-        For i As Integer = 0 To cantidades.Length - 1
-            If cantidades(i) = 0 Then Continue For
-            Dim det As Integer = g.Det(i)
-            Dim r = ds.Tables(0).Rows.Cast(Of DataRow).Single(Function(x) CInt(x("Id_Det")) = det)
-            Assert.True(db.InsProgramaDet(2, id, g.Det(i), g.IdCliente, g.Prod(i), cantidades(i), CInt(r("Linea")), CStr(r("FEC_COMPROMISO")),
-                                          IIf(cantidades(i) = CInt(r("TOTAL_Guia")), "1", "0"), -1, g.Id, r("COD_COMP"), r("Descripcion"), "") > 0)
-        Next
-        Return {id, nro}
-    End Function
-
     <Fact>
-    Public Sub ProgramaTomaLasCantidadesPendientesYSeImprime()
+    Public Sub ProgramaEnSuPantallaGrabaLasLineasMarcadasYSeImprime()
         Dim db = Bd.Datos()
         Dim g = NuevaGuia(db, 10, 5)
-        Assert.Equal({10, 5}, Pendientes(db, g).Values.ToArray)
-        Dim prg = NuevoPrograma(db, g, 10, 3)
+        Assert.Equal({10, 5}, Pendientes(db, g.Id, Hoy()).Values.ToArray)
+        ' Its date box refuses today's date, so the program is dated 2019.
+        Dim cls As Cls_Ingreso_Programa = Nothing
+        Responder(Sub() cls = New Cls_Ingreso_Programa(Dueno(), True, 0, ""))
+        Control(cls, "dtpFechaPrograma").Controls(0).Text = "10/12/2019"
+        Dim nro As String = Control(cls, "tbxNPrograma").Text
+        Dim guardar = Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()
+        Assert.Equal({"Debe seleccionar al menos una línea del detalle.", "¿Desea imprimir?"}, Responder(guardar))
+        ' Nothing saved: the same number is still proposed.
+        Assert.Equal(nro, Control(cls, "tbxNPrograma").Text)
+
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Dim filas = grilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.Id).Value) = g.Id).Select(Function(r) r.Index).ToArray
+        Assert.Equal({1, 2}, filas.Select(Function(f) CInt(grilla(Cls_Ingreso_Programa.ColGrid.LINEA, f).Value)))
+        ' Ticked as a click in the tick column does (evtEditar; under Mono a click ticks nothing on the first row).
+        For Each f In filas
+            Evento(cls, "evtEditar", CInt(Cls_Ingreso_Programa.ColGrid.Seleccionar), f)
+        Next
+        Assert.Empty(Escribir(cls, Cls_Ingreso_Programa.ColGrid.TOTAL, filas(1), "3"))
+        Dim ddlTurno As ComboBox = Control(cls, "ddlTurno")
+        ddlTurno.SelectedIndex = 1
+        Dim turno As Integer = ddlTurno.SelectedValue
+        Assert.Equal({"La operación se realizó correctamente.", "¿Desea imprimir?"}, Responder(guardar))
+
+        Dim prg = db.SelConsPrograma(CInt(nro)).Tables(0).Rows.Cast(Of DataRow).ToList
+        Assert.Equal({g.Nro, g.Nro}, prg.Select(Function(r) CInt(r("NRO_GUIA"))))
+        Assert.Equal({1, 2}, prg.Select(Function(r) CInt(r("Linea"))))
+        Assert.Equal({10, 3}, prg.Select(Function(r) CInt(r("TOTAL"))))
+        Assert.Equal({turno, turno}, prg.Select(Function(r) CInt(r("Turno"))))
+        Assert.Equal(New Date(2019, 12, 10), CDate(prg(0)("Fecha_Prg")))
         ' The full line leaves the pending list, the partial one keeps what is left; no more than that goes in.
-        Assert.Equal(New Dictionary(Of Integer, Integer) From {{g.Det(1), 2}}, Pendientes(db, g))
-        Assert.Equal(0, db.InsProgramaDet(2, prg(0), g.Det(1), g.IdCliente, g.Prod(1), 3, 2, "", "0", -1, g.Id, "", "", ""))
+        Assert.Equal(New Dictionary(Of Integer, Integer) From {{2, 2}}, Pendientes(db, g.Id, Hoy()))
+        Assert.Equal(0, db.InsProgramaDet(2, CInt(prg(0)("Id_ProgDet")), g.Det(1), g.IdCliente, g.Prod(1), 3, 2, "", "0", -1, g.Id, "", "", ""))
         Assert.Equal("Programada Incompleta", db.SelConsGuia(FiltroGuia(g)).Tables(0).Rows(0)("Estado"))
         ' The guide now belongs to a program: its header is locked and a programmed line cannot be deleted.
         Assert.False(IsDBNull(db.SelGuiaCargar(g.Id).Tables(0).Rows(0)("Id_Prg")))
         Assert.Equal(2, db.DelGuiaDetLinea(g.Det(0), 1))
         Dim imp As New dtsODBC.paConsPrograma_rptDataTable
-        Call New paConsPrograma_rptTableAdapter().Fill(imp, prg(1))
+        Call New paConsPrograma_rptTableAdapter().Fill(imp, CInt(nro))
         Assert.Equal({10D, 3D}, imp.Rows.Cast(Of dtsODBC.paConsPrograma_rptRow).Select(Function(r) r.CANTIDAD))
-    End Sub
-
-    ''' <summary>The program screen saves nothing while no line is ticked.</summary>
-    <Fact>
-    Public Sub IngresoDeProgramaSinLineaMarcadaNoGraba()
-        Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
-        ' Opened as the menu opens it; its date box refuses today's date, so the program is dated 2019.
-        Dim cls As Cls_Ingreso_Programa = Nothing
-        Responder(Sub() cls = New Cls_Ingreso_Programa(Dueno(), True, 0, ""))
-        Control(cls, "dtpFechaPrograma").Controls(0).Text = "10/12/2019"
-        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
-        Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.Id).Value) = g.Id)
-        Dim ultimo = db.SelPrograma(Hoy(), Hoy()).Tables(1).Rows(0)("Nro")
-        Assert.Equal({"Debe seleccionar al menos una línea del detalle.", "¿Desea imprimir?"}, Responder(Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()))
-        Assert.Equal(ultimo, db.SelPrograma(Hoy(), Hoy()).Tables(1).Rows(0)("Nro"))
     End Sub
 
     ''' <summary>The correction screen takes a new quantity only on lines still to hang, whichever row is current.</summary>
@@ -70,9 +77,7 @@ Public Class ProgramasTests
         Dim db = Bd.Datos()
         Dim p = Planta.Nueva(db)
         p.Colgar(db, p.IdViga1, p.IdProd2, 50)
-        Dim cls As New Cls_Corregir_Programa(Dueno(), False)
-        Control(cls, "tbxNPrograma").Text = p.NroPrograma.ToString
-        GetType(Cls_Corregir_Programa).GetMethod("CargarPrograma", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        Dim cls = Corregir(p.NroPrograma)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim editable = Function(fila As Integer)
                            grilla.CurrentCell = grilla(Cls_Corregir_Programa.ColGrid.TOTAL, fila)
@@ -84,63 +89,60 @@ Public Class ProgramasTests
         Assert.Equal({True, False}, {editable(0), editable(1)})
     End Sub
 
+    ''' <summary>
+    ''' The correction screen: shift and date changed, line 1's quantity and comment typed, line 2 ticked;
+    ''' Guardar stores the change and removes the ticked line, whose quantity is pending again.
+    ''' </summary>
     <Fact>
     Public Sub CorreccionDeProgramaCambiaCantidadTurnoFechaYQuitaUnaLinea()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
-        Dim prg = NuevoPrograma(db, g, 10, 3)
-
-        ' Cls_Corregir_Programa loads the program by number; EliminarLinea and evtGuardar read the grid by ColGrid.
-        Dim cls As New Cls_Corregir_Programa(Dueno(), False)
-        Control(cls, "tbxNPrograma").Text = prg(1).ToString
-        GetType(Cls_Corregir_Programa).GetMethod("CargarPrograma", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        Dim p = Planta.Nueva(db)
+        Dim cls = Corregir(p.NroPrograma)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
-        Assert.Equal(2, grilla.RowCount)
-        Dim c = Function(col As Cls_Corregir_Programa.ColGrid, n As Integer) grilla(col, n).Value
-        Assert.Equal(prg(0), CInt(c(Cls_Corregir_Programa.ColGrid.Id_Programa, 0)))
-        For i As Integer = 0 To 1
-            Assert.Equal(g.Nro, CInt(c(Cls_Corregir_Programa.ColGrid.NRO_GUIA, i)))
-            Assert.Equal(i + 1, CInt(c(Cls_Corregir_Programa.ColGrid.LINEA, i)))
-        Next
+        Assert.Equal({1, 2}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.LINEA).Value)))
+        Dim turno As ComboBox = Control(cls, "ddlTurno")
+        Assert.Equal(1, CInt(turno.SelectedValue))
+        turno.SelectedIndex = 1
+        Dim idTurno As Integer = turno.SelectedValue
+        CType(Control(cls, "dtpFecha"), DateTimePicker).Value = New Date(2019, 12, 11)
+        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.TOTAL, 0, "60"))
+        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.Comentario, 0, "Glosa"))
+        Evento(cls, "evtEditar", CInt(Cls_Corregir_Programa.ColGrid.Seleccionar), 1)
+        Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()))
 
-        ' Shift and date; quantity of the second line; first line removed (the calls evtGuardar makes).
-        Assert.True(db.UpdPrograma(prg(0), 2, "11-12-2019") > 0)
-        Dim id1 As Integer = CInt(c(Cls_Corregir_Programa.ColGrid.Id, 0)), id2 As Integer = CInt(c(Cls_Corregir_Programa.ColGrid.Id, 1))
-        Assert.Equal(0, db.UpdProgramaDet(id2, 6, 0, "0", 6, c(Cls_Corregir_Programa.ColGrid.FECHA_COMPROMISO, 1), "Glosa"))
-        db.UpdProgramaDet(id2, 4, 0, "0", 4, c(Cls_Corregir_Programa.ColGrid.FECHA_COMPROMISO, 1), "Glosa")
-        Assert.True(db.UpdConsPrograma(CInt(c(Cls_Corregir_Programa.ColGrid.LINEA, 0)), CInt(c(Cls_Corregir_Programa.ColGrid.NRO_GUIA, 0)), prg(1), id1, 1) > 0)
-
-        Dim fila = db.SelConsPrograma(prg(1)).Tables(0).Rows.Cast(Of DataRow).Single()
-        Assert.Equal(id2, CInt(fila("Id")))
-        Assert.Equal(4, CInt(fila("TOTAL")))
-        Assert.Equal(2, CInt(fila("Turno")))
+        ' The screen shows the program again, with one line left.
+        Assert.Equal({p.IdDet1}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.Id).Value)))
+        Dim fila = db.SelConsPrograma(p.NroPrograma).Tables(0).Rows.Cast(Of DataRow).Single()
+        Assert.Equal(p.IdDet1, CInt(fila("Id")))
+        Assert.Equal(60, CInt(fila("TOTAL")))
+        Assert.Equal(idTurno, CInt(fila("Turno")))
         Assert.Equal(New Date(2019, 12, 11), CDate(fila("Fecha_Prg")))
         Assert.Equal("Glosa", fila("Glosa"))
-        ' The removed line's quantity is pending again; the corrected one keeps what is left.
-        Assert.Equal(New Dictionary(Of Integer, Integer) From {{g.Det(0), 10}, {g.Det(1), 1}}, Pendientes(db, g))
+        ' The removed line's 50 is pending again; line 1 has the 40 no longer programmed.
+        Assert.Equal(New Dictionary(Of Integer, Integer) From {{1, 40}, {2, 50}}, Pendientes(db, p.IdGuia, "20190315"))
     End Sub
 
     <Fact>
     Public Sub ListadosDeControlPorGuiaYPorProgramaMuestranEImprimen()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
-        Dim prg = NuevoPrograma(db, g, 10, 3)
+        Dim p = Planta.Nueva(db)
+        Dim g As New Guia With {.Nro = p.NroGuia}
         ' By guide (Cls_ListadoControl, ListadoControlRecepcion): each line with the program it is in.
         Dim guia = db.SelConsListado(FiltroGuia(g)).Tables(0).Rows.Cast(Of DataRow)
-        Assert.Equal({prg(1), prg(1)}, guia.Select(Function(r) CInt(r("NRO_PROGRAMA"))))
-        Assert.Equal({10, 3}, guia.Select(Function(r) CInt(r("CantidadPrg"))))
+        Assert.Equal({p.NroPrograma, p.NroPrograma}, guia.Select(Function(r) CInt(r("NRO_PROGRAMA"))))
+        Assert.Equal({100, 50}, guia.Select(Function(r) CInt(r("CantidadPrg"))))
         Assert.Equal(0, db.SelConsListado(FiltroGuia(g).Replace(")'", ")And (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA is null)'")).Tables(0).Rows.Count)
         Dim porGuia As New dtsODBC.paListControlCons_rptDataTable
         Call New paListControlCons_rptTableAdapter().Fill(porGuia, g.Nro, g.Nro, "", "0", "0", "0", "0", 0, 0)
         Assert.Equal(2, porGuia.Rows.Count)
 
-        ' By program (ListadoControlPrograma), state filter as the screen sends it (2 = Programada Completa).
-        Dim filtro As String = " 'Where (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA >= " & prg(1) & ")And (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA <= " & prg(1) & ")'"
-        Assert.Equal(2, db.SelConsListadoPrg(filtro).Tables(0).Rows.Count)
-        Dim completa = db.SelConsListadoPrg(filtro.Replace(")'", ")And (TBL_GUIA_DETALLE.ESTADO_GUIA = 2 or 2=0)'")).Tables(0)
-        Assert.Equal(10, CInt(completa.Rows.Cast(Of DataRow).Single()("CantidadPrg")))
+        ' By program (ListadoControlPrograma), state filter as the screen sends it (2 = Programada Completa, 1 = Incompleta).
+        Dim filtro As String = " 'Where (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA >= " & p.NroPrograma & ")And (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA <= " & p.NroPrograma & ")'"
+        Dim estado = Function(n As Integer) db.SelConsListadoPrg(filtro.Replace(")'", ")And (TBL_GUIA_DETALLE.ESTADO_GUIA = " & n & " or " & n & "=0)'")).Tables(0).Rows.Cast(Of DataRow)
+        Assert.Equal({100, 50}, estado(2).Select(Function(r) CInt(r("CantidadPrg"))))
+        Assert.Empty(estado(1))
         Dim porPrograma As New dtsODBC.paListControlConsProg_rptDataTable
-        Call New paListControlConsProg_rptTableAdapter().Fill(porPrograma, prg(1), prg(1), "", "0", "0", "0", "0", 0)
+        Call New paListControlConsProg_rptTableAdapter().Fill(porPrograma, p.NroPrograma, p.NroPrograma, "", "0", "0", "0", "0", 0)
         Assert.Equal(2, porPrograma.Rows.Count)
     End Sub
 
