@@ -170,36 +170,65 @@ Public Class AdministracionTests
         End Try
     End Sub
 
-    ''' <summary>The parameters as the shift screen builds them: '1900-01-01 HH:mm:ss' and the colour as a signed ARGB.</summary>
-    Private Shared Function Turno(ByVal id As Integer, ByVal nombre As String, ByVal ini As String, ByVal fin As String,
-                                  Optional ByVal color As Integer = -18751) As String()
-        Return New String() {id, "'" & nombre & "'", "'1900-01-01 " & ini & "'", "'1900-01-01 " & fin & "'",
-                             clsParametros.Id_Usuario.ToString, color}
-    End Function
-
+    ''' <summary>
+    ''' The shift screen as the menu opens it: name and times typed, Grabar, messages answered. The seeded
+    ''' shifts cover the day, so 'Noche' is shortened (double-click, new end, Grabar) to make room; a new
+    ''' shift with its colour is added, a duplicate name and an overlapping change are refused, a change is
+    ''' saved and the row is deleted (selected, Eliminar, Yes).
+    ''' </summary>
     <Fact>
     Public Sub TurnoSeAgregaModificaYBorraSinTraslaparHoras()
         Dim db = Bd.Datos()
-        Dim noche = db.Seleccion("Turno", New String() {""}, -1).Tables(0).Select("Descripcion = 'Noche'")(0)
-        Dim idNoche = CInt(noche("Id"))
-        ' The seeded shifts cover the whole day: any new one overlaps (-1).
-        Assert.Equal(-1, db.AgregarActualizarDatos("Turno", Turno(2, Nombre(), "06:00:00", "06:30:00"), 5, True))
+        Dim turnos = Function() db.Seleccion("Turno", New String() {""}, -1).Tables(0)
+        Dim noche = turnos().Select("Descripcion = 'Noche'")(0)
+        Dim strNombre = Nombre()
+        Dim cls As New Cls_Mantenedor_Turno(Dueno())
+        Dim frm = Ventana(cls)
+        Dim grilla As DataGridView = Control(cls, "dgrPrincipal")
+        Dim fila = Function(n As String) grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(Cls_Mantenedor_Turno.ColGrid.Descripcion).Value) = n).Index
+        Dim editar = Sub(n As String) GetType(Frm_Mantenedor_Turno).GetMethod("dgrPrincipal_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                         .Invoke(frm, New Object() {grilla, New DataGridViewCellEventArgs(Cls_Mantenedor_Turno.ColGrid.Descripcion, fila(n))})
+        Dim grabar = Function(n As String, ini As String, fin As String)
+                         Control(cls, "tbxNombre").Text = n
+                         Control(cls, "mtbHoraInicio").Text = ini
+                         Control(cls, "mtbHoraTermino").Text = fin
+                         Return Responder(Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick())
+                     End Function
+        Dim solapa As String() = {"La hora no corresponde al horario de un turno."}
+        Dim hecho As String() = {"La operación se realizó correctamente."}
+
+        Assert.Equal(solapa, grabar(strNombre, "06:00:00", "06:30:00"))
         Try
-            Assert.Equal(idNoche, db.AgregarActualizarDatos("Turno", Turno(idNoche, "Noche", "23:00:00", "06:00:00", noche("Color")), 5, False))
-            Dim strNombre = Nombre()
-            Dim id = db.AgregarActualizarDatos("Turno", Turno(2, strNombre, "06:00:00", "07:00:00"), 5, True)
-            Assert.True(id > 0)
-            Dim drw = db.Seleccion("Turno", New String() {""}, -1).Tables(0).Select("Id = " & id)(0)
-            Assert.Equal(strNombre, drw("Descripcion"))
-            Assert.Equal(-18751, CInt(drw(4)))
+            editar("Noche")
+            Assert.Equal("23:00:00", Control(cls, "mtbHoraInicio").Text)
+            Assert.Equal(hecho, grabar("Noche", "23:00:00", "06:00:00"))
+            ' The colour the F4 colour dialog leaves in the box.
+            Control(cls, "tbxColor").BackColor = System.Drawing.Color.LightPink
+            Assert.Equal(hecho, grabar(strNombre, "06:00:00", "07:00:00"))
+            Dim drw = turnos().Select("Descripcion = '" & strNombre & "'").Single
+            Assert.Equal(System.Drawing.Color.LightPink.ToArgb, CInt(drw("Color")))
             Assert.Equal(New TimeSpan(6, 0, 0), CDate(drw("Hora_inicio")).TimeOfDay)
-            Assert.Equal(0, db.AgregarActualizarDatos("Turno", Turno(2, strNombre, "06:40:00", "06:50:00"), 5, True))
-            Assert.Equal(-1, db.AgregarActualizarDatos("Turno", Turno(id, strNombre, "05:00:00", "07:00:00"), 5, False))
-            Assert.Equal(id, db.AgregarActualizarDatos("Turno", Turno(id, strNombre, "06:15:00", "07:00:00"), 5, False))
-            Assert.True(db.DelTurno(id) > 0)
-            Assert.Empty(db.Seleccion("Turno", New String() {""}, -1).Tables(0).Select("Id = " & id))
+            Assert.Equal(New TimeSpan(6, 0, 0), CDate(grilla(Cls_Mantenedor_Turno.ColGrid.Hora_Inicio, fila(strNombre)).Value).TimeOfDay)
+            Assert.Equal({"La operación no se pudo realizar."}, grabar(strNombre, "06:40:00", "06:50:00"))
+            editar(strNombre)
+            Assert.Equal(solapa, grabar(strNombre, "05:00:00", "07:00:00"))
+            editar(strNombre)
+            Assert.Equal(hecho, grabar(strNombre, "06:15:00", "07:00:00"))
+            drw = turnos().Select("Id = " & drw("Id")).Single
+            Assert.Equal(New TimeSpan(6, 15, 0), CDate(drw("Hora_inicio")).TimeOfDay)
+
+            grilla.ClearSelection()
+            grilla.Rows(fila(strNombre)).Selected = True
+            Assert.Equal({"¿Está seguro de que desea eliminar los registros seleccionados?"},
+                         ResponderSi(Sub() CType(Planta.Campo(frm, "btnEliminar"), ToolStripButton).PerformClick()))
+            Assert.Empty(turnos().Select("Id = " & drw("Id")))
+            Assert.DoesNotContain(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(Cls_Mantenedor_Turno.ColGrid.Descripcion).Value) = strNombre)
         Finally
-            db.AgregarActualizarDatos("Turno", Turno(idNoche, "Noche", "23:00:00", "07:00:00", noche("Color")), 5, False)
+            For Each r As DataRow In turnos().Select("Descripcion = '" & strNombre & "'")
+                db.DelTurno(r("Id"))
+            Next
+            db.AgregarActualizarDatos("Turno", New String() {noche("Id"), "'Noche'", "'1900-01-01 23:00:00'", "'1900-01-01 07:00:00'",
+                                                             clsParametros.Id_Usuario.ToString, noche("Color")}, 5, False)
         End Try
     End Sub
 
