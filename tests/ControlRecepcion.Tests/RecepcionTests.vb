@@ -216,19 +216,29 @@ Public Class RecepcionTests
         Assert.Equal({1500, 1500}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
     End Sub
 
+    ''' <summary>
+    ''' The invoicing screen as the menu opens it: the customer code typed and Enter fill the customer's
+    ''' header and lock it, and the grid shows its priced work-order lines.
+    ''' </summary>
     <Fact>
     Public Sub FacturacionCargaElClienteYSusLineasValorizadas()
         Dim db = Bd.Datos()
         Dim g = NuevaGuia(db, 10, 5)
         Dim idOT As Integer = db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0)
         db.InsOT_Detalle(g.Det(0), idOT, 1500, 0)
-        ' As Cls_Ingreso_Factura.CargarCliente and CargarGrilla ask: one customer row, then its priced lines.
-        Dim cli = db.Seleccion("FacturaDatosCliente", {"'" & g.CodCliente & "'"}, 0).Tables(0)
-        Assert.Equal(g.IdCliente, CInt(cli.Rows.Cast(Of DataRow).Single()("Id")))
-        Dim det = db.Seleccion("FacturaDetalle", {g.IdCliente.ToString}, 0).Tables(0)
-        Dim fila = det.Rows.Cast(Of DataRow).Single()
-        Assert.Equal(g.Nro, CInt(fila("NRO_GUIA")))
-        Assert.Equal(15000, CInt(fila("Total")))
+        Dim cls As New Cls_Ingreso_Factura(Dueno())
+        Dim codigo As TextBox = Control(cls, "tbxCodRut")
+        codigo.Text = g.CodCliente
+        Assert.Empty(Responder(Sub() GetType(Frm_Ingreso_Facturacion).GetMethod("tbxCodRut_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                                         .Invoke(Ventana(cls), New Object() {codigo, New KeyEventArgs(Keys.Enter)})))
+        Assert.Equal("Cliente " & g.CodCliente, Control(cls, "tbxRazonSocial").Text)
+        Assert.Equal("Calle 1", Control(cls, "txtDireccion").Text)
+        Assert.True(codigo.ReadOnly)
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Dim celda = Function(nombre As String) grilla.Rows.Cast(Of DataGridViewRow).Single().Cells(grilla.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = nombre).Index).Value
+        Assert.Equal(g.Nro, CInt(celda("NRO_GUIA")))
+        Assert.Equal(1500, CInt(celda("Precio")))
+        Assert.Equal(15000, CInt(celda("Total")))
     End Sub
 
 End Class
