@@ -23,15 +23,6 @@ Public Class CalidadTests
         frm.GetType.GetMethod(caja & "_KeyPress", NoPublico).Invoke(frm, New Object() {Control(controlador, caja), New KeyPressEventArgs(ChrW(13))})
     End Sub
 
-    ''' <summary>A quantity typed in a cell and Enter pressed (the form's ProcessCmdKey first, then the grid).</summary>
-    Private Shared Sub Teclear(ByVal frm As Form, ByVal grilla As DataGridView, ByVal col As Integer, ByVal fila As Integer, ByVal cantidad As Integer)
-        grilla.CurrentCell = grilla(col, fila)
-        grilla.BeginEdit(True)
-        grilla.EditingControl.Text = cantidad.ToString
-        frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
-        GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
-    End Sub
-
     ''' <summary>
     ''' The quality-control screen: the control quantities typed with Enter make each line's total (under
     ''' Mono, which raises CellValueChanged for the total the screen writes, that must not recompute it),
@@ -42,7 +33,6 @@ Public Class CalidadTests
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Descolgado(bd)
         Dim cls As New Cls_Control_Calidad(Dueno(), True)
-        Dim frm As Form = Ventana(cls)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim boton = Function(n As String) CType(Control(cls, n), Button)
         Dim cerrar = Sub(fila As Integer)
@@ -57,10 +47,10 @@ Public Class CalidadTests
         Assert.Equal(2, grilla.RowCount)
 
         ' Line 1: 96 good and 6 to rework cover the 102 unhung. Line 2: 40 good, all that was unhung of the 50 programmed.
-        Teclear(frm, grilla, Col.Control_Calidad, 0, 96)
-        Teclear(frm, grilla, Col.Reproceso, 0, 6)
+        Escribir(cls, Col.Control_Calidad, 0, "96")
+        Escribir(cls, Col.Reproceso, 0, "6")
         cerrar(0)
-        Teclear(frm, grilla, Col.Control_Calidad, 1, 40)
+        Escribir(cls, Col.Control_Calidad, 1, "40")
         cerrar(1)
         Assert.Equal({102, 40}, {CInt(grilla(Col.Total_Control, 0).Value), CInt(grilla(Col.Total_Control, 1).Value)})
         Dim informes As List(Of frmReportes) = Nothing

@@ -67,12 +67,7 @@ Friend Module Dialogos
         End If
         Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
         Dim fila As Integer = grilla.CurrentCell.RowIndex
-        grilla.CurrentCell = grilla(colCantidad, fila)
-        grilla.BeginEdit(True)
-        grilla.EditingControl.Text = cantidad.ToString
-        ' Enter goes to the form's ProcessCmdKey first and then to the grid.
-        frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
-        GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
+        Escribir(controlador, colCantidad, fila, cantidad.ToString)
         Return fila
     End Function
 
@@ -112,6 +107,29 @@ Friend Module Dialogos
         End Try
         mirar()
         Return vistos
+    End Function
+
+    ''' <summary>Raises an event of a controller's form (e.g. evtEditar for a grid's tick column) as the form raises it.</summary>
+    Friend Sub Evento(ByVal controlador As Object, ByVal nombre As String, ByVal ParamArray args() As Object)
+        Dim frm As Form = Ventana(controlador)
+        CType(frm.GetType.GetField(nombre & "Event", NoPublico).GetValue(frm), [Delegate]).DynamicInvoke(args)
+    End Sub
+
+    ''' <summary>
+    ''' Types texto into the cell (col, fila) of the screen's dtgPrincipal and presses Enter, as a user does
+    ''' (Enter goes to the form's ProcessCmdKey first and then to the grid).
+    ''' Returns the texts of the messages this shows, answered as Responder answers them.
+    ''' </summary>
+    Friend Function Escribir(ByVal controlador As Object, ByVal col As Integer, ByVal fila As Integer, ByVal texto As String) As List(Of String)
+        Dim frm As Form = Ventana(controlador)
+        Dim grilla = CType(frm.Controls.Find("dtgPrincipal", True)(0), DataGridView)
+        Return Responder(Sub()
+                             grilla.CurrentCell = grilla(col, fila)
+                             grilla.BeginEdit(True)
+                             grilla.EditingControl.Text = texto
+                             frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
+                             GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
+                         End Sub)
     End Function
 
 End Module
