@@ -75,4 +75,30 @@ Friend Module Dialogos
         Return fila
     End Function
 
+    ''' <summary>
+    ''' Enter pressed in a box as Windows delivers it: the form's ProcessCmdKey first, then the box's
+    ''' KeyDown and, unless that suppressed it, its KeyPress.
+    ''' </summary>
+    Friend Sub Intro(ByVal caja As Control)
+        Dim frm As Form = caja.FindForm
+        If CBool(frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})) Then Return
+        Dim abajo As New KeyEventArgs(Keys.Enter)
+        GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(caja, New Object() {abajo})
+        If Not abajo.SuppressKeyPress Then GetType(Control).GetMethod("OnKeyPress", NoPublico).Invoke(caja, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>
+    ''' Types texto in a cell of the screen's grid dtgPrincipal as the user does: the cell is clicked,
+    ''' edited, and Enter pressed (the form's ProcessCmdKey, then the grid).
+    ''' </summary>
+    Friend Sub Teclear(ByVal controlador As Object, ByVal col As Integer, ByVal fila As Integer, ByVal texto As String)
+        Dim frm As Form = Ventana(controlador)
+        Dim grilla = CType(frm.Controls.Find("dtgPrincipal", True)(0), DataGridView)
+        grilla.CurrentCell = grilla(col, fila)
+        grilla.BeginEdit(True)
+        grilla.EditingControl.Text = texto
+        frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})
+        GetType(DataGridView).GetMethod("ProcessDialogKey", NoPublico).Invoke(grilla, New Object() {Keys.Enter})
+    End Sub
+
 End Module

@@ -1,4 +1,6 @@
+Imports System.Globalization
 Imports System.Reflection
+Imports System.Threading
 Imports Control_Recepcion
 Imports Control_Recepcion.dtsODBCTableAdapters
 
@@ -64,32 +66,49 @@ End Class
 ''' <summary>Hanging, unhanging, production control and the auxiliary process, with their reports.</summary>
 Public Class ProduccionTests
 
+    ''' <summary>
+    ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
+    ''' (under, then over the 100 programmed, each with its alarm), one beam unhung with its kilos typed
+    ''' with the decimal comma of the plant's culture (es-CL), and the print of each screen.
+    ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
-        Dim ds = bd.Seleccion("Colgado", New String() {p.NroPrograma}, 0)
-        Assert.Equal(2, ds.Tables(1).Rows.Count)
-        Dim fila = Planta.Tabla(bd.Seleccion("Colgadodatos", New String() {p.NroPrograma, p.IdProd1, p.IdGuia}, 2)).Rows(0)
-        Assert.Equal(p.IdPrograma, CInt(fila(2)))
-        Assert.Equal(100, CInt(fila("Cant_Colgado")))
+        Dim colgado As New Cls_Ingreso_Colgado(Dueno(), True)
+        Control(colgado, "tbxNPrograma").Text = p.NroPrograma.ToString
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxNPrograma"))))
+        Dim avisos As New List(Of String)
+        For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50})}
+            CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = c(0)
+            CType(Control(colgado, "ddlProductoOk"), ComboBox).SelectedValue = p.IdProd1
+            Control(colgado, "tbxCantidad").Text = c(1).ToString
+            avisos.AddRange(Responder(Sub() Intro(Control(colgado, "tbxCantidad"))))
+        Next
+        Assert.Equal({"Alarma: la cantidad colgada es menor que la cantidad recepcionada.", "Alarma: la cantidad colgada es mayor que la cantidad recepcionada."}, avisos)
+        Dim vista = CType(Control(colgado, "dtgPrincipal"), DataGridView)
+        Assert.Equal({60, 50}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_Colgado.ColGrid.Cantidad_Col).Value)))
+        CType(Control(colgado, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({"Galv" & p.Codigo, "Galv" & p.Codigo}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) r.RAZON_SOCIAL))
+        visor.Close()
 
-        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
-        Assert.True(r1 > 0)
-        Assert.True(p.Colgar(bd, p.IdViga2, p.IdProd1, 50) > 0)
-        Assert.Equal(2, Planta.Tabla(bd.Seleccion("ColgadoGrilla", New String() {p.NroPrograma}, 0)).Rows.Count)
-        Assert.Equal(r1, p.Descolgar(bd, r1, p.IdProd1, 58, "120.5", 2))
-        Dim grilla = Planta.Tabla(bd.Seleccion("DesColgadoGrilla", New String() {p.NroPrograma, p.IdViga1}, 1))
-        Assert.Equal(58, CInt(grilla.Rows(0)(7)))
-        Assert.Equal(120.5D, CDec(grilla.Rows(0)(9)))
-
-        Dim dts As New dtsODBC
-        Call New paConsColgado_rptTableAdapter().Fill(dts.paConsColgado_rpt, p.NroPrograma, 0, "a")
-        Assert.Equal(2, dts.paConsColgado_rpt.Rows.Count)
-        Assert.Equal("Galv" & p.Codigo, dts.paConsColgado_rpt(0).RAZON_SOCIAL)
-        Call New paConsDescolgado_rptTableAdapter().Fill(dts.paConsDescolgado_rpt, p.NroPrograma)
-        Assert.Equal(1, dts.paConsDescolgado_rpt.Rows.Count)
-        Assert.Equal(120.5, dts.paConsDescolgado_rpt(0).Kilo_Descol)
+        ' Beam 1, the first of the program, is shown; its line is ticked, and its quantity and kilos typed.
+        Dim descolgado As New Cls_Ingreso_Descolgado(Dueno(), True)
+        Control(descolgado, "tbxNPrograma").Text = p.NroPrograma.ToString
+        Assert.Empty(Responder(Sub() Intro(Control(descolgado, "tbxNPrograma"))))
+        vista = Control(descolgado, "dtgPrincipal")
+        Assert.Equal(1, vista.Rows.Count)
+        vista.CurrentCell = vista(0, 0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, 0)})
+        Teclear(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, 0, "58")
+        Teclear(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, 0, "120,5")
+        Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
+        CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
+        visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({120.5}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol))
+        visor.Close()
     End Sub
 
     ''' <summary>Quantities past their bound are stored; paAlarma_Sel gives the screens both sides.</summary>
