@@ -245,66 +245,60 @@ Public Class ProduccionTests
     End Sub
 
     ''' <summary>
-    ''' The auxiliary hanging screen with two picked lines. Under Mono the bound grid leaves blank rows
-    ''' with nothing behind them, which are no lines.
+    ''' The auxiliary process through its screens as the main window opens them: hung without a guide
+    ''' (two lines picked on two beams; under Mono the bound grid leaves blank rows with nothing behind
+    ''' them, which are no lines), one line's quantity corrected, beam 1 unhung with kilos and a
+    ''' reprocess, and the day's processes turned into guides and a program; then its reports.
     ''' </summary>
     <Fact>
-    Public Sub ProcesoAuxiliarColgadoEnSuPantallaSeGraba()
+    Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         ' The most lines a screen takes, as Sub Main loads it.
         clsParametros.CantDetGuia = bd.Cargar_Parametros().Tables(0).Rows(0)("CantidadDetGuia")
-        Dim cls As New Cls_Ingreso_ProcColgado(Dueno(), True, p.Rut, 0)
-        Control(cls, "tbxDocRef").Text = "4812"
-        cls.GetType.GetMethod("evtFiltrar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
-        For Each l In {({p.IdProd1, 10}), ({p.IdProd2, 5})}
-            Linea(cls, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(0), l(1))
+        Dim colgado As New Cls_Ingreso_ProcColgado(Dueno(), True, "", 0)
+        Control(colgado, "tbxCodRut").Text = p.Rut
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxCodRut"))))
+        Control(colgado, "tbxDocRef").Text = "4711"
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxDocRef"))))
+        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 10})}
+            CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = l(0)
+            Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2))
         Next
-        Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()))
-        Assert.Equal({10, 5}, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4812)).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
-    End Sub
-
-    ''' <summary>Auxiliary process: hung without a guide, unhung, turned into a guide and program, and its reports.</summary>
-    <Fact>
-    Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
-        Dim bd As CLS_BaseDatos = Datos()
-        Dim p = Planta.Nueva(bd)
-        Dim idProc = bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True)
-        Assert.True(idProc > 0)
-        Assert.Equal(0, bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True))
-        For Each l In {New String() {p.IdProd1, "20", p.IdViga1, "'" & p.Codigo & "0001'", "'Perfil L 50'"}, New String() {p.IdProd2, "10", p.IdViga2, "''", "''"}}
-            Assert.Equal(idProc, bd.AgregarActualizarDatos("ProcesoDet", New String() {idProc, l(0), l(1), l(2), "-1", l(3), l(4)}, 6, True))
-        Next
+        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick()))
+        grabar()
+        ' The screen now shows the stored lines; the second one is corrected.
+        Teclear(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
+        grabar()
         Dim lineas = Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711))
-        Assert.Equal(2, lineas.Rows.Count)
-        Dim l1 = CInt(lineas.Rows(0)("Id")), l2 = CInt(lineas.Rows(1)("Id"))
-        Assert.Equal(l2, bd.UpdProcesoColgadoDet(l2, p.IdProd2, 12, p.IdViga2, "", ""))
+        Assert.Equal({20, 12}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
+        Assert.Equal({p.IdViga1, p.IdViga2}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Viga"))))
 
-        ' Cls_Ingreso_ProcDescolgado: unhang with kilos; alarm 4 compares unhung + reprocess with hung.
-        Dim hoy As String = Format(Date.Now, "yyyyMMdd")
-        Assert.True(Planta.Tabla(bd.SelProcDescolgadoVigaGrilla(hoy, p.IdViga1)).Select("Id = " & l1).Length = 1)
-        Assert.Equal(l1, bd.UpdProceso(18, l1, 40.75D, 1, "Raya", 1))
-        Dim a = Planta.Tabla(bd.SelAlarma(4, l1, 0, 0)).Rows(0)
-        Assert.Equal({18, 1, 20}, {CInt(a("Cant_Descolgado")), CInt(a("Reproceso")), CInt(a("Cant_Colgado"))})
-        Assert.Equal(0, bd.DelProcesoColgadoDet(l1))
+        ' Cls_Ingreso_ProcDescolgado: beam 1's line of today, 18 unhung with 40,75 kilos and 2 to reprocess.
+        Dim descolgado As New Cls_Ingreso_ProcDescolgado(Dueno(), True)
+        CType(Control(descolgado, "ddlViga"), ComboBox).SelectedValue = p.IdViga1
+        Assert.Equal(1, CType(Control(descolgado, "dtgPrincipal"), DataGridView).Rows.Count)
+        Teclear(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Cantidad_Descol, 0, "18")
+        Teclear(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Kilo_Descol, 0, "40,75")
+        Teclear(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Reproceso, 0, "2")
+        Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
 
-        ' Cls_Ingreso_ProcGuia.grabar, for this process's rows of the day.
-        Dim idPrg As Integer = 0
-        For Each r As DataRow In Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc)
-            Dim idGuia = bd.InsProcGuia(r(1))
-            Dim idGuiaDet = bd.InsProcGuiaDet(r(1), idGuia)
-            If idPrg = 0 Then idPrg = bd.InsProcPrograma(idGuia)
-            Assert.True(bd.InsProcProgramaDet(r(1), idPrg, idGuiaDet) > 0)
-            Assert.True(bd.InsProcColgado(2, idPrg, r(5), r(8), r(6), r(4), r(7), If(IsDBNull(r(9)), 0, r(9)), If(IsDBNull(r(10)), 0D, r(10)),
-                idGuia, r(11), r(12), r(11), If(IsDBNull(r(14)), Date.Now.ToString, r(14)), If(IsDBNull(r(10)), 0D, r(10)), r(15), If(IsDBNull(r(16)), "", r(16))) > 0)
-        Next
-        Assert.Equal(0, Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc).Length)
+        ' Cls_Ingreso_ProcGuia: every process line of the day still without a guide is saved.
+        Dim guia As New Cls_Ingreso_ProcGuia(Dueno(), True)
+        Application.DoEvents()
+        Dim vista = CType(Control(guia, "dtgPrincipal"), DataGridView)
+        Dim nuestras = Function() vista.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Doc_Ref).Value & "" = "4711" AndAlso CInt(r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Cliente).Value) = p.IdCliente)
+        Assert.Equal(2, nuestras())
+        Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(guia, "btnGrabar"), Button).PerformClick()))
+        Assert.Equal(0, nuestras())
+
         Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
         Dim resumen = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
         Assert.Equal(2, resumen.Rows.Count)
         Dim nroPrg = CInt(resumen.Rows(0)("NRO_PROGRAMA"))
-        Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg))
-        Assert.Equal({20, 18}, {CInt(prg.Rows(0)("CantCol")), CInt(prg.Rows(0)("CantDescol"))})
+        Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg)).Select("Id_Producto = " & p.IdProd1)(0)
+        Assert.Equal({20, 18}, {CInt(prg("CantCol")), CInt(prg("CantDescol"))})
 
         Dim dts As New dtsODBC
         Call New paInformeGenerarProceso_RptTableAdapter().Fill(dts.paInformeGenerarProceso_Rpt, " Where " & filtro)
