@@ -14,6 +14,8 @@ Friend Class Planta
     Public Codigo, Rut As String
 
     Friend Shared Function Nueva(ByVal bd As CLS_BaseDatos) As Planta
+        ' The plant's culture (dates and decimal comma), as NuevaGuia sets it; the lines' dates are sent as text.
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim p As New Planta
         Dim n As Integer = 100000 + (Guid.NewGuid.GetHashCode And &HFFFFF) Mod 800000
         p.Codigo = n.ToString
@@ -73,7 +75,6 @@ Public Class ProduccionTests
     ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         Dim colgado As New Cls_Ingreso_Colgado(Dueno(), True)
@@ -108,6 +109,58 @@ Public Class ProduccionTests
         CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
         visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal({120.5}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol))
+        visor.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The hanging detail of a program (Cls_Ingreso_ColgadoCons) by shift and date: the grid of today
+    ''' is empty, that of the hangs' day shows them, and the print shows the same lines.
+    ''' </summary>
+    <Fact>
+    Public Sub DetalleDeColgadoPorTurnoYFecha()
+        Dim bd As CLS_BaseDatos = Datos()
+        ' The shift colours, as Sub Main loads them.
+        bd.CargarTurno()
+        Dim p = Planta.Nueva(bd)
+        p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        p.Colgar(bd, p.IdViga2, p.IdProd2, 50)
+        Dim cls As New Cls_Ingreso_ColgadoCons(Dueno())
+        Dim filtrar = Sub() Assert.Empty(Responder(Sub() CType(Control(cls, "btnFiltrar"), Button).PerformClick()))
+        Dim vista = CType(Control(cls, "dtgPrincipal"), DataGridView)
+        Control(cls, "tbxNPrograma").Text = p.NroPrograma.ToString
+        CType(Control(cls, "ddlTurno"), ComboBox).SelectedValue = 3
+        filtrar()
+        Assert.Equal(0, vista.Rows.Count)
+        Control(cls, "tbxFecha").Text = "15/12/2019"
+        filtrar()
+        Assert.Equal({60, 50}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_ColgadoCons.ColGrid.Cantidad_Col).Value)))
+        CType(Control(cls, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({60, 50}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) CInt(r.Cantidad_Col)))
+        visor.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Programmed against hung (Cls_ProgramaColg) for a program range, only the lines with a
+    ''' difference: the grid and the print show the line hung short.
+    ''' </summary>
+    <Fact>
+    Public Sub ProgramadoContraColgadoConDiferencias()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        p.Colgar(bd, p.IdViga2, p.IdProd2, 50)
+        Dim cls As New Cls_ProgramaColg(Dueno(), Control_Recepcion.My.Resources.msgValoresFormulario.MenuPrograma)
+        CType(Control(cls, "chkRangoGuia"), CheckBox).Checked = True
+        Control(cls, "tbxInicio").Text = p.NroPrograma.ToString
+        Control(cls, "tbxFinal").Text = p.NroPrograma.ToString
+        CType(Control(cls, "chkDiferencia"), CheckBox).Checked = True
+        Assert.Empty(Responder(Sub() CType(Control(cls, "btnBuscar"), Button).PerformClick()))
+        Dim filas = CType(CType(Control(cls, "dtgPrincipal"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)
+        Assert.Equal({"Perfil L 50|100|60|40"}, filas.Select(Function(r) String.Join("|", r("Descripcion"), r("CANTIDAD"), r("CANT_COLGADO"), r("DIFERENCIA"))))
+        CType(Control(cls, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({"Perfil L 50|40"}, visor.dtsODBC.paProgramaColgado_Rpt.Select(Function(r) r.DESCRIPCION & "|" & r.Diferencia))
         visor.Close()
     End Sub
 
@@ -252,7 +305,6 @@ Public Class ProduccionTests
     ''' </summary>
     <Fact>
     Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         ' The most lines a screen takes, as Sub Main loads it.
