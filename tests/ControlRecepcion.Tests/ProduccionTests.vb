@@ -23,10 +23,14 @@ Friend Class Planta
         p.IdCliente = bd.InsCliente(p.Codigo, 2, p.Rut, "Galvanizados del Pacifico Ltda " & n, "Calle 1", 0, 0, "", "", "", "", "", "", 0, 0, 100, 200, False, "", "Galv" & n, "", 0, "")
         p.IdProd1 = bd.InsProductos(p.IdCliente, "Perfil L 50", 2, 1, "0")
         p.IdProd2 = bd.InsProductos(p.IdCliente, "Plancha 3mm", 2, 2, "0")
-        Dim mayor As Object = bd.SelViga.Tables(0).Compute("MAX(Viga)", "")
-        p.Viga1 = If(IsDBNull(mayor), 0, CInt(mayor)) + 1
-        p.IdViga1 = bd.InsViga(p.Viga1, 2, "Area norte de la planta")
-        p.IdViga2 = bd.InsViga(p.Viga1 + 1, 2, "Area sur")
+        ' Beams are numbered last + 1: a number another run takes meanwhile gives 0, and the next ones are tried.
+        For intento As Integer = 1 To 5
+            Dim mayor As Object = bd.SelViga.Tables(0).Compute("MAX(Viga)", "")
+            p.Viga1 = If(IsDBNull(mayor), 0, CInt(mayor)) + 1
+            p.IdViga1 = bd.InsViga(p.Viga1, 2, "Area norte de la planta")
+            p.IdViga2 = bd.InsViga(p.Viga1 + 1, 2, "Area sur")
+            If p.IdViga1 > 0 AndAlso p.IdViga2 > 0 Then Exit For
+        Next
         Dim dr As DataRow = bd.SelGuiaValorMaximo.Tables(0).Rows(0)
         p.NroGuia = If(IsDBNull(dr(0)), 0, CInt(dr(0))) + 1
         p.IdGuia = bd.InsGuia(p.NroGuia, 555, New Date(2019, 3, 20), New Date(2019, 3, 15), p.IdCliente, 2, "guía de prueba", 150, "0")
@@ -37,7 +41,7 @@ Friend Class Planta
         p.IdPrograma = bd.InsPrograma(2, p.NroPrograma, New Date(2019, 3, 15), New Date(2019, 3, 20), 1, "15/03/2019")
         p.IdDet1 = bd.InsProgramaDet(2, p.IdPrograma, gd1, p.IdCliente, p.IdProd1, 100, 1, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0001", "Perfil L 50", "")
         p.IdDet2 = bd.InsProgramaDet(2, p.IdPrograma, gd2, p.IdCliente, p.IdProd2, 50, 2, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0002", "Plancha 3mm", "")
-        Assert.True(p.IdDet2 > 0, "the scenario could not be created")
+        Assert.True(p.IdDet2 > 0 AndAlso p.IdViga1 > 0 AndAlso p.IdViga2 > 0, "the scenario could not be created")
         Return p
     End Function
 
