@@ -132,4 +132,16 @@ Friend Module Dialogos
                          End Sub)
     End Function
 
+    ''' <summary>
+    ''' Enter pressed in a box as Windows delivers it: the form's ProcessCmdKey first, then the box's
+    ''' KeyDown and, unless that suppressed it, its KeyPress.
+    ''' </summary>
+    Friend Sub Intro(ByVal caja As Control)
+        Dim frm As Form = caja.FindForm
+        If CBool(frm.GetType.GetMethod("ProcessCmdKey", NoPublico).Invoke(frm, New Object() {New Message, Keys.Enter})) Then Return
+        Dim abajo As New KeyEventArgs(Keys.Enter)
+        GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(caja, New Object() {abajo})
+        If Not abajo.SuppressKeyPress Then GetType(Control).GetMethod("OnKeyPress", NoPublico).Invoke(caja, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
 End Module

@@ -1,4 +1,6 @@
+Imports System.Globalization
 Imports System.Reflection
+Imports System.Threading
 Imports Control_Recepcion
 Imports Control_Recepcion.dtsODBCTableAdapters
 
@@ -12,6 +14,8 @@ Friend Class Planta
     Public Codigo, Rut As String
 
     Friend Shared Function Nueva(ByVal bd As CLS_BaseDatos) As Planta
+        ' The plant's culture (dates and decimal comma), as NuevaGuia sets it; the lines' dates are sent as text.
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
         Dim p As New Planta
         Dim n As Integer = 100000 + (Guid.NewGuid.GetHashCode And &HFFFFF) Mod 800000
         p.Codigo = n.ToString
@@ -19,10 +23,14 @@ Friend Class Planta
         p.IdCliente = bd.InsCliente(p.Codigo, 2, p.Rut, "Galvanizados del Pacifico Ltda " & n, "Calle 1", 0, 0, "", "", "", "", "", "", 0, 0, 100, 200, False, "", "Galv" & n, "", 0, "")
         p.IdProd1 = bd.InsProductos(p.IdCliente, "Perfil L 50", 2, 1, "0")
         p.IdProd2 = bd.InsProductos(p.IdCliente, "Plancha 3mm", 2, 2, "0")
-        Dim mayor As Object = bd.SelViga.Tables(0).Compute("MAX(Viga)", "")
-        p.Viga1 = If(IsDBNull(mayor), 0, CInt(mayor)) + 1
-        p.IdViga1 = bd.InsViga(p.Viga1, 2, "Area norte de la planta")
-        p.IdViga2 = bd.InsViga(p.Viga1 + 1, 2, "Area sur")
+        ' Beams are numbered last + 1: a number another run takes meanwhile gives 0, and the next ones are tried.
+        For intento As Integer = 1 To 5
+            Dim mayor As Object = bd.SelViga.Tables(0).Compute("MAX(Viga)", "")
+            p.Viga1 = If(IsDBNull(mayor), 0, CInt(mayor)) + 1
+            p.IdViga1 = bd.InsViga(p.Viga1, 2, "Area norte de la planta")
+            p.IdViga2 = bd.InsViga(p.Viga1 + 1, 2, "Area sur")
+            If p.IdViga1 > 0 AndAlso p.IdViga2 > 0 Then Exit For
+        Next
         Dim dr As DataRow = bd.SelGuiaValorMaximo.Tables(0).Rows(0)
         p.NroGuia = If(IsDBNull(dr(0)), 0, CInt(dr(0))) + 1
         p.IdGuia = bd.InsGuia(p.NroGuia, 555, New Date(2019, 3, 20), New Date(2019, 3, 15), p.IdCliente, 2, "guía de prueba", 150, "0")
@@ -33,7 +41,7 @@ Friend Class Planta
         p.IdPrograma = bd.InsPrograma(2, p.NroPrograma, New Date(2019, 3, 15), New Date(2019, 3, 20), 1, "15/03/2019")
         p.IdDet1 = bd.InsProgramaDet(2, p.IdPrograma, gd1, p.IdCliente, p.IdProd1, 100, 1, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0001", "Perfil L 50", "")
         p.IdDet2 = bd.InsProgramaDet(2, p.IdPrograma, gd2, p.IdCliente, p.IdProd2, 50, 2, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0002", "Plancha 3mm", "")
-        Assert.True(p.IdDet2 > 0, "the scenario could not be created")
+        Assert.True(p.IdDet2 > 0 AndAlso p.IdViga1 > 0 AndAlso p.IdViga2 > 0, "the scenario could not be created")
         Return p
     End Function
 
@@ -64,32 +72,100 @@ End Class
 ''' <summary>Hanging, unhanging, production control and the auxiliary process, with their reports.</summary>
 Public Class ProduccionTests
 
+    ''' <summary>
+    ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
+    ''' (under, then over the 100 programmed, each with its alarm), one beam unhung with its kilos typed
+    ''' with the decimal comma of the plant's culture (es-CL), and the print of each screen.
+    ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
-        Dim ds = bd.Seleccion("Colgado", New String() {p.NroPrograma}, 0)
-        Assert.Equal(2, ds.Tables(1).Rows.Count)
-        Dim fila = Planta.Tabla(bd.Seleccion("Colgadodatos", New String() {p.NroPrograma, p.IdProd1, p.IdGuia}, 2)).Rows(0)
-        Assert.Equal(p.IdPrograma, CInt(fila(2)))
-        Assert.Equal(100, CInt(fila("Cant_Colgado")))
+        Dim colgado As New Cls_Ingreso_Colgado(Dueno(), True)
+        Control(colgado, "tbxNPrograma").Text = p.NroPrograma.ToString
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxNPrograma"))))
+        Dim avisos As New List(Of String)
+        For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50})}
+            CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = c(0)
+            CType(Control(colgado, "ddlProductoOk"), ComboBox).SelectedValue = p.IdProd1
+            Control(colgado, "tbxCantidad").Text = c(1).ToString
+            avisos.AddRange(Responder(Sub() Intro(Control(colgado, "tbxCantidad"))))
+        Next
+        Assert.Equal({"Alarma: la cantidad colgada es menor que la cantidad recepcionada.", "Alarma: la cantidad colgada es mayor que la cantidad recepcionada."}, avisos)
+        Dim vista = CType(Control(colgado, "dtgPrincipal"), DataGridView)
+        Assert.Equal({60, 50}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_Colgado.ColGrid.Cantidad_Col).Value)))
+        CType(Control(colgado, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({"Galv" & p.Codigo, "Galv" & p.Codigo}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) r.RAZON_SOCIAL))
+        visor.Close()
 
-        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
-        Assert.True(r1 > 0)
-        Assert.True(p.Colgar(bd, p.IdViga2, p.IdProd1, 50) > 0)
-        Assert.Equal(2, Planta.Tabla(bd.Seleccion("ColgadoGrilla", New String() {p.NroPrograma}, 0)).Rows.Count)
-        Assert.Equal(r1, p.Descolgar(bd, r1, p.IdProd1, 58, "120.5", 2))
-        Dim grilla = Planta.Tabla(bd.Seleccion("DesColgadoGrilla", New String() {p.NroPrograma, p.IdViga1}, 1))
-        Assert.Equal(58, CInt(grilla.Rows(0)(7)))
-        Assert.Equal(120.5D, CDec(grilla.Rows(0)(9)))
+        ' Beam 1, the first of the program, is shown; its line is ticked, and its quantity and kilos typed.
+        Dim descolgado As New Cls_Ingreso_Descolgado(Dueno(), True)
+        Control(descolgado, "tbxNPrograma").Text = p.NroPrograma.ToString
+        Assert.Empty(Responder(Sub() Intro(Control(descolgado, "tbxNPrograma"))))
+        vista = Control(descolgado, "dtgPrincipal")
+        Assert.Equal(1, vista.Rows.Count)
+        vista.CurrentCell = vista(0, 0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, 0)})
+        Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, 0, "58")
+        Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, 0, "120,5")
+        Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
+        CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
+        visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({120.5}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol))
+        visor.Close()
+    End Sub
 
-        Dim dts As New dtsODBC
-        Call New paConsColgado_rptTableAdapter().Fill(dts.paConsColgado_rpt, p.NroPrograma, 0, "a")
-        Assert.Equal(2, dts.paConsColgado_rpt.Rows.Count)
-        Assert.Equal("Galv" & p.Codigo, dts.paConsColgado_rpt(0).RAZON_SOCIAL)
-        Call New paConsDescolgado_rptTableAdapter().Fill(dts.paConsDescolgado_rpt, p.NroPrograma)
-        Assert.Equal(1, dts.paConsDescolgado_rpt.Rows.Count)
-        Assert.Equal(120.5, dts.paConsDescolgado_rpt(0).Kilo_Descol)
+    ''' <summary>
+    ''' The hanging detail of a program (Cls_Ingreso_ColgadoCons) by shift and date: the grid of today
+    ''' is empty, that of the hangs' day shows them, and the print shows the same lines.
+    ''' </summary>
+    <Fact>
+    Public Sub DetalleDeColgadoPorTurnoYFecha()
+        Dim bd As CLS_BaseDatos = Datos()
+        ' The shift colours, as Sub Main loads them.
+        bd.CargarTurno()
+        Dim p = Planta.Nueva(bd)
+        p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        p.Colgar(bd, p.IdViga2, p.IdProd2, 50)
+        Dim cls As New Cls_Ingreso_ColgadoCons(Dueno())
+        Dim filtrar = Sub() Assert.Empty(Responder(Sub() CType(Control(cls, "btnFiltrar"), Button).PerformClick()))
+        Dim vista = CType(Control(cls, "dtgPrincipal"), DataGridView)
+        Control(cls, "tbxNPrograma").Text = p.NroPrograma.ToString
+        CType(Control(cls, "ddlTurno"), ComboBox).SelectedValue = 3
+        filtrar()
+        Assert.Equal(0, vista.Rows.Count)
+        Control(cls, "tbxFecha").Text = "15/12/2019"
+        filtrar()
+        Assert.Equal({60, 50}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_ColgadoCons.ColGrid.Cantidad_Col).Value)))
+        CType(Control(cls, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({60, 50}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) CInt(r.Cantidad_Col)))
+        visor.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Programmed against hung (Cls_ProgramaColg) for a program range, only the lines with a
+    ''' difference: the grid and the print show the line hung short.
+    ''' </summary>
+    <Fact>
+    Public Sub ProgramadoContraColgadoConDiferencias()
+        Dim bd As CLS_BaseDatos = Datos()
+        Dim p = Planta.Nueva(bd)
+        p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
+        p.Colgar(bd, p.IdViga2, p.IdProd2, 50)
+        Dim cls As New Cls_ProgramaColg(Dueno(), Control_Recepcion.My.Resources.msgValoresFormulario.MenuPrograma)
+        CType(Control(cls, "chkRangoGuia"), CheckBox).Checked = True
+        Control(cls, "tbxInicio").Text = p.NroPrograma.ToString
+        Control(cls, "tbxFinal").Text = p.NroPrograma.ToString
+        CType(Control(cls, "chkDiferencia"), CheckBox).Checked = True
+        Assert.Empty(Responder(Sub() CType(Control(cls, "btnBuscar"), Button).PerformClick()))
+        Dim filas = CType(CType(Control(cls, "dtgPrincipal"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)
+        Assert.Equal({"Perfil L 50|100|60|40"}, filas.Select(Function(r) String.Join("|", r("Descripcion"), r("CANTIDAD"), r("CANT_COLGADO"), r("DIFERENCIA"))))
+        CType(Control(cls, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Assert.Equal({"Perfil L 50|40"}, visor.dtsODBC.paProgramaColgado_Rpt.Select(Function(r) r.DESCRIPCION & "|" & r.Diferencia))
+        visor.Close()
     End Sub
 
     ''' <summary>Quantities past their bound are stored; paAlarma_Sel gives the screens both sides.</summary>
@@ -288,66 +364,59 @@ Public Class ProduccionTests
     End Sub
 
     ''' <summary>
-    ''' The auxiliary hanging screen with two picked lines. Under Mono the bound grid leaves blank rows
-    ''' with nothing behind them, which are no lines.
+    ''' The auxiliary process through its screens as the main window opens them: hung without a guide
+    ''' (two lines picked on two beams; under Mono the bound grid leaves blank rows with nothing behind
+    ''' them, which are no lines), one line's quantity corrected, beam 1 unhung with kilos and a
+    ''' reprocess, and the day's processes turned into guides and a program; then its reports.
     ''' </summary>
-    <Fact>
-    Public Sub ProcesoAuxiliarColgadoEnSuPantallaSeGraba()
-        Dim bd As CLS_BaseDatos = Datos()
-        Dim p = Planta.Nueva(bd)
-        ' The most lines a screen takes, as Sub Main loads it.
-        clsParametros.CantDetGuia = bd.Cargar_Parametros().Tables(0).Rows(0)("CantidadDetGuia")
-        Dim cls As New Cls_Ingreso_ProcColgado(Dueno(), True, p.Rut, 0)
-        Control(cls, "tbxDocRef").Text = "4812"
-        cls.GetType.GetMethod("evtFiltrar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
-        For Each l In {({p.IdProd1, 10}), ({p.IdProd2, 5})}
-            Linea(cls, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(0), l(1))
-        Next
-        Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()))
-        Assert.Equal({10, 5}, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4812)).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
-    End Sub
-
-    ''' <summary>Auxiliary process: hung without a guide, unhung, turned into a guide and program, and its reports.</summary>
     <Fact>
     Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
-        Dim idProc = bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True)
-        Assert.True(idProc > 0)
-        Assert.Equal(0, bd.AgregarActualizarDatos("Proceso", New String() {"2", "4711", p.IdCliente, "1", "0", "-1"}, 5, True))
-        For Each l In {New String() {p.IdProd1, "20", p.IdViga1, "'" & p.Codigo & "0001'", "'Perfil L 50'"}, New String() {p.IdProd2, "10", p.IdViga2, "''", "''"}}
-            Assert.Equal(idProc, bd.AgregarActualizarDatos("ProcesoDet", New String() {idProc, l(0), l(1), l(2), "-1", l(3), l(4)}, 6, True))
+        ' The most lines a screen takes, as Sub Main loads it.
+        clsParametros.CantDetGuia = bd.Cargar_Parametros().Tables(0).Rows(0)("CantidadDetGuia")
+        Dim colgado As New Cls_Ingreso_ProcColgado(Dueno(), True, "", 0)
+        Control(colgado, "tbxCodRut").Text = p.Rut
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxCodRut"))))
+        Control(colgado, "tbxDocRef").Text = "4711"
+        Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxDocRef"))))
+        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 10})}
+            CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = l(0)
+            Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2))
         Next
+        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick()))
+        grabar()
+        ' The screen now shows the stored lines; the second one is corrected.
+        Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
+        grabar()
         Dim lineas = Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711))
-        Assert.Equal(2, lineas.Rows.Count)
-        Dim l1 = CInt(lineas.Rows(0)("Id")), l2 = CInt(lineas.Rows(1)("Id"))
-        Assert.Equal(l2, bd.UpdProcesoColgadoDet(l2, p.IdProd2, 12, p.IdViga2, "", ""))
+        Assert.Equal({20, 12}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
+        Assert.Equal({p.IdViga1, p.IdViga2}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Viga"))))
 
-        ' Cls_Ingreso_ProcDescolgado: unhang with kilos; alarm 4 compares unhung + reprocess with hung.
-        Dim hoy As String = Format(Date.Now, "yyyyMMdd")
-        Assert.True(Planta.Tabla(bd.SelProcDescolgadoVigaGrilla(hoy, p.IdViga1)).Select("Id = " & l1).Length = 1)
-        Assert.Equal(l1, bd.UpdProceso(18, l1, 40.75D, 1, "Raya", 1))
-        Dim a = Planta.Tabla(bd.SelAlarma(4, l1, 0, 0)).Rows(0)
-        Assert.Equal({18, 1, 20}, {CInt(a("Cant_Descolgado")), CInt(a("Reproceso")), CInt(a("Cant_Colgado"))})
-        Assert.Equal(0, bd.DelProcesoColgadoDet(l1))
+        ' Cls_Ingreso_ProcDescolgado: beam 1's line of today, 18 unhung with 40,75 kilos and 2 to reprocess.
+        Dim descolgado As New Cls_Ingreso_ProcDescolgado(Dueno(), True)
+        CType(Control(descolgado, "ddlViga"), ComboBox).SelectedValue = p.IdViga1
+        Assert.Equal(1, CType(Control(descolgado, "dtgPrincipal"), DataGridView).Rows.Count)
+        Escribir(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Cantidad_Descol, 0, "18")
+        Escribir(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Kilo_Descol, 0, "40,75")
+        Escribir(descolgado, Cls_Ingreso_ProcDescolgado.ColGrid.Reproceso, 0, "2")
+        Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
 
-        ' Cls_Ingreso_ProcGuia.grabar, for this process's rows of the day.
-        Dim idPrg As Integer = 0
-        For Each r As DataRow In Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc)
-            Dim idGuia = bd.InsProcGuia(r(1))
-            Dim idGuiaDet = bd.InsProcGuiaDet(r(1), idGuia)
-            If idPrg = 0 Then idPrg = bd.InsProcPrograma(idGuia)
-            Assert.True(bd.InsProcProgramaDet(r(1), idPrg, idGuiaDet) > 0)
-            Assert.True(bd.InsProcColgado(2, idPrg, r(5), r(8), r(6), r(4), r(7), If(IsDBNull(r(9)), 0, r(9)), If(IsDBNull(r(10)), 0D, r(10)),
-                idGuia, r(11), r(12), r(11), If(IsDBNull(r(14)), Date.Now.ToString, r(14)), If(IsDBNull(r(10)), 0D, r(10)), r(15), If(IsDBNull(r(16)), "", r(16))) > 0)
-        Next
-        Assert.Equal(0, Planta.Tabla(bd.SelProcGuia(hoy)).Select("Id_Proc = " & idProc).Length)
+        ' Cls_Ingreso_ProcGuia: every process line of the day still without a guide is saved.
+        Dim guia As New Cls_Ingreso_ProcGuia(Dueno(), True)
+        Application.DoEvents()
+        Dim vista = CType(Control(guia, "dtgPrincipal"), DataGridView)
+        Dim nuestras = Function() vista.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Doc_Ref).Value & "" = "4711" AndAlso CInt(r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Cliente).Value) = p.IdCliente)
+        Assert.Equal(2, nuestras())
+        Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(guia, "btnGrabar"), Button).PerformClick()))
+        Assert.Equal(0, nuestras())
+
         Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
         Dim resumen = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
         Assert.Equal(2, resumen.Rows.Count)
         Dim nroPrg = CInt(resumen.Rows(0)("NRO_PROGRAMA"))
-        Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg))
-        Assert.Equal({20, 18}, {CInt(prg.Rows(0)("CantCol")), CInt(prg.Rows(0)("CantDescol"))})
+        Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg)).Select("Id_Producto = " & p.IdProd1)(0)
+        Assert.Equal({20, 18}, {CInt(prg("CantCol")), CInt(prg("CantDescol"))})
 
         Dim dts As New dtsODBC
         Call New paInformeGenerarProceso_RptTableAdapter().Fill(dts.paInformeGenerarProceso_Rpt, " Where " & filtro)
