@@ -19,32 +19,25 @@ Friend Module Dialogos
     Friend Function Responder(ByVal accion As Action, Optional ByVal elegido As Integer = 0, Optional ByVal si As Boolean = False) As List(Of String)
         Dim textos As New List(Of String)
         Dim vistas As New List(Of Form)
-        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList
-                                       Dim texto = f.GetType.GetField("msgbox_text", NoPublico)
-                                       If texto IsNot Nothing Then
-                                           If Not vistas.Contains(f) Then
-                                               vistas.Add(f)
-                                               textos.Add(CStr(texto.GetValue(f)))
-                                           End If
-                                           Dim botones = CType(f.GetType.GetField("buttons", NoPublico).GetValue(f), Button()).Where(Function(b) b IsNot Nothing)
-                                           Dim boton = If(si, botones.First, botones.Last)
-                                           f.BeginInvoke(New MethodInvoker(AddressOf boton.PerformClick))
-                                       ElseIf TypeOf f Is Frm_Mantenedor_ConsProductos AndAlso Not vistas.Contains(f) Then
-                                           vistas.Add(f)
-                                           Dim grilla = CType(f.Controls.Find("dgrPrincipal", True)(0), DataGridView)
-                                           Dim fila = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = elegido)
-                                           f.GetType.GetMethod("dgrPrincipal_CellDoubleClick", NoPublico).Invoke(f, New Object() {grilla, New DataGridViewCellEventArgs(1, fila.Index)})
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Stop()
-        End Try
+        Vigilando(accion, Sub()
+                              For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList
+                                  Dim texto = f.GetType.GetField("msgbox_text", NoPublico)
+                                  If texto IsNot Nothing Then
+                                      If Not vistas.Contains(f) Then
+                                          vistas.Add(f)
+                                          textos.Add(CStr(texto.GetValue(f)))
+                                      End If
+                                      Dim botones = CType(f.GetType.GetField("buttons", NoPublico).GetValue(f), Button()).Where(Function(b) b IsNot Nothing)
+                                      Dim boton = If(si, botones.First, botones.Last)
+                                      f.BeginInvoke(New MethodInvoker(AddressOf boton.PerformClick))
+                                  ElseIf TypeOf f Is Frm_Mantenedor_ConsProductos AndAlso Not vistas.Contains(f) Then
+                                      vistas.Add(f)
+                                      Dim grilla = CType(f.Controls.Find("dgrPrincipal", True)(0), DataGridView)
+                                      Dim fila = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = elegido)
+                                      f.GetType.GetMethod("dgrPrincipal_CellDoubleClick", NoPublico).Invoke(f, New Object() {grilla, New DataGridViewCellEventArgs(1, fila.Index)})
+                                  End If
+                              Next
+                          End Sub)
         Return textos
     End Function
 
@@ -97,14 +90,7 @@ Friend Module Dialogos
                             If f.Modal Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                         Next
                     End Sub
-        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler reloj.Tick, Sub() mirar()
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Stop()
-        End Try
+        Vigilando(accion, mirar)
         mirar()
         Return vistos
     End Function
@@ -142,6 +128,18 @@ Friend Module Dialogos
         Dim abajo As New KeyEventArgs(Keys.Enter)
         GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(caja, New Object() {abajo})
         If Not abajo.SuppressKeyPress Then GetType(Control).GetMethod("OnKeyPress", NoPublico).Invoke(caja, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>Runs accion while mirar runs every 50 ms in the message loop, modal loops included.</summary>
+    Private Sub Vigilando(ByVal accion As Action, ByVal mirar As Action)
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub() mirar()
+        reloj.Start()
+        Try
+            accion()
+        Finally
+            reloj.Stop()
+        End Try
     End Sub
 
 End Module

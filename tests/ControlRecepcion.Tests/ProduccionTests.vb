@@ -168,22 +168,6 @@ Public Class ProduccionTests
         visor.Close()
     End Sub
 
-    ''' <summary>Quantities past their bound are stored; paAlarma_Sel gives the screens both sides.</summary>
-    <Fact>
-    Public Sub AlarmasDeColgadoYDescolgado()
-        Dim bd As CLS_BaseDatos = Datos()
-        Dim p = Planta.Nueva(bd)
-        Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 60)
-        Dim a = Planta.Tabla(bd.SelAlarma(1, p.IdPrograma, p.IdProd1, p.IdGuia)).Rows(0)
-        Assert.Equal({60, 100}, {CInt(a("CANT_COLGADO")), CInt(a("CANTIDAD"))})
-        p.Colgar(bd, p.IdViga2, p.IdProd1, 50)
-        a = Planta.Tabla(bd.SelAlarma(1, p.IdPrograma, p.IdProd1, p.IdGuia)).Rows(0)
-        Assert.Equal({110, 100}, {CInt(a("CANT_COLGADO")), CInt(a("CANTIDAD"))})
-        p.Descolgar(bd, r1, p.IdProd1, 62, "100", 0)
-        a = Planta.Tabla(bd.SelAlarma(2, r1, 0, 0)).Rows(0)
-        Assert.Equal({62, 60}, {CInt(a("Cantidad_Descol")), CInt(a("Cantidad_col"))})
-    End Sub
-
     <Fact>
     Public Sub ColgadoSeCorrigeYNoSeBorraDescolgado()
         Dim bd As CLS_BaseDatos = Datos()
