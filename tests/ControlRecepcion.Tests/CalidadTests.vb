@@ -18,9 +18,8 @@ Public Class CalidadTests
 
     ''' <summary>The program number typed in the screen's box and Enter pressed there.</summary>
     Private Shared Sub Buscar(ByVal controlador As Object, ByVal caja As String, ByVal p As Planta)
-        Dim frm As Form = Ventana(controlador)
         Control(controlador, caja).Text = p.NroPrograma.ToString
-        frm.GetType.GetMethod(caja & "_KeyPress", NoPublico).Invoke(frm, New Object() {Control(controlador, caja), New KeyPressEventArgs(ChrW(13))})
+        Intro(Control(controlador, caja))
     End Sub
 
     ''' <summary>

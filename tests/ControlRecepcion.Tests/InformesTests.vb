@@ -21,8 +21,7 @@ Public Class InformesTests
 
     ''' <summary>An auxiliary process of the client of p, hung, unhung, and turned into a guide and program.</summary>
     Private Shared Sub ProcesoAuxiliar(ByVal bd As CLS_BaseDatos, ByVal p As Planta)
-        Dim idProc As Integer = bd.AgregarActualizarDatos("Proceso", New String() {"2", p.Codigo, p.IdCliente, "1", "10", "-1"}, 5, True)
-        bd.AgregarActualizarDatos("ProcesoDet", New String() {idProc, p.IdProd1, "10", p.IdViga1, "-1", "''", "''"}, 6, True)
+        Dim idProc As Integer = p.Proceso(bd, p.Codigo)
         bd.UpdProceso(10, bd.SelProcGuia(Hoy()).Tables(0).Select("Id_Proc = " & idProc)(0)("Id"), 25D, 0, "", 1)
         Dim idGuia As Integer = bd.InsProcGuia(idProc)
         Assert.True(bd.InsProcProgramaDet(idProc, bd.InsProcPrograma(idGuia), bd.InsProcGuiaDet(idProc, idGuia)) > 0)

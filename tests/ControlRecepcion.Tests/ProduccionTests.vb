@@ -58,6 +58,13 @@ Friend Class Planta
             IdPrograma, idProd, "3", "3", "'15/12/2019'", "'obs'"}, 11, False)
     End Function
 
+    ''' <summary>An auxiliary process of the client, document doc, dated now, with one line of 10 of product 1 hung on beam 1: its Id.</summary>
+    Friend Function Proceso(ByVal bd As CLS_BaseDatos, ByVal doc As String) As Integer
+        Dim id As Integer = bd.AgregarActualizarDatos("Proceso", New String() {"2", doc, IdCliente, "1", "10", "-1"}, 5, True)
+        Assert.Equal(id, bd.AgregarActualizarDatos("ProcesoDet", New String() {id, IdProd1, "10", IdViga1, "-1", "''", "''"}, 6, True))
+        Return id
+    End Function
+
     ''' <summary>A control of a form, or the form of a controller (its WithEvents field).</summary>
     Friend Shared Function Campo(ByVal frm As Object, ByVal nombre As String) As Object
         Return frm.GetType.GetField("_" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
@@ -192,7 +199,6 @@ Public Class ProduccionTests
     ''' </summary>
     <Fact>
     Public Sub ControlDeProduccionDeUnTurnoYSuInforme()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-CL")
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 40)
@@ -203,13 +209,12 @@ Public Class ProduccionTests
         Dim dia As Date = New Date(2000, 1, 1).AddDays(p.NroPrograma Mod 7300)
         Dim cls As New Cls_Control_Produccion(Dueno())
         Dim frm As Frm_Control_Produccion = Ventana(cls)
-        Dim tecla = Sub(caja As String) frm.GetType.GetMethod(caja & "_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {frm, New KeyEventArgs(Keys.Enter)})
         Dim fila = Function(id As Integer) frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(1).Value) = id).Index
         Dim guardado As String = "La operación se realizó correctamente."
         frm.tbxFecha.Controls(0).Text = Format(dia, "dd/MM/yyyy")
         frm.ddlTurno.SelectedValue = 3
         frm.tbxNPrograma.Text = p.NroPrograma
-        Assert.Empty(Responder(Sub() tecla("tbxNPrograma")))
+        Assert.Empty(Responder(Sub() Intro(frm.tbxNPrograma)))
         Assert.Equal(2, frm.dtgPrincipal.Rows.Count)
         Clic(frm.dtgPrincipal, 0, fila(r1))
         frm.tbxAlturaIntermedia.Text = "3,5"
@@ -238,7 +243,7 @@ Public Class ProduccionTests
 
         ' The control reloaded by its number (Enter), saved again, printed.
         frm.tbxControl.Text = idControl
-        Assert.Empty(Responder(Sub() tecla("tbxControl")))
+        Assert.Empty(Responder(Sub() Intro(frm.tbxControl)))
         Assert.Equal({"3,5", "Inspectora Turno Nocturno", "2"}, {frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
         Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
         Assert.Equal({"¿Desea guardar los datos?"}, Responder(Sub() frm.btnImprimir.PerformClick()))
@@ -270,11 +275,7 @@ Public Class ProduccionTests
     Public Sub GuiaYProgramaPorProcesoSoloDelMarcado()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
-        Dim procs As New List(Of Integer)
-        For Each doc In {"8101", "8102"}
-            procs.Add(bd.AgregarActualizarDatos("Proceso", New String() {"2", doc, p.IdCliente, "1", "10", "-1"}, 5, True))
-            Assert.Equal(procs.Last, bd.AgregarActualizarDatos("ProcesoDet", New String() {procs.Last, p.IdProd1, "10", p.IdViga1, "-1", "''", "''"}, 6, True))
-        Next
+        Dim procs = {p.Proceso(bd, "8101"), p.Proceso(bd, "8102")}
         Dim listados As New List(Of Integer)
         AdministracionTests.AlMostrar(Of Frm_Ingreso_ProcGuiaDet)(
             Sub(f)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Control_Recepcion
 Imports Control_Recepcion.dtsODBCTableAdapters
 
@@ -16,8 +15,7 @@ Public Class ProgramasTests
         Dim cls As New Cls_Corregir_Programa(Dueno(), False)
         Dim numero = Control(cls, "tbxNPrograma")
         numero.Text = nro.ToString
-        GetType(Frm_Corregir_Programa).GetMethod("tbxNPrograma_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(Ventana(cls), New Object() {numero, New KeyPressEventArgs(ChrW(Keys.Return))})
+        Intro(numero)
         Return cls
     End Function
 

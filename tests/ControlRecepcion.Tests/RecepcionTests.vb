@@ -229,8 +229,7 @@ Public Class RecepcionTests
         Dim cls As New Cls_Ingreso_Factura(Dueno())
         Dim codigo As TextBox = Control(cls, "tbxCodRut")
         codigo.Text = g.CodCliente
-        Assert.Empty(Responder(Sub() GetType(Frm_Ingreso_Facturacion).GetMethod("tbxCodRut_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
-                                         .Invoke(Ventana(cls), New Object() {codigo, New KeyEventArgs(Keys.Enter)})))
+        Assert.Empty(Responder(Sub() Intro(codigo)))
         Assert.Equal("Cliente " & g.CodCliente, Control(cls, "tbxRazonSocial").Text)
         Assert.Equal("Calle 1", Control(cls, "txtDireccion").Text)
         Assert.True(codigo.ReadOnly)
