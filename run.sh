@@ -6,7 +6,7 @@
 # afresh into the database Evtanor, builds the solution and starts the stand-in on 127.0.0.1:1433.
 set -euo pipefail
 cd "$(dirname "$0")"
-# The program runs in the plant's culture (Spanish, Chile): dates and numbers as it writes them.
+# The program runs in the culture it was written for (Spanish, Spain): dates with "/" and a decimal comma.
 export MONO_IOMAP=all
 
 PAQUETES="mono-complete xvfb xauth mariadb-server odbc-mariadb tdsodbc unixodbc"
@@ -37,7 +37,7 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
 fi
 
 case "${1:-}" in
-    test)  LANG=es_CL.UTF-8 xvfb-run -a dotnet test ControlRecepcion.slnx --no-build -nologo ;;
-    start) LANG=es_CL.UTF-8 mono 001_ControlRecepcion/src/bin/Debug/net48/ControlRecepcion.exe ;;
+    test)  LANG=es_ES.UTF-8 xvfb-run -a dotnet test ControlRecepcion.slnx --no-build -nologo ;;
+    start) LANG=es_ES.UTF-8 mono 001_ControlRecepcion/src/bin/Debug/net48/ControlRecepcion.exe ;;
     *)     echo "uso: $0 test|start" >&2; exit 2 ;;
 esac

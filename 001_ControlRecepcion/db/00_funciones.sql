@@ -4,7 +4,7 @@
 DELIMITER $$
 
 -- A date that arrives as text in one of the shapes the program sends:
--- 'yyyyMMdd' (filters), 'dd/MM/yyyy' (date boxes), 'dd-MM-yyyy H:mm:ss' (Date.ToString, es-CL),
+-- 'yyyyMMdd' (filters), 'dd/MM/yyyy' (date boxes), 'dd/MM/yyyy H:mm:ss' (Date.ToString, es-ES),
 -- 'yyyy-MM-dd HH:mm:ss' (shift times). NULL, '' or any other text, or no such day (31/02, 00/00), gives NULL.
 CREATE FUNCTION fnFecha(p VARCHAR(40)) RETURNS DATETIME DETERMINISTIC
 BEGIN
@@ -15,8 +15,6 @@ BEGIN
         SET f = STR_TO_DATE(t, '%Y%m%d');
     ELSEIF t REGEXP '^[0-9]{1,2}/[0-9]{1,2}/[0-9]{4}' THEN
         SET f = COALESCE(STR_TO_DATE(t, '%d/%m/%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d/%m/%Y'));
-    ELSEIF t REGEXP '^[0-9]{1,2}-[0-9]{1,2}-[0-9]{4}' THEN
-        SET f = COALESCE(STR_TO_DATE(t, '%d-%m-%Y %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%d-%m-%Y'));
     ELSEIF t REGEXP '^[0-9]{4}-[0-9]{1,2}-[0-9]{1,2}' THEN
         SET f = COALESCE(STR_TO_DATE(t, '%Y-%m-%d %H:%i:%s'), STR_TO_DATE(LEFT(t, 10), '%Y-%m-%d'));
     END IF;

@@ -6,7 +6,7 @@ Imports System.Threading
 Public Class FechaTests
 
     Private Shared Function Enter(ByVal texto As String) As String
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
         Using ucs As New fecha.UcsFecha
             Dim tbx As Control = ucs.Controls(0)
             tbx.Text = texto

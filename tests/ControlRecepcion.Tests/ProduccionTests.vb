@@ -15,7 +15,7 @@ Friend Class Planta
 
     Friend Shared Function Nueva(ByVal bd As CLS_BaseDatos) As Planta
         ' The plant's culture (dates and decimal comma), as NuevaGuia sets it; the lines' dates are sent as text.
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
         Dim p As New Planta
         Dim n As Integer = 100000 + (Guid.NewGuid.GetHashCode And &HFFFFF) Mod 800000
         p.Codigo = n.ToString
@@ -81,8 +81,9 @@ Public Class ProduccionTests
 
     ''' <summary>
     ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
-    ''' (under, then over the 100 programmed, each with its alarm), one beam unhung with its kilos typed
-    ''' with the decimal comma of the plant's culture (es-CL), and the print of each screen.
+    ''' (under, then over the 100 programmed, each with its alarm) and refused a second time on the same
+    ''' beam, one beam unhung with its kilos typed with the decimal comma of the program's culture (es-ES),
+    ''' and the print of each screen.
     ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
@@ -92,13 +93,15 @@ Public Class ProduccionTests
         Control(colgado, "tbxNPrograma").Text = p.NroPrograma.ToString
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxNPrograma"))))
         Dim avisos As New List(Of String)
-        For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50})}
+        ' The third, beam 1 again with the same product, shift, date and guide, is refused.
+        For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50}), ({p.IdViga1, 10})}
             CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = c(0)
             CType(Control(colgado, "ddlProductoOk"), ComboBox).SelectedValue = p.IdProd1
             Control(colgado, "tbxCantidad").Text = c(1).ToString
             avisos.AddRange(Responder(Sub() Intro(Control(colgado, "tbxCantidad"))))
         Next
-        Assert.Equal({"Alarma: la cantidad colgada es menor que la cantidad recepcionada.", "Alarma: la cantidad colgada es mayor que la cantidad recepcionada."}, avisos)
+        Assert.Equal({"Alarma: la cantidad colgada es menor que la cantidad recepcionada.", "Alarma: la cantidad colgada es mayor que la cantidad recepcionada.",
+                      "El producto ya está colgado en esa viga para el mismo turno, fecha y guía."}, avisos)
         Dim vista = CType(Control(colgado, "dtgPrincipal"), DataGridView)
         Assert.Equal({60, 50}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_Colgado.ColGrid.Cantidad_Col).Value)))
         CType(Control(colgado, "btnImprimir"), Button).PerformClick()
@@ -294,22 +297,32 @@ Public Class ProduccionTests
         Assert.False(IsDBNull(hechas.Rows(0)("NRO_PROGRAMA")))
     End Sub
 
+    ''' <summary>
+    ''' Cls_InformeProduccion for one program with only its differences: the grid's "Turno" column and the
+    ''' print show the program's shift (DESCRIPCION), the product stands apart, with the hung and unhung figures.
+    ''' </summary>
     <Fact>
-    Public Sub InformeDeProduccionConDiferencias()
+    Public Sub InformeDeProduccionConDiferenciasYTurno()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
         Dim r1 = p.Colgar(bd, p.IdViga1, p.IdProd1, 100)
         p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
         p.Descolgar(bd, r1, p.IdProd1, 90, "300", 0)
-        Dim dif As String = "(TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA >= " & p.NroPrograma & ")And (TBL_PROGRAMA_ENCABEZADO.NRO_PROGRAMA <= " &
-            p.NroPrograma & ")And ((TBL_PROGRAMA_DETALLE.CANTIDAD <> " &
-            "TBL_GUIA_DETALLE.CANTIDAD) or (TBL_PROGRAMA_DETALLE.CANT_COLGADO <> TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO))"
-        Dim filas = Planta.Tabla(bd.SelInformeProd(" 'Where " & dif.Replace("'", "''") & "'"))
-        Assert.Equal(2, filas.Rows.Count)
-        Dim dts As New dtsODBC
-        Call New paInformeProduccion_RptTableAdapter().Fill(dts.paInformeProduccion_Rpt, " Where " & dif & " And (TBL_PROGRAMA_DETALLE.CANT_DESCOLGADO > 0)")
-        Dim f = dts.paInformeProduccion_Rpt(0)
+        Dim cls As New Cls_InformeProduccion(Dueno())
+        CType(Control(cls, "chkRangoNroPrg"), CheckBox).Checked = True
+        Control(cls, "tbxPrgInicio").Text = p.NroPrograma.ToString
+        Control(cls, "tbxPrgFinal").Text = p.NroPrograma.ToString
+        CType(Control(cls, "chkDiferencia"), CheckBox).Checked = True
+        Assert.Empty(Responder(Sub() CType(Control(cls, "btnBusqueda"), Button).PerformClick()))
+        Dim vista = CType(Control(cls, "dtgPrincipal"), DataGridView)
+        Dim turno = vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Turno").Index
+        Assert.Equal({"Mañana|Perfil L 50", "Mañana|Plancha 3mm"}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(turno).Value & "|" & r.Cells(turno + 3).Value))
+        CType(Control(cls, "btnImprimir"), Button).PerformClick()
+        Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
+        Dim f = visor.dtsODBC.paInformeProduccion_Rpt(0)
+        Assert.Equal({"Mañana", "Perfil L 50"}, {f.DESCRIPCION, f.NomProducto})
         Assert.Equal({100D, 90D, 10D, 300D}, {f.CANT_COLGADO, f.CANT_DESCOLGADO, f.DifDescol, f.KILOS_DESCOL})
+        visor.Close()
     End Sub
 
     ''' <summary>Frm_GenerarInformeProduccion: the grid through SqlClient (sp_Produccion) and the Crystal print.</summary>

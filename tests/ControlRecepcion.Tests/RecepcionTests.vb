@@ -24,7 +24,7 @@ Friend Module Recepcion
     End Function
 
     Friend Function NuevaGuia(ByVal db As CLS_BaseDatos, ByVal ParamArray cantidades() As Integer) As Guia
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
         Dim g As New Guia
         Dim n As Integer = azar.Next(100000, 999999)
         g.CodCliente = n.ToString : g.Rut = "7" & n & "-1"

@@ -12,7 +12,7 @@ Public Class TextoTests
 
     <Fact>
     Public Sub DejaPasarDigitosBarraYRetrocesoYValidaLaFecha()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-CL")
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
         Using tbx As New Controles.Texto With {.TipoDato = Controles.Texto.TipoDatos.Fecha}
             Dim tecla = Function(c As Char) CType(Llamar(tbx, "OnKeyPress", New KeyPressEventArgs(c)), KeyPressEventArgs).KeyChar
             Assert.Equal({"5"c, "/"c, ControlChars.Back, ChrW(0), ChrW(0), ChrW(0), ChrW(0)}, {tecla("5"c), tecla("/"c), tecla(ControlChars.Back), tecla("a"c), tecla(" "c), tecla("-"c), tecla(ChrW(3))})
