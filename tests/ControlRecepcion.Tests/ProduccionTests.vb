@@ -92,6 +92,7 @@ Public Class ProduccionTests
         Dim colgado As New Cls_Ingreso_Colgado(Dueno(), True)
         Control(colgado, "tbxNPrograma").Text = p.NroPrograma.ToString
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxNPrograma"))))
+        Control(colgado, "dtpFechaPrograma").Text = "20/03/2019"
         Dim avisos As New List(Of String)
         ' The third, beam 1 again with the same product, shift, date and guide, is refused.
         For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50}), ({p.IdViga1, 10})}
