@@ -31,4 +31,8 @@ BEGIN
     RETURN t;
 END$$
 
+-- 0 or 1 as a flag (BIT(1)), which reaches the program as a Boolean like SQL Server's CAST(p AS bit); a bare 0
+-- or 1 reaches it as a number, and Mono draws a check box cell holding a number unticked.
+CREATE FUNCTION fnBit(p INT) RETURNS BIT(1) DETERMINISTIC RETURN p$$
+
 DELIMITER ;

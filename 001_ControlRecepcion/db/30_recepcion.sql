@@ -669,7 +669,7 @@ END$$
 -- ('yyyyMMdd', inclusive), and the last program number (Nro, NULL when none).
 CREATE PROCEDURE paPrograma_Sel(IN pFechaInicio VARCHAR(10), IN pFechaTermino VARCHAR(10))
 BEGIN
-    SELECT g.Id, CAST(0 AS SIGNED) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, d.LINEA AS Linea,
+    SELECT g.Id, fnBit(0) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, d.LINEA AS Linea,
            d.COD_COMP, d.DESCRIPCION AS Descripcion, g.DOC_REFERENCIA, g.FEC_COMPROMISO,
            fnGuiaDetPendiente(d.Id) AS TOTAL_Prg, g.Id_Cliente, d.Id_Producto, d.CANTIDAD AS TOTAL_Guia,
            COALESCE(ELT(COALESCE(od.Prioridad, o.TipoServicio) + 1, 'N', 'P', 'E'), '') AS Prioridad,

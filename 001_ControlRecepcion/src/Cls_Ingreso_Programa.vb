@@ -211,8 +211,9 @@ Public Class Cls_Ingreso_Programa
                 Case ColGrid.Seleccionar
 
                     ' An untouched checkbox cell holds DBNull, so it is given a value before the
-                    ' toggle below compares it. Values are written as 1 and 0 because
-                    ' Validar_Campo_vacio and grabar test for 1.
+                    ' toggle below compares it. The 1 and 0 written are kept as True and False, as
+                    ' Seleccionar comes as a flag (paPrograma_Sel), which Validar_Campo_vacio and
+                    ' grabar test for True.
                     If .dtgPrincipal(col, row).Value Is DBNull.Value Then
                         .dtgPrincipal(col, row).Value = 1
                     End If
@@ -638,10 +639,10 @@ Public Class Cls_Ingreso_Programa
                 'Ver campos VACIOS...
                 For i = 0 To .dtgPrincipal.RowCount - 1
 
-                    ' A row counts as ticked only when column 1 holds 1, matching the 1/0 values
-                    ' written by evtEditar. The function returns True when no row is ticked, and
-                    ' grabar saves only when it returns False.
-                    If .dtgPrincipal(1, i).Value = 1 Then
+                    ' A row counts as ticked only when column 1 holds True, as evtEditar sets it.
+                    ' The function returns True when no row is ticked, and grabar saves only when
+                    ' it returns False.
+                    If .dtgPrincipal(1, i).Value = True Then
 
                         .staLabel.Text = My.Resources.Mensajes.msgListo
                         bolPaso = True
@@ -754,9 +755,9 @@ Public Class Cls_Ingreso_Programa
                         For j = 0 To .dtgPrincipal.RowCount - 1
 
                             ' Rows whose checkbox was never touched hold DBNull and are skipped.
-                            ' Only a value of 1 counts as selected.
+                            ' Only a value of True counts as selected.
                             If Not .dtgPrincipal(1, j).Value Is DBNull.Value Then
-                                If .dtgPrincipal(1, j).Value = 1 Then
+                                If .dtgPrincipal(1, j).Value = True Then
 
                                     ' The "1"/"0" argument is "1" only when the programmed total
                                     ' (TOTAL_Prg, column 10) equals the delivery-note total

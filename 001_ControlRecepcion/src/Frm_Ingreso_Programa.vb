@@ -239,8 +239,8 @@ Public Class Frm_Ingreso_Programa
         Dim K As Integer = e.RowIndex
 
         If e.RowIndex <> -1 Then
-            ' Column 1 is Seleccionar. Clicks on the first row never raise evtEditar.
-            If dtgPrincipal.CurrentCell.ColumnIndex = 1 And e.RowIndex <> 0 Then
+            ' Column 1 is Seleccionar.
+            If dtgPrincipal.CurrentCell.ColumnIndex = 1 Then
                 RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
             End If
         End If

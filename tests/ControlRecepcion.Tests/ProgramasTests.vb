@@ -20,32 +20,42 @@ Public Class ProgramasTests
     End Function
 
     ''' <summary>
-    ''' The program screen as the menu opens it: with no line ticked Guardar saves nothing; then the guide's two
-    ''' lines ticked, 3 of the second line's 5 typed, Guardar saves them under the proposed number and prints.
+    ''' The program screen as the menu opens it: each click on a tick toggles it and the cell shows it (row 0
+    ''' included); with none left ticked Guardar saves nothing; then the guide's lines 1, 2, 2 again and 3
+    ''' clicked, 3 of line 3's 7 typed, Guardar saves lines 1 and 3 under the proposed number and prints.
     ''' </summary>
     <Fact>
     Public Sub ProgramaEnSuPantallaGrabaLasLineasMarcadasYSeImprime()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
-        Assert.Equal({10, 5}, Pendientes(db, g.Id, Hoy()).Values.ToArray)
+        Dim g = NuevaGuia(db, 10, 5, 7)
+        Assert.Equal({10, 5, 7}, Pendientes(db, g.Id, Hoy()).Values.ToArray)
         ' Its date box refuses today's date, so the program is dated 2019.
         Dim cls As Cls_Ingreso_Programa = Nothing
         Responder(Sub() cls = New Cls_Ingreso_Programa(Dueno(), True, 0, ""))
         Control(cls, "dtpFechaPrograma").Controls(0).Text = "10/12/2019"
         Dim nro As String = Control(cls, "tbxNPrograma").Text
         Dim guardar = Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        Dim sel As Integer = Cls_Ingreso_Programa.ColGrid.Seleccionar
+        ' Which tick cells show a tick: their formatted value is True (under Mono a number shows none).
+        Dim marcas = Function(cuales As IEnumerable(Of Integer)) cuales.Select(Function(f) Object.Equals(grilla(sel, f).FormattedValue, True)).ToArray
+        Clic(grilla, sel, 0)
+        Assert.Equal({True}, marcas({0}))
+        Clic(grilla, sel, 0)
+        Assert.Equal({False}, marcas({0}))
         Assert.Equal({"Debe seleccionar al menos una línea del detalle.", "¿Desea imprimir?"}, Responder(guardar))
         ' Nothing saved: the same number is still proposed.
         Assert.Equal(nro, Control(cls, "tbxNPrograma").Text)
 
-        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim filas = grilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.Id).Value) = g.Id).Select(Function(r) r.Index).ToArray
-        Assert.Equal({1, 2}, filas.Select(Function(f) CInt(grilla(Cls_Ingreso_Programa.ColGrid.LINEA, f).Value)))
-        ' Ticked as a click in the tick column does (evtEditar; under Mono a click ticks nothing on the first row).
-        For Each f In filas
-            Evento(cls, "evtEditar", CInt(Cls_Ingreso_Programa.ColGrid.Seleccionar), f)
+        Assert.Equal({1, 2, 3}, filas.Select(Function(f) CInt(grilla(Cls_Ingreso_Programa.ColGrid.LINEA, f).Value)))
+        ' The guide's lines may lie below the others of the year: the grid is scrolled to them.
+        grilla.CurrentCell = grilla(sel, filas(2))
+        For Each f In {filas(0), filas(1), filas(1), filas(2)}
+            Clic(grilla, sel, f)
         Next
-        Assert.Empty(Escribir(cls, Cls_Ingreso_Programa.ColGrid.TOTAL, filas(1), "3"))
+        Assert.Equal({True, False, True}, marcas(filas))
+        Assert.Empty(Escribir(cls, Cls_Ingreso_Programa.ColGrid.TOTAL, filas(2), "3"))
         Dim ddlTurno As ComboBox = Control(cls, "ddlTurno")
         ddlTurno.SelectedIndex = 1
         Dim turno As Integer = ddlTurno.SelectedValue
@@ -53,13 +63,13 @@ Public Class ProgramasTests
 
         Dim prg = db.SelConsPrograma(CInt(nro)).Tables(0).Rows.Cast(Of DataRow).ToList
         Assert.Equal({g.Nro, g.Nro}, prg.Select(Function(r) CInt(r("NRO_GUIA"))))
-        Assert.Equal({1, 2}, prg.Select(Function(r) CInt(r("Linea"))))
+        Assert.Equal({1, 3}, prg.Select(Function(r) CInt(r("Linea"))))
         Assert.Equal({10, 3}, prg.Select(Function(r) CInt(r("TOTAL"))))
         Assert.Equal({turno, turno}, prg.Select(Function(r) CInt(r("Turno"))))
         Assert.Equal(New Date(2019, 12, 10), CDate(prg(0)("Fecha_Prg")))
         ' The full line leaves the pending list, the partial one keeps what is left; no more than that goes in.
-        Assert.Equal(New Dictionary(Of Integer, Integer) From {{2, 2}}, Pendientes(db, g.Id, Hoy()))
-        Assert.Equal(0, db.InsProgramaDet(2, CInt(prg(0)("Id_ProgDet")), g.Det(1), g.IdCliente, g.Prod(1), 3, 2, "", "0", -1, g.Id, "", "", ""))
+        Assert.Equal(New Dictionary(Of Integer, Integer) From {{2, 5}, {3, 4}}, Pendientes(db, g.Id, Hoy()))
+        Assert.Equal(0, db.InsProgramaDet(2, CInt(prg(0)("Id_ProgDet")), g.Det(2), g.IdCliente, g.Prod(2), 5, 3, "", "0", -1, g.Id, "", "", ""))
         Assert.Equal("Programada Incompleta", db.SelConsGuia(FiltroGuia(g)).Tables(0).Rows(0)("Estado"))
         ' The guide now belongs to a program: its header is locked and a programmed line cannot be deleted.
         Assert.False(IsDBNull(db.SelGuiaCargar(g.Id).Tables(0).Rows(0)("Id_Prg")))
