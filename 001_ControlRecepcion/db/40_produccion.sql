@@ -500,7 +500,8 @@ END$$
 
 -- The unhung records of the programs in pProgramas ('n' or 'n,n,...') not yet in a control; pTurno (not sent
 -- by one caller, 0 = all) = the unhang shift. Positional: 7 Cantidad_DesCol, 8 Kilo_Descol, 9 Reproceso.
--- pControl (internal): the records of that control instead, ticked.
+-- pControl (internal): the records of that control instead. Every record comes ticked (Marcado, a flag), as the
+-- screen counts each listed record in its figures and takes a record off when it is unticked.
 CREATE PROCEDURE paControlProduccion_Sel(IN pProgramas VARCHAR(255), IN pTurno INT)
 BEGIN
     CALL prProd_ControlLineas(pProgramas, pTurno, NULL);
@@ -508,7 +509,7 @@ END$$
 
 CREATE PROCEDURE prProd_ControlLineas(IN pProgramas VARCHAR(255), IN pTurno INT, IN pControl INT)
 BEGIN
-    SELECT IF(pControl IS NULL, CAST(NULL AS SIGNED), 1) AS Marcado, Id, Viga, NRO_PROGRAMA AS Nro_programa,
+    SELECT fnBit(1) AS Marcado, Id, Viga, NRO_PROGRAMA AS Nro_programa,
            Cliente AS Nombre_Fantasia, IFNULL(Cod_Comp, '') AS Cod_Comp, IFNULL(COALESCE(Nom_Producto, DESCRIPCION), '') AS Descripcion,
            Cantidad_Descol AS Cantidad_DesCol, Kilo_Descol, Reproceso, IFNULL(Motivo, '') AS Motivo,
            Id_Programa AS Id_Prg_Enc, Id_Producto, TurnoDescol AS Turno

@@ -212,7 +212,7 @@ Public Class Cls_Control_Produccion
                         .tbxProduccionTurno.Text = Format(CDbl(.tbxProduccionTurno.Text) + .dtgPrincipal.Item(ColGrid.Kilo_Descol, row).Value, "########0.000")
                         .tbxTotal.Text = Format(CDbl(.tbxProduccionTurno.Text), "########0.000")
                         .tbxReproceso.Text = Format(CDbl(.tbxReproceso.Text), "########0.000") + ((.dtgPrincipal.Item(ColGrid.Kilo_Descol, row).Value / .dtgPrincipal.Item(ColGrid.Cantidad_Descol, row).Value) * .dtgPrincipal.Item(ColGrid.Reproceso, row).Value)
-                    ElseIf .dtgPrincipal.Item(col, row).Value = 1 Then
+                    ElseIf .dtgPrincipal.Item(col, row).Value = True Then
                         .dtgPrincipal.Item(col, row).Value = 0
                         .tbxProduccionTurno.Text = Format(CDbl(.tbxProduccionTurno.Text) - .dtgPrincipal.Item(ColGrid.Kilo_Descol, row).Value, "########0.000")
                         .tbxTotal.Text = Format(CDbl(.tbxProduccionTurno.Text), "########0.000")
@@ -400,7 +400,7 @@ Public Class Cls_Control_Produccion
                     Dim ParametrosD(12) As String 'PARA ENVIAR LOS OBJETOS AL PROCEDIMIENTO
                     For i As Integer = 0 To .dtgPrincipal.RowCount - 1
                         If Not IsDBNull(.dtgPrincipal.Item(ColGrid.Seleccionado, i).Value) Then
-                            If .dtgPrincipal.Item(ColGrid.Seleccionado, i).Value = 1 Then
+                            If .dtgPrincipal.Item(ColGrid.Seleccionado, i).Value = True Then
                                 If bolEstado_Nuevo Then
                                     ParametrosD(0) = .dtgPrincipal.Item(ColGrid.Viga, i).Value
                                     ParametrosD(1) = .dtgPrincipal.Item(ColGrid.NRO_PROGRAMA, i).Value

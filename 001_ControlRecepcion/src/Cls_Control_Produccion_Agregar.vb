@@ -308,7 +308,7 @@ Public Class Cls_Control_Produccion_Agregar
 
     ''' <summary>
     ''' Saves one detail record per ticked row. A row is taken only if its column 0 cell is not
-    ''' DBNull and equals 1.
+    ''' DBNull and is True (Marcado comes as a flag).
     ''' </summary>
     Private Sub grabar()
         Try
@@ -324,7 +324,7 @@ Public Class Cls_Control_Produccion_Agregar
                 For i As Integer = 0 To .dtgPrincipal.RowCount - 1
 
                     If Not IsDBNull(.dtgPrincipal(0, i).Value) Then
-                        If .dtgPrincipal(0, i).Value = 1 Then
+                        If .dtgPrincipal(0, i).Value = True Then
                             If bolEstado_Nuevo Then
                                 ' The ArgDet positions follow the ColGrid columns. Text columns go
                                 ' through Comillas, while numeric ones pass as they are.

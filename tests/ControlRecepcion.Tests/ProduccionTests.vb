@@ -196,9 +196,10 @@ Public Class ProduccionTests
 
     ''' <summary>
     ''' The production-control screen as the main window opens it, in the plant's culture: a shift's unhung
-    ''' lines of a program, one ticked and saved with the measurements, the other added through Agregar,
-    ''' both with decimal kilos; Nuevo clears the screen for the next control; the control reloaded by its
-    ''' number shows its Alt. Intermedia and keeps it when saved again; its print and the quality report.
+    ''' lines of a program come ticked and counted; one unticked takes its kilos off and the other is saved
+    ''' with the measurements, the unticked one then added through Agregar, both with decimal kilos; Nuevo
+    ''' clears the screen for the next control; the control reloaded by its number shows its lines ticked
+    ''' and its Alt. Intermedia, and keeps it when saved again; its print and the quality report.
     ''' </summary>
     <Fact>
     Public Sub ControlDeProduccionDeUnTurnoYSuInforme()
@@ -218,21 +219,24 @@ Public Class ProduccionTests
         frm.ddlTurno.SelectedValue = 3
         frm.tbxNPrograma.Text = p.NroPrograma
         Assert.Empty(Responder(Sub() Intro(frm.tbxNPrograma)))
-        Assert.Equal(2, frm.dtgPrincipal.Rows.Count)
-        Clic(frm.dtgPrincipal, 0, fila(r1))
+        ' Which lines show a tick: the cell's formatted value is True (under Mono a number shows none).
+        Dim marcas = Function(g As DataGridView) g.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True))
+        Dim cifras = Function() {frm.tbxProduccionTurno.Text, frm.tbxTotal.Text}
+        Assert.Equal({True, True}, marcas(frm.dtgPrincipal))
+        Assert.Equal({"230,750", "230,750"}, cifras())
+        Clic(frm.dtgPrincipal, 0, fila(r2))
+        Assert.Equal({"150,250", "150,250"}, cifras())
         frm.tbxAlturaIntermedia.Text = "3,5"
         frm.txtInspector.Text = "Inspectora Turno Nocturno"
         Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
         Dim idControl = CInt(frm.tbxControl.Text)
         Assert.Equal({r1}, frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)))
+        Assert.Equal({"150,250", "150,250"}, cifras())
 
-        ' Agregar lists the program's lines still out of a control; the one ticked joins this control.
+        ' Agregar lists the program's lines still out of a control, ticked; they join this control.
         AdministracionTests.AlMostrar(Of Frm_Control_Produccion_Agregar)(
             Sub(f)
-                Assert.Equal(1, f.dtgPrincipal.Rows.Count)
-                Clic(f.dtgPrincipal, 0, 0)
-                ' The mouse on Grabar takes the focus from the grid, which ends the tick's edit.
-                f.btnGrabar.Focus()
+                Assert.Equal({True}, marcas(f.dtgPrincipal))
                 Assert.Equal({guardado}, Responder(Sub() f.btnGrabar.PerformClick()))
             End Sub)
         frm.btnAgregar.PerformClick()
@@ -248,6 +252,7 @@ Public Class ProduccionTests
         frm.tbxControl.Text = idControl
         Assert.Empty(Responder(Sub() Intro(frm.tbxControl)))
         Assert.Equal({"3,5", "Inspectora Turno Nocturno", "2"}, {frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
+        Assert.Equal({True, True}, marcas(frm.dtgPrincipal))
         Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
         Assert.Equal({"¿Desea guardar los datos?"}, Responder(Sub() frm.btnImprimir.PerformClick()))
         Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
