@@ -103,7 +103,7 @@ Public Class Cls_Ingreso_Descolgado
         If objform.bolInicial = False Then
             With objform
                 Try
-                    Dim Total As Integer = 0
+                    Dim Total As Double = 0
                     If suma = 7 Then
                         For ff As Integer = 0 To .dtgPrincipal.RowCount - 1
                             If .dtgPrincipal(7, ff).Value.ToString <> "" Then

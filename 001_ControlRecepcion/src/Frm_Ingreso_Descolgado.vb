@@ -4,8 +4,8 @@ Public Class Frm_Ingreso_Descolgado
 
 #Region "Declaraciones"
     ''' <summary>
-    ''' These values must match the grid's column order. Other code uses the raw indexes 7, 8, 9 and
-    ''' 10 for Cantidad_Descol, Kilo_Descol, Reproceso and Motivo.
+    ''' These values must match the grid's column order. Other code uses the raw indexes 7, 9, 10 and
+    ''' 11 for Cantidad_Descol, Kilo_Descol, Reproceso and Motivo.
     ''' </summary>
     Public Enum ColGrid
         Seleccionar = 0
@@ -16,12 +16,13 @@ Public Class Frm_Ingreso_Descolgado
         Nombre_Fantasia = 5
         DESCRIPCION = 6
         Cantidad_Descol = 7
-        Kilo_Descol = 8
-        Reproceso = 9
-        Motivo = 10
-        Id_Programa = 11
-        Id_Producto = 12
-        turnoDesColgado = 13
+        Cant_Colgada = 8
+        Kilo_Descol = 9
+        Reproceso = 10
+        Motivo = 11
+        Id_Programa = 12
+        Id_Producto = 13
+        turnoDesColgado = 14
     End Enum
 
     Public Event evtNuevo()
@@ -175,12 +176,12 @@ Public Class Frm_Ingreso_Descolgado
 
     ''' <summary>
     ''' SuppressKeyPress stops the grid's own move-down on Enter. TAB moves to the next column
-    ''' instead. Column 10 is ColGrid.Motivo, which opens the editor through evtEditar instead.
+    ''' instead. Column 11 is ColGrid.Motivo, which opens the editor through evtEditar instead.
     ''' </summary>
     Private Sub dtgPrincipal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgPrincipal.KeyDown
         Select Case e.KeyValue
             Case Keys.Enter
-                If dtgPrincipal.CurrentCell.ColumnIndex = 10 Then
+                If dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
                     RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
                 End If
                 e.SuppressKeyPress = True
@@ -191,7 +192,7 @@ Public Class Frm_Ingreso_Descolgado
 
 
     Private Sub dtgPrincipal_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgPrincipal.DoubleClick
-        If dtgPrincipal.CurrentCell.ColumnIndex = 10 Then
+        If dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
             RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
     End Sub
@@ -207,7 +208,7 @@ Public Class Frm_Ingreso_Descolgado
     End Sub
     ''' <summary>
     ''' Setting KeyChar to Chr(0) discards the key. Column 7 (quantity) accepts only digits and
-    ''' backspace. Columns 8 and 9 also accept a comma as the decimal separator. Other columns are
+    ''' backspace. Columns 9 and 10 also accept a comma as the decimal separator. Other columns are
     ''' not filtered.
     ''' </summary>
     Private Sub validar_KeypressNumero(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -220,17 +221,17 @@ Public Class Frm_Ingreso_Descolgado
 
             If Not (Char.IsNumber(car) Or car = Chr(Keys.Back)) Then
                 e.KeyChar = Chr(0)
-            ElseIf Not (dtgPrincipal.CurrentCell.ColumnIndex = 7) And Not (dtgPrincipal.CurrentCell.ColumnIndex = 9) Then
+            ElseIf Not (dtgPrincipal.CurrentCell.ColumnIndex = 7) And Not (dtgPrincipal.CurrentCell.ColumnIndex = 10) Then
 
                 e.KeyChar = Chr(0)
 
             End If
 
-        ElseIf (dtgPrincipal.CurrentCell.ColumnIndex = 8 Or dtgPrincipal.CurrentCell.ColumnIndex = 9) Then
+        ElseIf (dtgPrincipal.CurrentCell.ColumnIndex = 9 Or dtgPrincipal.CurrentCell.ColumnIndex = 10) Then
 
             If Not (Char.IsNumber(car) Or car = Chr(Keys.Back) Or car = ",") Then
                 e.KeyChar = Chr(0)
-            ElseIf Not dtgPrincipal.CurrentCell.ColumnIndex = 8 And Not (dtgPrincipal.CurrentCell.ColumnIndex = 9) Then
+            ElseIf Not dtgPrincipal.CurrentCell.ColumnIndex = 9 And Not (dtgPrincipal.CurrentCell.ColumnIndex = 10) Then
 
                 e.KeyChar = Chr(0)
 
@@ -255,33 +256,49 @@ Public Class Frm_Ingreso_Descolgado
                         Return
                     Else
 
-                        ' The argument is the column index (7 or 8), not a sum.
+                        ' The argument is the column index (7 or 9), not a sum.
                         RaiseEvent evtTotalCantidad(7)
 
                     End If
 
                     If Saltar = True Then
-                        Dim col As Integer = 8
+                        ' Cleared before the move, as in Frm_Control_Calidad: the move raises
+                        ' CellLeave, which would otherwise also send UP and TAB. The move waits
+                        ' until the grid's own Enter move to the next row is done: under Mono that
+                        ' move follows this event and undid it (and made here, inside the commit,
+                        ' the move raised this event again until a stack overflow).
+                        Saltar = False
+                        Dim col As Integer = 9
                         Dim row As Integer = dtgPrincipal.CurrentCell.RowIndex
-                        dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row)
+                        BeginInvoke(New MethodInvoker(Sub() dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row)))
 
                     End If
 
                 Case ColGrid.Kilo_Descol
-                    If Me.dtgPrincipal.Item(8, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "" Or Me.dtgPrincipal.Item(8, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "0" Then
-                        Dim col As Integer = 8
+                    If Me.dtgPrincipal.Item(9, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "" Or Me.dtgPrincipal.Item(9, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "0" Then
+                        Dim col As Integer = 9
                         Dim row As Integer = dtgPrincipal.CurrentCell.RowIndex
                         dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row)
 
                     Else
 
-                        RaiseEvent evtTotalCantidad(8)
+                        RaiseEvent evtTotalCantidad(9)
 
-                        ' After a valid weight, Enter moves to Motivo on the next row.
+                        ' After a valid weight, Enter moves to Motivo on the next row. Motivo is
+                        ' hidden (ConfigurarGrilla), so under Mono the grid's own Enter move leaves
+                        ' the cursor on the next row's Kilo.
                         If Saltar = True Then
-                            Dim col As Integer = 10
+                            ' Cleared before the move: under Mono the move raises this event again
+                            ' for the same cell.
+                            Saltar = False
+                            Dim col As Integer = 11
                             Dim row As Integer = dtgPrincipal.CurrentCell.RowIndex
-                            dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row + 1)
+                            ' On the last row RowIndex + 1 is out of range. Item throws, the Catch
+                            ' swallows it, and the cursor stays where it is, as in Frm_Ingreso_Guia.
+                            Try
+                                dtgPrincipal.CurrentCell = dtgPrincipal.Item(col, row + 1)
+                            Catch ex As Exception
+                            End Try
                         End If
 
 
