@@ -355,8 +355,10 @@ Public Class Cls_Ingreso_ProcColgado
                 For intCont = 0 To .dtgPrincipal.RowCount - 1
                     ' A row other than the new-entry row with an empty Cantidad or Descripcion
                     ' ends the loop early. intCont then stays below RowCount and the detail
-                    ' message is shown.
-                    If .dtgPrincipal.Item(4, intCont).Value = "" Or .dtgPrincipal.Item(3, intCont).Value = "" Then
+                    ' message is shown. The cells are read as text (a numeric one compared with ""
+                    ' threw), and a row with no data behind it is no line, as at the save: under
+                    ' Mono the bound grid's new row leaves such blank rows.
+                    If .dtgPrincipal.Rows(intCont).DataBoundItem IsNot Nothing AndAlso (.dtgPrincipal.Item(4, intCont).Value & "" = "" Or .dtgPrincipal.Item(3, intCont).Value & "" = "") Then
                         If .dtgPrincipal.Rows(intCont).IsNewRow = False Then
                             .staLabel.Text = My.Resources.Mensajes.msgListo
                             Exit For

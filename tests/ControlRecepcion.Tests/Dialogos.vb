@@ -44,7 +44,7 @@ Friend Module Dialogos
     ''' <summary>
     ''' Enters a line as the user does: the first row without a product (col is its product Id column)
     ''' is double-clicked in the column colBuscar and the product is picked in the lookup; then the
-    ''' quantity is typed in colCantidad and Enter pressed.
+    ''' quantity, unless 0, is typed in colCantidad and Enter pressed.
     ''' Returns the row that got the product.
     ''' </summary>
     Friend Function Linea(ByVal controlador As Object, ByVal col As Integer, ByVal colBuscar As Integer, ByVal colCantidad As Integer, ByVal producto As Integer, ByVal cantidad As Integer) As Integer
@@ -60,7 +60,7 @@ Friend Module Dialogos
         End If
         Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
         Dim fila As Integer = grilla.CurrentCell.RowIndex
-        Escribir(controlador, colCantidad, fila, cantidad.ToString)
+        If cantidad <> 0 Then Escribir(controlador, colCantidad, fila, cantidad.ToString)
         Return fila
     End Function
 

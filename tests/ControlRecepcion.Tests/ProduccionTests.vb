@@ -379,8 +379,9 @@ Public Class ProduccionTests
     ''' <summary>
     ''' The auxiliary process through its screens as the main window opens them: hung without a guide
     ''' (two lines picked on two beams; under Mono the bound grid leaves blank rows with nothing behind
-    ''' them, which are no lines), one line's quantity corrected, beam 1 unhung with kilos and a
-    ''' reprocess, and the day's processes turned into guides and a program; then its reports.
+    ''' them, which are no lines; refused while a line lacks its quantity or the document is empty), one
+    ''' line's quantity corrected, beam 1 unhung with kilos and a reprocess, and the day's processes
+    ''' turned into guides and a program; then its reports.
     ''' </summary>
     <Fact>
     Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
@@ -393,11 +394,20 @@ Public Class ProduccionTests
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxCodRut"))))
         Control(colgado, "tbxDocRef").Text = "4711"
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxDocRef"))))
-        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 10})}
+        Dim filas As New List(Of Integer)
+        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 0})}
             CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = l(0)
-            Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2))
+            filas.Add(Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2)))
         Next
-        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick()))
+        Dim pulsar = Function() Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick())
+        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, pulsar())
+        ' The second line has no quantity yet, then the document is emptied: each time Grabar asks for it and saves nothing.
+        Assert.Equal({"Debe seleccionar al menos una línea del detalle."}, pulsar())
+        Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, filas(1), "10")
+        Control(colgado, "tbxDocRef").Text = ""
+        Assert.Equal({"Debe ingresar el documento de referencia."}, pulsar())
+        Assert.Equal(0, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711)).Rows.Count)
+        Control(colgado, "tbxDocRef").Text = "4711"
         grabar()
         ' The screen now shows the stored lines; the second one is corrected.
         Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
