@@ -82,8 +82,8 @@ Public Class ProduccionTests
     ''' <summary>
     ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
     ''' (under, then over the 100 programmed, each with its alarm) and refused a second time on the same
-    ''' beam, one beam unhung with its kilos typed with the decimal comma of the program's culture (es-ES),
-    ''' and the print of each screen.
+    ''' beam, one beam's two lines unhung with quantity and kilos (the decimal comma of the program's culture,
+    ''' es-ES) typed with Enter, and the print of each screen.
     ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
@@ -110,20 +110,35 @@ Public Class ProduccionTests
         Assert.Equal({"Galv" & p.Codigo, "Galv" & p.Codigo}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) r.RAZON_SOCIAL))
         visor.Close()
 
-        ' Beam 1, the first of the program, is shown; its line is ticked, and its quantity and kilos typed.
+        ' Beam 1, the first of the program, is shown with a second line hung on it; both are ticked, and on each the
+        ' quantity and the kilos are typed with Enter: the cursor goes quantity, kilos, next line (on the last it
+        ' stays), and the totals follow the typing.
+        p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
         Dim descolgado As New Cls_Ingreso_Descolgado(Dueno(), True)
         Control(descolgado, "tbxNPrograma").Text = p.NroPrograma.ToString
         Assert.Empty(Responder(Sub() Intro(Control(descolgado, "tbxNPrograma"))))
         vista = Control(descolgado, "dtgPrincipal")
-        Assert.Equal(1, vista.Rows.Count)
-        vista.CurrentCell = vista(0, 0)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, 0)})
-        Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, 0, "58")
-        Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, 0, "120,5")
+        Assert.Equal(2, vista.Rows.Count)
+        For fila As Integer = 0 To 1
+            vista.CurrentCell = vista(0, fila)
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, fila)})
+        Next
+        Dim cursor As New List(Of String)
+        For Each l In {({0, 48}), ({1, 60})}
+            Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, l(0), l(1).ToString)
+            Application.DoEvents()
+            cursor.Add(vista.CurrentCell.ColumnIndex & "," & vista.CurrentCell.RowIndex)
+            Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, l(0), {"250,125", "398,4"}(l(0)))
+            Application.DoEvents()
+            cursor.Add(vista.CurrentCell.ColumnIndex & "," & vista.CurrentCell.RowIndex)
+        Next
+        Assert.Equal({"9,0", "9,1", "9,1", "9,1"}, cursor)
+        Assert.False(vista.IsCurrentCellInEditMode)
+        Assert.Equal({"108", "648,525"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
         Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
         CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
         visor = Application.OpenForms.OfType(Of frmReportes).Last
-        Assert.Equal({120.5}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol))
+        Assert.Equal({250.125, 398.4}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol).OrderBy(Function(k) k))
         visor.Close()
     End Sub
 
@@ -370,8 +385,9 @@ Public Class ProduccionTests
     ''' <summary>
     ''' The auxiliary process through its screens as the main window opens them: hung without a guide
     ''' (two lines picked on two beams; under Mono the bound grid leaves blank rows with nothing behind
-    ''' them, which are no lines), one line's quantity corrected, beam 1 unhung with kilos and a
-    ''' reprocess, and the day's processes turned into guides and a program; then its reports.
+    ''' them, which are no lines; refused while a line lacks its quantity or the document is empty), one
+    ''' line's quantity corrected, beam 1 unhung with kilos and a reprocess, and the day's processes
+    ''' turned into guides and a program; then its reports.
     ''' </summary>
     <Fact>
     Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
@@ -384,11 +400,20 @@ Public Class ProduccionTests
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxCodRut"))))
         Control(colgado, "tbxDocRef").Text = "4711"
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxDocRef"))))
-        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 10})}
+        Dim filas As New List(Of Integer)
+        For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 0})}
             CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = l(0)
-            Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2))
+            filas.Add(Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2)))
         Next
-        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick()))
+        Dim pulsar = Function() Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick())
+        Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, pulsar())
+        ' The second line has no quantity yet, then the document is emptied: each time Grabar asks for it and saves nothing.
+        Assert.Equal({"Debe seleccionar al menos una línea del detalle."}, pulsar())
+        Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, filas(1), "10")
+        Control(colgado, "tbxDocRef").Text = ""
+        Assert.Equal({"Debe ingresar el documento de referencia."}, pulsar())
+        Assert.Equal(0, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711)).Rows.Count)
+        Control(colgado, "tbxDocRef").Text = "4711"
         grabar()
         ' The screen now shows the stored lines; the second one is corrected.
         Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
