@@ -124,7 +124,7 @@ Public Class ProduccionTests
             GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, fila)})
         Next
         Dim cursor As New List(Of String)
-        For Each l In {({0, 48}), ({1, 60})}
+        For Each l In {({0, 48}), ({1, 50})}
             Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, l(0), l(1).ToString)
             Application.DoEvents()
             cursor.Add(vista.CurrentCell.ColumnIndex & "," & vista.CurrentCell.RowIndex)
@@ -134,7 +134,7 @@ Public Class ProduccionTests
         Next
         Assert.Equal({"9,0", "9,1", "9,1", "9,1"}, cursor)
         Assert.False(vista.IsCurrentCellInEditMode)
-        Assert.Equal({"108", "648,525"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
+        Assert.Equal({"98", "648,525"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
         Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
         CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
         visor = Application.OpenForms.OfType(Of frmReportes).Last
