@@ -171,8 +171,11 @@ Public Class Cls_Ingreso_Guia
                     Dim intContdorLinea As Integer = 0
                     For intLinea As Integer = 0 To .dtgPrincipal.RowCount - 1
                         ' A value in column 5 that cannot be converted raises an exception, which
-                        ' leaves the previous total in place.
-                        intContdorLinea += .dtgPrincipal.Item(5, intLinea).Value
+                        ' leaves the previous total in place. An empty one is skipped: under Mono
+                        ' the bound new row leaves blank rows.
+                        If .dtgPrincipal.Item(5, intLinea).Value & "" <> "" Then
+                            intContdorLinea += .dtgPrincipal.Item(5, intLinea).Value
+                        End If
                     Next
                     .tbxCantidad.Text = intContdorLinea.ToString
                 Catch ex As Exception
@@ -204,7 +207,20 @@ Public Class Cls_Ingreso_Guia
                         ' inserts it, and a quantity of 0 forces the user to enter one before
                         ' validation passes.
                         If Cod_Producto = "" Then
-
+                            ' The line goes into the first data row without a product, or into one
+                            ' added for it. Under Mono a click into the new row (*) may add two data
+                            ' rows (one left blank) or none, and writing into a row with no data
+                            ' behind it throws.
+                            Dim dtvDetalle As DataView = CType(.dtgPrincipal.DataSource, DataTable).DefaultView
+                            Dim intFila As Integer = 0
+                            Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
+                                intFila += 1
+                            Loop
+                            If intFila <> .dtgPrincipal.CurrentRow.Index Then
+                                If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
+                                .dtgPrincipal.CancelEdit()
+                                .dtgPrincipal.CurrentCell = .dtgPrincipal.Item(2, intFila)
+                            End If
                             .dtgPrincipal.Item(1, .dtgPrincipal.CurrentCell.RowIndex).Value = 0
                             .dtgPrincipal.Item(3, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.Id_Producto
                             .dtgPrincipal.Item(2, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.str_CodCompuesto
@@ -566,9 +582,10 @@ Public Class Cls_Ingreso_Guia
                     For cont As Integer = 0 To int_Limite
 
                         ' A quantity of "0" counts as missing, so every line needs a non-zero
-                        ' amount as well as a code and a description. A row with no data behind it
-                        ' is no line: under Mono the bound new row leaves such blank rows.
-                        If .dtgPrincipal.Rows(cont).DataBoundItem IsNot Nothing AndAlso (.dtgPrincipal.Item(5, cont).Value.ToString = "" Or .dtgPrincipal.Item(4, cont).Value.ToString = "" Or .dtgPrincipal.Item(2, cont).Value.ToString = "" Or .dtgPrincipal.Item(5, cont).Value.ToString = "0") AndAlso Not .dtgPrincipal.Rows(cont).IsNewRow Then
+                        ' amount as well as a code and a description. A row with no data behind it,
+                        ' or with none of the three, is no line: under Mono the bound new row
+                        ' leaves such blank rows.
+                        If .dtgPrincipal.Rows(cont).DataBoundItem IsNot Nothing AndAlso .dtgPrincipal.Item(5, cont).Value & .dtgPrincipal.Item(4, cont).Value & .dtgPrincipal.Item(2, cont).Value & "" <> "" AndAlso (.dtgPrincipal.Item(5, cont).Value.ToString = "" Or .dtgPrincipal.Item(4, cont).Value.ToString = "" Or .dtgPrincipal.Item(2, cont).Value.ToString = "" Or .dtgPrincipal.Item(5, cont).Value.ToString = "0") AndAlso Not .dtgPrincipal.Rows(cont).IsNewRow Then
                             .staLabel.Text = My.Resources.Mensajes.msgListo
                             bolCampoVacio = True
                             Exit For
