@@ -42,22 +42,17 @@ Friend Module Dialogos
     End Function
 
     ''' <summary>
-    ''' Enters a line as the user does: the first row without a product (col is its product Id column)
-    ''' is double-clicked in the column colBuscar and the product is picked in the lookup; then the
-    ''' quantity is typed in colCantidad and Enter pressed.
+    ''' Enters a line as the user does: the first row without a product (col is its product Id column),
+    ''' or the new row (*) when nueva, is double-clicked in the column colBuscar (two clicks of the mouse)
+    ''' and the product is picked in the lookup; then the quantity is typed in colCantidad and Enter pressed.
     ''' Returns the row that got the product.
     ''' </summary>
-    Friend Function Linea(ByVal controlador As Object, ByVal col As Integer, ByVal colBuscar As Integer, ByVal colCantidad As Integer, ByVal producto As Integer, ByVal cantidad As Integer) As Integer
+    Friend Function Linea(ByVal controlador As Object, ByVal col As Integer, ByVal colBuscar As Integer, ByVal colCantidad As Integer, ByVal producto As Integer, ByVal cantidad As Integer, Optional ByVal nueva As Boolean = False) As Integer
         Dim frm As Form = Ventana(controlador)
         Dim grilla = CType(frm.Controls.Find("dtgPrincipal", True)(0), DataGridView)
-        Dim libre = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(col).Value Is Nothing OrElse IsDBNull(r.Cells(col).Value))
-        grilla.CurrentCell = grilla(colBuscar, libre.Index)
-        ' The second click lands on the same place; on the cell already current, Mono starts editing it.
-        If grilla.CurrentCell.RowIndex = libre.Index Then
-            grilla.BeginEdit(True)
-        Else
-            grilla.CurrentCell = grilla(colBuscar, libre.Index)
-        End If
+        Dim libre As Integer = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) If(nueva, r.IsNewRow, r.Cells(col).Value Is Nothing OrElse IsDBNull(r.Cells(col).Value))).Index
+        Clic(grilla, colBuscar, libre)
+        Clic(grilla, colBuscar, libre)
         Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
         Dim fila As Integer = grilla.CurrentCell.RowIndex
         Escribir(controlador, colCantidad, fila, cantidad.ToString)

@@ -103,25 +103,27 @@ Public Class RecepcionTests
     End Sub
 
     ''' <summary>
-    ''' A new guide entered in its screen with two picked lines. Under Mono the bound grid leaves blank
-    ''' rows with nothing behind them, which are no lines.
+    ''' A new guide entered in its screen with three lines, each picked in the new row (*). Under Mono
+    ''' the bound grid leaves blank rows, with or without data behind them, which are no lines.
     ''' </summary>
     <Fact>
     Public Sub GuiaNuevaEnSuPantallaSeGrabaUnaVezYSeImprime()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 1, 1)
+        Dim g = NuevaGuia(db, 1, 1, 1)
         Dim cls As New Cls_Ingreso_Guia(Dueno(), True, g.Rut, 0)
         Control(cls, "tbxDocRef").Text = "4711"
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
-        For i As Integer = 0 To 1
-            Dim fila = Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(i), 10 - 5 * i)
+        For i As Integer = 0 To 2
+            Dim fila = Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(i), 10 * (i + 1), nueva:=True)
             grilla(Cls_Ingreso_Guia.ColGrid.servicio, fila).Value = "Galvanizado"
+            Assert.Equal({"10", "30", "60"}(i), Control(cls, "tbxCantidad").Text)
         Next
         Dim boton = Function(n As String) CType(Control(cls, n), Button)
         Assert.Equal({"La guía se grabó correctamente."}, Responder(Sub() boton("btnGrabar").PerformClick()))
         Assert.False(cls.Estado_Form)
         Dim lineas = db.SelGuiaCargar(cls.Id_Guia).Tables(1).Rows.Cast(Of DataRow)
-        Assert.Equal({10, 5}, lineas.OrderBy(Function(r) g.Prod.IndexOf(CInt(r("Id_Producto")))).Select(Function(r) CInt(r("Cantidad"))))
+        Assert.Equal(g.Prod, lineas.Select(Function(r) CInt(r("Id_Producto"))))
+        Assert.Equal({10, 20, 30}, lineas.Select(Function(r) CInt(r("Cantidad"))))
         ' Saved, it prints without asking to save again.
         Dim informes As Integer = Application.OpenForms.OfType(Of frmReportes).Count
         Assert.Empty(Responder(Sub() boton("btnImprimir").PerformClick()))
