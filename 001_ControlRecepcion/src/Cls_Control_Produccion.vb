@@ -399,8 +399,7 @@ Public Class Cls_Control_Produccion
 
                     Dim ParametrosD(12) As String 'PARA ENVIAR LOS OBJETOS AL PROCEDIMIENTO
                     For i As Integer = 0 To .dtgPrincipal.RowCount - 1
-                        If Not IsDBNull(.dtgPrincipal.Item(ColGrid.Seleccionado, i).Value) Then
-                            If .dtgPrincipal.Item(ColGrid.Seleccionado, i).Value = True Then
+                        If Not IsDBNull(.dtgPrincipal.Item(ColGrid.Seleccionado, i).Value) AndAlso .dtgPrincipal.Item(ColGrid.Seleccionado, i).Value = True Then
                                 If bolEstado_Nuevo Then
                                     ParametrosD(0) = .dtgPrincipal.Item(ColGrid.Viga, i).Value
                                     ParametrosD(1) = .dtgPrincipal.Item(ColGrid.NRO_PROGRAMA, i).Value
@@ -418,7 +417,6 @@ Public Class Cls_Control_Produccion
                                     intResultado = clsBaseDatos.AgregarActualizarDatos("ControlProduccionDet", ParametrosD, 12, True)
 
                                 End If
-                            End If
                         Else
                             If Not bolEstado_Nuevo Then
                                 Dim Elimi As Integer ' PARA PREGUNTAR SI ES QUE TIENE ID PORQUE SINO EXISTE NO SE PUEDE ELIMINAR, ERROR

@@ -215,7 +215,8 @@ Public Class ProduccionTests
     ''' lines of a program come ticked and counted; one unticked takes its kilos off and the other is saved
     ''' with the measurements, the unticked one then added through Agregar, both with decimal kilos; Nuevo
     ''' clears the screen for the next control; the control reloaded by its number shows its lines ticked
-    ''' and its Alt. Intermedia, and keeps it when saved again; its print and the quality report.
+    ''' and its Alt. Intermedia, and keeps it when saved again with one line unticked, which leaves the
+    ''' control; its print and the quality report.
     ''' </summary>
     <Fact>
     Public Sub ControlDeProduccionDeUnTurnoYSuInforme()
@@ -264,17 +265,19 @@ Public Class ProduccionTests
         Assert.Equal({"", "0", "", "0"}, {frm.tbxNPrograma.Text, frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
         Assert.False(frm.tbxNPrograma.ReadOnly)
 
-        ' The control reloaded by its number (Enter), saved again, printed.
+        ' The control reloaded by its number (Enter), saved again with r2 unticked, printed.
         frm.tbxControl.Text = idControl
         Assert.Empty(Responder(Sub() Intro(frm.tbxControl)))
         Assert.Equal({"3,5", "Inspectora Turno Nocturno", "2"}, {frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
         Assert.Equal({True, True}, marcas(frm.dtgPrincipal))
+        Clic(frm.dtgPrincipal, 0, fila(r2))
         Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
+        Assert.Equal({r1}, frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)))
         Assert.Equal({"¿Desea guardar los datos?"}, Responder(Sub() frm.btnImprimir.PerformClick()))
         Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
         Dim impreso = visor.dtsODBC.paControlProduccion_rpt
-        Assert.Equal(230.75, CDbl(impreso.Compute("SUM(kilo_descol)", "")))
-        Assert.Equal({"3,5", "3,5"}, impreso.Select(Function(r) r.AlturaIntermedia))
+        Assert.Equal(150.25, CDbl(impreso.Compute("SUM(kilo_descol)", "")))
+        Assert.Equal({"3,5"}, impreso.Select(Function(r) r.AlturaIntermedia))
         visor.Close()
         frm.Close()
 
@@ -286,7 +289,7 @@ Public Class ProduccionTests
         CType(Control(informe, "chkRangoTurno"), CheckBox).Checked = True
         CType(Control(informe, "ddlTurno"), ComboBox).SelectedValue = 3
         CType(Control(informe, "btnBusqueda"), Button).PerformClick()
-        Assert.Equal(2, CType(Control(informe, "dtgPrincipal"), DataGridView).Rows.Count)
+        Assert.Equal(1, CType(Control(informe, "dtgPrincipal"), DataGridView).Rows.Count)
         CType(Control(informe, "btnImprimir"), Button).PerformClick()
         visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal("Inspectora Turno Noc", visor.dtsODBC.paInformeControlCalidad_Rpt(0).inspector)
