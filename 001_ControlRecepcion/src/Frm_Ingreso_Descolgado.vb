@@ -145,7 +145,7 @@ Public Class Frm_Ingreso_Descolgado
 
     Private Sub dtgPrincipal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtgPrincipal.KeyPress
         Select Case e.KeyChar.ToString
-            Case CChar(CStr(13))
+            Case Chr(13)
                 SendKeys.Send("{UP}")
                 SendKeys.Send("{TAB}")
         End Select
