@@ -401,7 +401,7 @@ END$$
 -- Positional: 7 Cantidad_DesCol, 9 Kilo_Descol (both NULL until unhung), 14 unhang shift (row colour).
 CREATE PROCEDURE paDesColgadoGrilla_Sel(IN pNro BIGINT, IN pIdViga INT)
 BEGIN
-    SELECT 0 AS Seleccionar, Id, Viga, NRO_PROGRAMA AS Nro_programa, Cod_Comp, Cliente AS Nombre_Fantasia,
+    SELECT fnBit(0) AS Seleccionar, Id, Viga, NRO_PROGRAMA AS Nro_programa, Cod_Comp, Cliente AS Nombre_Fantasia,
            COALESCE(Nom_Producto, DESCRIPCION) AS Descripcion, Cantidad_Descol AS Cantidad_DesCol,
            Cantidad_Col AS Cant_Colgada, IF(Cantidad_Descol IS NULL, NULL, IFNULL(Kilo_Descol, 0)) AS Kilo_Descol,
            Reproceso, Motivo, Id_Programa AS Id_Prg_Enc, Id_Producto, Id_TurnoDesColgado AS Id_turnoDesColgado,

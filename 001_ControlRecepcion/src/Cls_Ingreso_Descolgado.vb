@@ -178,7 +178,7 @@ Public Class Cls_Ingreso_Descolgado
                     If .dtgPrincipal.Item(col, row).Value Is DBNull.Value Then
                         .dtgPrincipal.Item(col, row).Value = 1
                     End If
-                    If .dtgPrincipal.Item(col, row).Value = 1 Then
+                    If .dtgPrincipal.Item(col, row).Value = True Then
                         .dtgPrincipal.Item(col, row).Value = 0
                     Else
                         .dtgPrincipal.Item(col, row).Value = 1
@@ -658,7 +658,7 @@ Public Class Cls_Ingreso_Descolgado
             .dtgPrincipal.ClearSelection()
             For i = 0 To .dtgPrincipal.RowCount - 1
                 If Not (.dtgPrincipal(7, i).Value.ToString = "") And Not (.dtgPrincipal(9, i).Value.ToString = "") Then
-                    If .dtgPrincipal(0, i).Value = 1 Then
+                    If .dtgPrincipal(0, i).Value = True Then
                         Dim prm(11) As String
                         prm(0) = .dtgPrincipal(1, i).Value
                         prm(1) = .dtgPrincipal(7, i).Value

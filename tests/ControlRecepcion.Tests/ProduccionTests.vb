@@ -82,8 +82,9 @@ Public Class ProduccionTests
     ''' <summary>
     ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
     ''' (under, then over the 100 programmed, each with its alarm) and refused a second time on the same
-    ''' beam, one beam's two lines unhung with quantity and kilos (the decimal comma of the program's culture,
-    ''' es-ES) typed with Enter, and the print of each screen.
+    ''' beam, one beam's three lines ticked by clicks (the second unticked again), typed with quantity and kilos
+    ''' (the decimal comma of the program's culture, es-ES) and Enter, the ticked two unhung, and the print of each
+    ''' screen.
     ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
@@ -110,35 +111,38 @@ Public Class ProduccionTests
         Assert.Equal({"Galv" & p.Codigo, "Galv" & p.Codigo}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) r.RAZON_SOCIAL))
         visor.Close()
 
-        ' Beam 1, the first of the program, is shown with a second line hung on it; both are ticked, and on each the
-        ' quantity and the kilos are typed with Enter: the cursor goes quantity, kilos, next line (on the last it
-        ' stays), and the totals follow the typing.
+        ' Beam 1, the first of the program, is shown with two more lines hung on it; the ticks of lines 1, 2, 2 again
+        ' and 3 are clicked, and on each line the quantity and the kilos are typed with Enter: the cursor goes
+        ' quantity, kilos, next line (on the last it stays), and the totals follow the typing. Once their cells are
+        ' left lines 1 and 3 show ticked (their formatted value is True; under Mono a number shows none), and only
+        ' they are saved.
         p.Colgar(bd, p.IdViga1, p.IdProd2, 50)
+        p.Colgar(bd, p.IdViga1, p.IdProd1, 40)
         Dim descolgado As New Cls_Ingreso_Descolgado(Dueno(), True)
         Control(descolgado, "tbxNPrograma").Text = p.NroPrograma.ToString
         Assert.Empty(Responder(Sub() Intro(Control(descolgado, "tbxNPrograma"))))
         vista = Control(descolgado, "dtgPrincipal")
-        Assert.Equal(2, vista.Rows.Count)
-        For fila As Integer = 0 To 1
-            vista.CurrentCell = vista(0, fila)
-            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, New Object() {New DataGridViewCellEventArgs(0, fila)})
+        Assert.Equal({60, 50, 40}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Ingreso_Descolgado.ColGrid.Cant_Colgada).Value)))
+        For Each fila In {0, 1, 1, 2}
+            Clic(vista, 0, fila)
         Next
         Dim cursor As New List(Of String)
-        For Each l In {({0, 48}), ({1, 50})}
+        For Each l In {({0, 48}), ({1, 50}), ({2, 40})}
             Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Cantidad_Descol, l(0), l(1).ToString)
             Application.DoEvents()
             cursor.Add(vista.CurrentCell.ColumnIndex & "," & vista.CurrentCell.RowIndex)
-            Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, l(0), {"250,125", "398,4"}(l(0)))
+            Escribir(descolgado, Cls_Ingreso_Descolgado.ColGrid.Kilo_Descol, l(0), {"250,125", "398,4", "120,5"}(l(0)))
             Application.DoEvents()
             cursor.Add(vista.CurrentCell.ColumnIndex & "," & vista.CurrentCell.RowIndex)
         Next
-        Assert.Equal({"9,0", "9,1", "9,1", "9,1"}, cursor)
+        Assert.Equal({"9,0", "9,1", "9,1", "9,2", "9,2", "9,2"}, cursor)
         Assert.False(vista.IsCurrentCellInEditMode)
-        Assert.Equal({"98", "648,525"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
+        Assert.Equal({True, False, True}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True)))
+        Assert.Equal({"138", "769,025"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
         Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
         CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
         visor = Application.OpenForms.OfType(Of frmReportes).Last
-        Assert.Equal({250.125, 398.4}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol).OrderBy(Function(k) k))
+        Assert.Equal({120.5, 250.125}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol).OrderBy(Function(k) k))
         visor.Close()
     End Sub
 
