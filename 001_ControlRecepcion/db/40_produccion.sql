@@ -1019,7 +1019,7 @@ END$$
 -- 'yyyyMMdd': that day's processes with lines still to turn into guides.
 CREATE PROCEDURE paProcGenGuiaDetGrid_Sel(IN pFecha VARCHAR(30))
 BEGIN
-    SELECT p.Id, 0 AS Seleccionar, p.Fecha, p.Doc_Ref, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia
+    SELECT p.Id, fnBit(0) AS Seleccionar, p.Fecha, p.Doc_Ref, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Nombre_Fantasia
       FROM TBL_PROCESO_EXPRESS p JOIN TBL_CLIENTES c ON c.Id = p.Id_Cliente
      WHERE DATE(p.Fecha) = DATE(fnFecha(pFecha))
        AND EXISTS (SELECT 1 FROM TBL_PROCESO_EXPRESS_DETALLE WHERE Id_ProcesoExpress = p.Id AND Id_GuiaDet IS NULL)

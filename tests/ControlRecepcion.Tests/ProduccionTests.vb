@@ -301,28 +301,40 @@ Public Class ProduccionTests
         Ventana(informe).Close()
     End Sub
 
-    ''' <summary>GP detalle makes the guide and program of the ticked process only.</summary>
+    ''' <summary>
+    ''' GP detalle: the ticks of three processes clicked (the first, the second twice, the third) show the first and
+    ''' the third ticked once the cells are left (under Mono a number shows none), and Grabar makes the guide and
+    ''' program of those two only.
+    ''' </summary>
     <Fact>
     Public Sub GuiaYProgramaPorProcesoSoloDelMarcado()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Planta.Nueva(bd)
-        Dim procs = {p.Proceso(bd, "8101"), p.Proceso(bd, "8102")}
+        Dim procs = {p.Proceso(bd, "8101"), p.Proceso(bd, "8102"), p.Proceso(bd, "8103")}
         Dim listados As New List(Of Integer)
+        Dim marcas As Boolean() = Nothing
         AdministracionTests.AlMostrar(Of Frm_Ingreso_ProcGuiaDet)(
             Sub(f)
-                Clic(f.dtgPrincipal, 1, f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = procs(0)).Index)
+                Dim filas = procs.Select(Function(id) f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = id).Index).ToArray
+                ' The day's processes of other runs may come first: the grid is scrolled to these.
+                f.dtgPrincipal.CurrentCell = f.dtgPrincipal(2, filas(2))
+                For Each fila In {filas(0), filas(1), filas(1), filas(2)}
+                    Clic(f.dtgPrincipal, 1, fila)
+                Next
+                f.dtgPrincipal.CurrentCell = f.dtgPrincipal(2, filas(0))
+                marcas = filas.Select(Function(fila) Object.Equals(f.dtgPrincipal(1, fila).FormattedValue, True)).ToArray
                 f.btnGrabar.Focus()
                 f.btnGrabar.PerformClick()
                 listados.AddRange(f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
                 f.Close()
             End Sub)
         Dim cls As New Cls_Ingreso_ProcGuiaDet(Dueno(), True)
-        Assert.DoesNotContain(procs(0), listados)
-        Assert.Contains(procs(1), listados)
+        Assert.Equal({True, False, True}, marcas)
+        Assert.Equal({procs(1)}, procs.Intersect(listados))
         Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
         Dim hechas = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
-        Assert.Equal("8101", Assert.Single(hechas.Rows.Cast(Of DataRow)).Item("Doc_Ref").ToString)
-        Assert.False(IsDBNull(hechas.Rows(0)("NRO_PROGRAMA")))
+        Assert.Equal({"8101", "8103"}, hechas.Rows.Cast(Of DataRow).Select(Function(r) r("Doc_Ref").ToString).OrderBy(Function(d) d))
+        Assert.DoesNotContain(hechas.Rows.Cast(Of DataRow), Function(r) IsDBNull(r("NRO_PROGRAMA")))
     End Sub
 
     ''' <summary>
