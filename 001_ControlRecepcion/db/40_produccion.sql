@@ -655,13 +655,13 @@ END$$
 
 -- ---------------------------------------------------------------- quality control and rework programs
 -- The open lines of a program (closed = dispatched: none left gives the screen's "guía despachada").
--- ESTADO_GUIA (close) and Marca (in a rework program) are 0/1 numbers: the screen compares them with 1.
+-- ESTADO_GUIA (close) and Marca (in a rework program) come as flags (fnBit), which the screen's check boxes show.
 CREATE PROCEDURE paControlCalidad_Sel(IN pNro BIGINT)
 BEGIN
     SELECT d.Id, e.NRO_PROGRAMA, COALESCE(NULLIF(c.Nombre_Fantasia, ''), c.RAZON_SOCIAL) AS Cliente, d.COD_COMP,
            d.DESCRIPCION, d.CANTIDAD, d.CANT_COLGADO AS CantCol, d.CANT_DESCOLGADO AS CantDescol, d.KILOS_DESCOL AS kilo,
-           d.Control_Calidad, d.Reproceso, d.Merma, d.Total_Control, CAST(d.ESTADO_GUIA AS SIGNED) AS ESTADO_GUIA,
-           d.Id_Producto AS Id_producto, d.MotivoMerma, IFNULL(d.Id_Guia, 0) AS Id_Guia, CAST(d.Marca AS SIGNED) AS Marca
+           d.Control_Calidad, d.Reproceso, d.Merma, d.Total_Control, fnBit(d.ESTADO_GUIA) AS ESTADO_GUIA,
+           d.Id_Producto AS Id_producto, d.MotivoMerma, IFNULL(d.Id_Guia, 0) AS Id_Guia, fnBit(d.Marca) AS Marca
       FROM TBL_PROGRAMA_DETALLE d JOIN TBL_PROGRAMA_ENCABEZADO e ON e.Id = d.Id_Programa
       LEFT JOIN TBL_GUIA_ENCABEZADO g ON g.Id = d.Id_Guia
       LEFT JOIN TBL_CLIENTES c ON c.Id = COALESCE(g.Id_Cliente, d.Id_Cliente)

@@ -50,7 +50,7 @@ Public Class Cls_Control_Calidad
                     ' shown.
                     If .dtgPrincipal(col, row).Value Is DBNull.Value Then
                         .dtgPrincipal(col, row).Value = True
-                    ElseIf .dtgPrincipal(col, row).Value = 1 Then
+                    ElseIf .dtgPrincipal(col, row).Value = True Then
                         .dtgPrincipal(col, row).Value = 0
 
                     ' This compares against the programmed quantity (CANTIDAD), while guardar
@@ -550,12 +550,14 @@ Public Class Cls_Control_Calidad
                 ' is selected and raises the quality-control alarm.
                 For intFila As Integer = 0 To .dtgPrincipal.RowCount - 1
                     'si codigo producto es >0
-                    If .dtgPrincipal(ColGrid.Marca, intFila).Value >= 0 Then
+                    ' Every loaded row has a Marca, and every row goes on, a set one too (Marca is a flag:
+                    ' True is -1 as a number, so >= 0 would leave it out).
+                    If Not .dtgPrincipal(ColGrid.Marca, intFila).Value Is DBNull.Value Then
                         Dim strEstado As String
                         'estado solo antes de ingresar en BD
                         If .dtgPrincipal(ColGrid.Marca, intFila).Value Is DBNull.Value Then
                             strEstado = "0"
-                        ElseIf .dtgPrincipal(ColGrid.Marca, intFila).Value = 1 Then
+                        ElseIf .dtgPrincipal(ColGrid.Marca, intFila).Value = True Then
                             strEstado = "1"
                         Else
                             strEstado = "0"

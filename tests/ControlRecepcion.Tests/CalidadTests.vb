@@ -1,11 +1,9 @@
-Imports System.Reflection
 Imports Control_Recepcion
 Imports Col = Control_Recepcion.Cls_Control_Calidad.ColGrid
 
 ''' <summary>Quality control (closing lines, rework program) and reprocessing records, in their screens, with their reports.</summary>
 Public Class CalidadTests
 
-    Private Const NoPublico As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
     Private Const Realizada As String = "La operación se realizó correctamente."
 
     ''' <summary>A program whose first line (100) is hung 102 and unhung 102, second line (50) hung and unhung 40.</summary>
@@ -25,44 +23,53 @@ Public Class CalidadTests
     ''' <summary>
     ''' The quality-control screen: the control quantities typed with Enter make each line's total (under
     ''' Mono, which raises CellValueChanged for the total the screen writes, that must not recompute it),
-    ''' lines ticked to close, saved, reloaded and printed.
+    ''' lines ticked to close by clicks (lines 1, 2, 3 and 3 again: each click toggles and the tick shows,
+    ''' under Mono too), line 3 ticked by hand in Marca, saved, reloaded and printed.
     ''' </summary>
     <Fact>
     Public Sub ControlDeCalidadCierraLineasYHaceProgramaDeReproceso()
         Dim bd As CLS_BaseDatos = Datos()
         Dim p = Descolgado(bd)
+        ' A third line (30 of a third product), hung and unhung whole.
+        Dim prod3 = bd.InsProductos(p.IdCliente, "Tubo 2in", 2, 3, "0")
+        Dim gd3 = bd.InsGuiaDetalle(p.IdGuia, 3, prod3, 30, p.IdCliente, 2, p.Codigo & "0003", "Tubo 2in", "Galvanizado")
+        Dim idDet3 = bd.InsProgramaDet(2, p.IdPrograma, gd3, p.IdCliente, prod3, 30, 3, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0003", "Tubo 2in", "")
+        p.Descolgar(bd, p.Colgar(bd, p.IdViga2, prod3, 30), prod3, 30, "60", 0)
         Dim cls As New Cls_Control_Calidad(Dueno(), True)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim boton = Function(n As String) CType(Control(cls, n), Button)
-        Dim cerrar = Sub(fila As Integer)
-                         ' The space bar ticks the current check box cell; the tick is committed when the cell is left.
-                         grilla.CurrentCell = grilla(Col.ESTADO_GUIA, fila)
-                         For Each tecla In {"OnKeyDown", "OnKeyUp"}
-                             GetType(Control).GetMethod(tecla, NoPublico).Invoke(grilla, New Object() {New KeyEventArgs(Keys.Space)})
-                         Next
-                         grilla.CurrentCell = grilla(Col.MotivoMerma, fila)
-                     End Sub
+        ' Which lines show a tick in a column: the cell's formatted value is True (under Mono a number shows none).
+        Dim marcas = Function(col As Integer) grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(col).FormattedValue, True))
         Buscar(cls, "tbxNPrograma", p)
-        Assert.Equal(2, grilla.RowCount)
+        Assert.Equal(3, grilla.RowCount)
 
         ' Line 1: 96 good and 6 to rework cover the 102 unhung. Line 2: 40 good, all that was unhung of the 50 programmed.
         Escribir(cls, Col.Control_Calidad, 0, "96")
         Escribir(cls, Col.Reproceso, 0, "6")
-        cerrar(0)
         Escribir(cls, Col.Control_Calidad, 1, "40")
-        cerrar(1)
-        Assert.Equal({102, 40}, {CInt(grilla(Col.Total_Control, 0).Value), CInt(grilla(Col.Total_Control, 1).Value)})
+        Escribir(cls, Col.Control_Calidad, 2, "30")
+        For Each c In {({Col.ESTADO_GUIA, 0}), ({Col.ESTADO_GUIA, 1}), ({Col.ESTADO_GUIA, 2}), ({Col.ESTADO_GUIA, 2}), ({Col.Marca, 2})}
+            Clic(grilla, c(0), c(1))
+        Next
+        ' Leaving the cell ends the tick's edit.
+        grilla.CurrentCell = grilla(Col.MotivoMerma, 2)
+        Assert.Equal({True, True, False}, marcas(Col.ESTADO_GUIA))
+        Assert.Equal({False, False, True}, marcas(Col.Marca))
+        Assert.Equal({102, 40, 30}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Total_Control).Value)))
         Dim informes As List(Of frmReportes) = Nothing
         Assert.Equal({Realizada}, Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnGrabar").PerformClick())))
         ' The rework program it shows takes line 1's 6.
         Assert.Equal(6D, informes.Single.dtsODBC.paProgramaControlcalidad_rpt.Single.CANTIDAD)
 
-        ' Closing needs the programmed quantity covered: line 1 is closed, line 2 (40 of 50) stays open.
+        ' Closing needs the tick and the programmed quantity covered: line 1 is closed, line 2 (40 of 50) stays open,
+        ' line 3 (unticked) too; line 3 was saved with its hand-ticked Marca, which is not stored.
         Buscar(cls, "tbxNPrograma", p)
-        Assert.Equal(p.IdDet2, CInt(grilla.Rows.Cast(Of DataGridViewRow).Single().Cells(Col.Id).Value))
+        Assert.Equal({p.IdDet2, idDet3}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Id).Value)))
+        Assert.Equal({40, 30}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Control_Calidad).Value)))
+        Assert.Equal({False, False}, marcas(Col.Marca))
         ' Saved, it prints without asking.
         Assert.Empty(Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnImprimir").PerformClick())))
-        Assert.Equal({96, 40}, informes.Single.dtsODBC.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))))
+        Assert.Equal({96, 40, 30}, informes.Single.dtsODBC.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))))
     End Sub
 
     ''' <summary>
