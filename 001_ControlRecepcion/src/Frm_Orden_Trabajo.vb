@@ -66,17 +66,23 @@ Public Class Frm_Orden_Trabajo
                 RaiseEvent evtTotalCantidad()
 
                 ' Moves on only when the edit was committed with Enter. From row r it goes to
-                ' column 1 (Cantidad) of row r + 1. On the last row it sends a Tab so focus leaves
-                ' the grid.
+                ' column 1 (Cantidad) of row r + 1. On the last row focus goes to the next control,
+                ' as a Tab on the grid's last cell does (a Tab sent with SendKeys was lost under Mono
+                ' without a window manager, as under Xvfb: Mono sends keys only to the active window,
+                ' which X tells it through a window manager). Saltar is cleared before the move, as
+                ' in Frm_Ingreso_Guia: under Mono the move commits the edit again and raises this
+                ' event for the same cell. Both wait for the grid's own Enter move, as in
+                ' Frm_Ingreso_Descolgado.
                 If Saltar Then
+                    Saltar = False
                     Col = 1
                     Row = dtgPrincipal.CurrentCell.RowIndex
 
                     If Row < dtgPrincipal.RowCount - 1 Then
-                        dtgPrincipal.CurrentCell = dtgPrincipal.Item(Col, Row + 1)
+                        BeginInvoke(New MethodInvoker(Sub() dtgPrincipal.CurrentCell = dtgPrincipal.Item(Col, Row + 1)))
                     Else
 
-                        SendKeys.Send("{TAB}")
+                        BeginInvoke(New MethodInvoker(Sub() SelectNextControl(dtgPrincipal, True, True, True, True)))
 
                     End If
 

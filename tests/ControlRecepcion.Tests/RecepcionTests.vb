@@ -193,17 +193,22 @@ Public Class RecepcionTests
         Assert.Equal(-1, db.DelGuiaAnulada(g.Id))
     End Sub
 
-    ''' <summary>The work-order screen asks for each missing datum in turn and saves only then.</summary>
+    ''' <summary>
+    ''' The work-order screen asks for each missing datum in turn and saves only then; a price typed with Enter
+    ''' makes the total and sends the cursor to the next line's Cantidad, and out of the grid on the last line;
+    ''' the typed prices are saved and printed.
+    ''' </summary>
     <Fact>
     Public Sub OrdenDeTrabajoEnSuPantallaPideCadaDatoAntesDeGrabar()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
+        Dim g = NuevaGuia(db, 10, 5, 7)
         Dim cls As New Cls_Orden_Trabajo(Dueno(), True, 0)
         Control(cls, "tbxNGuia").Text = g.Nro.ToString
         cls.GetType.GetMethod("evtBuscar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
         Dim grabar = Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()
         Assert.Equal({"Falta el precio en una o más líneas."}, Responder(grabar))
-        For Each r As DataGridViewRow In CType(Control(cls, "dtgPrincipal"), DataGridView).Rows
+        Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
+        For Each r As DataGridViewRow In grilla.Rows
             r.Cells(Cls_Orden_Trabajo.ColGrid.Precio).Value = 2000
         Next
         Assert.Equal({"Debe seleccionar el servicio."}, Responder(grabar))
@@ -213,9 +218,20 @@ Public Class RecepcionTests
         Assert.Equal({"Debe ingresar la condición de venta (contado, documentado o cuenta corriente)."}, Responder(grabar))
         Assert.Equal(0, cls.Id_OT)
         Control(cls, "tbxContado").Text = "Efectivo"
+        ' Normal service put each line at the client's normal price (1500); a price typed on each line with Enter.
+        CType(Control(cls, "tclPrincipal"), TabControl).SelectedIndex = 1
+        Dim pasos As New List(Of String)
+        For Each l In {({0, 120}), ({1, 95}), ({2, 110})}
+            Escribir(cls, Cls_Orden_Trabajo.ColGrid.Precio, l(0), l(1).ToString)
+            Application.DoEvents()
+            pasos.Add(Control(cls, "tbxTotalPrecio").Text & " " & Ventana(cls).ActiveControl.Name & " " & grilla.CurrentCell.ColumnIndex & "," & grilla.CurrentCell.RowIndex)
+        Next
+        Assert.Equal({"3120 dtgPrincipal 1,1", "1715 dtgPrincipal 1,2", "325 tbxObservacion 4,2"}, pasos)
         Assert.Equal({"La orden de trabajo se grabó correctamente."}, Responder(grabar))
-        ' Normal service: each line at the client's normal price.
-        Assert.Equal({1500, 1500}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
+        Assert.Equal({120, 95, 110}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
+        ' Saved, it prints without asking.
+        Dim informes = Dialogos.Informes(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick())
+        Assert.Equal({120, 95, 110}, informes.Single.dtsODBC.paOrdenTrabajo_Rpt.Select(Function(r) CInt(r("Precio"))))
     End Sub
 
     ''' <summary>
