@@ -216,7 +216,7 @@ Public Class Cls_Ingreso_Guia
                             Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
                                 intFila += 1
                             Loop
-                            If intFila <> .dtgPrincipal.CurrentRow.Index Then
+                            If intFila <> .dtgPrincipal.CurrentRow.Index Or intFila = dtvDetalle.Count Then
                                 If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
                                 .dtgPrincipal.CancelEdit()
                                 .dtgPrincipal.CurrentCell = .dtgPrincipal.Item(2, intFila)

@@ -43,18 +43,22 @@ Friend Module Dialogos
 
     ''' <summary>
     ''' Enters a line as the user does: the first row without a product (col is its product Id column),
-    ''' or the new row (*) when nueva, is double-clicked in the column colBuscar (two clicks of the mouse)
-    ''' and the product is picked in the lookup; then the quantity, unless 0, is typed in colCantidad and
-    ''' Enter pressed.
+    ''' or the new row (*) when nueva, is double-clicked in the column colBuscar (two clicks of the mouse),
+    ''' or clicked and F4 pressed when f4, and the product is picked in the lookup; then the quantity,
+    ''' unless 0, is typed in colCantidad and Enter pressed.
     ''' Returns the row that got the product.
     ''' </summary>
-    Friend Function Linea(ByVal controlador As Object, ByVal col As Integer, ByVal colBuscar As Integer, ByVal colCantidad As Integer, ByVal producto As Integer, ByVal cantidad As Integer, Optional ByVal nueva As Boolean = False) As Integer
+    Friend Function Linea(ByVal controlador As Object, ByVal col As Integer, ByVal colBuscar As Integer, ByVal colCantidad As Integer, ByVal producto As Integer, ByVal cantidad As Integer, Optional ByVal nueva As Boolean = False, Optional ByVal f4 As Boolean = False) As Integer
         Dim frm As Form = Ventana(controlador)
         Dim grilla = CType(frm.Controls.Find("dtgPrincipal", True)(0), DataGridView)
         Dim libre As Integer = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) If(nueva, r.IsNewRow, r.Cells(col).Value Is Nothing OrElse IsDBNull(r.Cells(col).Value))).Index
         Clic(grilla, colBuscar, libre)
-        Clic(grilla, colBuscar, libre)
-        Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
+        If f4 Then
+            Assert.Empty(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(grilla, New Object() {New KeyEventArgs(Keys.F4)}), producto))
+        Else
+            Clic(grilla, colBuscar, libre)
+            Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
+        End If
         Dim fila As Integer = grilla.CurrentCell.RowIndex
         If cantidad <> 0 Then Escribir(controlador, colCantidad, fila, cantidad.ToString)
         Return fila

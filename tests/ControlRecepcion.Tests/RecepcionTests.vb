@@ -103,8 +103,10 @@ Public Class RecepcionTests
     End Sub
 
     ''' <summary>
-    ''' A new guide entered in its screen with three lines, each picked in the new row (*). Under Mono
-    ''' the bound grid leaves blank rows, with or without data behind them, which are no lines.
+    ''' A new guide entered in its screen with three lines, each picked in the new row (*), by F4 or a
+    ''' double-click. Under Mono the bound grid leaves blank rows, with or without data behind them, which
+    ''' are no lines. After Nuevo the grid's current cell is already in the new row, whose click then adds
+    ''' no data row: the next guide's first line, picked there with F4, still lands in row 0.
     ''' </summary>
     <Fact>
     Public Sub GuiaNuevaEnSuPantallaSeGrabaUnaVezYSeImprime()
@@ -114,7 +116,7 @@ Public Class RecepcionTests
         Control(cls, "tbxDocRef").Text = "4711"
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         For i As Integer = 0 To 2
-            Dim fila = Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(i), 10 * (i + 1), nueva:=True)
+            Dim fila = Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(i), 10 * (i + 1), nueva:=True, f4:=i <> 1)
             grilla(Cls_Ingreso_Guia.ColGrid.servicio, fila).Value = "Galvanizado"
             Assert.Equal({"10", "30", "60"}(i), Control(cls, "tbxCantidad").Text)
         Next
@@ -128,6 +130,14 @@ Public Class RecepcionTests
         Dim informes As Integer = Application.OpenForms.OfType(Of frmReportes).Count
         Assert.Empty(Responder(Sub() boton("btnImprimir").PerformClick()))
         Assert.Equal(informes + 1, Application.OpenForms.OfType(Of frmReportes).Count)
+        Assert.Empty(Responder(Sub() CType(Planta.Campo(Ventana(cls), "btnNuevo"), ToolStripButton).PerformClick()))
+        Control(cls, "tbxCodRut").Text = g.Rut
+        Assert.Empty(Responder(Sub() Intro(Control(cls, "tbxCodRut"))))
+        Control(cls, "tbxDocRef").Text = "4712"
+        Assert.Equal(0, Linea(cls, Cls_Ingreso_Guia.ColGrid.IdProducto, Cls_Ingreso_Guia.ColGrid.CodComp, Cls_Ingreso_Guia.ColGrid.Cantidad, g.Prod(2), 5, nueva:=True, f4:=True))
+        grilla(Cls_Ingreso_Guia.ColGrid.servicio, 0).Value = "Galvanizado"
+        Assert.Equal({"La guía se grabó correctamente."}, Responder(Sub() boton("btnGrabar").PerformClick()))
+        Assert.Equal({g.Prod(2)}, db.SelGuiaCargar(cls.Id_Guia).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Producto"))))
     End Sub
 
     <Fact>
