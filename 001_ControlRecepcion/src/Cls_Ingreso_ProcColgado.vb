@@ -214,8 +214,11 @@ Public Class Cls_Ingreso_ProcColgado
                     For intCont = 0 To .dtgPrincipal.RowCount - 1
                         ' Sums column 4 (Cantidad) over every row, e.g. 3 and 5 give "8". A cell
                         ' that cannot convert to Integer ends the sum and leaves tbxCantidad
-                        ' unchanged.
-                        intTotal += .dtgPrincipal.Item(4, intCont).Value
+                        ' unchanged. An empty one is skipped: under Mono the bound new row leaves
+                        ' blank rows.
+                        If .dtgPrincipal.Item(4, intCont).Value & "" <> "" Then
+                            intTotal += .dtgPrincipal.Item(4, intCont).Value
+                        End If
                     Next
                     .tbxCantidad.Text = intTotal.ToString
                 Catch ex As Exception
@@ -231,7 +234,22 @@ Public Class Cls_Ingreso_ProcColgado
                 Dim ObjFormMaterialSimple As Cls_Mantenedor_ConsProductos = New Cls_Mantenedor_ConsProductos(objform, .tbxCodRut.Text.Trim)
                 ' The chosen product is read from clsParametros after the lookup is constructed.
                 ' The rack comes from the current ddlViga selection, whose second field fills the
-                ' visible Viga column.
+                ' visible Viga column. A new line goes into the first data row of the bound
+                ' table without a product, or into one added for it. Under Mono a click into the
+                ' new row (*) may add two data rows (one left blank) or none, and writing into a
+                ' row with no data behind it throws.
+                If TypeOf .dtgPrincipal.DataSource Is DataTable AndAlso .dtgPrincipal.Item(1, .dtgPrincipal.CurrentRow.Index).Value & "" = "" Then
+                    Dim dtvDetalle As DataView = CType(.dtgPrincipal.DataSource, DataTable).DefaultView
+                    Dim intFila As Integer = 0
+                    Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
+                        intFila += 1
+                    Loop
+                    If intFila <> .dtgPrincipal.CurrentRow.Index Or intFila = dtvDetalle.Count Then
+                        If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
+                        .dtgPrincipal.CancelEdit()
+                        .dtgPrincipal.CurrentCell = .dtgPrincipal.Item(3, intFila)
+                    End If
+                End If
                 .dtgPrincipal.Item(1, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.Id_Producto
                 .dtgPrincipal.Item(3, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.str_Descripcion
                 .dtgPrincipal.Item(5, .dtgPrincipal.CurrentRow.Index).Value = .ddlViga.SelectedValue
@@ -356,9 +374,10 @@ Public Class Cls_Ingreso_ProcColgado
                     ' A row other than the new-entry row with an empty Cantidad or Descripcion
                     ' ends the loop early. intCont then stays below RowCount and the detail
                     ' message is shown. The cells are read as text (a numeric one compared with ""
-                    ' threw), and a row with no data behind it is no line, as at the save: under
-                    ' Mono the bound grid's new row leaves such blank rows.
-                    If .dtgPrincipal.Rows(intCont).DataBoundItem IsNot Nothing AndAlso (.dtgPrincipal.Item(4, intCont).Value & "" = "" Or .dtgPrincipal.Item(3, intCont).Value & "" = "") Then
+                    ' threw), and a row with no data behind it, or with neither quantity nor
+                    ' description, is no line, as at the save: under Mono the bound grid's new row
+                    ' leaves such blank rows.
+                    If .dtgPrincipal.Rows(intCont).DataBoundItem IsNot Nothing AndAlso .dtgPrincipal.Item(4, intCont).Value & .dtgPrincipal.Item(3, intCont).Value & "" <> "" AndAlso (.dtgPrincipal.Item(4, intCont).Value & "" = "" Or .dtgPrincipal.Item(3, intCont).Value & "" = "") Then
                         If .dtgPrincipal.Rows(intCont).IsNewRow = False Then
                             .staLabel.Text = My.Resources.Mensajes.msgListo
                             Exit For

@@ -387,8 +387,9 @@ Public Class ProduccionTests
 
     ''' <summary>
     ''' The auxiliary process through its screens as the main window opens them: hung without a guide
-    ''' (two lines picked on two beams; under Mono the bound grid leaves blank rows with nothing behind
-    ''' them, which are no lines; refused while a line lacks its quantity or the document is empty), one
+    ''' (two lines picked in the new row (*) on two beams, by a double-click and by F4, the total following
+    ''' the quantities; under Mono the bound grid leaves blank rows, with or without data behind them,
+    ''' which are no lines; refused while a line lacks its quantity or the document is empty), one
     ''' line's quantity corrected, beam 1 unhung with kilos and a reprocess, and the day's processes
     ''' turned into guides and a program; then its reports.
     ''' </summary>
@@ -406,13 +407,15 @@ Public Class ProduccionTests
         Dim filas As New List(Of Integer)
         For Each l In {({p.IdViga1, p.IdProd1, 20}), ({p.IdViga2, p.IdProd2, 0})}
             CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = l(0)
-            filas.Add(Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2)))
+            filas.Add(Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, l(1), l(2), nueva:=True, f4:=filas.Count = 1))
         Next
+        Assert.Equal({0, 1}, filas)
         Dim pulsar = Function() Responder(Sub() CType(Control(colgado, "btnGrabar"), Button).PerformClick())
         Dim grabar = Sub() Assert.Equal({"Los datos se grabaron correctamente."}, pulsar())
         ' The second line has no quantity yet, then the document is emptied: each time Grabar asks for it and saves nothing.
         Assert.Equal({"Debe seleccionar al menos una línea del detalle."}, pulsar())
         Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, filas(1), "10")
+        Assert.Equal("30", Control(colgado, "tbxCantidad").Text)
         Control(colgado, "tbxDocRef").Text = ""
         Assert.Equal({"Debe ingresar el documento de referencia."}, pulsar())
         Assert.Equal(0, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711)).Rows.Count)
