@@ -725,7 +725,7 @@ END$$
 -- 17 the program date.
 CREATE PROCEDURE paConsPrograma_Sel(IN pNroPrograma DECIMAL(18,0))
 BEGIN
-    SELECT pd.Id, CAST(0 AS SIGNED) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, pd.LINEA AS Linea,
+    SELECT pd.Id, fnBit(0) AS Seleccionar, g.FECHA AS Fecha, g.NRO_GUIA, c.Nombre_Fantasia, pd.LINEA AS Linea,
            pd.COD_COMP, pd.DESCRIPCION AS Descripcion, g.DOC_REFERENCIA, pd.Fecha_Programa AS FEC_COMPROMISO,
            pd.CANTIDAD AS TOTAL, pd.Id_Cliente, pd.Id_Producto, pe.Id AS Id_ProgDet, pe.Turno, pd.CANT_COLGADO,
            COALESCE(pd.Glosa, '') AS Glosa, pe.FECHA AS Fecha_Prg, d.SERVICIO AS Servicio

@@ -108,10 +108,13 @@ Public Class Cls_Corregir_Programa
     Private Sub evtMarcar(ByVal bolMarcar As Boolean) Handles objform.evtMarcar
         With objform
             Dim i As Integer
+            ' A tick still being edited (the menu opened on it) is ended first; left in edit, it would
+            ' write its own value back over the mark when the cell is left.
+            .dtgPrincipal.EndEdit()
             For i = 0 To .dtgPrincipal.RowCount - 1
-                ' Marks are written as 1 or 0. Validar_Campo_vacio and EliminarLinea test for the
-                ' value 1.
-                .dtgPrincipal(ColGrid.Seleccionar, i).Value = IIf(bolMarcar = True, 1, 0)
+                ' Seleccionar is a flag (paConsPrograma_Sel). Validar_Campo_vacio and EliminarLinea
+                ' test for True.
+                .dtgPrincipal(ColGrid.Seleccionar, i).Value = bolMarcar
             Next
         End With
     End Sub
@@ -149,7 +152,7 @@ Public Class Cls_Corregir_Programa
                 ' An empty checkbox cell becomes unmarked.
                 If IsDBNull(.dtgPrincipal(col, row).Value) Then
                     .dtgPrincipal(col, row).Value = False
-                ElseIf .dtgPrincipal(col, row).Value = 1 Then
+                ElseIf .dtgPrincipal(col, row).Value = True Then
                     .dtgPrincipal(col, row).Value = False
                 Else
                     .dtgPrincipal(col, row).Value = True
@@ -304,7 +307,7 @@ Public Class Cls_Corregir_Programa
             Try
                 Dim i As Integer
                 For i = 0 To .dtgPrincipal.RowCount - 1
-                    If .dtgPrincipal(ColGrid.Seleccionar, i).Value = 1 Then
+                    If .dtgPrincipal(ColGrid.Seleccionar, i).Value = True Then
                         .staLabel.Text = My.Resources.Mensajes.msgListo
                         Exit For
                     End If
@@ -619,7 +622,7 @@ Public Class Cls_Corregir_Programa
                     ' later row up by one. Going backwards keeps the rows not yet visited at their
                     ' original indexes.
                     For i As Integer = .dtgPrincipal.RowCount - 1 To 0 Step -1
-                        If .dtgPrincipal(ColGrid.Seleccionar, i).Value = 1 Then
+                        If .dtgPrincipal(ColGrid.Seleccionar, i).Value = True Then
                             Dim intEliminado As Integer
                             ' A marked row is removed from the grid only when the database call
                             ' reports success.

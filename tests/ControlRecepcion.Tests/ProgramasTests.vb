@@ -98,36 +98,54 @@ Public Class ProgramasTests
     End Sub
 
     ''' <summary>
-    ''' The correction screen: shift and date changed, line 1's quantity and comment typed, line 2 ticked;
-    ''' Guardar stores the change and removes the ticked line, whose quantity is pending again.
+    ''' The correction screen on a program of three lines: shift and date changed, line 2's quantity and comment
+    ''' typed; Marcar todo and Desmarcar todo tick and untick every line; the ticks of lines 1, 2, 2 again and 3
+    ''' clicked; Guardar stores the change and removes lines 1 and 3, whose quantities are pending again.
     ''' </summary>
     <Fact>
-    Public Sub CorreccionDeProgramaCambiaCantidadTurnoFechaYQuitaUnaLinea()
+    Public Sub CorreccionDeProgramaCambiaCantidadTurnoFechaYQuitaLasLineasMarcadas()
         Dim db = Bd.Datos()
         Dim p = Planta.Nueva(db)
+        Dim gd3 As Integer = db.InsGuiaDetalle(p.IdGuia, 3, p.IdProd1, 30, p.IdCliente, 2, p.Codigo & "0001", "Perfil L 50", "Galvanizado")
+        Assert.True(db.InsProgramaDet(2, p.IdPrograma, gd3, p.IdCliente, p.IdProd1, 30, 3, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0001", "Perfil L 50", "") > 0)
         Dim cls = Corregir(p.NroPrograma)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
-        Assert.Equal({1, 2}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.LINEA).Value)))
+        Assert.Equal({1, 2, 3}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.LINEA).Value)))
         Dim turno As ComboBox = Control(cls, "ddlTurno")
         Assert.Equal(1, CInt(turno.SelectedValue))
         turno.SelectedIndex = 1
         Dim idTurno As Integer = turno.SelectedValue
         CType(Control(cls, "dtpFecha"), DateTimePicker).Value = New Date(2019, 12, 11)
-        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.TOTAL, 0, "60"))
-        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.Comentario, 0, "Glosa"))
-        Evento(cls, "evtEditar", CInt(Cls_Corregir_Programa.ColGrid.Seleccionar), 1)
+        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.TOTAL, 1, "30"))
+        Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.Comentario, 1, "Glosa"))
+        Dim sel As Integer = Cls_Corregir_Programa.ColGrid.Seleccionar
+        ' Which lines show a tick (a number shows none under Mono).
+        Dim marcas = Function() grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(sel).FormattedValue, True)).ToArray
+        ' The comment typed scrolled the grid right: it is scrolled back to the ticks. The menu is used while
+        ' line 2's tick is being edited.
+        grilla.CurrentCell = grilla(sel, 0)
+        Clic(grilla, sel, 1)
+        grilla.ContextMenuStrip.Items(0).PerformClick()
+        Assert.Equal({True, True, True}, marcas())
+        grilla.ContextMenuStrip.Items(1).PerformClick()
+        Assert.Equal({False, False, False}, marcas())
+        For Each f In {0, 1, 1, 2}
+            Clic(grilla, sel, f)
+        Next
+        Clic(grilla, Cls_Corregir_Programa.ColGrid.DESCRIPCION, 0)
+        Assert.Equal({True, False, True}, marcas())
         Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()))
 
-        ' The screen shows the program again, with one line left.
-        Assert.Equal({p.IdDet1}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.Id).Value)))
+        ' The screen shows the program again, with line 2 left.
+        Assert.Equal({p.IdDet2}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Cls_Corregir_Programa.ColGrid.Id).Value)))
         Dim fila = db.SelConsPrograma(p.NroPrograma).Tables(0).Rows.Cast(Of DataRow).Single()
-        Assert.Equal(p.IdDet1, CInt(fila("Id")))
-        Assert.Equal(60, CInt(fila("TOTAL")))
+        Assert.Equal(p.IdDet2, CInt(fila("Id")))
+        Assert.Equal(30, CInt(fila("TOTAL")))
         Assert.Equal(idTurno, CInt(fila("Turno")))
         Assert.Equal(New Date(2019, 12, 11), CDate(fila("Fecha_Prg")))
         Assert.Equal("Glosa", fila("Glosa"))
-        ' The removed line's 50 is pending again; line 1 has the 40 no longer programmed.
-        Assert.Equal(New Dictionary(Of Integer, Integer) From {{1, 40}, {2, 50}}, Pendientes(db, p.IdGuia, "20190315"))
+        ' The removed lines' quantities are pending again; line 2 has the 20 no longer programmed.
+        Assert.Equal(New Dictionary(Of Integer, Integer) From {{1, 100}, {2, 20}, {3, 30}}, Pendientes(db, p.IdGuia, "20190315"))
     End Sub
 
     <Fact>
