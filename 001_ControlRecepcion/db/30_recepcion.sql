@@ -654,7 +654,7 @@ END$$
 -- Id_PrgDetalle = OT-line Id, Id_servicio = OT service index (0 Normal, 1 Preferencial, 2 Express).
 CREATE PROCEDURE paFacturaDetalle_Sel(IN pIdCliente INT)
 BEGIN
-    SELECT 0 AS marca, d.CANTIDAD AS Cantidad, g.NRO_GUIA, d.COD_COMP, d.DESCRIPCION AS Descripcion, od.Precio,
+    SELECT fnBit(0) AS marca, d.CANTIDAD AS Cantidad, g.NRO_GUIA, d.COD_COMP, d.DESCRIPCION AS Descripcion, od.Precio,
            CAST(d.CANTIDAD * od.Precio AS DECIMAL(18,0)) AS Total, d.SERVICIO AS Servicio, od.Id AS Id_PrgDetalle,
            od.Prioridad AS Id_servicio
       FROM TBL_ORDEN_TRABAJO o JOIN TBL_GUIA_ENCABEZADO g ON g.Id = o.Id_GUIA AND g.Anulada = 0

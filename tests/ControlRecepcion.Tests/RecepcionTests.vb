@@ -220,14 +220,17 @@ Public Class RecepcionTests
 
     ''' <summary>
     ''' The invoicing screen as the menu opens it: the customer code typed and Enter fill the customer's
-    ''' header and lock it, and the grid shows its priced work-order lines.
+    ''' header and lock it, and the grid shows its priced work-order lines; the ticks of lines 1, 2, 2 again
+    ''' and 3 clicked leave lines 1 and 3 ticked, shown and held, once the cell is left.
     ''' </summary>
     <Fact>
     Public Sub FacturacionCargaElClienteYSusLineasValorizadas()
         Dim db = Bd.Datos()
-        Dim g = NuevaGuia(db, 10, 5)
+        Dim g = NuevaGuia(db, 10, 5, 7)
         Dim idOT As Integer = db.InsOT(2, g.Id, "", "", 0, "Si", "", "", 1, 0, "", "", 0, 0, 0, 0)
-        db.InsOT_Detalle(g.Det(0), idOT, 1500, 0)
+        For Each d In g.Det
+            db.InsOT_Detalle(d, idOT, 1500, 0)
+        Next
         Dim cls As New Cls_Ingreso_Factura(Dueno())
         Dim codigo As TextBox = Control(cls, "tbxCodRut")
         codigo.Text = g.CodCliente
@@ -236,10 +239,17 @@ Public Class RecepcionTests
         Assert.Equal("Calle 1", Control(cls, "txtDireccion").Text)
         Assert.True(codigo.ReadOnly)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
-        Dim celda = Function(nombre As String) grilla.Rows.Cast(Of DataGridViewRow).Single().Cells(grilla.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = nombre).Index).Value
+        Dim celda = Function(nombre As String) grilla.Rows(0).Cells(grilla.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = nombre).Index).Value
+        Assert.Equal(3, grilla.RowCount)
         Assert.Equal(g.Nro, CInt(celda("NRO_GUIA")))
         Assert.Equal(1500, CInt(celda("Precio")))
         Assert.Equal(15000, CInt(celda("Total")))
+        ' The tick column is the first; the Descripcion cell is clicked to leave it.
+        For Each f In {0, 1, 1, 2}
+            Clic(grilla, 0, f)
+        Next
+        Clic(grilla, 4, 0)
+        Assert.Equal({True, False, True}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True) AndAlso Object.Equals(r.Cells(0).Value, True)))
     End Sub
 
 End Class
