@@ -208,19 +208,8 @@ Public Class Cls_Ingreso_Guia
                         ' validation passes.
                         If Cod_Producto = "" Then
                             ' The line goes into the first data row without a product, or into one
-                            ' added for it. Under Mono a click into the new row (*) may add two data
-                            ' rows (one left blank) or none, and writing into a row with no data
-                            ' behind it throws.
-                            Dim dtvDetalle As DataView = CType(.dtgPrincipal.DataSource, DataTable).DefaultView
-                            Dim intFila As Integer = 0
-                            Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
-                                intFila += 1
-                            Loop
-                            If intFila <> .dtgPrincipal.CurrentRow.Index Or intFila = dtvDetalle.Count Then
-                                If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
-                                .dtgPrincipal.CancelEdit()
-                                .dtgPrincipal.CurrentCell = .dtgPrincipal.Item(2, intFila)
-                            End If
+                            ' added for it (under Mono the new row may have no data behind it).
+                            IrALineaNueva(.dtgPrincipal, 2)
                             .dtgPrincipal.Item(1, .dtgPrincipal.CurrentCell.RowIndex).Value = 0
                             .dtgPrincipal.Item(3, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.Id_Producto
                             .dtgPrincipal.Item(2, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.str_CodCompuesto

@@ -235,20 +235,10 @@ Public Class Cls_Ingreso_ProcColgado
                 ' The chosen product is read from clsParametros after the lookup is constructed.
                 ' The rack comes from the current ddlViga selection, whose second field fills the
                 ' visible Viga column. A new line goes into the first data row of the bound
-                ' table without a product, or into one added for it. Under Mono a click into the
-                ' new row (*) may add two data rows (one left blank) or none, and writing into a
-                ' row with no data behind it throws.
+                ' table without a product, or into one added for it (under Mono the new row may
+                ' have no data behind it).
                 If TypeOf .dtgPrincipal.DataSource Is DataTable AndAlso .dtgPrincipal.Item(1, .dtgPrincipal.CurrentRow.Index).Value & "" = "" Then
-                    Dim dtvDetalle As DataView = CType(.dtgPrincipal.DataSource, DataTable).DefaultView
-                    Dim intFila As Integer = 0
-                    Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
-                        intFila += 1
-                    Loop
-                    If intFila <> .dtgPrincipal.CurrentRow.Index Or intFila = dtvDetalle.Count Then
-                        If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
-                        .dtgPrincipal.CancelEdit()
-                        .dtgPrincipal.CurrentCell = .dtgPrincipal.Item(3, intFila)
-                    End If
+                    IrALineaNueva(.dtgPrincipal, 3)
                 End If
                 .dtgPrincipal.Item(1, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.Id_Producto
                 .dtgPrincipal.Item(3, .dtgPrincipal.CurrentRow.Index).Value = clsParametros.str_Descripcion

@@ -40,4 +40,23 @@ Module modGlobal
         Application.Run(New frmPrincipal)
     End Sub
 
+    ''' <summary>
+    ''' Makes a new line's row current in a grid bound to a detail table: the first data row without a
+    ''' product (Id_Producto), or one added to the table, at column col. Under Mono a click into the new row
+    ''' (*) may add two data rows (one left blank) or none, and writing into a row with no data behind it
+    ''' throws; on .NET it is the row picked.
+    ''' </summary>
+    Public Sub IrALineaNueva(ByVal dtg As DataGridView, ByVal col As Integer)
+        Dim dtvDetalle As DataView = CType(dtg.DataSource, DataTable).DefaultView
+        Dim intFila As Integer = 0
+        Do While intFila < dtvDetalle.Count AndAlso dtvDetalle(intFila)("Id_Producto") & "" <> ""
+            intFila += 1
+        Loop
+        If intFila <> dtg.CurrentRow.Index Or intFila = dtvDetalle.Count Then
+            If intFila = dtvDetalle.Count Then dtvDetalle.Table.Rows.Add()
+            dtg.CancelEdit()
+            dtg.CurrentCell = dtg.Item(col, intFila)
+        End If
+    End Sub
+
 End Module

@@ -95,12 +95,6 @@ Friend Module Dialogos
         Return vistos
     End Function
 
-    ''' <summary>Raises an event of a controller's form (e.g. evtEditar for a grid's tick column) as the form raises it.</summary>
-    Friend Sub Evento(ByVal controlador As Object, ByVal nombre As String, ByVal ParamArray args() As Object)
-        Dim frm As Form = Ventana(controlador)
-        CType(frm.GetType.GetField(nombre & "Event", NoPublico).GetValue(frm), [Delegate]).DynamicInvoke(args)
-    End Sub
-
     ''' <summary>
     ''' Types texto into the cell (col, fila) of the screen's dtgPrincipal and presses Enter, as a user does
     ''' (Enter goes to the form's ProcessCmdKey first and then to the grid).
