@@ -38,8 +38,6 @@ Public Class CalidadTests
         Dim cls As New Cls_Control_Calidad(Dueno(), True)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim boton = Function(n As String) CType(Control(cls, n), Button)
-        ' Which lines show a tick in a column: the cell's formatted value is True (under Mono a number shows none).
-        Dim marcas = Function(col As Integer) grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(col).FormattedValue, True))
         Buscar(cls, "tbxNPrograma", p)
         Assert.Equal(3, grilla.RowCount)
 
@@ -53,8 +51,8 @@ Public Class CalidadTests
         Next
         ' Leaving the cell ends the tick's edit.
         grilla.CurrentCell = grilla(Col.MotivoMerma, 2)
-        Assert.Equal({True, True, False}, marcas(Col.ESTADO_GUIA))
-        Assert.Equal({False, False, True}, marcas(Col.Marca))
+        Assert.Equal({True, True, False}, Marcas(grilla, Col.ESTADO_GUIA))
+        Assert.Equal({False, False, True}, Marcas(grilla, Col.Marca))
         Assert.Equal({102, 40, 30}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Total_Control).Value)))
         Dim informes As List(Of frmReportes) = Nothing
         Assert.Equal({Realizada}, Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnGrabar").PerformClick())))
@@ -66,7 +64,7 @@ Public Class CalidadTests
         Buscar(cls, "tbxNPrograma", p)
         Assert.Equal({p.IdDet2, idDet3}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Id).Value)))
         Assert.Equal({40, 30}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(Col.Control_Calidad).Value)))
-        Assert.Equal({False, False}, marcas(Col.Marca))
+        Assert.Equal({False, False}, Marcas(grilla, Col.Marca))
         ' Saved, it prints without asking.
         Assert.Empty(Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnImprimir").PerformClick())))
         Assert.Equal({96, 40, 30}, informes.Single.dtsODBC.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))))

@@ -78,6 +78,15 @@ Friend Module Dialogos
     End Sub
 
     ''' <summary>
+    ''' Which rows (the ones given, or all) show a tick in column col: the cell's formatted value is True (under
+    ''' Mono a check box cell holding a number shows none).
+    ''' </summary>
+    Friend Function Marcas(ByVal grilla As DataGridView, ByVal col As Integer, ByVal ParamArray filas() As Integer) As Boolean()
+        If filas.Length = 0 Then filas = Enumerable.Range(0, grilla.RowCount).ToArray
+        Return filas.Select(Function(f) Object.Equals(grilla(col, f).FormattedValue, True)).ToArray
+    End Function
+
+    ''' <summary>
     ''' Runs accion and returns the report windows it opened, in order; one shown modally is closed from
     ''' inside its loop (its tables stay filled). Message boxes shown meanwhile are left to Responder.
     ''' </summary>

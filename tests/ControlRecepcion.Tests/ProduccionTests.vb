@@ -137,7 +137,7 @@ Public Class ProduccionTests
         Next
         Assert.Equal({"9,0", "9,1", "9,1", "9,2", "9,2", "9,2"}, cursor)
         Assert.False(vista.IsCurrentCellInEditMode)
-        Assert.Equal({True, False, True}, vista.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True)))
+        Assert.Equal({True, False, True}, Marcas(vista, 0))
         Assert.Equal({"138", "769,025"}, {Control(descolgado, "tbxTotalCantidad").Text, Control(descolgado, "tbxTotalKilo").Text})
         Assert.Equal({"Alarma: la cantidad descolgada es menor que la cantidad colgada.", "La operación se realizó correctamente."}, Responder(Sub() CType(Control(descolgado, "btnGrabar"), Button).PerformClick()))
         CType(Control(descolgado, "btnImprimir"), Button).PerformClick()
@@ -240,10 +240,8 @@ Public Class ProduccionTests
         frm.ddlTurno.SelectedValue = 3
         frm.tbxNPrograma.Text = p.NroPrograma
         Assert.Empty(Responder(Sub() Intro(frm.tbxNPrograma)))
-        ' Which lines show a tick: the cell's formatted value is True (under Mono a number shows none).
-        Dim marcas = Function(g As DataGridView) g.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True))
         Dim cifras = Function() {frm.tbxProduccionTurno.Text, frm.tbxTotal.Text}
-        Assert.Equal({True, True}, marcas(frm.dtgPrincipal))
+        Assert.Equal({True, True}, Marcas(frm.dtgPrincipal, 0))
         Assert.Equal({"230,750", "230,750"}, cifras())
         Clic(frm.dtgPrincipal, 0, fila(r2))
         Assert.Equal({"150,250", "150,250"}, cifras())
@@ -257,7 +255,7 @@ Public Class ProduccionTests
         ' Agregar lists the program's lines still out of a control, ticked; they join this control.
         AdministracionTests.AlMostrar(Of Frm_Control_Produccion_Agregar)(
             Sub(f)
-                Assert.Equal({True}, marcas(f.dtgPrincipal))
+                Assert.Equal({True}, Marcas(f.dtgPrincipal, 0))
                 Assert.Equal({guardado}, Responder(Sub() f.btnGrabar.PerformClick()))
             End Sub)
         frm.btnAgregar.PerformClick()
@@ -273,7 +271,7 @@ Public Class ProduccionTests
         frm.tbxControl.Text = idControl
         Assert.Empty(Responder(Sub() Intro(frm.tbxControl)))
         Assert.Equal({"3,5", "Inspectora Turno Nocturno", "2"}, {frm.tbxAlturaIntermedia.Text, frm.txtInspector.Text, frm.dtgPrincipal.Rows.Count.ToString})
-        Assert.Equal({True, True}, marcas(frm.dtgPrincipal))
+        Assert.Equal({True, True}, Marcas(frm.dtgPrincipal, 0))
         Clic(frm.dtgPrincipal, 0, fila(r2))
         Assert.Equal({guardado}, Responder(Sub() frm.btnGrabar.PerformClick()))
         Assert.Equal({r1}, frm.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)))
@@ -322,7 +320,7 @@ Public Class ProduccionTests
                     Clic(f.dtgPrincipal, 1, fila)
                 Next
                 f.dtgPrincipal.CurrentCell = f.dtgPrincipal(2, filas(0))
-                marcas = filas.Select(Function(fila) Object.Equals(f.dtgPrincipal(1, fila).FormattedValue, True)).ToArray
+                marcas = Dialogos.Marcas(f.dtgPrincipal, 1, filas)
                 f.btnGrabar.Focus()
                 f.btnGrabar.PerformClick()
                 listados.AddRange(f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))

@@ -37,12 +37,10 @@ Public Class ProgramasTests
         Dim guardar = Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim sel As Integer = Cls_Ingreso_Programa.ColGrid.Seleccionar
-        ' Which tick cells show a tick: their formatted value is True (under Mono a number shows none).
-        Dim marcas = Function(cuales As IEnumerable(Of Integer)) cuales.Select(Function(f) Object.Equals(grilla(sel, f).FormattedValue, True)).ToArray
         Clic(grilla, sel, 0)
-        Assert.Equal({True}, marcas({0}))
+        Assert.Equal({True}, Marcas(grilla, sel, 0))
         Clic(grilla, sel, 0)
-        Assert.Equal({False}, marcas({0}))
+        Assert.Equal({False}, Marcas(grilla, sel, 0))
         Assert.Equal({"Debe seleccionar al menos una línea del detalle.", "¿Desea imprimir?"}, Responder(guardar))
         ' Nothing saved: the same number is still proposed.
         Assert.Equal(nro, Control(cls, "tbxNPrograma").Text)
@@ -54,7 +52,7 @@ Public Class ProgramasTests
         For Each f In {filas(0), filas(1), filas(1), filas(2)}
             Clic(grilla, sel, f)
         Next
-        Assert.Equal({True, False, True}, marcas(filas))
+        Assert.Equal({True, False, True}, Marcas(grilla, sel, filas))
         Assert.Empty(Escribir(cls, Cls_Ingreso_Programa.ColGrid.TOTAL, filas(2), "3"))
         Dim ddlTurno As ComboBox = Control(cls, "ddlTurno")
         ddlTurno.SelectedIndex = 1
@@ -119,21 +117,19 @@ Public Class ProgramasTests
         Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.TOTAL, 1, "30"))
         Assert.Empty(Escribir(cls, Cls_Corregir_Programa.ColGrid.Comentario, 1, "Glosa"))
         Dim sel As Integer = Cls_Corregir_Programa.ColGrid.Seleccionar
-        ' Which lines show a tick (a number shows none under Mono).
-        Dim marcas = Function() grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(sel).FormattedValue, True)).ToArray
         ' The comment typed scrolled the grid right: it is scrolled back to the ticks. The menu is used while
         ' line 2's tick is being edited.
         grilla.CurrentCell = grilla(sel, 0)
         Clic(grilla, sel, 1)
         grilla.ContextMenuStrip.Items(0).PerformClick()
-        Assert.Equal({True, True, True}, marcas())
+        Assert.Equal({True, True, True}, Marcas(grilla, sel))
         grilla.ContextMenuStrip.Items(1).PerformClick()
-        Assert.Equal({False, False, False}, marcas())
+        Assert.Equal({False, False, False}, Marcas(grilla, sel))
         For Each f In {0, 1, 1, 2}
             Clic(grilla, sel, f)
         Next
         Clic(grilla, Cls_Corregir_Programa.ColGrid.DESCRIPCION, 0)
-        Assert.Equal({True, False, True}, marcas())
+        Assert.Equal({True, False, True}, Marcas(grilla, sel))
         Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(cls, "btnGuardar"), Button).PerformClick()))
 
         ' The screen shows the program again, with line 2 left.

@@ -275,7 +275,8 @@ Public Class RecepcionTests
             Clic(grilla, 0, f)
         Next
         Clic(grilla, 4, 0)
-        Assert.Equal({True, False, True}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).FormattedValue, True) AndAlso Object.Equals(r.Cells(0).Value, True)))
+        Assert.Equal({True, False, True}, Marcas(grilla, 0))
+        Assert.Equal({True, False, True}, grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Object.Equals(r.Cells(0).Value, True)))
     End Sub
 
 End Class
