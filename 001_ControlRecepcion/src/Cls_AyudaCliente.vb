@@ -24,6 +24,7 @@ Public Class Cls_AyudaCliente
         clsParametros.str_PorRut = ""
 
         objform.ShowDialog()
+        objform.Dispose()
 
     End Sub
 
@@ -72,7 +73,7 @@ Public Class Cls_AyudaCliente
                         .dtgPrincipal.DataSource = DSTablaDatos.Tables(0)
                     End If
                 Else
-                    .dtgPrincipal.DataSource = DSTablaDatos.Tables(0)
+                    .dtgPrincipal.DataSource = Nothing
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
