@@ -61,7 +61,7 @@ Public Class Cls_AyudaControlProduccion
                         .dtgPrincipal.DataSource = DSTablaDatos.Tables(0)
                     End If
                 Else
-                    .dtgPrincipal.DataSource = DSVacio.Tables(0)
+                    .dtgPrincipal.DataSource = DSVacio.Tables.Add()
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
