@@ -51,6 +51,7 @@ Public Class Cls_AyudaGuia
                 End Select
                 .Close()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
 
