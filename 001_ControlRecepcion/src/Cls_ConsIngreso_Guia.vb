@@ -106,7 +106,7 @@ Public Class Cls_ConsIngreso_Guia
                         End If
 
                     Catch exc As Exception
-                        MsgBox(exc, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                        MsgBox(exc.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                     End Try
                 Next
                 CargarForm()
@@ -127,7 +127,7 @@ Public Class Cls_ConsIngreso_Guia
                 Case BusquedaCliente.Desde
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgConsIngrGuia
-                            If .tbxRutDesde.Text.Trim <> "" Then
+                            If .tbxRutDesde.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)) Then
                                 clsParametros.str_PorRut = CStr(CInt(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)))
                             End If
                             Dim ayuda = New Cls_AyudaCliente(Me.objform, 1)
@@ -137,7 +137,7 @@ Public Class Cls_ConsIngreso_Guia
                 Case BusquedaCliente.Hasta
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgConsIngrGuia
-                            If .tbxRutHasta.Text.Trim <> "" Then
+                            If .tbxRutHasta.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)) Then
                                 clsParametros.str_PorRut = CStr(CInt(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)))
                             End If
                             Dim ayuda = New Cls_AyudaCliente(Me.objform, 1)
@@ -203,6 +203,9 @@ Public Class Cls_ConsIngreso_Guia
                 End If
 
             Catch exc As Exception
+                .dtgPrincipal.DataSource = Nothing
+                .btnImprimir.Enabled = False
+                MsgBox(exc.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
@@ -426,10 +429,10 @@ Public Class Cls_ConsIngreso_Guia
 
 
             If .chkRangoCliente.Checked = True Then
-                If .tbxRutDesde.Text.Trim <> "" Then
+                If .tbxRutDesde.Text.Trim.Length > 2 Then
                     RUT_Desde = .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)
                 End If
-                If .tbxRutHasta.Text.Trim <> "" Then
+                If .tbxRutHasta.Text.Trim.Length > 2 Then
                     RUT_Hasta = .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)
                 End If
             End If
