@@ -71,24 +71,28 @@ Public Class Cls_ConsOT
                 ' True with Id 0 opens a new order. evtEditCell passes False with the row's Id.
                 Dim obj As New Cls_Orden_Trabajo(objform, True, 0)
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
 
     Private Sub evtEditCell(ByVal col As Integer, ByVal row As Integer) Handles objform.evtEditCell
+        ' A double-click on a column header sends row -1: no order to open, and no error to show.
+        If row < 0 Then Exit Sub
         With objform
             Try
                 .dtgPrincipal.ReadOnly = True
                 ' The Id comes from the hidden first column of the clicked row.
                 Dim obj As New Cls_Orden_Trabajo(objform, False, .dtgPrincipal.Item(ColGrid.Id, row).Value)
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
 
     Private Sub evtEliminar() Handles objform.evtEliminar
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.Question + MsgBoxStyle.YesNo, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim returnvalue As Boolean = False
                 Dim intResultado As Integer
 
@@ -168,6 +172,9 @@ Public Class Cls_ConsOT
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, , My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
+                .dtgPrincipal.DataSource = Nothing
+                .btnImprimir.Enabled = False
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
