@@ -274,7 +274,15 @@ Public Class Cls_Corregir_Colgado
         With objform
             ' Print is enabled only after a grid load that returned rows, so the box normally
             ' holds that program's number.
-            imprimir(CInt(.tbxNPrograma.Text.Trim))
+            Dim intNroPrograma As Integer
+            Try
+                intNroPrograma = CInt(.tbxNPrograma.Text.Trim)
+            Catch ex As Exception
+                MsgBox(msgColgado.msgNumeroPrograma, MsgBoxStyle.OkOnly, msgMensaje)
+                .tbxNPrograma.Focus()
+                Exit Sub
+            End Try
+            imprimir(intNroPrograma)
         End With
     End Sub
 
@@ -761,8 +769,8 @@ Public Class Cls_Corregir_Colgado
                             strCadena(0) = Id_Control
                             strCadena(1) = Id_Programa
                             strCadena(2) = .ddlProducto.SelectedValue
-                            ' A non-numeric quantity makes CInt throw here. The empty Catch below
-                            ' then ends the save with no message.
+                            ' A non-numeric quantity makes CInt throw here. The Catch below
+                            ' then ends the save and shows the error.
                             strCadena(3) = CInt(.tbxCantidad.Text.Trim)
                             ' The quantity as it was before the edit, captured from the grid row
                             ' in evtEditCell, is sent alongside the new one in slot 3.
@@ -822,6 +830,7 @@ Public Class Cls_Corregir_Colgado
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, msgMensaje)
                 End Try
             End With
         End If
