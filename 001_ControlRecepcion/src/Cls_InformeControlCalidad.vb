@@ -11,8 +11,8 @@ Public Class Cls_InformeControlCalidad
     Dim _nombre_actual As String
 
     Public Sub New(ByVal frmPrincipal As Form)
-        ' Shifts are loaded first because Limpiar sets SelectedIndex to 0, and that throws on an
-        ' empty list.
+        ' Shifts are loaded first because Limpiar sets SelectedIndex to 0, which needs a filled
+        ' list.
         Call CargarTurno()
         Call Limpiar()
 
@@ -278,7 +278,9 @@ Public Class Cls_InformeControlCalidad
             ' Both ends start at the current moment. With the date filter on, this gives a one-day
             ' range.
             .dtpDesdeFecRecepcion.Value = Now
-            .ddlTurno.SelectedIndex = 0 ' No podría tener 0 registros
+            If .ddlTurno.Items.Count > 0 Then
+                .ddlTurno.SelectedIndex = 0 ' No podría tener 0 registros
+            End If
             .dtpHastaFecRecepcion.Value = Now
         End With
     End Sub
@@ -288,6 +290,7 @@ Public Class Cls_InformeControlCalidad
             ' Printing is blocked while the insert runs, so a second click cannot start another
             ' copy.
             .btnImprimir.Enabled = False
+            Try
             Dim strFiltro As String
             Dim strFiltroReporte As String = ""
 
@@ -310,7 +313,11 @@ Public Class Cls_InformeControlCalidad
                 frmRpt.rptInformeControlCalidad.Visible = True
                 frmRpt.Show()
             End If
-            .btnImprimir.Enabled = True
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+            Finally
+                .btnImprimir.Enabled = True
+            End Try
         End With
     End Sub
 
@@ -327,8 +334,8 @@ Public Class Cls_InformeControlCalidad
                     If dts.Tables(0).Rows.Count > 0 Then
                         .ddlTurno.DataSource = dts.Tables(0)
                     Else
-                        ' An empty shift list is still bound. Limpiar then fails at SelectedIndex
-                        ' = 0, and the constructor does not catch that.
+                        ' An empty shift list is still bound. Limpiar then leaves the selection
+                        ' unset.
                         .ddlTurno.DataSource = dts.Tables(0)
                         .staLabel.Text = My.Resources.Mensajes.ErrorBusquedaNoProdujoResult
                     End If
@@ -336,6 +343,7 @@ Public Class Cls_InformeControlCalidad
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
