@@ -219,7 +219,11 @@ Public Class Cls_Ingreso_Colgado
     End Sub
     Private Sub evtImprimir() Handles objform.evtImprimir
         With objform
-            imprimir(.tbxNPrograma.Text.Trim)
+            If .tbxNPrograma.Text.Trim <> "" Then
+                imprimir(.tbxNPrograma.Text.Trim)
+            Else
+                MsgBox(My.Resources.msgColgado.msgNumeroPrograma, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+            End If
         End With
     End Sub
     Private Sub evtLimpiar() Handles objform.evtLimpiar
@@ -436,6 +440,8 @@ Public Class Cls_Ingreso_Colgado
                 End If
                 Return False
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                Return True
             End Try
         End With
     End Function
@@ -662,7 +668,7 @@ Public Class Cls_Ingreso_Colgado
 
     End Sub
     Private Sub Grabar()
-        If Validar_Campo_vacio() = False Then
+        If bolGrabar AndAlso Validar_Campo_vacio() = False Then
             With objform
                 Try
                     Dim intResult As Integer
@@ -713,7 +719,7 @@ Public Class Cls_Ingreso_Colgado
                         If Not dsRes Is Nothing AndAlso dsRes.Tables(0).Rows.Count > 0 Then
 
                             For Each Fila As DataRow In dsRes.Tables(0).Rows
-                                If Not (Fila("CANT_COLGADO") Is Nothing) Then
+                                If Not IsDBNull(Fila("CANT_COLGADO")) Then
                                     If Fila("CANT_COLGADO") < Fila("CANTIDAD") Then
                                         MsgBox(My.Resources.msgAlarma.msgRecepColgadoMenor, MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje)
                                     End If
@@ -736,6 +742,7 @@ Public Class Cls_Ingreso_Colgado
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End Try
 
             End With
