@@ -153,7 +153,12 @@ Public Class Cls_Ingreso_ColgadoCons
     End Sub
     Private Sub evtImprimir() Handles objform.evtImprimir
         With objform
-            imprimir(CInt(.tbxNPrograma.Text.Trim))
+            Dim intNPrograma As Integer
+            If Integer.TryParse(.tbxNPrograma.Text.Trim, intNPrograma) Then
+                imprimir(intNPrograma)
+            Else
+                MsgBox(My.Resources.msgColgado.msgNumeroPrograma, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+            End If
         End With
     End Sub
     Private Sub evtLimpiar() Handles objform.evtLimpiar
@@ -178,6 +183,7 @@ Public Class Cls_Ingreso_ColgadoCons
                 End If
             Catch ex As Exception
 
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
