@@ -143,7 +143,7 @@ Public Class Cls_Ingreso_Descolgado
         With objform
             If bolGuardar = False Then
                 If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
-                    grabar()
+                    If .btnGrabar.Enabled Then grabar()
                     imprimir(CInt(.tbxNPrograma.Text.Trim))
                 Else
                     imprimir(CInt(.tbxNPrograma.Text.Trim))
@@ -176,7 +176,7 @@ Public Class Cls_Ingreso_Descolgado
                     End If
                 Case 0
                     If .dtgPrincipal.Item(col, row).Value Is DBNull.Value Then
-                        .dtgPrincipal.Item(col, row).Value = 1
+                        .dtgPrincipal.Item(col, row).Value = 0
                     End If
                     If .dtgPrincipal.Item(col, row).Value = True Then
                         .dtgPrincipal.Item(col, row).Value = 0
@@ -652,6 +652,7 @@ Public Class Cls_Ingreso_Descolgado
         Dim i As Integer
 
         Dim Aviso As Boolean = True
+        Dim bolGrabado As Boolean = False
         Dim dtsAlarma As DataSet
         With objform
             dtsAlarma = New DataSet
@@ -675,6 +676,7 @@ Public Class Cls_Ingreso_Descolgado
                         Resultado = clsBaseDatos.AgregarActualizarDatos("DesColgado", prm, 11, False)
                         If Resultado > 0 Then
                             bolGuardar = True
+                            bolGrabado = True
                             dtsAlarma = clsBaseDatos.SelAlarma(2, Resultado, 0, 0)
                             If IsNothing(dtsAlarma) = False AndAlso dtsAlarma.Tables(0).Rows.Count > 0 Then
                                 For Each Rw As DataRow In dtsAlarma.Tables(0).Rows
@@ -690,11 +692,13 @@ Public Class Cls_Ingreso_Descolgado
                                     End If
                                 Next
                             End If
+                        Else
+                            MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                         End If
                     End If
                 End If
             Next
-            If Resultado > 0 Then
+            If bolGrabado Then
                 CargarGrilla()
                 MsgBox(My.Resources.Mensajes.msgOperacionRealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End If
