@@ -246,7 +246,9 @@ Public Class Cls_Ingreso_Guia
                     If objform.bolCambio Then
                         If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                             Grabar()
-                            imprimir(Me.Id_Guia)
+                            If bolGrabar Then
+                                imprimir(Me.Id_Guia)
+                            End If
                         End If
                     Else
                         imprimir(Me.Id_Guia)
@@ -327,10 +329,14 @@ Public Class Cls_Ingreso_Guia
                     ' Column 0 is the rejection checkbox. The line is deleted in the database with
                     ' mode 2, unlike the manual delete, which uses mode 1.
                     If .dtgPrincipal.Item(0, intLinea).Value = True Then
-                        If bolEliminado = False Then
+                        If bolpreguntar = False Then
+                            bolpreguntar = True
                             If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                                 bolEliminado = True
                             End If
+                        End If
+                        If bolEliminado = False Then
+                            Exit For
                         End If
                         If Estado_Form = False Then
 
@@ -599,15 +605,14 @@ Public Class Cls_Ingreso_Guia
                     Exit Function
                 End If
 
-                ' Returns False here, unlike the other checks, so this message is only a warning
-                ' and the save still goes ahead. DateDiff counts calendar days, so a note dated
+                ' Unlike the other checks, this message is only a warning: the checks below still
+                ' run and the save goes ahead. DateDiff counts calendar days, so a note dated
                 ' Monday with a due date of Tuesday gives 1 and triggers the warning.
                 If (DateDiff("d", .dtpFecha.Value, .dtpFechaCompromiso.Value) < 2) Then
                     .staLabel.Text = My.Resources.Mensajes.msgListo
                     MsgBox(My.Resources.msgIGuia.msgLafechaorgura, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                     Validar_Campo_vacio = False
                     .dtpFechaCompromiso.Focus()
-                    Exit Function
                 End If
 
 
@@ -806,10 +811,6 @@ Public Class Cls_Ingreso_Guia
                         Else
                             intFilaGrilla = .dtgPrincipal.RowCount - 1
                         End If
-                        'Elimina las lineas que perteneces auna programa
-                        If objform.dtgPrincipal.Columns(0).Visible = True Then
-                            EliminarLineaPrograma()
-                        End If
                         For Intlinea As Integer = 0 To intFilaGrilla
 
                             If .dtgPrincipal.Item(5, Intlinea).Value & "" <> "" Then
@@ -826,6 +827,10 @@ Public Class Cls_Ingreso_Guia
 
                             End If
                         Next
+                        'Elimina las lineas que perteneces auna programa
+                        If objform.dtgPrincipal.Columns(0).Visible = True Then
+                            EliminarLineaPrograma()
+                        End If
                         Id_Guia = intInsertado
                         ' Acá le devuelve el código
                         .bolCambio = False
@@ -852,6 +857,7 @@ Public Class Cls_Ingreso_Guia
                     End If
                 Catch ex As Exception
                     .btnGrabar.DialogResult = Windows.Forms.DialogResult.None
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End Try
             End With
         End If
