@@ -170,8 +170,7 @@ Public Class Cls_Ingreso_ProcDescolgado
         With objform
             Try
 
-                ' Any exception here is swallowed, leaving the shift list unbound without a
-                ' message.
+                ' Any exception here is shown in a message, and the shift list stays unbound.
                 clsDataset = clsBaseDatos.Seleccion("Turno", strArreglo_Valores, -1)
 
                 If Not clsDataset Is Nothing Then
@@ -185,7 +184,7 @@ Public Class Cls_Ingreso_ProcDescolgado
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch exc As Exception
-
+                MsgBox(exc.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
@@ -399,7 +398,7 @@ Public Class Cls_Ingreso_ProcDescolgado
                         If Not .dtgPrincipal.Item(3, J).ToString = "" And Not .dtgPrincipal.Item(4, J).ToString = "" Then
                             ' Parameters are quantity, row id, weight, reprocess count, reason
                             ' (empty text when null) and selected shift.
-                            intNumSql = clsBaseDatos.UpdProceso(CType(.dtgPrincipal.Item(3, J).Value, Integer), CType(.dtgPrincipal.Item(0, J).Value, Integer), CType(.dtgPrincipal.Item(4, J).Value, Decimal), CType(.dtgPrincipal.Item(5, J).Value, Integer), CStr(IIf(Not IsDBNull(.dtgPrincipal.Item(6, J).Value), .dtgPrincipal.Item(6, J).Value, "")), CType(.ddlTurno.SelectedValue, Integer))
+                            intNumSql = clsBaseDatos.UpdProceso(CType(.dtgPrincipal.Item(3, J).Value, Integer), CType(.dtgPrincipal.Item(0, J).Value, Integer), CType(.dtgPrincipal.Item(4, J).Value, Decimal), CType(IIf(Not IsDBNull(.dtgPrincipal.Item(5, J).Value), .dtgPrincipal.Item(5, J).Value, 0), Integer), CStr(IIf(Not IsDBNull(.dtgPrincipal.Item(6, J).Value), .dtgPrincipal.Item(6, J).Value, "")), CType(.ddlTurno.SelectedValue, Integer))
                             ' A positive affected-row count means the row was stored. Only then is
                             ' the alarm check run.
                             If intNumSql > 0 Then
@@ -441,11 +440,13 @@ Public Class Cls_Ingreso_ProcDescolgado
             Select Case col
                 Case ColGrid.Motivo
                     ' The reason prompt opens only for rows with a non-zero reprocess count.
-                    If .dtgPrincipal.Item(ColGrid.Reproceso, row).Value <> 0 Then
+                    If Not IsDBNull(.dtgPrincipal.Item(ColGrid.Reproceso, row).Value) AndAlso .dtgPrincipal.Item(ColGrid.Reproceso, row).Value <> 0 Then
                         Reproceso = InputBox("Motivo", "Motivo de Reproceso", IIf(.dtgPrincipal.Item(ColGrid.Motivo, row).Value Is System.DBNull.Value, "", .dtgPrincipal.Item(ColGrid.Motivo, row).Value))
-                        ' InputBox returns empty text when cancelled, so cancelling replaces any
-                        ' existing reason with blank.
-                        .dtgPrincipal.Item(ColGrid.Motivo, row).Value = Reproceso
+                        ' InputBox returns empty text when cancelled, so empty text keeps any
+                        ' existing reason.
+                        If Reproceso <> "" Then
+                            .dtgPrincipal.Item(ColGrid.Motivo, row).Value = Reproceso
+                        End If
                     End If
             End Select
         End With
