@@ -140,17 +140,22 @@ Public Class Cls_ListadoControl
             End If
 
             If .chkRangoGuia.Checked Then
-                If .tbxInicio.Text.Trim <> "" Then
-                    intRangoGuiaI = CInt(.tbxInicio.Text.Trim)
-                Else
-                    intRangoGuiaI = 0
-                End If
+                Try
+                    If .tbxInicio.Text.Trim <> "" Then
+                        intRangoGuiaI = CInt(.tbxInicio.Text.Trim)
+                    Else
+                        intRangoGuiaI = 0
+                    End If
 
-                If .tbxFinal.Text.Trim <> "" Then
-                    intRangoGuiaII = CInt(.tbxFinal.Text.Trim)
-                Else
-                    intRangoGuiaII = 0
-                End If
+                    If .tbxFinal.Text.Trim <> "" Then
+                        intRangoGuiaII = CInt(.tbxFinal.Text.Trim)
+                    Else
+                        intRangoGuiaII = 0
+                    End If
+                Catch ex As Exception
+                    MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, , My.Resources.Mensajes.msgMensaje)
+                    Exit Sub
+                End Try
             End If
 
             If .chkFechaEmision.Checked Then
