@@ -254,6 +254,7 @@ Public Class Cls_Mantenedor_Ciudad
                         .btnEliminar.Enabled = bolEliminar
                     Else
                         .btnEliminar.Enabled = False
+                        .dgrPrincipal.DataSource = dsDatos.Tables(0)
                         .staLabel.Text = My.Resources.Mensajes.ErrorBusquedaNoProdujoResult
                     End If
                 Else
@@ -261,7 +262,10 @@ Public Class Cls_Mantenedor_Ciudad
                 End If
 
             Catch ex As Exception
-
+                .dgrPrincipal.DataSource = Nothing
+                .btnEliminar.Enabled = False
+                .staLabel.Text = My.Resources.Mensajes.msgListo
+                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
             .tbxNombre.Text = ""
             .grpCiudad.Enabled = True
@@ -326,11 +330,15 @@ Public Class Cls_Mantenedor_Ciudad
                 Dim SelRegion As DataSet
                 SelRegion = New DataSet
                 Dim StrArray(0) As String
-                ' The region list is rebound before the cities are queried, so SelCiudad receives
-                ' the region that is selected after binding.
+                ' The region list is rebound before the cities are queried, and the previous
+                ' selection is restored, so SelCiudad receives the region being worked on.
+                Dim regionActual As Object = .ddlRegion.SelectedValue
                 SelRegion = clsBaseDatos.Seleccion("Region", StrArray, -1)
                 If Not SelRegion Is Nothing Then
                     .ddlRegion.DataSource = SelRegion.Tables(0)
+                    If Not regionActual Is Nothing Then
+                        .ddlRegion.SelectedValue = regionActual
+                    End If
                 End If
                 Dim dsDatos As DataSet
                 dsDatos = New DataSet
@@ -353,7 +361,8 @@ Public Class Cls_Mantenedor_Ciudad
                 End If
 
             Catch ex As Exception
-
+                .staLabel.Text = My.Resources.Mensajes.msgListo
+                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
             .tbxNombre.Text = ""
             .grpCiudad.Enabled = True
