@@ -319,14 +319,14 @@ Public Class Cls_Mantenedor_Clientes
                             ' Substring(56, 10) needs at least 66 characters, otherwise it throws
                             ' and the Catch shows the message.
                             If drw("DIRECCION").ToString.Length < 62 Then
-                                .tbxDireccion.Text = drw("DIRECCION")
+                                .tbxDireccion.Text = drw("DIRECCION").ToString
                             Else
-                                .tbxDireccion.Text = drw("DIRECCION").ToString.Substring(0, 49).Trim
+                                .tbxDireccion.Text = drw("DIRECCION").ToString.Substring(0, 50).Trim
                                 .tbxNumero.Text = drw("DIRECCION").ToString.Substring(50, 6).Trim
                                 .tbxOfDpto.Text = drw("DIRECCION").ToString.Substring(56, 10).Trim
                             End If
                             .tbxFecha.Text = Format(drw("Fecha"), "dd-MM-yyyy")
-                            If drw("Condicion_Venta") IsNot Nothing Then
+                            If IsDBNull(drw("Condicion_Venta")) = False Then
                                 .ddlCondVenta.SelectedValue = drw("Condicion_Venta")
                             Else
                                 .ddlCondVenta.SelectedValue = 0
