@@ -214,7 +214,7 @@ Public Class Cls_Mantenedor_Cobrador
             Try
                 Me.imprimir()
             Catch ex As Exception
-
+                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
