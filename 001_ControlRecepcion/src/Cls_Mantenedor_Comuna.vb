@@ -190,9 +190,16 @@ Public Class Cls_Mantenedor_Comuna
                     f.staLabel.Text = My.Resources.Mensajes.ErrorBusquedaNoProdujoResult
                 End If
             Else
+                ' Clearing the source clears DisplayMember too, so it is set again.
+                f.ddlCiudad.DataSource = Nothing
+                f.ddlCiudad.DisplayMember = "Ciudad"
                 MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End If
         Catch ex As Exception
+            f.ddlCiudad.DataSource = Nothing
+            f.ddlCiudad.DisplayMember = "Ciudad"
+            f.staLabel.Text = My.Resources.Mensajes.msgListo
+            MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
         End Try
     End Sub
     Private Sub evtRefrescarGrilla() Handles objform.evtRefrescarGrilla
@@ -217,6 +224,10 @@ Public Class Cls_Mantenedor_Comuna
                 MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End If
         Catch ex As Exception
+            f.dgrPrincipal.DataSource = Nothing
+            f.btnEliminar.Enabled = False
+            f.staLabel.Text = My.Resources.Mensajes.msgListo
+            MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
         End Try
         ' After a refresh the entry box is always cleared and disabled. The user must press Nuevo
         ' or pick a row to enter data again.
@@ -302,6 +313,14 @@ Public Class Cls_Mantenedor_Comuna
                 MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End If
         Catch ex As Exception
+            f.dgrPrincipal.DataSource = Nothing
+            f.btnEliminar.Enabled = False
+            f.grpCiudad.Enabled = False
+            f.btnGrabar.Enabled = False
+            f.btnGuardar.Enabled = False
+            f.staLabel.Text = My.Resources.Mensajes.msgListo
+            MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+            Exit Sub
         End Try
         f.tbxNombre.Text = ""
         f.grpCiudad.Enabled = True
