@@ -70,7 +70,7 @@ Public Class Cls_Mantenedor_CondPago
                     .staLabel.Text = My.Resources.Mensajes.msgListo
                     MsgBox(My.Resources.msgCondPago.msgNombreCondPago, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                     .tbxNombre.Focus()
-                    Exit Try
+                    Exit Sub
                 End If
                 'si es una modificacion
                 If Me.Estado_formulario = Estado.Modificar Then
@@ -89,6 +89,7 @@ Public Class Cls_Mantenedor_CondPago
 
                 ElseIf intIdRegion = 0 Then
                     .staLabel.Text = My.Resources.Mensajes.msgListo
+                    Exit Sub
                     'Error al grabar el registro
                 Else
                     .staLabel.Text = My.Resources.Mensajes.msgListo
@@ -101,8 +102,8 @@ Public Class Cls_Mantenedor_CondPago
 
                 CargarForm()
             End Try
-            ' This runs for every outcome, including the empty-name exit, so the fields are always
-            ' cleared.
+            ' This runs for every other outcome. The empty-name and zero exits keep the fields and
+            ' the state so the user can save again.
             Call Limpiar_Controles()
         End With
     End Sub
