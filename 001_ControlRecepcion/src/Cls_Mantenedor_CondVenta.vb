@@ -245,6 +245,7 @@ Public Class Cls_Mantenedor_CondVenta
         Select Case objformPrincipal.Name
             Case My.Resources.msgFormulario.msgMantCliente
                 Me.objform.ShowDialog()
+                Me.objform.Dispose()
             Case Else
                 Me.objform.Show(objformPrincipal)
         End Select
