@@ -141,6 +141,7 @@ Public Class Cls_Mantenedor_ConsClientes
                 Dim objMant As New Cls_Mantenedor_Clientes(False, .dgrPrincipal.Item(ColGrid.Id, row).Value)
                 Filtro(.tbxNombre.Text.Trim, .tbxRut.Text.Trim)
             Catch ex As Exception
+                MsgBox(ex.Message, vbOKOnly, My.Resources.Mensajes.msgMensaje)
 
             End Try
         End With
@@ -192,8 +193,8 @@ Public Class Cls_Mantenedor_ConsClientes
             .tbxHasta.Clear()
             .tbxDesde.Clear()
             .chkBloqueado.Checked = False
-            ' chkBloqueado was just set to False, so this always disables the salesperson group.
-            .grpCodVendedor.Enabled = .chkBloqueado.Checked
+            ' The salesperson group follows the range checkbox.
+            .grpCodVendedor.Enabled = .chkRangoCodVendedor.Checked
             CargarForm("")
         End With
     End Sub
@@ -267,7 +268,7 @@ Public Class Cls_Mantenedor_ConsClientes
 
     ''' <summary>
     ''' Loads the grid from SelCliente. An empty table is still bound so the grid clears. A Nothing
-    ''' result clears the grid and shows a message. Exceptions are swallowed.
+    ''' result clears the grid and shows a message. Exceptions are shown in a message.
     ''' </summary>
     Private Sub CargarForm(ByVal Filtro As String)
         With objform
@@ -303,6 +304,7 @@ Public Class Cls_Mantenedor_ConsClientes
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, vbOKOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, vbOKOnly, My.Resources.Mensajes.msgMensaje)
 
             End Try
         End With
@@ -492,10 +494,10 @@ Public Class Cls_Mantenedor_ConsClientes
             Dim CodVendedorHasta As Integer = 0
             If .chkRangoCodVendedor.Checked Then
                 If .tbxDesde.Text.Trim <> "" Then
-                    CodVendedorInicio = .tbxDesde.Text.Trim
+                    Integer.TryParse(.tbxDesde.Text.Trim, CodVendedorInicio)
                 End If
                 If .tbxHasta.Text.Trim <> "" Then
-                    CodVendedorHasta = .tbxHasta.Text.Trim
+                    Integer.TryParse(.tbxHasta.Text.Trim, CodVendedorHasta)
                 End If
             End If
             Dim frmReport As New frmReportes
