@@ -112,7 +112,7 @@ Public Class Cls_Mantenedor_ConsProductos
 
     Private Sub evtEliminar() Handles objform.evtEliminar
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminar, vbYesNo + vbCritical + vbQuestion, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminar, vbYesNo + vbQuestion, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim b As Boolean = False
 
                 ' Each selected row is deleted on its own. An error on one row shows a message and
@@ -213,6 +213,8 @@ Public Class Cls_Mantenedor_ConsProductos
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, , My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
+                .dgrPrincipal.DataSource = Nothing
+                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, , My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
