@@ -156,9 +156,9 @@ Public Class Cls_Mantenedor_Parametros
                         Next
                         .staLabel.Text = My.Resources.Mensajes.msgListo
                     Else
-                        ' With no permission row, the save button is disabled for user Id 1 and
-                        ' enabled for every other user.
-                        If clsParametros.Id_Usuario <> 1 Then
+                        ' With no permission row, the save button is enabled for the built-in
+                        ' administrator (Id -1) and disabled for every other user.
+                        If clsParametros.Id_Usuario = -1 Then
                             .btnGrabar.Enabled = True
                         Else
                             .btnGrabar.Enabled = False
