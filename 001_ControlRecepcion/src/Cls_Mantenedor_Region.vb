@@ -56,7 +56,7 @@ Public Class Cls_Mantenedor_Region
         Dim form = objform
         With form
             ' Pressing Enter saves, with the same checks as the save button.
-            If _chr = ControlChars.Cr Then
+            If _chr = ControlChars.Cr AndAlso .btnGrabar.Enabled Then
                 evtGrabar()
             End If
         End With
@@ -192,7 +192,7 @@ Public Class Cls_Mantenedor_Region
                 .txtId.Text = .dgrPrincipal.Item(ColGrid.Id, row).Value
                 .tbxNombre.Text = .dgrPrincipal.Item(ColGrid.Region, row).Value
                 .grpRegión.Enabled = True
-                .txtId.Enabled = True
+                .txtId.Enabled = False
                 .btnGrabar.Enabled = bolModificar
                 .btnGuardar.Enabled = bolModificar
                 Me.Estado_formulario = Estado.Modificar
@@ -299,6 +299,7 @@ Public Class Cls_Mantenedor_Region
                 End If
 
             Catch ex As Exception
+                MsgBox(ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, msgMensaje)
             End Try
 
             ' These resets run even when the load fails. The Id box is not cleared here;
