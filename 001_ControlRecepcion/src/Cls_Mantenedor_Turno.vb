@@ -232,8 +232,8 @@ Public Class Cls_Mantenedor_Turno
             With objform
                 .txtId.Clear()
                 .tbxNombre.Clear()
-                .mtbHoraInicio.Text = Format(Now, "hh:mm:ss")
-                .mtbHoraTermino.Text = Format(Now, "hh:mm:ss")
+                .mtbHoraInicio.Text = Format(Now, "HH:mm:ss")
+                .mtbHoraTermino.Text = Format(Now, "HH:mm:ss")
                 .grpRegión.Enabled = True
                 .txtId.Enabled = False
                 .txtId.Clear()
@@ -367,7 +367,8 @@ Public Class Cls_Mantenedor_Turno
                 End If
 
             Catch ex As Exception
-
+                .dgrPrincipal.Visible = True
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
 
 
