@@ -55,7 +55,7 @@ Public Class Cls_Mantenedor_Usuario
     End Sub
     Private Sub evtKeyPress(ByVal _chr As Char) Handles objform.evtKeyPress
         With objform
-            If _chr = Chr(13) Then
+            If _chr = Chr(13) AndAlso .btnGrabar.Enabled Then
                 evtGrabar()
             End If
         End With
@@ -121,8 +121,13 @@ Public Class Cls_Mantenedor_Usuario
                         MsgBox(My.Resources.msgVendedor.msgErrorExistente, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                     ElseIf intFilasAfectadas = -1 Then
                         MsgBox(My.Resources.msgUsuario.msgUsuarioExiste, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
-                        If MsgBox(My.Resources.msgUsuario.msgUsuarioActivar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                        If MsgBox(My.Resources.msgUsuario.msgUsuarioActivar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                             intFilasAfectadas = clsBaseDatos.UpdUsuarioActivo(.tbxUsuario.Text.Trim)
+                            If intFilasAfectadas > 0 Then
+                                MsgBox(My.Resources.Mensajes.msgOperacionRealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                            Else
+                                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                            End If
                             CargarForm()
                         End If
                     ElseIf intFilasAfectadas = -2 Then
@@ -197,6 +202,7 @@ Public Class Cls_Mantenedor_Usuario
     Private Sub evtPrivilegio() Handles objform.evtPrivilegio
         Dim clsMantenedor As Cls_Mantenedor_Privilegio
         With objform
+            If .dgrPrincipal.CurrentCell Is Nothing Then Exit Sub
             clsMantenedor = New Cls_Mantenedor_Privilegio(.dgrPrincipal.Item(ColGrid.Id, .dgrPrincipal.CurrentCell.RowIndex).Value, .dgrPrincipal.Item(ColGrid.NombreUsuario, .dgrPrincipal.CurrentCell.RowIndex).Value, .dgrPrincipal.Item(ColGrid.Menu, .dgrPrincipal.CurrentCell.RowIndex).Value)
             CargarForm()
 
@@ -314,7 +320,7 @@ Public Class Cls_Mantenedor_Usuario
                 End If
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
             Limpiar_Controles()
             .grpRegión.Enabled = True
