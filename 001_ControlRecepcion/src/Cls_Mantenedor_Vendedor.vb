@@ -78,7 +78,9 @@ Public Class Cls_Mantenedor_Vendedor
             Select Case _chr
                 ' Enter in the form triggers the same save as the save buttons.
                 Case (Microsoft.VisualBasic.ChrW(System.Windows.Forms.Keys.Enter))
-                    evtGrabar()
+                    If (Estado_formulario = Estado.Modificar AndAlso bolModificar) OrElse (Estado_formulario <> Estado.Modificar AndAlso bolNuevo) Then
+                        evtGrabar()
+                    End If
             End Select
         End With
     End Sub
@@ -324,7 +326,8 @@ Public Class Cls_Mantenedor_Vendedor
                     MsgBox(Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
-
+                .staLabel.Text = Mensajes.msgListo
+                MsgBox(Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, Mensajes.msgMensaje)
             End Try
             ' Runs even when loading failed, leaving the form in new-record mode.
             Limpiar_Controles()
@@ -376,10 +379,10 @@ Public Class Cls_Mantenedor_Vendedor
                 .tbxPorcentaje.Focus()
                 Return True
             End If
-            ' CInt rounds, so a value such as 0.4 becomes 0 and is rejected here. Non-numeric text
-            ' makes CInt throw; from evtGrabar that lands in its Catch, which reports the
+            ' Only an exact zero is rejected here. Non-numeric text
+            ' makes CDbl throw; from evtGrabar that lands in its Catch, which reports the
             ' operation as not done and reloads the grid.
-            If CInt(.tbxPorcentaje.Text.Trim) = 0 Then
+            If CDbl(.tbxPorcentaje.Text.Trim) = 0 Then
                 MsgBox(msgVendedor.msgProcentajeMayor, MsgBoxStyle.OkOnly, Mensajes.msgMensaje)
                 .tbxPorcentaje.Focus()
                 Return True
