@@ -51,7 +51,7 @@ Public Class Cls_Mantenedor_Viga
 	Private Sub evtKeyPress(ByVal _chr As Char) Handles objform.evtKeyPress
 		With objform
 			' Pressing Enter saves in the same way as the save buttons.
-			If _chr = Chr(Keys.Enter) Then
+			If _chr = Chr(Keys.Enter) AndAlso .btnGrabar.Enabled Then
 				evtGrabar()
 			End If
 		End With
@@ -72,6 +72,7 @@ Public Class Cls_Mantenedor_Viga
 		With objform
 
 			Dim intResultado_insert As Integer
+			Dim intEstado_actual As Integer = Estado_formulario
 
 			Try
 
@@ -111,12 +112,14 @@ Public Class Cls_Mantenedor_Viga
 					.staLabel.Text = My.Resources.Mensajes.msgListo
 					MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
 					CargarForm()
+					Estado_formulario = intEstado_actual
 				End If
 
 			Catch ex As Exception
 				.staLabel.Text = My.Resources.Mensajes.msgListo
 				MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
 				CargarForm()
+				Estado_formulario = intEstado_actual
 			End Try
 
 		End With
@@ -201,6 +204,7 @@ Public Class Cls_Mantenedor_Viga
 				Estado_formulario = 2
 				.grpRegión.Text = My.Resources.msgViga.msgTituloGrpModificar
 			Catch ex As Exception
+				Limpiar_Controles()
 			End Try
 		End With
 	End Sub
