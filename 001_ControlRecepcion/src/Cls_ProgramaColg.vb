@@ -74,8 +74,14 @@ Public Class Cls_ProgramaColg
             Dim strfecha_emision_asta As String = "0"
             If .chkRangoGuia.Checked Then
                 ' CType throws on text that is not numeric.
-                If .tbxInicio.Text.Trim <> "" Then dblinicio = CType(.tbxInicio.Text.Trim, Decimal)
-                If .tbxFinal.Text.Trim <> "" Then dblFinal = CType(.tbxFinal.Text.Trim, Decimal)
+                Try
+                    If .tbxInicio.Text.Trim <> "" Then dblinicio = CType(.tbxInicio.Text.Trim, Decimal)
+                    If .tbxFinal.Text.Trim <> "" Then dblFinal = CType(.tbxFinal.Text.Trim, Decimal)
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                    .btnImprimir.Enabled = True
+                    Exit Sub
+                End Try
             End If
             If .chkFechaEmision.Checked Then
                 If .dtpFechaDesde.Controls(0).Text <> "" Then strfecha_emision_desde = Format(CDate(.dtpFechaDesde.Controls(0).Text), "yyyyMMdd")
@@ -101,16 +107,26 @@ Public Class Cls_ProgramaColg
                     ' The current box value is put into clsParametros.Id_Nro_Programa before the
                     ' help is opened. The result is read back from the same field. If the box is
                     ' empty, the previous value in that field is written back.
-                    If .tbxInicio.Text.Trim <> "" Then
-                        clsParametros.Id_Nro_Programa = CInt(.tbxInicio.Text.Trim)
-                    End If
+                    Try
+                        If .tbxInicio.Text.Trim <> "" Then
+                            clsParametros.Id_Nro_Programa = CInt(.tbxInicio.Text.Trim)
+                        End If
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                        Exit Sub
+                    End Try
                     objAyudaPrograma = New Cls_AyudaPrograma(objform)
                     .tbxInicio.Text = clsParametros.Id_Nro_Programa.ToString
                     .tbxInicio.Focus()
                 Case Busqueda.RangoGuiaHasta
-                    If .tbxFinal.Text.Trim <> "" Then
-                        clsParametros.Id_Nro_Programa = CInt(.tbxFinal.Text.Trim)
-                    End If
+                    Try
+                        If .tbxFinal.Text.Trim <> "" Then
+                            clsParametros.Id_Nro_Programa = CInt(.tbxFinal.Text.Trim)
+                        End If
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                        Exit Sub
+                    End Try
                     objAyudaPrograma = New Cls_AyudaPrograma(objform)
                     .tbxFinal.Text = clsParametros.Id_Nro_Programa.ToString
                     .tbxFinal.Focus()
