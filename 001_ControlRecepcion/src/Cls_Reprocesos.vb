@@ -14,6 +14,8 @@ Public Class Cls_Reprocesos
     Dim bolIniciado As Boolean
     Dim bolModificar As Boolean
     Dim bolInsertar As Boolean
+    Dim bolPermisoModificar As Boolean
+    Dim bolPermisoInsertar As Boolean
     ''' <summary>
     ''' Set by CargarPrograma from Id_Encabezado; it stays 0 until a program with rows is found.
     ''' </summary>
@@ -330,7 +332,7 @@ Public Class Cls_Reprocesos
                     bolModificar = False
                     bolInsertar = True
                     .grpProducto.Enabled = True
-                    .btnGrabar.Enabled = bolInsertar
+                    .btnGrabar.Enabled = bolInsertar AndAlso bolPermisoInsertar
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
@@ -536,7 +538,7 @@ Public Class Cls_Reprocesos
                     bolModificar = False
                     bolInsertar = True
                     .grpProducto.Enabled = True
-                    .btnGrabar.Enabled = bolInsertar
+                    .btnGrabar.Enabled = bolInsertar AndAlso bolPermisoInsertar
                     dtsReproceso = clsBaseDatos.SelReprocesoRechazado(intId_Programa, .tbxN_Programa.Text.Trim, .ddlrazonSocial.SelectedValue)
                     If dtsReproceso.Tables(1).Rows.Count > 0 Then
                         .ddlReproceso.DataSource = dtsReproceso.Tables(1)
@@ -555,8 +557,8 @@ Public Class Cls_Reprocesos
                         bolEstado_Nuevo = 0
                         .grpProducto.Enabled = True
                         ' Until the end of the row the save button follows bolInsertar, the value
-                        ' from before this load.
-                        .btnGrabar.Enabled = bolInsertar
+                        ' from before this load, and the insert permission.
+                        .btnGrabar.Enabled = bolInsertar AndAlso bolPermisoInsertar
                         ' For each reason, a checked row fills quantity and kilo and makes the
                         ' quantity editable. An unchecked row resets both to 0 and read-only.
                         .chkItem1.Checked = dtsReproceso_Items("Motivo1")
@@ -768,7 +770,7 @@ Public Class Cls_Reprocesos
                         ' button then follows bolModificar.
                         bolModificar = True
                         bolInsertar = False
-                        .btnGrabar.Enabled = bolModificar
+                        .btnGrabar.Enabled = bolModificar AndAlso bolPermisoModificar
                     Next
                 End If
             Catch ex As Exception
@@ -792,6 +794,8 @@ Public Class Cls_Reprocesos
                     For Each obj In dtsPermiso.Tables(0).Rows
                         bolModificar = obj("MODIFICAR")
                         bolInsertar = obj("ESCRIBIR")
+                        bolPermisoModificar = bolModificar
+                        bolPermisoInsertar = bolInsertar
                     Next
                 Else
                     .btnGrabar.Enabled = False
@@ -803,7 +807,8 @@ Public Class Cls_Reprocesos
 
     ''' <summary>
     ''' Fills the report table for the selected ddlReproceso value and opens a new report window
-    ''' each time. Exceptions are swallowed here with no message.
+    ''' each time. Exceptions are caught here, shown in a message, and the print button is enabled
+    ''' again.
     ''' </summary>
     Private Sub imprimir()
         Try
@@ -817,7 +822,8 @@ Public Class Cls_Reprocesos
             objformReporte.Show()
             objform.btnImprimir.Enabled = True
         Catch ex As Exception
-
+            objform.btnImprimir.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
         End Try
 
     End Sub
