@@ -60,7 +60,7 @@ Public Class Cls_Utiles
 
                     For ini = 1 To lNumero
                         Numero = num.Substring(lNumero - ini, 1)
-                        sSecuencia = Secuencia.Substring(lSecuencia - ini, 1)
+                        sSecuencia = Secuencia.Substring(lSecuencia - 1 - ((ini - 1) Mod Secuencia.Length), 1)
                         Resto += CInt(Numero) * CInt(sSecuencia)
                     Next
                     Resto = 11 - (Resto Mod 11)
@@ -155,7 +155,7 @@ Public Class Cls_Utiles
         'si es diferente de, los 10 digitos y las teclas borrar y enter permitirán que se tecle en el control; de lo contrario devolverá verdadero y
         'no se permitirá que se teclee en el control
 
-        If InStr("0123456789qwertyuiopasdfghjklñzxcvbnm-.", valor) = 0 And valor <> ChrW(Keys.Back) And valor <> ChrW(Keys.Enter) Then
+        If InStr("0123456789qwertyuiopasdfghjklñzxcvbnm-.", valor.ToString.ToLower) = 0 And valor <> ChrW(Keys.Back) And valor <> ChrW(Keys.Enter) Then
             Return True
         End If
         Return False
@@ -198,7 +198,7 @@ Public Class Cls_Utiles
 
             ' cortar los decimales si es mayor que el máximo
             If sDecim.Length > intCantDecimal Then
-                sDecim = sDecim.Substring(0, IIf(sDecim.Length > intCantDecimal, sDecim.Length - 1, sDecim.Length)).ToString
+                sDecim = sDecim.Substring(0, intCantDecimal).ToString
             End If
 
             ' obtengo la parte entera
@@ -307,8 +307,8 @@ Public Class Cls_Utiles
             tabla.Rows.Add("6", "Junio")
             tabla.Rows.Add("7", "Julio")
             tabla.Rows.Add("8", "Agosto")
-            tabla.Rows.Add("9", "Septiempre")
-            tabla.Rows.Add("10", "Ocubre")
+            tabla.Rows.Add("9", "Septiembre")
+            tabla.Rows.Add("10", "Octubre")
             tabla.Rows.Add("11", "Noviembre")
             tabla.Rows.Add("12", "Diciembre")
 
