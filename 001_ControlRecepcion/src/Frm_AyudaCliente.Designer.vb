@@ -144,7 +144,7 @@ Partial Class Frm_AyudaCliente
         'tbxRazonSocial
         '
         Me.tbxRazonSocial.Location = New System.Drawing.Point(206, 13)
-        Me.tbxRazonSocial.MaxLength = 11
+        Me.tbxRazonSocial.MaxLength = 32767
         Me.tbxRazonSocial.Name = "tbxRazonSocial"
         Me.tbxRazonSocial.Size = New System.Drawing.Size(139, 20)
         Me.tbxRazonSocial.TabIndex = 109
