@@ -36,7 +36,7 @@ Public Class Frm_AyudaViga
     End Sub
 
     Private Sub dtgPrincipal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgPrincipal.KeyDown
-        If (e.KeyValue = Keys.Enter) Then
+        If (e.KeyValue = Keys.Enter) AndAlso dtgPrincipal.CurrentCell IsNot Nothing AndAlso dtgPrincipal.CurrentRow IsNot Nothing Then
             RaiseEvent evtEditCell(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
     End Sub
