@@ -187,7 +187,7 @@ Public Class Frm_ConsIngreso_Guia
     End Sub
 
     Private Sub dtgPrincipal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgPrincipal.KeyDown
-        If e.KeyValue = Keys.Enter Then
+        If e.KeyValue = Keys.Enter AndAlso dtgPrincipal.CurrentCell IsNot Nothing Then
             ' Sends the same column and row pair as a double-click, taken from the current cell.
             RaiseEvent evtEditCell(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
