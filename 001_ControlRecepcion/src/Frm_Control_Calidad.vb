@@ -118,7 +118,7 @@ Public Class Frm_Control_Calidad
 
     Private Sub dtgPrincipal_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgPrincipal.CellClick
 
-        If Me.dtgPrincipal.Columns(e.ColumnIndex).Name = "btnAyuda" Then
+        If e.RowIndex >= 0 AndAlso Me.dtgPrincipal.Columns(e.ColumnIndex).Name = "btnAyuda" Then
             ' The indices 1, 17 and 15 are Id, Id_Guia and Id_producto and must stay in step with
             ' ColGrid.
             RaiseEvent evtAyudaViga(dtgPrincipal(1, e.RowIndex).Value.ToString, dtgPrincipal(17, e.RowIndex).Value, dtgPrincipal(15, e.RowIndex).Value)
@@ -182,6 +182,7 @@ Public Class Frm_Control_Calidad
 
         _TextBox = CType(e.Control, TextBox)
         'le añadimos un manejador para el evento KeyPress  
+        RemoveHandler _TextBox.KeyPress, AddressOf Me.validar_KeypressNumero
         AddHandler _TextBox.KeyPress, AddressOf Me.validar_KeypressNumero
 
     End Sub
@@ -232,7 +233,7 @@ Public Class Frm_Control_Calidad
     Private Sub dtgPrincipal_DoubleClick(sender As Object, e As EventArgs) Handles dtgPrincipal.DoubleClick
 
         ' Only the scrap reason cell opens the controller's editor.
-        If Me.dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.MotivoMerma Then
+        If Me.dtgPrincipal.CurrentCell IsNot Nothing AndAlso Me.dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.MotivoMerma Then
             RaiseEvent evtEditar(Me.dtgPrincipal.CurrentCell.ColumnIndex, Me.dtgPrincipal.CurrentRow.Index)
         End If
 
