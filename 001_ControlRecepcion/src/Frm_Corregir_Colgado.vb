@@ -199,7 +199,7 @@ Public Class Frm_Corregir_Colgado
 
         Select Case key
 
-            Case CChar(CStr(Keys.Enter))
+            Case Chr(Keys.Enter)
                 SendKeys.Send("{UP}")
                 SendKeys.Send("{TAB}")
 
