@@ -226,6 +226,7 @@ Public Class Frm_Corregir_Programa
         Dim txt As TextBox
         txt = CType(e.Control, TextBox)
 
+        RemoveHandler txt.KeyPress, AddressOf validar_KeypressNumero
         AddHandler txt.KeyPress, AddressOf validar_KeypressNumero
 
     End Sub
