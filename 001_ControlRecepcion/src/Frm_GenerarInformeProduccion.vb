@@ -284,21 +284,27 @@ Public Class Frm_GenerarInformeProduccion
             adp.SelectCommand.Parameters.AddWithValue("@RecepcionFin", tbxFechaRecepcionHasta.Value)
             adp.SelectCommand.Parameters.AddWithValue("@ProgramaIni", tbxNumeroProgramaDesde.Value)
             adp.SelectCommand.Parameters.AddWithValue("@ProgramaFin", tbxnumeroProgramaHasta.Value)
-            adp.Fill(Ds)
+            Try
+                adp.Fill(Ds)
+            Finally
+                cnx.Close()
+            End Try
 
             dtgPrincipal.DataSource = Ds.Tables(0)
-            cnx.Close()
             ' FormatGrid looks up columns by name. If the procedure stops returning any of them,
-            ' the lookup gives Nothing and the With block throws, which the Catch here turns into
-            ' an empty grid.
+            ' the lookup gives Nothing and the With block throws, which the Catch here reports and
+            ' turns into an empty grid.
             FormatGrid()
             dtgPrincipal.Focus()
             dtgPrincipal.Visible = True
-            ' With an empty result, row 0 does not exist and this line throws. The Catch then
-            ' clears the grid, so an empty search leaves the grid blank.
-            dtgPrincipal.CurrentCell = Me.dtgPrincipal.Item(1, 0)
+            ' With an empty result, row 0 does not exist, so the current cell is only set when
+            ' there are rows and an empty search leaves the grid blank.
+            If dtgPrincipal.Rows.Count > 0 Then
+                dtgPrincipal.CurrentCell = Me.dtgPrincipal.Item(1, 0)
+            End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Problema en Búsqueda")
             Try
                 dtgPrincipal.DataSource = Nothing
             Catch ex2 As Exception
