@@ -61,7 +61,7 @@ Public Class Frm_Ingreso_Colgado
     End Sub
 
     ''' <summary>
-    ''' Enter here saves through evtGrabar, as the save button does not raise that event.
+    ''' Enter here saves through evtGrabar, as the save button does.
     ''' </summary>
     Private Sub tbxCantidad_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbxCantidad.KeyPress
         If e.KeyChar = ChrW(13) Then
@@ -126,7 +126,7 @@ Public Class Frm_Ingreso_Colgado
 
     Private Sub dtgPrincipal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtgPrincipal.KeyPress
         Select Case e.KeyChar.ToString
-            Case CChar(CStr(13))
+            Case ChrW(13)
                 SendKeys.Send("{UP}")
                 SendKeys.Send("{TAB}")
         End Select
@@ -201,7 +201,7 @@ Public Class Frm_Ingreso_Colgado
     End Sub
 
     Private Sub btnGrabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrabar.Click
-        RaiseEvent evtLimpiar()
+        RaiseEvent evtGrabar()
     End Sub
 
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
