@@ -175,6 +175,7 @@ Public Class Frm_Ingreso_Guia
         Try
             Dim validar As TextBox
             validar = CType(e.Control, TextBox)
+            RemoveHandler validar.KeyPress, AddressOf validar_KeypressNumero
             AddHandler validar.KeyPress, AddressOf validar_KeypressNumero
         Catch ex As Exception
 
