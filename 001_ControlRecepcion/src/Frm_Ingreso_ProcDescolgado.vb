@@ -109,6 +109,7 @@ Public Class Frm_Ingreso_ProcDescolgado
     Private Sub dtgPrincipal_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgPrincipal.EditingControlShowing
         Dim validar As TextBox
         validar = e.Control
+        RemoveHandler validar.KeyPress, AddressOf validar_KeypressNumero
         AddHandler validar.KeyPress, AddressOf validar_KeypressNumero
     End Sub
 
@@ -162,7 +163,7 @@ Public Class Frm_Ingreso_ProcDescolgado
 
     Private Sub dtgPrincipal_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgPrincipal.DoubleClick
         ' Only Motivo cells raise evtEditar, which passes the column and row.
-        If dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.Motivo Then
+        If dtgPrincipal.CurrentCell IsNot Nothing AndAlso dtgPrincipal.CurrentCell.ColumnIndex = ColGrid.Motivo Then
             RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
 
