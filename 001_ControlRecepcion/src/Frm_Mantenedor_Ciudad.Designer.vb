@@ -136,6 +136,7 @@ Partial Class Frm_Mantenedor_Ciudad
         'Status
         '
         Me.Status.AllowMerge = False
+        Me.Status.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.staLabel, Me.staProgress})
         Me.Status.Location = New System.Drawing.Point(0, 445)
         Me.Status.Name = "Status"
         Me.Status.RenderMode = System.Windows.Forms.ToolStripRenderMode.ManagerRenderMode
