@@ -33,7 +33,7 @@ Public Class Frm_Mantenedor_Clientes
     ''' <summary>
     ''' Unsaved-change flag read on close. Any field's TextChanged or SelectedIndexChanged sets it,
     ''' including text set from code, such as a record load or the Rut copy in tbxCodigo_LostFocus.
-    ''' Only btnLimpiar clears it; saving does not.
+    ''' btnLimpiar and btnGuardar clear it.
     ''' </summary>
     Dim bolCambio As Boolean = False
     Private Sub tbxRut_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tbxRut.KeyDown
@@ -378,10 +378,14 @@ Public Class Frm_Mantenedor_Clientes
     End Sub
 
     ''' <summary>
-    ''' The flag is not reset here, so closing after a save still prompts if a field was touched.
+    ''' The flag is cleared before the save event, because a saved edit sets DialogResult and under
+    ''' Mono the form closes (FormClosed runs) inside the event, and again after it, because a saved
+    ''' new record empties the fields. So closing after a save does not prompt again.
     ''' </summary>
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
+        bolCambio = False
         RaiseEvent evtGrabar()
+        bolCambio = False
     End Sub
 
     Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
