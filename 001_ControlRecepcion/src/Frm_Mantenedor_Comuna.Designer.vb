@@ -129,6 +129,7 @@ Partial Class Frm_Mantenedor_Comuna
         'Status
         '
         Me.Status.AllowMerge = False
+        Me.Status.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.staLabel, Me.staProgress})
         Me.Status.Location = New System.Drawing.Point(0, 465)
         Me.Status.Name = "Status"
         Me.Status.RenderMode = System.Windows.Forms.ToolStripRenderMode.ManagerRenderMode
