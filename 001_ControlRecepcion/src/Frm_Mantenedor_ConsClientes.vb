@@ -172,7 +172,9 @@ Public Class Frm_Mantenedor_ConsClientes
         Dim c As Integer = e.KeyValue
         Select Case c
             Case TECLA.Enter
-                RaiseEvent evtEditCell(dgrPrincipal.CurrentCell.ColumnIndex, dgrPrincipal.CurrentRow.Index)
+                If dgrPrincipal.CurrentCell IsNot Nothing Then
+                    RaiseEvent evtEditCell(dgrPrincipal.CurrentCell.ColumnIndex, dgrPrincipal.CurrentCell.RowIndex)
+                End If
 
         End Select
     End Sub
