@@ -182,6 +182,7 @@ Partial Class Frm_Mantenedor_Usuario
         'Status
         '
         Me.Status.AllowMerge = False
+        Me.Status.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.staLabel, Me.staProgress})
         Me.Status.Location = New System.Drawing.Point(0, 419)
         Me.Status.Name = "Status"
         Me.Status.RenderMode = System.Windows.Forms.ToolStripRenderMode.ManagerRenderMode
