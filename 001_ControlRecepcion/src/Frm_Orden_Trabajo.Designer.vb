@@ -833,7 +833,7 @@ Partial Class Frm_Orden_Trabajo
         'dtpFechaEmision
         '
         Me.dtpFechaEmision.CausesValidation = False
-        Me.dtpFechaEmision.CustomFormat = "dd/MM/yyyy HH:MM"
+        Me.dtpFechaEmision.CustomFormat = "dd/MM/yyyy HH:mm"
         Me.dtpFechaEmision.Enabled = False
         Me.dtpFechaEmision.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpFechaEmision.Location = New System.Drawing.Point(137, 12)
