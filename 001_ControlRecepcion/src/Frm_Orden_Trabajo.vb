@@ -101,6 +101,7 @@ Public Class Frm_Orden_Trabajo
 
         ' The handler is attached every time an editing control is shown. It filters keystrokes
         ' for all columns, not only the price column.
+        RemoveHandler tb.KeyPress, AddressOf validar_KeypressNumero
         AddHandler tb.KeyPress, AddressOf validar_KeypressNumero
 
     End Sub
@@ -486,14 +487,15 @@ Public Class Frm_Orden_Trabajo
 
                         ' An empty or "0" price keeps the current cell on the price, so the user
                         ' cannot Enter past a row without a price.
-                        If dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "" Or dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value.ToString = "0" Then
+                        If Convert.ToString(dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value) = "" Or Convert.ToString(dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value) = "0" Then
                             Row = dtgPrincipal.CurrentCell.RowIndex
                             Col = 4
                             dtgPrincipal.CurrentCell = dtgPrincipal.Item(Col, Row)
                         Else
-                            If Row < dtgPrincipal.CurrentCell.RowIndex - 1 Then
+                            If Row < dtgPrincipal.RowCount - 1 Then
                                 Col = 3
-                                dtgPrincipal.CurrentCell = dtgPrincipal.Item(Col, Row + 1)
+                                e.SuppressKeyPress = True
+                                BeginInvoke(New MethodInvoker(Sub() dtgPrincipal.CurrentCell = dtgPrincipal.Item(Col, Row + 1)))
                             Else
                                 e.SuppressKeyPress = True
                                 SendKeys.Send("{TAB}")
@@ -558,7 +560,7 @@ Public Class Frm_Orden_Trabajo
         Select Case Key.ToString
 
 
-            Case CChar(CStr(Keys.Enter))
+            Case ChrW(Keys.Enter)
 
                 SendKeys.Send("{UP}")
                 SendKeys.Send("{TAB}")
