@@ -198,7 +198,7 @@ Public Class Frm_ProgramaColg
     End Sub
 
     Private Sub dtpFechaDesde_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtpFechaDesde.KeyPress
-          MsgBox("dfd")
+
     End Sub
 
     Private Sub dtgPrincipal_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dtgPrincipal.CellContentClick
