@@ -444,14 +444,15 @@ Public Class Frm_Reprocesos
     End Sub
 
     ''' <summary>
-    ''' Runs whenever the check box loses focus, checked or not, and compares only against "0". The
+    ''' Runs whenever the check box loses focus, acts only while it is checked, and compares
+    ''' only against "0". The
     ''' designer leaves the quantity boxes empty, so this only pulls focus after the quantity
     ''' LostFocus has written "0" once or the caller has filled the box. Sending focus back to the
     ''' quantity box makes its LostFocus run again when the user leaves it, so a zero quantity
     ''' clears the row each time.
     ''' </summary>
     Private Sub chkItem1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem1.LostFocus
-        If tbxCantidad1.Text = "0" Then
+        If chkItem1.Checked AndAlso tbxCantidad1.Text = "0" Then
             tbxCantidad1.Focus()
         End If
     End Sub
