@@ -85,6 +85,9 @@ Public Class ayuClientesAll
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            objSqlConn.Close()
+            objSqlConn.Dispose()
         End Try
 
     End Sub
@@ -193,6 +196,9 @@ Public Class ayuClientesAll
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            objSqlConn.Close()
+            objSqlConn.Dispose()
         End Try
 
     End Sub
