@@ -127,7 +127,7 @@ Partial Class Frm_AyudaOrdenTrabajo
         'tbxRazonSocial
         '
         Me.tbxRazonSocial.Location = New System.Drawing.Point(195, 17)
-        Me.tbxRazonSocial.MaxLength = 11
+        Me.tbxRazonSocial.MaxLength = 32767
         Me.tbxRazonSocial.Name = "tbxRazonSocial"
         Me.tbxRazonSocial.Size = New System.Drawing.Size(240, 20)
         Me.tbxRazonSocial.TabIndex = 113
