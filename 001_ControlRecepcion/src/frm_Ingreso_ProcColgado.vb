@@ -149,6 +149,7 @@ Public Class frm_Ingreso_ProcColgado
         ' editing control.
         Dim masked As TextBox
         masked = CType(e.Control, System.Windows.Forms.TextBox)
+        RemoveHandler masked.KeyPress, AddressOf validar_KeypressNumero
         AddHandler masked.KeyPress, AddressOf validar_KeypressNumero
 
 
@@ -193,7 +194,7 @@ Public Class frm_Ingreso_ProcColgado
                     Case ColGrid.Cantidad
                         ' Enter on an empty or zero quantity does not advance. It types a 0 into
                         ' the cell instead.
-                        If dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value.ToString <> "" And dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value.ToString <> "0" Then
+                        If Convert.ToString(dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value) <> "" And Convert.ToString(dtgPrincipal.Item(4, dtgPrincipal.CurrentCell.RowIndex).Value) <> "0" Then
                             clsUtiles.tab(e)
                         Else
                             e.SuppressKeyPress = False
