@@ -164,6 +164,7 @@ Partial Class Frm_Mantenedor_Privilegio
         'Status
         '
         Me.Status.AllowMerge = False
+        Me.Status.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.staLabel, Me.staProgress})
         Me.Status.Location = New System.Drawing.Point(0, 399)
         Me.Status.Name = "Status"
         Me.Status.RenderMode = System.Windows.Forms.ToolStripRenderMode.ManagerRenderMode
