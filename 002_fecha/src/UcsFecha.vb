@@ -92,8 +92,8 @@ Public Class UcsFecha
             Dim strDate As String
             Dim dtmFecha As Date
             Try
-                ' The flag is set before validating. On success it stays True, so the next Enter
-                ' or LostFocus only resets it and does not validate.
+                ' The flag is set before validating and cleared again on success, so the next
+                ' Enter or LostFocus validates again.
                 bolLostFocus = True
                 If tbxFecha.Text <> "" Then
                     If tbxFecha.Text <> "" Then
@@ -133,6 +133,7 @@ Public Class UcsFecha
 
                     End If
                 End If
+                bolLostFocus = False
             Catch ex As Exception
                 bolLostFocus = True
                 tbxFecha.Clear()
