@@ -91,7 +91,7 @@ Public Class Texto
     End Property
 
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-
+        MyBase.OnValidating(e)
 
         ' e.Cancel is never set; Focus() is called instead.
         If _ValidarDatos = ValidarDato.ValidarTrue AndAlso Me.Text.Length = 0 Then
@@ -99,6 +99,7 @@ Public Class Texto
             Me.Focus()
             Exit Sub
         End If
+        ErrorP.SetError(Me, "")
 
         Try
             Select Case _tipoDato
@@ -166,13 +167,10 @@ Public Class Texto
             e.Handled = True
             ' Enter is swallowed and a Tab sent, moving focus to the next control.
             SendKeys.Send("{tab}")
-        ElseIf (tecla >= ChrW(0) And tecla <= ChrW(7)) Then
-            e.KeyChar = Chr(0)
-        ElseIf (tecla >= ChrW(9) And tecla <= ChrW(46)) Then
-            e.KeyChar = Chr(0)
-        ElseIf (tecla >= ChrW(58) And tecla <= ChrW(255)) Then
+        ElseIf Array.IndexOf(digitos, tecla) < 0 Then
             e.KeyChar = Chr(0)
         End If
+        MyBase.OnKeyPress(e)
 
     End Sub
 
@@ -184,5 +182,6 @@ Public Class Texto
         Else
             Me.BackColor = Color.White
         End If
+        MyBase.OnReadOnlyChanged(e)
     End Sub
 End Class
