@@ -138,6 +138,22 @@ Public Class RecepcionTests
         grilla(Cls_Ingreso_Guia.ColGrid.servicio, 0).Value = "Galvanizado"
         Assert.Equal({"La guía se grabó correctamente."}, Responder(Sub() boton("btnGrabar").PerformClick()))
         Assert.Equal({g.Prod(2)}, db.SelGuiaCargar(cls.Id_Guia).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Producto"))))
+
+        ' A programmed guide: line 2 ticked as rejected is kept when the question is answered No, asked once;
+        ' answered Yes it goes, and line 1's quantity typed meanwhile is saved.
+        Ventana(cls).Close()
+        Dim p = Planta.Nueva(db)
+        Dim pregunta = "¿Está seguro de que desea eliminar la línea seleccionada?"
+        For Each si In {False, True}
+            Dim guia As New Cls_Ingreso_Guia(Dueno(), False, "", p.IdGuia)
+            grilla = Control(guia, "dtgPrincipal")
+            Clic(grilla, Cls_Ingreso_Guia.ColGrid.Rechazado, 1)
+            Clic(grilla, Cls_Ingreso_Guia.ColGrid.Descripcion, 0)
+            If si Then Escribir(guia, Cls_Ingreso_Guia.ColGrid.Cantidad, 0, "120")
+            Assert.Equal({pregunta, "La guía se grabó correctamente."}, Responder(Sub() CType(Control(guia, "btnGrabar"), Button).PerformClick(), si:=si))
+            Ventana(guia).Close()
+        Next
+        Assert.Equal({120}, db.SelGuiaCargar(p.IdGuia).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
     End Sub
 
     <Fact>
