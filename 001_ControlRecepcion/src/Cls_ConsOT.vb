@@ -125,7 +125,7 @@ Public Class Cls_ConsOT
                             End If
                         End If
                     Catch ex As Exception
-                        MsgBox(ex, , My.Resources.Mensajes.msgMensaje)
+                        MsgBox(ex.Message, , My.Resources.Mensajes.msgMensaje)
                     End Try
                 Next
                 ' Reloads from the database with the current filters so the grid matches what was
