@@ -127,7 +127,7 @@ Partial Class Frm_AyudaVendedor
         'tbxRazonSocial
         '
         Me.tbxRazonSocial.Location = New System.Drawing.Point(191, 16)
-        Me.tbxRazonSocial.MaxLength = 11
+        Me.tbxRazonSocial.MaxLength = 32767
         Me.tbxRazonSocial.Name = "tbxRazonSocial"
         Me.tbxRazonSocial.Size = New System.Drawing.Size(150, 20)
         Me.tbxRazonSocial.TabIndex = 117
