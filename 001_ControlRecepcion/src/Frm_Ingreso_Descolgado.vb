@@ -203,6 +203,7 @@ Public Class Frm_Ingreso_Descolgado
     Private Sub dtgPrincipal_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgPrincipal.EditingControlShowing
         Dim validar As TextBox
         validar = CType(e.Control, TextBox)
+        RemoveHandler validar.KeyPress, AddressOf validar_KeypressNumero
         AddHandler validar.KeyPress, AddressOf validar_KeypressNumero
 
     End Sub
