@@ -218,6 +218,7 @@ Public Class Frm_Ingreso_Programa
 
         ' Every editable column must use a text box editor, or this cast throws.
         Dim W_Valor As TextBox = CType(e.Control, TextBox)
+        RemoveHandler W_Valor.KeyPress, AddressOf validar_KeypressNumero
         AddHandler W_Valor.KeyPress, AddressOf validar_KeypressNumero
 
     End Sub
