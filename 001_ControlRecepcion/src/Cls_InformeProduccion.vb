@@ -192,7 +192,7 @@ End Sub
                         .btnImprimir.Enabled = False
                     End If
                 Else
-                    .dtgPrincipal.DataSource = Ds.Tables(0)
+                    .dtgPrincipal.DataSource = Nothing
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                     .btnImprimir.Enabled = False
                 End If
