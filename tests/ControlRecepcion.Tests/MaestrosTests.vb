@@ -156,15 +156,19 @@ Public Class MaestrosTests
         Dim idCiudad = db.InsCiudad("C" & id, id)
         Dim idComuna = db.InsComuna("CO" & id, idCiudad)
         Dim idCliente = Cliente(db, id, comuna:=idComuna, ciudad:=idCiudad)
+        ' The address as the screen saves it: street padded to 50, number to 6, office to 10; a 50-character street.
+        Dim strCalle = New String("A"c, 49) & "Z"
+        db.UpdCliente(id, idCliente, id & "-1", "CLIENTE " & id, strCalle & "123   " & "B".PadRight(10), idComuna, idCiudad, "22", "", "", "", "", "",
+                      0, 0, 100, 200, False, "", "F" & id, "", 0, "GIRO")
         Dim valores As Object() = Nothing
         AdministracionTests.AlMostrar(Of Frm_Mantenedor_Clientes)(
             Sub(f)
-                valores = {f.ddlRegion.SelectedValue, f.ddlCiudad.SelectedValue, f.ddlComuna.SelectedValue}
+                valores = {f.ddlRegion.SelectedValue, f.ddlCiudad.SelectedValue, f.ddlComuna.SelectedValue, f.tbxDireccion.Text, f.tbxNumero.Text, f.tbxOfDpto.Text}
                 GetType(Frm_Mantenedor_Clientes).GetField("bolCambio", NoPublico).SetValue(f, False)
                 f.Close()
             End Sub)
         Dim cls As New Cls_Mantenedor_Clientes(False, idCliente)
-        Assert.Equal(New Object() {id, idCiudad, idComuna}, valores)
+        Assert.Equal(New Object() {id, idCiudad, idComuna, strCalle, "123", "B"}, valores)
     End Sub
 
     <Fact>
