@@ -86,6 +86,14 @@ Public Class AdministracionTests
         ' Deleted by the administrator in the users screen: out of the list, cannot log in; its login offers re-activation (-1).
         Dim cls As New Cls_Mantenedor_Usuario(Recepcion.Dueno())
         Dim grilla As DataGridView = Recepcion.Control(cls, "dgrPrincipal")
+        ' Edited in the screen (double-click): only the name is changed; the password it shows is saved again.
+        Dim filaGrilla = grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id)
+        GetType(Frm_Mantenedor_Usuario).GetMethod("dgrPrincipal_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(Ventana(cls), New Object() {grilla, New DataGridViewCellEventArgs(1, filaGrilla.Index)})
+        Recepcion.Control(cls, "tbxNombre").Text = "EDITADO"
+        Responder(Sub() CType(Recepcion.Control(cls, "btnGrabar"), Button).PerformClick())
+        Assert.Equal("EDITADO", db.SelUsuario.Tables(0).Select("Id = " & id).Single()("Nombre"))
+        Assert.Equal(1, db.SelLogin(usuario, utl.GenerateHashMD5("CLAVE2")).Tables(0).Rows.Count)
         grilla.ClearSelection()
         grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Selected = True
         Dim eliminar As ToolStripButton = Planta.Campo(Ventana(cls), "btnEliminar")
