@@ -226,6 +226,11 @@ Public Class MaestrosTests
             Assert.True(Hay(Imprimir(New Cls_Mantenedor_Cobrador(owner), "paCobradores_Rpt"), "COB" & id))
             Assert.True(Hay(Imprimir(New Cls_Mantenedor_Vendedor(owner), "paVendedor_Rpt"), "VEN" & id))
             Assert.True(Hay(Imprimir(New Cls_Mantenedor_ConsClientes(owner, ""), "paCliente_Rpt", "tbxRut", id), id))
+            ' A salesperson range bound that is not a number is ignored by the print, as by the search.
+            Dim clsCons As New Cls_Mantenedor_ConsClientes(owner, "")
+            CType(Recepcion.Control(clsCons, "chkRangoCodVendedor"), CheckBox).Checked = True
+            Recepcion.Control(clsCons, "tbxDesde").Text = "A1"
+            Assert.True(Hay(Imprimir(clsCons, "paCliente_Rpt", "tbxRut", id), id))
             Assert.True(Hay(Imprimir(New Cls_Mantenedor_ConsProductos(owner, ""), "paProductos_Rpt", "tbxCodigo", id), id & "0001"))
         End Using
     End Sub
