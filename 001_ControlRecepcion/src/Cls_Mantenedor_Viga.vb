@@ -321,7 +321,7 @@ Public Class Cls_Mantenedor_Viga
 				End If
 
 			Catch ex As Exception
-
+				MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
 			End Try
 
 			' This runs even when loading failed and always returns the form to new mode.
