@@ -149,7 +149,7 @@ Public Class Cls_Mantenedor_Vendedor
         With objform
             Dim intResult As Integer
             ' Nothing is deleted unless the user answers Yes.
-            If MsgBox(Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim bool As Boolean = False
                 ' Every selected row is sent to DelVendedor. Successful deletes are deselected and
                 ' rows refused with -1 stay selected.
