@@ -149,7 +149,7 @@ Public Class Cls_Mantenedor_ConsClientes
 
     Private Sub evtEliminar() Handles objform.evtEliminar
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminar, vbQuestion + vbYesNo + vbCritical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminar, vbQuestion + vbYesNo, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim bolError As Boolean = False
                 Dim intId = 0
                 Dim intRes = 0
