@@ -129,7 +129,7 @@ Public Class Cls_Mantenedor_Clientes
                         End If
                     ElseIf intRespuesta = -1 Then
                         If Me.Estado_Form Then
-                            If MsgBox(Mensajes.MsgRestaurar, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                            If MsgBox(Mensajes.MsgRestaurar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                                 intRespuesta = clsBaseDatos.DelClienteActualizaEliminar(CInt(.tbxCodigo.Text.Trim))
                                 ' A zero from the restore call means it failed, and the dialog
                                 ' stays open.
