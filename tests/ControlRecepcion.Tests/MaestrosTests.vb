@@ -169,6 +169,17 @@ Public Class MaestrosTests
             End Sub)
         Dim cls As New Cls_Mantenedor_Clientes(False, idCliente)
         Assert.Equal(New Object() {id, idCiudad, idComuna, strCalle, "123", "B"}, valores)
+
+        ' Saved with Guardar (a valid RUT typed): the dialog closes without asking to save again; the street stays whole.
+        Dim strRut = "0123456789K".Select(Function(d) id & "-" & d).First(Function(r) New Cls_Utiles().ValidarRut(r))
+        AdministracionTests.AlMostrar(Of Frm_Mantenedor_Clientes)(Sub(f)
+                                                                     f.tbxRut.Text = strRut
+                                                                     f.btnGuardar.PerformClick()
+                                                                 End Sub)
+        Assert.Empty(Responder(Sub() cls = New Cls_Mantenedor_Clientes(False, idCliente)))
+        Dim drw = db.SelClienteIngreso(idCliente).Tables(0).Rows(0)
+        Assert.Equal(strRut, drw("RUT"))
+        Assert.StartsWith(strCalle & "123", CStr(drw("DIRECCION")))
     End Sub
 
     <Fact>
