@@ -56,6 +56,7 @@ Public Class Cls_Mantenedor_Ciudad
 
             Case My.Resources.msgFormulario.msgMantCliente
                 objform.ShowDialog()
+                objform.Dispose()
             Case Else
                 objform.Show(objformPrincipal)
         End Select
