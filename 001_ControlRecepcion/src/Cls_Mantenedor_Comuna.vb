@@ -33,6 +33,7 @@ Public Class Cls_Mantenedor_Comuna
         ' shown modeless, owned by the calling form.
         If objformPrincipal.Name = My.Resources.msgFormulario.msgMantCliente Then
             objform.ShowDialog()
+            objform.Dispose()
         Else
             objform.Show(objformPrincipal)
         End If
