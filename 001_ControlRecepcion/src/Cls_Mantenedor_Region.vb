@@ -27,6 +27,7 @@ Public Class Cls_Mantenedor_Region
         Select Case objformPrincipal.Name
             Case msgFormulario.msgMantCliente
                 objform.ShowDialog()
+                objform.Dispose()
             Case Else
                 objform.Show(objformPrincipal)
         End Select
