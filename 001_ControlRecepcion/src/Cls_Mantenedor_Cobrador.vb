@@ -50,6 +50,7 @@ Public Class Cls_Mantenedor_Cobrador
         Select Case objformPrincipal.Name
             Case My.Resources.msgFormulario.msgMantCliente
                 objform.ShowDialog()
+                objform.Dispose()
             Case Else
                 Me.objform.Show(objformPrincipal)
         End Select
