@@ -41,6 +41,21 @@ Public Class MaestrosTests
         Assert.Equal(0, db.InsCiudad("C" & id, id))
         Assert.Equal(idCiudad, db.UpdCiudad("CE" & id, idCiudad))
         Assert.True(Hay(db.SelCiudad(id).Tables(0), "CE" & id))
+        ' A city saved on the screen leaves its region selected; a region opened for a change keeps its number.
+        Dim clsCiudad As New Cls_Mantenedor_Ciudad(Dueno())
+        Dim lista As ComboBox = Control(clsCiudad, "ddlRegion")
+        lista.SelectedValue = id
+        Control(clsCiudad, "tbxNombre").Text = "CP" & id
+        Responder(Sub() CType(Control(clsCiudad, "btnGrabar"), Button).PerformClick())
+        Assert.Equal(id, CInt(lista.SelectedValue))
+        Ventana(clsCiudad).Close()
+        Assert.True(db.DelCiudad(db.SelCiudad(id).Tables(0).Select("Ciudad = 'CP" & id & "'")(0)("Id")) > 0)
+        Dim clsRegion As New Cls_Mantenedor_Region(Dueno())
+        Dim grilla As DataGridView = Control(clsRegion, "dgrPrincipal")
+        GetType(Frm_Mantenedor_Region).GetMethod("dgrPrincipal_CellDoubleClick", NoPublico).Invoke(Ventana(clsRegion),
+            New Object() {grilla, New DataGridViewCellEventArgs(1, grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Index)})
+        Assert.False(Control(clsRegion, "txtId").Enabled)
+        Ventana(clsRegion).Close()
         Dim idComuna = db.InsComuna("CO" & id, idCiudad)
         Assert.Equal(idComuna, db.UpdComuna("COE" & id, idComuna))
         Assert.True(Hay(db.SelComuna(idCiudad).Tables(0), "COE" & id))
