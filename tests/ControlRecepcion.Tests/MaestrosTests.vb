@@ -83,6 +83,17 @@ Public Class MaestrosTests
         Assert.Equal(0, db.InsCondPago("PAGO" & id, 2))
         Assert.Equal(idPago, db.UpdCondPago("PAGOE" & id, idPago))
         Assert.True(Hay(db.SelCondPago.Tables(0), "PAGOE" & id))
+        ' On the screen, a change first saved with a blank name is saved once the name is typed.
+        Dim clsPago As New Cls_Mantenedor_CondPago(Dueno())
+        Dim grilla As DataGridView = Control(clsPago, "dgrPrincipal")
+        GetType(Frm_Mantenedor_Condpago).GetMethod("dgrPrincipal_CellDoubleClick", NoPublico).Invoke(Ventana(clsPago),
+            New Object() {grilla, New DataGridViewCellEventArgs(1, grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = idPago).Index)})
+        Control(clsPago, "tbxNombre").Text = ""
+        Responder(Sub() CType(Control(clsPago, "btnGrabar"), Button).PerformClick())
+        Control(clsPago, "tbxNombre").Text = "PAGOX" & id
+        Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(clsPago, "btnGrabar"), Button).PerformClick()))
+        Assert.True(Hay(db.SelCondPago.Tables(0), "PAGOX" & id))
+        Ventana(clsPago).Close()
         Assert.True(db.DelCondpago(idPago) > 0)
         Assert.False(Hay(db.SelCondPago.Tables(0), "PAGOE" & id))
 
