@@ -215,6 +215,9 @@ Public Class AdministracionTests
         Try
             editar("Noche")
             Assert.Equal("23:00:00", Control(cls, "mtbHoraInicio").Text)
+            ' Hour 24 is midnight.
+            Assert.Equal(hecho, grabar("Noche", "23:00:00", "24:00:00"))
+            editar("Noche")
             Assert.Equal(hecho, grabar("Noche", "23:00:00", "06:00:00"))
             ' The colour the F4 colour dialog leaves in the box.
             Control(cls, "tbxColor").BackColor = System.Drawing.Color.LightPink
