@@ -890,10 +890,11 @@ Public Class Frm_Reprocesos
     End Sub
 
     ''' <summary>
-    ''' Same focus rule as row 1: a quantity still at "0" takes focus back from the check box.
+    ''' Same focus rule as row 1: a quantity still at "0" takes focus back from the check box while
+    ''' it is checked.
     ''' </summary>
     Private Sub chkItem2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem2.LostFocus
-        If tbxCantidad2.Text = "0" Then
+        If chkItem2.Checked AndAlso tbxCantidad2.Text = "0" Then
             tbxCantidad2.Focus()
         End If
     End Sub
@@ -906,7 +907,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem3.LostFocus
-        If tbxCantidad3.Text = "0" Then
+        If chkItem3.Checked AndAlso tbxCantidad3.Text = "0" Then
             tbxCantidad3.Focus()
         End If
     End Sub
@@ -919,7 +920,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem4.LostFocus
-        If tbxCantidad4.Text = "0" Then
+        If chkItem4.Checked AndAlso tbxCantidad4.Text = "0" Then
             tbxCantidad4.Focus()
         End If
     End Sub
@@ -932,7 +933,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem5.LostFocus
-        If tbxCantidad5.Text = "0" Then
+        If chkItem5.Checked AndAlso tbxCantidad5.Text = "0" Then
             tbxCantidad5.Focus()
         End If
     End Sub
@@ -945,7 +946,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem6.LostFocus
-        If tbxCantidad6.Text = "0" Then
+        If chkItem6.Checked AndAlso tbxCantidad6.Text = "0" Then
             tbxCantidad6.Focus()
         End If
     End Sub
@@ -958,7 +959,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem7.LostFocus
-        If tbxCantidad7.Text = "0" Then
+        If chkItem7.Checked AndAlso tbxCantidad7.Text = "0" Then
             tbxCantidad7.Focus()
         End If
     End Sub
@@ -971,7 +972,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem8.LostFocus
-        If tbxCantidad8.Text = "0" Then
+        If chkItem8.Checked AndAlso tbxCantidad8.Text = "0" Then
             tbxCantidad8.Focus()
         End If
     End Sub
@@ -984,7 +985,7 @@ Public Class Frm_Reprocesos
     End Sub
 
     Private Sub chkItem9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem9.LostFocus
-        If tbxCantidad9.Text = "0" Then
+        If chkItem9.Checked AndAlso tbxCantidad9.Text = "0" Then
             tbxCantidad9.Focus()
         End If
     End Sub
