@@ -202,6 +202,7 @@ Public Class Cls_ListadoControl
     Private Sub evtAyudaBusqueda(ByVal intBusqueda As Integer) Handles objform.evtAyudaBusqueda
 
         With objform
+            Try
             Select Case intBusqueda
                 Case Busqueda.RangoGuiaInicio
                     Select Case intId_Formulario
@@ -240,6 +241,9 @@ Public Class Cls_ListadoControl
                     End Select
 
             End Select
+            Catch ex As Exception
+                MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, , My.Resources.Mensajes.msgMensaje)
+            End Try
 
 
         End With
