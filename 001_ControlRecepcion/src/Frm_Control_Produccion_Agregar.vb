@@ -230,7 +230,7 @@ Public Class Frm_Control_Produccion_Agregar
     Private Sub dtgPrincipal_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgPrincipal.DoubleClick
         ' Only column 9 (Motivo) raises evtEditar on double-click. The controller receives the
         ' column and row index.
-        If dtgPrincipal.CurrentCell.ColumnIndex = 9 Then
+        If dtgPrincipal.CurrentCell IsNot Nothing AndAlso dtgPrincipal.CurrentCell.ColumnIndex = 9 Then
             RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
     End Sub
