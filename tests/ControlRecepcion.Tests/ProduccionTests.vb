@@ -196,6 +196,9 @@ Public Class ProduccionTests
         Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal({"Perfil L 50|40"}, visor.dtsODBC.paProgramaColgado_Rpt.Select(Function(r) r.DESCRIPCION & "|" & r.Diferencia))
         visor.Close()
+        ' Ten digits (the box's limit) are too large a program number for the help (F4): a message.
+        Control(cls, "tbxInicio").Text = "9999999999"
+        Assert.Single(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Control(cls, "tbxInicio"), New Object() {New KeyEventArgs(Keys.F4)})))
     End Sub
 
     <Fact>

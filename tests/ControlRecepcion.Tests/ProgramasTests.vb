@@ -166,6 +166,13 @@ Public Class ProgramasTests
         Dim porPrograma As New dtsODBC.paListControlConsProg_rptDataTable
         Call New paListControlConsProg_rptTableAdapter().Fill(porPrograma, p.NroPrograma, p.NroPrograma, "", "0", "0", "0", "0", 0)
         Assert.Equal(2, porPrograma.Rows.Count)
+
+        ' In the screen, ten digits (the boxes' limit) are too large a guide number: printing and the help (F4) say so.
+        Dim cls As New Cls_ListadoControl(Dueno(), Control_Recepcion.My.Resources.msgValoresFormulario.ListadoControlRecepcion)
+        CType(Control(cls, "chkRangoGuia"), CheckBox).Checked = True
+        Control(cls, "tbxInicio").Text = "9999999999"
+        Assert.Single(Responder(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick()))
+        Assert.Single(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control(cls, "tbxInicio"), New Object() {New KeyEventArgs(Keys.F4)})))
     End Sub
 
 End Class
