@@ -118,6 +118,20 @@ Public Class CalidadTests
         Assert.True(f.motivo1 And Not f.motivo11 And f.Tratamiento3 And f.Tratamiento7 And f.Seguimiento1)
         Assert.Equal({"Perfil L 50", "", "Otra observación"}, {f.Producto1, f.Producto11, f.Observaciones})
         Assert.Equal({"Galv" & p.Codigo, "Responsable de contr"}, {f.Nombre_Fantasia, f.Responsable})
+
+        ' A user who may only read this screen can neither add a record nor change the saved one.
+        Dim lector = bd.InsUsuario("L" & Guid.NewGuid.ToString("N").Substring(0, 8), 2, "X", "Lector")
+        bd.InsPrivilegio(lector, CInt(Control_Recepcion.My.Resources.msgValoresFormulario.Reproceso), True, False, False, False, 1)
+        clsParametros.Id_Usuario = lector
+        Try
+            Dim leer As New Cls_Reprocesos(Dueno())
+            Buscar(leer, "tbxN_Programa", p)
+            Assert.False(Control(leer, "btnGrabar").Enabled)
+            CType(Control(leer, "ddlReproceso"), ComboBox).SelectedValue = id
+            Assert.False(Control(leer, "btnGrabar").Enabled)
+        Finally
+            Datos()
+        End Try
     End Sub
 
 End Class
