@@ -38,6 +38,8 @@ Public Class CalidadTests
         Dim cls As New Cls_Control_Calidad(Dueno(), True)
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
         Dim boton = Function(n As String) CType(Control(cls, n), Button)
+        ' A double-click on the still empty grid opens nothing.
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grilla, New Object() {EventArgs.Empty})
         Buscar(cls, "tbxNPrograma", p)
         Assert.Equal(3, grilla.RowCount)
 
