@@ -140,6 +140,7 @@ Public Class Cls_Ingreso_Descolgado
     End Sub
 
     Private Sub evtImprimir() Handles objform.evtImprimir
+        If Validar_Campo_vacio() Then Exit Sub
         With objform
             If bolGuardar = False Then
                 If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
