@@ -181,7 +181,7 @@ Public Class Frm_Ingreso_Descolgado
     Private Sub dtgPrincipal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgPrincipal.KeyDown
         Select Case e.KeyValue
             Case Keys.Enter
-                If dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
+                If dtgPrincipal.CurrentCell IsNot Nothing AndAlso dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
                     RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
                 End If
                 e.SuppressKeyPress = True
@@ -192,7 +192,7 @@ Public Class Frm_Ingreso_Descolgado
 
 
     Private Sub dtgPrincipal_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgPrincipal.DoubleClick
-        If dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
+        If dtgPrincipal.CurrentCell IsNot Nothing AndAlso dtgPrincipal.CurrentCell.ColumnIndex = 11 Then
             RaiseEvent evtEditar(dtgPrincipal.CurrentCell.ColumnIndex, dtgPrincipal.CurrentRow.Index)
         End If
     End Sub
