@@ -81,10 +81,10 @@ Public Class ProduccionTests
 
     ''' <summary>
     ''' Hanging and unhanging in their screens as the main window opens them: a line hung on two beams
-    ''' (under, then over the 100 programmed, each with its alarm) and refused a second time on the same
-    ''' beam, one beam's three lines ticked by clicks (the second unticked again), typed with quantity and kilos
-    ''' (the decimal comma of the program's culture, es-ES) and Enter, the ticked two unhung, and the print of each
-    ''' screen.
+    ''' (under, then over the 100 programmed, each with its alarm; the second through the Grabar button) and
+    ''' refused a second time on the same beam, one beam's three lines ticked by clicks (the second unticked
+    ''' again), typed with quantity and kilos (the decimal comma of the program's culture, es-ES) and Enter, the
+    ''' ticked two unhung, and the print of each screen, which asks for the program number once its box is cleared.
     ''' </summary>
     <Fact>
     Public Sub ColgadoYDescolgadoConKilosYSuInforme()
@@ -95,12 +95,13 @@ Public Class ProduccionTests
         Assert.Empty(Responder(Sub() Intro(Control(colgado, "tbxNPrograma"))))
         Control(colgado, "dtpFechaPrograma").Text = "20/03/2019"
         Dim avisos As New List(Of String)
-        ' The third, beam 1 again with the same product, shift, date and guide, is refused.
+        ' The second is saved with the Grabar button, the others with Enter. The third, beam 1 again with the
+        ' same product, shift, date and guide, is refused.
         For Each c In {({p.IdViga1, 60}), ({p.IdViga2, 50}), ({p.IdViga1, 10})}
             CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = c(0)
             CType(Control(colgado, "ddlProductoOk"), ComboBox).SelectedValue = p.IdProd1
             Control(colgado, "tbxCantidad").Text = c(1).ToString
-            avisos.AddRange(Responder(Sub() Intro(Control(colgado, "tbxCantidad"))))
+            avisos.AddRange(Responder(Sub() If c(0) = p.IdViga2 Then CType(Control(colgado, "btnGrabar"), Button).PerformClick() Else Intro(Control(colgado, "tbxCantidad"))))
         Next
         Assert.Equal({"Alarma: la cantidad colgada es menor que la cantidad recepcionada.", "Alarma: la cantidad colgada es mayor que la cantidad recepcionada.",
                       "El producto ya está colgado en esa viga para el mismo turno, fecha y guía."}, avisos)
@@ -110,6 +111,8 @@ Public Class ProduccionTests
         Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal({"Galv" & p.Codigo, "Galv" & p.Codigo}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) r.RAZON_SOCIAL))
         visor.Close()
+        Control(colgado, "tbxNPrograma").Text = ""
+        Assert.Equal({"Debe ingresar el número de programa."}, Responder(Sub() CType(Control(colgado, "btnImprimir"), Button).PerformClick()))
 
         ' Beam 1, the first of the program, is shown with two more lines hung on it; the ticks of lines 1, 2, 2 again
         ' and 3 are clicked, and on each line the quantity and the kilos are typed with Enter: the cursor goes
@@ -144,11 +147,14 @@ Public Class ProduccionTests
         visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal({120.5, 250.125}, visor.dtsODBC.paConsDescolgado_rpt.Select(Function(r) r.Kilo_Descol).OrderBy(Function(k) k))
         visor.Close()
+        Control(descolgado, "tbxNPrograma").Text = ""
+        Assert.Equal({"Debe ingresar el número de programa."}, Responder(Sub() CType(Control(descolgado, "btnImprimir"), Button).PerformClick()))
     End Sub
 
     ''' <summary>
     ''' The hanging detail of a program (Cls_Ingreso_ColgadoCons) by shift and date: the grid of today
-    ''' is empty, that of the hangs' day shows them, and the print shows the same lines.
+    ''' is empty, that of the hangs' day shows them, and the print shows the same lines (and asks for the
+    ''' program number once its box is cleared).
     ''' </summary>
     <Fact>
     Public Sub DetalleDeColgadoPorTurnoYFecha()
@@ -172,6 +178,8 @@ Public Class ProduccionTests
         Dim visor = Application.OpenForms.OfType(Of frmReportes).Last
         Assert.Equal({60, 50}, visor.dtsODBC.paConsColgado_rpt.Select(Function(r) CInt(r.Cantidad_Col)))
         visor.Close()
+        Control(cls, "tbxNPrograma").Text = ""
+        Assert.Equal({"Debe ingresar el número de programa."}, Responder(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick()))
     End Sub
 
     ''' <summary>
