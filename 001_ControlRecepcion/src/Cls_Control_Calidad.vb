@@ -506,7 +506,7 @@ Public Class Cls_Control_Calidad
             ' first. Answering No prints nothing. Any exception while saving the report is
             ' discarded.
             If bolGrabar = False Then
-                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                     Call guardar()
                     Dim frmInforme As New frmReportes
                     frmInforme.paControlCalidad_rptTableAdapter.Fill(frmInforme.dtsODBC.paControlCalidad_rpt, Id)

@@ -145,7 +145,7 @@ Public Class Cls_Control_Produccion
     Private Sub evtImprimir() Handles objform.evtImprimir
         With objform
             If Me.bolGuardar = False Then
-                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                     Me.grabar()
                     imprimir(.tbxNPrograma.Text.Trim)
                 Else

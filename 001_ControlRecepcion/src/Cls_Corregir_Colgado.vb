@@ -205,7 +205,7 @@ Public Class Cls_Corregir_Colgado
         Dim intresult As Integer
 
         With objform
-            If MsgBox(msgEliminar, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(msgEliminar, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim bolRegistro As Boolean = False
 
                 ' Each selected row is deleted inside its own Try, so one failure does not stop

@@ -244,7 +244,7 @@ Public Class Cls_Ingreso_Guia
             Else
                 If objform.btnGrabar.Enabled Then
                     If objform.bolCambio Then
-                        If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                        If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                             Grabar()
                             If bolGrabar Then
                                 imprimir(Me.Id_Guia)
@@ -274,7 +274,7 @@ Public Class Cls_Ingreso_Guia
     End Sub
     Private Sub EliminarLinea()
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim bolEliminado As Boolean = False
                 Dim intEstado As Integer
                 ' Runs backwards so that RemoveAt does not shift the indexes of rows still to be
@@ -331,7 +331,7 @@ Public Class Cls_Ingreso_Guia
                     If .dtgPrincipal.Item(0, intLinea).Value = True Then
                         If bolpreguntar = False Then
                             bolpreguntar = True
-                            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                                 bolEliminado = True
                             End If
                         End If

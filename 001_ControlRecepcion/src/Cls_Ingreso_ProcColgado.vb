@@ -133,7 +133,7 @@ Public Class Cls_Ingreso_ProcColgado
 
     Private Sub evtEliminar() Handles objform.evtEliminar
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminarLinea, MsgBoxStyle.Question + MsgBoxStyle.YesNo, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
 
                 Dim cuentaID, j, valor As Integer
                 Dim bolBanderaElim As Boolean = False

@@ -89,7 +89,7 @@ Public Class Cls_Ingreso_ProcGuia
     Private Sub evtImprimir() Handles objform.evtImprimir
         With objform
             If bolGuardar = False Then
-                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+                If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                     grabar()
                 End If
             End If

@@ -81,7 +81,7 @@ Public Class Cls_Ingreso_ProcGuiaDet
             ' bolGuardar is only ever set to True, so once anything has been saved the prompt no
             ' longer appears.
             If bolGuardar = False Then
-                If MsgBox(My.Resources.Mensajes.msgGuardar, vbCritical + vbYesNo + vbQuestion, My.Resources.Mensajes.msgMensaje) = vbYes Then
+                If MsgBox(My.Resources.Mensajes.msgGuardar, vbYesNo + vbQuestion, My.Resources.Mensajes.msgMensaje) = vbYes Then
                     grabar()
                 End If
             End If

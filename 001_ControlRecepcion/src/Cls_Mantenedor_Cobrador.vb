@@ -146,7 +146,7 @@ Public Class Cls_Mantenedor_Cobrador
         With Me.objform
             Dim hasError As Boolean
             Dim intResult As Integer
-            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
 
                 hasError = False
                 ' Rows that fail to delete stay selected and the reload is skipped, so the user

@@ -117,7 +117,7 @@ Public Class Cls_Mantenedor_Comuna
     Private Sub evtEliminar() Handles objform.evtEliminar
         Dim respuesta As MsgBoxResult
         Dim f = objform
-        respuesta = MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje)
+        respuesta = MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje)
         '   Eliminar registro seleccionado
         If respuesta = MsgBoxResult.Yes Then
             Dim row As Integer

@@ -140,7 +140,7 @@ Public Class Cls_Mantenedor_Region
     Private Sub evtEliminar() Handles objform.evtEliminar
         Dim form = objform
         With form
-            If MsgBox(msgEliminar, MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgMensaje) = MsgBoxResult.Yes Then
                 Dim intRes As Integer
                 Dim bolError As Boolean = False
                 ' Rows are visited from last to first, and the loop keeps going after a failed

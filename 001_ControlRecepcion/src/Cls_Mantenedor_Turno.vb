@@ -154,7 +154,7 @@ Public Class Cls_Mantenedor_Turno
 
     Private Sub evtEliminar() Handles objform.evtEliminar
         With objform
-            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
+            If MsgBox(My.Resources.Mensajes.msgEliminar, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 Dim bolMsgBox As Boolean = False
 
                 ' Walks the selected rows from last to first, deleting each one by its Id. A

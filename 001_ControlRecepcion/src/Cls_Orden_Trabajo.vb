@@ -244,7 +244,7 @@ Public Class Cls_Orden_Trabajo
                 imprimir(objform.tbxNGuia.Text)
             Else
                 If bolPermisoGrabar = True Then
-                    If MsgBox(Mensajes.msgGuardar, vbYesNo + vbQuestion + vbCritical, Mensajes.msgMensaje) = vbYes Then
+                    If MsgBox(Mensajes.msgGuardar, vbYesNo + vbQuestion, Mensajes.msgMensaje) = vbYes Then
                         If Validar_Campo_vacio() = True Then Exit Sub
                         grabar()
                         imprimir(objform.tbxNGuia.Text)
