@@ -198,7 +198,7 @@ CREATE FUNCTION fnEstadoGuia(p INT) RETURNS VARCHAR(30) DETERMINISTIC
 CREATE FUNCTION fnEstadoGuiaCod(p INT) RETURNS VARCHAR(2) DETERMINISTIC
     RETURN ELT(p, 'PI', 'PC', 'SP', 'AN')$$
 
--- ============================================================ reception guides (db.md 2.C)
+-- ============================================================ reception guides
 CREATE PROCEDURE paGuiaValorMaximo_Sel()
 BEGIN
     SELECT MAX(NRO_GUIA) AS n_mayor FROM TBL_GUIA_ENCABEZADO;
@@ -376,7 +376,7 @@ DELIMITER ;
 
 DELIMITER $$
 
--- ============================================================ guide reports (db.md 2.K)
+-- ============================================================ guide reports
 -- Filters: RUT bounds without check digit, guide numbers, 'yyyyMMdd' dates; 0, '0' or '' = open.
 -- The printed columns fit the report's typed table: state code and Si/No pending (2), services (20).
 CREATE PROCEDURE paGuiaCons_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(50), IN pGuiaInicio INT, IN pGuiaFin INT,
@@ -423,7 +423,7 @@ BEGIN
      ORDER BY g.NRO_GUIA, d.LINEA, d.Id;
 END$$
 
--- ============================================================ work orders (db.md 2.D)
+-- ============================================================ work orders
 CREATE PROCEDURE paOTMaximo_Sel()
 BEGIN
     SELECT MAX(Nro_Orden) AS n_mayor FROM TBL_ORDEN_TRABAJO;
@@ -637,7 +637,7 @@ DELIMITER ;
 
 DELIMITER $$
 
--- ============================================================ invoicing data (db.md 2.M)
+-- ============================================================ invoicing data
 -- Client by code or RUT (exactly one row expected).
 CREATE PROCEDURE paFacturaDatosCliente_Sel(IN pCodRut VARCHAR(20))
 BEGIN
@@ -664,7 +664,7 @@ BEGIN
      ORDER BY g.NRO_GUIA, d.LINEA, d.Id;
 END$$
 
--- ============================================================ programs (db.md 2.E)
+-- ============================================================ programs
 -- Two result sets: the guide lines with quantity still to program of the guides dated in the range
 -- ('yyyyMMdd', inclusive), and the last program number (Nro, NULL when none).
 CREATE PROCEDURE paPrograma_Sel(IN pFechaInicio VARCHAR(10), IN pFechaTermino VARCHAR(10))
@@ -877,7 +877,7 @@ DELIMITER ;
 
 DELIMITER $$
 
--- ============================================================ control listings (db.md 2.J, 2.K)
+-- ============================================================ control listings
 -- By guide: each guide line (not deleted, guide not voided) with the program lines it is in
 -- (NRO_PROGRAMA NULL when in none). Filter 'Where ...' in SQL Server syntax or ''.
 CREATE PROCEDURE paListControlCons_Sel(IN pFiltro TEXT)
