@@ -80,7 +80,7 @@ Public Class Frm_Control_Produccion
         Select Case e.KeyValue
             Case Keys.F4
                 RaiseEvent evtAyudaControlProduccion()
-            Case 13
+            Case Keys.Enter
                 RaiseEvent evtCargarDatos()
         End Select
     End Sub
@@ -92,7 +92,7 @@ Public Class Frm_Control_Produccion
         Select Case e.KeyValue
             Case Keys.F4
                 AyudaPrograma()
-            Case 13
+            Case Keys.Enter
                 RaiseEvent evtBuscar()
         End Select
     End Sub
@@ -117,7 +117,7 @@ Public Class Frm_Control_Produccion
             tbxNInmerHorno.KeyDown, tbxAlturaIntermedia.KeyDown, tbxDobleInversion.KeyDown, tbxAlturaFinal.KeyDown, _
             tbxTierra.KeyDown, tbxMate.KeyDown, tbxEstano.KeyDown, tbxAluminio.KeyDown, tbxPlomo.KeyDown, tbxAcidoClori.KeyDown, _
             tbxDesengrasante.KeyDown, tbxCloruroZinc.KeyDown, tbxCloruroAmoniaco.KeyDown, tbxSalFlux.KeyDown, tbxRechazo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             clsUtiles.tab(e)
         End If
     End Sub

@@ -27,7 +27,7 @@ Public Class Frm_Ingreso_Facturacion
         Select Case e.KeyValue
             Case Keys.F4
                 RaiseEvent evtBuscar()
-            Case 13
+            Case Keys.Enter
                 RaiseEvent evtBuscar()
         End Select
     End Sub
@@ -43,7 +43,7 @@ Public Class Frm_Ingreso_Facturacion
 
     Private Sub tbxDocRef_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles tbxDocRef.KeyDown
         Select Case e.KeyValue
-            Case 13
+            Case Keys.Enter
                 clsUtiles.tab(e)
         End Select
     End Sub

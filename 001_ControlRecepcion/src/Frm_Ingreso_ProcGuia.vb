@@ -37,7 +37,7 @@ Public Class Frm_Ingreso_ProcGuia
 
     Private Sub dtpFechaPrograma_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dtpFechaPrograma.KeyDown
         Select Case e.KeyValue
-            Case 13
+            Case Keys.Enter
                 clsUtiles.tab(e)
         End Select
     End Sub
