@@ -243,7 +243,7 @@ Public Class MaestrosTests
             cls.GetType.GetMethod("evtImprimir", NoPublico).Invoke(cls, Nothing)
             Dim frm = Application.OpenForms.OfType(Of frmReportes).Except(antes).Single
             frm.Close()
-            Return DirectCast(frm.dtsODBC, DataSet).Tables(tabla)
+            Return frm.dtsODBC.Tables(tabla)
         Finally
             frmMant.Close()
         End Try
