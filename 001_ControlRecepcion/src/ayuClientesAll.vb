@@ -76,10 +76,6 @@ Public Class ayuClientesAll
             Dim dsCargar As New DataSet
             objSqlDataAdapter.Fill(dsCargar)
 
-            objSqlConn.Close()
-            objSqlConn.Dispose()
-
-
             dgvAyuda.DataSource = dsCargar.Tables(0)
             FormatGrid()
 
@@ -191,7 +187,6 @@ Public Class ayuClientesAll
             FormatGrid()
             Pn_Buscar.Visible = False
             dgvAyuda.Focus()
-            objSqlConn.Close()
 
 
         Catch ex As Exception
