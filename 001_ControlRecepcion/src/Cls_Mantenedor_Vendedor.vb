@@ -78,7 +78,7 @@ Public Class Cls_Mantenedor_Vendedor
             Select Case _chr
                 ' Enter in the form triggers the same save as the save buttons.
                 Case (Microsoft.VisualBasic.ChrW(System.Windows.Forms.Keys.Enter))
-                    If (Estado_formulario = Estado.Modificar AndAlso bolModificar) OrElse (Estado_formulario <> Estado.Modificar AndAlso bolNuevo) Then
+                    If .btnGrabar.Enabled Then
                         evtGrabar()
                     End If
             End Select
