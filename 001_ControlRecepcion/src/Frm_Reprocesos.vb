@@ -445,11 +445,10 @@ Public Class Frm_Reprocesos
 
     ''' <summary>
     ''' Runs whenever the check box loses focus, acts only while it is checked, and compares
-    ''' only against "0". The
-    ''' designer leaves the quantity boxes empty, so this only pulls focus after the quantity
-    ''' LostFocus has written "0" once or the caller has filled the box. Sending focus back to the
-    ''' quantity box makes its LostFocus run again when the user leaves it, so a zero quantity
-    ''' clears the row each time.
+    ''' only against "0". The designer leaves the quantity boxes empty, so this only pulls focus
+    ''' after the quantity LostFocus has written "0" once or the caller has filled the box.
+    ''' Sending focus back to the quantity box makes its LostFocus run again when the user
+    ''' leaves it, so a zero quantity clears the row each time.
     ''' </summary>
     Private Sub chkItem1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkItem1.LostFocus
         If chkItem1.Checked AndAlso tbxCantidad1.Text = "0" Then
