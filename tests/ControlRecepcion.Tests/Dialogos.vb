@@ -54,7 +54,7 @@ Friend Module Dialogos
         Dim libre As Integer = grilla.Rows.Cast(Of DataGridViewRow).First(Function(r) If(nueva, r.IsNewRow, r.Cells(col).Value Is Nothing OrElse IsDBNull(r.Cells(col).Value))).Index
         Clic(grilla, colBuscar, libre)
         If f4 Then
-            Assert.Empty(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(grilla, New Object() {New KeyEventArgs(Keys.F4)}), producto))
+            Assert.Empty(Responder(Sub() Dialogos.F4(grilla), producto))
         Else
             Clic(grilla, colBuscar, libre)
             Assert.Empty(Responder(Sub() controlador.GetType.GetMethod("evtBuscarProductos", NoPublico).Invoke(controlador, Nothing), producto))
@@ -131,6 +131,11 @@ Friend Module Dialogos
         Dim abajo As New KeyEventArgs(Keys.Enter)
         GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(caja, New Object() {abajo})
         If Not abajo.SuppressKeyPress Then GetType(Control).GetMethod("OnKeyPress", NoPublico).Invoke(caja, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>F4 (the help) pressed in a box or grid: its KeyDown.</summary>
+    Friend Sub F4(ByVal caja As Control)
+        GetType(Control).GetMethod("OnKeyDown", NoPublico).Invoke(caja, New Object() {New KeyEventArgs(Keys.F4)})
     End Sub
 
     ''' <summary>Runs accion while mirar runs every 50 ms in the message loop, modal loops included.</summary>

@@ -206,7 +206,7 @@ Public Class ProduccionTests
         visor.Close()
         ' Ten digits (the box's limit) are too large a program number for the help (F4): a message.
         Control(cls, "tbxInicio").Text = "9999999999"
-        Assert.Single(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Control(cls, "tbxInicio"), New Object() {New KeyEventArgs(Keys.F4)})))
+        Assert.Single(Responder(Sub() F4(Control(cls, "tbxInicio"))))
     End Sub
 
     <Fact>

@@ -172,7 +172,7 @@ Public Class ProgramasTests
         CType(Control(cls, "chkRangoGuia"), CheckBox).Checked = True
         Control(cls, "tbxInicio").Text = "9999999999"
         Assert.Single(Responder(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick()))
-        Assert.Single(Responder(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control(cls, "tbxInicio"), New Object() {New KeyEventArgs(Keys.F4)})))
+        Assert.Single(Responder(Sub() F4(Control(cls, "tbxInicio"))))
     End Sub
 
 End Class
