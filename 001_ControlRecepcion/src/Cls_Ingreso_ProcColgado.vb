@@ -625,7 +625,7 @@ Public Class Cls_Ingreso_ProcColgado
                                     ' "" turns a Nothing cell into an empty string.
                                     strCampos(5) = "'" & Replace(.dtgPrincipal.Item(2, i).Value & "", "'", "''") & "'"
                                     strCampos(6) = "'" & Replace(.dtgPrincipal.Item(3, i).Value & "", "'", "''") & "'"
-                                    cuentaIdAux = clsBaseDatos.AgregarActualizarDatos("ProcesoDet", strCampos, 6, True)
+                                    cuentaId = clsBaseDatos.AgregarActualizarDatos("ProcesoDet", strCampos, 6, True)
                                 End If
                             Else
                                 If .dtgPrincipal.Item(4, i).Value & "" <> "" Then

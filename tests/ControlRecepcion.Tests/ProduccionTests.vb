@@ -415,8 +415,8 @@ Public Class ProduccionTests
     ''' (two lines picked in the new row (*) on two beams, by a double-click and by F4, the total following
     ''' the quantities; under Mono the bound grid leaves blank rows, with or without data behind them,
     ''' which are no lines; refused while a line lacks its quantity or the document is empty), one
-    ''' line's quantity corrected, beam 1 unhung with kilos and a reprocess, and the day's processes
-    ''' turned into guides and a program; then its reports.
+    ''' line's quantity corrected and two lines added (the first of 0, refused), beam 1 unhung with kilos
+    ''' and a reprocess, and the day's processes turned into guides and a program; then its reports.
     ''' </summary>
     <Fact>
     Public Sub ProcesoAuxiliarHastaGuiaYPrograma()
@@ -446,12 +446,18 @@ Public Class ProduccionTests
         Assert.Equal(0, Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711)).Rows.Count)
         Control(colgado, "tbxDocRef").Text = "4711"
         grabar()
-        ' The screen now shows the stored lines; the second one is corrected.
+        ' The screen now shows the stored lines; the second one is corrected, and two lines are added on
+        ' beam 2: a quantity of 0, which the database refuses, and then 5, which is still saved on this process.
         Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
+        CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = p.IdViga2
+        For Each intCantidad In {0, 5}
+            Dim fila = Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, p.IdProd2, 0, nueva:=True)
+            Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, fila, intCantidad.ToString)
+        Next
         grabar()
         Dim lineas = Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711))
-        Assert.Equal({20, 12}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
-        Assert.Equal({p.IdViga1, p.IdViga2}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Viga"))))
+        Assert.Equal({20, 12, 5}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
+        Assert.Equal({p.IdViga1, p.IdViga2, p.IdViga2}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Viga"))))
 
         ' Cls_Ingreso_ProcDescolgado: beam 1's line of today, 18 unhung with 40,75 kilos and 2 to reprocess.
         Dim descolgado As New Cls_Ingreso_ProcDescolgado(Dueno(), True)
@@ -467,13 +473,13 @@ Public Class ProduccionTests
         Application.DoEvents()
         Dim vista = CType(Control(guia, "dtgPrincipal"), DataGridView)
         Dim nuestras = Function() vista.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Doc_Ref).Value & "" = "4711" AndAlso CInt(r.Cells(Cls_Ingreso_ProcGuia.ColGrid.Cliente).Value) = p.IdCliente)
-        Assert.Equal(2, nuestras())
+        Assert.Equal(3, nuestras())
         Assert.Equal({"La operación se realizó correctamente."}, Responder(Sub() CType(Control(guia, "btnGrabar"), Button).PerformClick()))
         Assert.Equal(0, nuestras())
 
         Dim filtro As String = "(Substring(Rut,1,len(Rut)-2) >= '7" & p.Codigo & "') And (Substring(Rut,1,len(Rut)-2) <= '7" & p.Codigo & "')"
         Dim resumen = Planta.Tabla(bd.SelInformeGenerarProc(" 'Where " & filtro.Replace("'", "''") & "'"))
-        Assert.Equal(2, resumen.Rows.Count)
+        Assert.Equal(3, resumen.Rows.Count)
         Dim nroPrg = CInt(resumen.Rows(0)("NRO_PROGRAMA"))
         Dim prg = Planta.Tabla(bd.SelControlCalidad(nroPrg)).Select("Id_Producto = " & p.IdProd1)(0)
         Assert.Equal({20, 18}, {CInt(prg("CantCol")), CInt(prg("CantDescol"))})
@@ -482,10 +488,10 @@ Public Class ProduccionTests
         Call New paInformeGenerarProceso_RptTableAdapter().Fill(dts.paInformeGenerarProceso_Rpt, " Where " & filtro)
         Assert.Equal(nroPrg, CInt(dts.paInformeGenerarProceso_Rpt(0).NRO_PROGRAMA))
         Call New paInformeProcesoColgado_RptTableAdapter().Fill(dts.paInformeProcesoColgado_Rpt, " Where " & filtro)
-        Assert.Equal(32, CInt(dts.paInformeProcesoColgado_Rpt.Compute("SUM(Cant_Colgado)", "")))
+        Assert.Equal(37, CInt(dts.paInformeProcesoColgado_Rpt.Compute("SUM(Cant_Colgado)", "")))
         Call New paInformeProcesoDesColgado_RptTableAdapter().Fill(dts.paInformeProcesoDesColgado_Rpt, " Where " & filtro)
         Assert.Equal(40.75, dts.paInformeProcesoDesColgado_Rpt(0).Kilo)
-        Assert.Equal(2, Planta.Tabla(bd.SelInformeProcCOlgado(" 'Where " & filtro.Replace("'", "''") & "'")).Rows.Count)
+        Assert.Equal(3, Planta.Tabla(bd.SelInformeProcCOlgado(" 'Where " & filtro.Replace("'", "''") & "'")).Rows.Count)
         Assert.Equal(1, Planta.Tabla(bd.SelInformeProcDesColgado(" 'Where " & filtro.Replace("'", "''") & "'")).Rows.Count)
     End Sub
 
