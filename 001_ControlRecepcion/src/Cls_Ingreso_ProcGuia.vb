@@ -341,6 +341,7 @@ Public Class Cls_Ingreso_ProcGuia
                 ' RowCount has no new-row placeholder here, because CargarGrilla always turns off
                 ' AllowUserToAddRows.
                 For i = 0 To .dtgPrincipal.RowCount - 1
+                    IdPrD = 0
 
                     ' Column 1 is Id_Proc (ColGrid.Id_Proc).
                     Id_ProcGuia = clsBaseDatos.InsProcGuia(.dtgPrincipal.Item(1, i).Value)
@@ -371,12 +372,14 @@ Public Class Cls_Ingreso_ProcGuia
                             End If
                         End If
                     End If
-                    ' This runs for every row, whatever the inserts above returned. IdPr and Id
-                    ' keep the values from the last row that succeeded, or 0 if none has.
-                    IdControl = clsBaseDatos.InsProcColgado(2, IdPr, .dtgPrincipal.Item(ColGrid.Viga, i).Value, .dtgPrincipal.Item(ColGrid.Cliente, i).Value, .dtgPrincipal.Item(ColGrid.Producto, i).Value, .dtgPrincipal.Item(ColGrid.Cant_Colgado, i).Value, .dtgPrincipal.Item(ColGrid.Turno, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Cant_Desc, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Desc, i).Value), IIf(.dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value), Id, .dtgPrincipal.Item(ColGrid.Id_UsuarioModCol, i).Value, .dtgPrincipal.Item(ColGrid.FechaModCol, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Id_UsuarioModDesCol, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Id_UsuarioModDesCol, i).Value), IIf(.dtgPrincipal.Item(ColGrid.FechaModDesCol, i).Value Is DBNull.Value, Now, .dtgPrincipal.Item(ColGrid.FechaModDesCol, i).Value), IIf(.dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value), .dtgPrincipal.Item(ColGrid.Reproceso, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Motivo, i).Value Is DBNull.Value, "", .dtgPrincipal.Item(ColGrid.Motivo, i).Value))
+                    ' The hang record is inserted only when this row's guide, detail, program and
+                    ' program line all got ids, so it is never linked to another row's.
+                    If IdPrD > 0 Then
+                        IdControl = clsBaseDatos.InsProcColgado(2, IdPr, .dtgPrincipal.Item(ColGrid.Viga, i).Value, .dtgPrincipal.Item(ColGrid.Cliente, i).Value, .dtgPrincipal.Item(ColGrid.Producto, i).Value, .dtgPrincipal.Item(ColGrid.Cant_Colgado, i).Value, .dtgPrincipal.Item(ColGrid.Turno, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Cant_Desc, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Desc, i).Value), IIf(.dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value), Id, .dtgPrincipal.Item(ColGrid.Id_UsuarioModCol, i).Value, .dtgPrincipal.Item(ColGrid.FechaModCol, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Id_UsuarioModDesCol, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Id_UsuarioModDesCol, i).Value), IIf(.dtgPrincipal.Item(ColGrid.FechaModDesCol, i).Value Is DBNull.Value, Now, .dtgPrincipal.Item(ColGrid.FechaModDesCol, i).Value), IIf(.dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value Is DBNull.Value, 0, .dtgPrincipal.Item(ColGrid.Cant_Kilos, i).Value), .dtgPrincipal.Item(ColGrid.Reproceso, i).Value, IIf(.dtgPrincipal.Item(ColGrid.Motivo, i).Value Is DBNull.Value, "", .dtgPrincipal.Item(ColGrid.Motivo, i).Value))
 
-                    If IdControl > 0 Then
-                        bolGuardar = True
+                        If IdControl > 0 Then
+                            bolGuardar = True
+                        End If
                     End If
 
                 Next
