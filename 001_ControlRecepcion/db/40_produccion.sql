@@ -1081,7 +1081,7 @@ proc: BEGIN
     SELECT IFNULL(vPrg, 0) AS Resultado;
 END$$
 
--- id (process; one caller sends another column), Id_Prog, Id_GuiaDet, uid: every line of that guide line's
+-- id (process), Id_Prog, Id_GuiaDet, uid: every line of that guide line's
 -- guide not yet programmed goes into the program (express priority); returns the program line of Id_GuiaDet.
 CREATE PROCEDURE paProcesoProgramaDet_Ins(IN pIdProc INT, IN pIdPrg INT, IN pIdGuiaDet INT, IN pUid INT)
 proc: BEGIN

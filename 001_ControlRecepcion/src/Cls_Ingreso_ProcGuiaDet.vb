@@ -223,7 +223,7 @@ Public Class Cls_Ingreso_ProcGuiaDet
 
                                 If Idcabecera > 0 Then
                                     IdPrograma = Idcabecera
-                                    intResultadoP = clsBaseDatos.InsProcProgramaDet(.dtgPrincipal.Item(ColGrid.Id_Proc, Fila).Value, IdPrograma, intresultado)
+                                    intResultadoP = clsBaseDatos.InsProcProgramaDet(.dtgPrincipal.Item(ColGrid.Id, Fila).Value, IdPrograma, intresultado)
                                     If intResultadoP > 0 Then
                                         bolGuardar = True
                                     End If
