@@ -561,7 +561,7 @@ BEGIN
 END$$
 
 -- COD_COMP = customer code followed by the product code in four digits (what the screen shows); it is
--- rebuilt here because the insert call sends it as a bare number.
+-- rebuilt here from the customer's code.
 CREATE PROCEDURE paProductos_Ins(IN pId INT, IN pDescripcion VARCHAR(100), IN pId_Cliente INT, IN pCodigo INT,
                                  IN pCodComp VARCHAR(20), IN pUid INT)
 BEGIN

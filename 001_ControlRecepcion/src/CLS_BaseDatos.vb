@@ -911,7 +911,8 @@ Public Class CLS_BaseDatos
         Try
             With MyOdbc
                 .Connection = clsCarga.sqlConexion
-                .CommandText = "paProductos_Ins " & 2 & ",'" & Texto(nombre) & "'," & id_Cliente.ToString & "," & Codigo.ToString & "," & CodComp.ToString & "," & clsParametros.Id_Usuario.ToString
+                .CommandText = "paProductos_Ins " & 2 & ",'" & Texto(nombre) & "'," & id_Cliente.ToString & "," & Codigo.ToString & ",?," & clsParametros.Id_Usuario.ToString
+                .Parameters.Add("@CodComp", Odbc.OdbcType.VarChar, 20).Value = CodComp
             End With
             Return clsCarga.sqlCargaInt(MyOdbc)
         Catch ex As Exception

@@ -395,6 +395,15 @@ Public Class Session
                     p += n
                 End If
                 Return If(unicode, Encoding.Unicode, Encoding.GetEncoding(1252)).GetString(bytes.ToArray())
+            Case &H63, &H23
+                ' ntext / text (a statement with ? markers comes so): maximum length and collation, then the
+                ' length (all ones = NULL) and the data
+                p += 9
+                n = BitConverter.ToInt32(m, p)
+                p += 4
+                If n = -1 Then Return DBNull.Value
+                p += n
+                Return If(type = &H63, Encoding.Unicode, Encoding.GetEncoding(1252)).GetString(m, p - n, n)
             Case Else
                 Throw New NotSupportedException("Unsupported parameter type 0x" & type.ToString("X2"))
         End Select
