@@ -344,8 +344,9 @@ Public Class Cls_Control_Produccion_Agregar
                                 ArgDet(8) = .dtgPrincipal(11, i).Value
                                 ArgDet(9) = .dtgPrincipal(12, i).Value
                                 ArgDet(10) = Comillas(.dtgPrincipal(13, i).Value)
-                                ' The control number is the trimmed text of tbxControl.
-                                ArgDet(11) = .tbxControl.Text.Trim
+                                ' The control number is the trimmed text of tbxControl, quoted like
+                                ' the text values, as the box takes any text.
+                                ArgDet(11) = Comillas(.tbxControl.Text.Trim)
                                 ArgDet(12) = .dtgPrincipal(1, i).Value
 
                                 ' 12 is the last index of ArgDet.
