@@ -313,9 +313,8 @@ Public Class Cls_Orden_Trabajo
     End Sub
 
     ''' <summary>
-    ''' clsParametros.Nro_Guia is reused here to carry the order number. After loading, the screen
-    ''' switches to edit mode, but Permiso is not run again, so bolPermisoGrabar keeps the right
-    ''' taken at construction.
+    ''' clsParametros.Nro_Guia is reused here to carry the order number. The screen switches to edit
+    ''' mode before loading, and Permiso is run again, so bolPermisoGrabar holds the Modificar right.
     ''' </summary>
     Private Sub evtOrdenTrabajo() Handles objform.evtAyudaOT
         With objform
@@ -323,11 +322,12 @@ Public Class Cls_Orden_Trabajo
                 clsParametros.Nro_Guia = .tbxNroOrden.Text.Trim
             End If
             Dim clsAyuda As New Cls_AyudaOrdenTrabajo(objform, 1, 1)
+            Me.Estado_Form = False
+            Me.Permiso(msgValoresFormulario.OrdendeTrabajo)
             CargarOT(clsParametros.Nro_Guia.ToString)
             .tbxNGuia.Enabled = False
             .tbxNGuia.BackColor = Color.LightGoldenrodYellow
             .btnRangoClienteDesde.Visible = False
-            Me.Estado_Form = False
         End With
     End Sub
 
@@ -652,9 +652,9 @@ Public Class Cls_Orden_Trabajo
 #Region "Limpiar Ventana"
 
     ''' <summary>
-    ''' Returns the screen to new-order mode. CargarEncabezado(Nothing) rebinds the grid with the
-    ''' result for 0, bolGrabar is cleared so Print asks again, and a fresh order number is
-    ''' proposed.
+    ''' Returns the screen to new-order mode, with the Escribir right taken again by Permiso.
+    ''' CargarEncabezado(Nothing) rebinds the grid with the result for 0, bolGrabar is cleared so
+    ''' Print asks again, and a fresh order number is proposed.
     ''' </summary>
     Private Sub LimpiarFormulario()
         With objform
@@ -691,11 +691,12 @@ Public Class Cls_Orden_Trabajo
                 .tbxPNormal.Clear()
                 .btnRangoClienteDesde.Visible = True
                 .ddlEstadoServicio.SelectedIndex = -1
+                Me.Estado_Form = True
+                Me.Permiso(msgValoresFormulario.OrdendeTrabajo)
                 .btnGrabar.Enabled = False
                 .btnImprimir.Enabled = False
                 .btnCambio.Enabled = False
                 bolGrabar = False
-                Me.Estado_Form = True
                 .tbxNGuia.Enabled = True
                 .tbxNGuia.BackColor = Color.White
                 .btnRangoClienteDesde.Visible = True

@@ -222,7 +222,8 @@ Public Class RecepcionTests
     ''' <summary>
     ''' The work-order screen asks for each missing datum in turn and saves only then; a price typed with Enter
     ''' makes the total and sends the cursor to the next line's Cantidad, and out of the grid on the last line;
-    ''' the typed prices are saved and printed.
+    ''' the typed prices are saved and printed. A user who may create orders but not change them gets no Grabar
+    ''' on an order picked in the order help, and gets it back with Nuevo.
     ''' </summary>
     <Fact>
     Public Sub OrdenDeTrabajoEnSuPantallaPideCadaDatoAntesDeGrabar()
@@ -258,6 +259,29 @@ Public Class RecepcionTests
         ' Saved, it prints without asking.
         Dim informes = Dialogos.Informes(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick())
         Assert.Equal({120, 95, 110}, informes.Single.dtsODBC.paOrdenTrabajo_Rpt.Select(Function(r) CInt(r("Precio"))))
+
+        ' A user who may create orders but not change them: the order picked in the order help opens without
+        ' Grabar, and Nuevo gives Grabar back for a new order's guide.
+        Dim idUsuario = db.InsUsuario("U" & Guid.NewGuid.ToString("N").Substring(0, 9), 2, New Cls_Utiles().GenerateHashMD5("CLAVE1"), "PRUEBA")
+        db.InsPrivilegio(idUsuario, CInt(Control_Recepcion.My.Resources.msgValoresFormulario.OrdendeTrabajo), True, True, False, False, 1)
+        clsParametros.Id_Usuario = idUsuario
+        Try
+            Dim otra As New Cls_Orden_Trabajo(Dueno(), True, 0)
+            AdministracionTests.AlMostrar(Of Frm_AyudaOrdenTrabajo)(
+                Sub(f)
+                    Dim fila = f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(Cls_AyudaOrdenTrabajo.ColGrid.ID).Value) = cls.Id_OT)
+                    f.GetType.GetMethod("dtgPrincipal_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f.dtgPrincipal, New DataGridViewCellEventArgs(1, fila.Index)})
+                End Sub)
+            CType(Control(otra, "btnAyudaOT"), Button).PerformClick()
+            Assert.Equal(g.Nro.ToString, Control(otra, "tbxNGuia").Text)
+            Assert.False(CType(Control(otra, "btnGrabar"), Button).Enabled)
+            CType(Ventana(otra), Frm_Orden_Trabajo).btnNuevo.PerformClick()
+            Control(otra, "tbxNGuia").Text = NuevaGuia(db, 4).Nro.ToString
+            otra.GetType.GetMethod("evtBuscar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(otra, Nothing)
+            Assert.True(CType(Control(otra, "btnGrabar"), Button).Enabled)
+        Finally
+            Bd.Datos()
+        End Try
     End Sub
 
     ''' <summary>
