@@ -289,9 +289,9 @@ BEGIN
     DROP TEMPORARY TABLE tmpPrivilegio;
 END$$
 
-CREATE PROCEDURE paPrivilegio_Del(IN pId_Usuario INT)
+CREATE PROCEDURE paPrivilegio_Del(IN pId_Usuario INT, IN pId_Menu INT)
 BEGIN
-    DELETE FROM TBL_PRIVILEGIO WHERE Id_Usuario = pId_Usuario;
+    DELETE FROM TBL_PRIVILEGIO WHERE Id_Usuario = pId_Usuario AND Id_Menu = pId_Menu;
     SELECT ROW_COUNT() AS Resultado;
 END$$
 

@@ -1727,13 +1727,13 @@ Public Class CLS_BaseDatos
             Return -1
         End Try
     End Function
-    Public Function DelPrivilegio(ByVal Id As Integer) As Integer
+    Public Function DelPrivilegio(ByVal Id As Integer, ByVal Id_Menu As Integer) As Integer
         Dim MyOdbc As New Odbc.OdbcCommand
         Dim ds As New DataSet
         Try
             With MyOdbc
                 .Connection = clsCarga.sqlConexion
-                .CommandText = "paPrivilegio_Del " & Id.ToString
+                .CommandText = "paPrivilegio_Del " & Id.ToString & "," & Id_Menu.ToString
             End With
             Return clsCarga.sqlCargaInt(MyOdbc)
         Catch ex As Exception

@@ -51,8 +51,8 @@ Public Class Cls_Mantenedor_Privilegio
     End Sub
 
     ''' <summary>
-    ''' Deletes the user's stored privileges, then inserts one row per grid line that has at least
-    ''' one right ticked. Lines with nothing ticked are not stored.
+    ''' Deletes the user's stored privileges of the selected menu, then inserts one row per grid line
+    ''' that has at least one right ticked. Lines with nothing ticked are not stored.
     ''' </summary>
     Private Sub evtGrabar() Handles objform.evtGrabar
         Dim intExito, intE, intC As Integer
@@ -65,7 +65,7 @@ Public Class Cls_Mantenedor_Privilegio
 
             Try
 
-                intExito = clsBaseDatos.DelPrivilegio(CInt(.tbxId.Text.Trim))
+                intExito = clsBaseDatos.DelPrivilegio(CInt(.tbxId.Text.Trim), CInt(.ddlMenu.SelectedValue))
 
 
                 For intC = 0 To .dgrPrincipal.RowCount - 1

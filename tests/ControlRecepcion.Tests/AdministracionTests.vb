@@ -116,6 +116,10 @@ Public Class AdministracionTests
         Dim intRegion = CInt(Control_Recepcion.My.Resources.msgValoresFormulario.Region)
         Dim intTurnos = CInt(Control_Recepcion.My.Resources.msgValoresFormulario.Turnos)
 
+        ' A right the user holds on another menu (2) outlives the save of menu 1.
+        db.InsPrivilegio(id, intTurnos, True, False, False, False, 2)
+        Dim otroMenu = Function() New Odbc.OdbcCommand("SELECT COUNT(*) FROM TBL_PRIVILEGIO WHERE Id_Menu = 2 AND Id_Usuario = " & id, modGlobal.clsCarga.sqlConexion).ExecuteScalar()
+
         ' The privilege dialog lists every form of the menu; ticking Access on the Maestro section
         ' ticks its forms, and Grabar stores them.
         AlMostrar(Of Frm_Mantenedor_Privilegio)(
@@ -126,6 +130,7 @@ Public Class AdministracionTests
                 f.btnGrabar.PerformClick()
             End Sub)
         Dim cls As New Cls_Mantenedor_Privilegio(id, usuario, 1)
+        Assert.Equal(1, CInt(otroMenu()))
 
         Dim ds = db.Cargar_Previligio(id, 1)
         Assert.True(ds.Tables(0).Rows.Count > 40)
