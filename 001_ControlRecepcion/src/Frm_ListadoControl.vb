@@ -103,7 +103,7 @@ Public Class Frm_ListadoControl
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         RaiseEvent evtImprimir()
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RaiseEvent evtCancelar()
     End Sub
     ''' <summary>

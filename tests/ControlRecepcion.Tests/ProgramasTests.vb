@@ -173,6 +173,11 @@ Public Class ProgramasTests
         Control(cls, "tbxInicio").Text = "9999999999"
         Assert.Single(Responder(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick()))
         Assert.Single(Responder(Sub() F4(Control(cls, "tbxInicio"))))
+        ' Cancelar is one click: the screen's cancel event goes out once.
+        Dim intCancelar As Integer
+        AddHandler CType(Ventana(cls), Frm_ListadoControl).evtCancelar, Sub() intCancelar += 1
+        CType(Control(cls, "btnCancelar"), Button).PerformClick()
+        Assert.Equal(1, intCancelar)
     End Sub
 
 End Class
