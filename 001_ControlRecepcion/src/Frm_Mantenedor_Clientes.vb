@@ -379,7 +379,7 @@ Public Class Frm_Mantenedor_Clientes
 
     ''' <summary>
     ''' The flag is cleared before the save event, because a saved edit sets DialogResult and under
-    ''' Mono the form closes (FormClosed runs) inside the event, and again after it, because a saved
+    ''' Mono the form closes (FormClosing runs) inside the event, and again after it, because a saved
     ''' new record empties the fields. So closing after a save does not prompt again.
     ''' </summary>
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
@@ -608,14 +608,20 @@ Public Class Frm_Mantenedor_Clientes
         bolCambio = True
     End Sub
     ''' <summary>
-    ''' This runs in FormClosed, so the close cannot be cancelled. Answering No discards the edits,
-    ''' and answering Yes raises evtGrabar after the window has already closed.
+    ''' This runs in FormClosing, so the close can be cancelled. Answering No discards the edits.
+    ''' Answering Yes raises evtGrabar while the window is still open, with the flag cleared first as
+    ''' Guardar does. A saved edit sets DialogResult OK, and a saved new record empties the fields,
+    ''' which sets the flag again; the window then closes. Otherwise the save was refused, and the
+    ''' window stays open with the edits, still flagged.
     ''' </summary>
-    Private Sub Frm_Mantenedor_Clientes_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Mantenedor_Clientes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If bolCambio = True Then
             Dim resp As Integer = MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.Information + MsgBoxStyle.YesNo, My.Resources.Mensajes.msgMensaje)
             If resp = MsgBoxResult.Yes Then
+                bolCambio = False
                 RaiseEvent evtGrabar()
+                e.Cancel = Me.DialogResult <> Windows.Forms.DialogResult.OK AndAlso Not bolCambio
+                bolCambio = e.Cancel
             End If
         End If
     End Sub

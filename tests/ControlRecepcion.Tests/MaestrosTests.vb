@@ -203,8 +203,22 @@ Public Class MaestrosTests
                                                                      f.btnGuardar.PerformClick()
                                                                  End Sub)
         Assert.Empty(Responder(Sub() cls = New Cls_Mantenedor_Clientes(False, idCliente)))
+        ' Closed with Yes to saving an edit the save refuses (no business name): the window stays open with
+        ' the edit; closed again with the name typed, it saves and closes.
+        Dim pasos As New List(Of String)
+        AdministracionTests.AlMostrar(Of Frm_Mantenedor_Clientes)(
+            Sub(f)
+                f.tbxRazonSocial.Text = ""
+                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.Add(f.Visible & " " & f.tbxRut.Text)
+                f.tbxRazonSocial.Text = "OTRA " & id
+                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+            End Sub)
+        cls = New Cls_Mantenedor_Clientes(False, idCliente)
+        Assert.Equal({"¿Desea guardar los datos?", "Debe ingresar la razón social.", "True " & strRut, "¿Desea guardar los datos?"}, pasos)
         Dim drw = db.SelClienteIngreso(idCliente).Tables(0).Rows(0)
         Assert.Equal(strRut, drw("RUT"))
+        Assert.Equal("OTRA " & id, drw("RAZON_SOCIAL"))
         Assert.StartsWith(strCalle & "123", CStr(drw("DIRECCION")))
     End Sub
 
