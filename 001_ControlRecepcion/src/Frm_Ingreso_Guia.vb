@@ -313,15 +313,17 @@ Public Class Frm_Ingreso_Guia
 #End Region
 
     ''' <summary>
-    ''' This runs after the form has already closed, so answering No cannot keep it open. A Yes
-    ''' answer raises evtGrabar on the closed form.
+    ''' This runs in FormClosing, so the close can be cancelled. A Yes answer raises evtGrabar while
+    ''' the form is still open; a save clears bolCambio, and a refused one leaves it set and keeps the
+    ''' form open with the changes.
     ''' </summary>
-    Private Sub Frm_Ingreso_Guia_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Ingreso_Guia_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Leaving the grid cursor in place also counts as a change, because CurrentCellChanged
         ' sets bolCambio.
         If bolCambio And btnGrabar.Enabled Then
             If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
                 RaiseEvent evtGrabar()
+                e.Cancel = bolCambio
             End If
         End If
     End Sub

@@ -113,14 +113,18 @@ Public Class Frm_Mantenedor_Productos
     End Sub
 
     ''' <summary>
-    ''' FormClosed cannot cancel the close, so answering Yes raises evtGrabar after the form is
-    ''' already closed.
+    ''' FormClosing can cancel the close, so answering Yes raises evtGrabar while the form is still
+    ''' open, with the flag cleared first. A saved edit sets DialogResult OK, and a saved new product
+    ''' empties the description, which sets the flag again; the form then closes. Otherwise the save
+    ''' was refused, and the form stays open with the edits, still flagged.
     ''' </summary>
-    Private Sub Frm_Mantenedor_Productos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Mantenedor_Productos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If bolCambio = True Then
             If MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.YesNo + MsgBoxStyle.Information, My.Resources.Mensajes.msgMensaje) = MsgBoxResult.Yes Then
-                RaiseEvent evtGrabar()
                 bolCambio = False
+                RaiseEvent evtGrabar()
+                e.Cancel = Me.DialogResult <> Windows.Forms.DialogResult.OK AndAlso Not bolCambio
+                bolCambio = e.Cancel
             End If
         End If
     End Sub

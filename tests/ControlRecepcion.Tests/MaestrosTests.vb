@@ -243,6 +243,20 @@ Public Class MaestrosTests
         Dim drw = db.SelProductosClientes(1, idProducto).Tables(0).Rows(0)
         Assert.Equal("TUBO " & id, drw("Descripcion"))
         Assert.Equal(idCliente, CInt(drw("Id")))
+        ' In its screen, closed with Yes to saving an emptied description: refused, the window stays open;
+        ' closed again with a description, it saves and closes.
+        Dim pasos As New List(Of String)
+        AdministracionTests.AlMostrar(Of Frm_Mantenedor_Productos)(
+            Sub(f)
+                f.tbxDescripcion.Text = ""
+                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.Add(f.Visible.ToString)
+                f.tbxDescripcion.Text = "CANAL " & id
+                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+            End Sub)
+        Dim cls As New Cls_Mantenedor_Productos(False, idProducto, id.ToString)
+        Assert.Equal({"¿Desea guardar los datos?", "Debe ingresar la descripción del producto.", "True", "¿Desea guardar los datos?"}, pasos)
+        Assert.Equal("CANAL " & id, db.SelProductosClientes(1, idProducto).Tables(0).Rows(0)("Descripcion"))
         Assert.True(db.DelProductosEliminar(idProducto) > 0)
         Assert.Equal(0, db.SelProductos(id, "").Tables(0).Rows.Count)
     End Sub

@@ -154,6 +154,21 @@ Public Class RecepcionTests
             Ventana(guia).Close()
         Next
         Assert.Equal({120}, db.SelGuiaCargar(p.IdGuia).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
+
+        ' Closed with Yes to saving a due date the save refuses (before the guide's date): the window stays
+        ' open with the note typed; closed again with the due date put back, it saves and closes.
+        Dim abierta As New Cls_Ingreso_Guia(Dueno(), False, "", p.IdGuia)
+        Dim cerrar = Function() Responder(Sub() Ventana(abierta).Close(), si:=True)
+        Dim compromiso = CType(Control(abierta, "dtpFechaCompromiso"), DateTimePicker)
+        Dim fecha = compromiso.Value
+        Control(abierta, "tbxGlosa").Text = "Revisada"
+        compromiso.Value = CType(Control(abierta, "dtpFecha"), DateTimePicker).Value.AddDays(-1)
+        Assert.Equal({"¿Desea guardar los datos?", "La fecha de compromiso debe ser mayor o igual a la fecha de la guía."}, cerrar())
+        Assert.True(Ventana(abierta).Visible)
+        compromiso.Value = fecha
+        Assert.Equal({"¿Desea guardar los datos?", "La guía se grabó correctamente."}, cerrar())
+        Assert.False(Ventana(abierta).Visible)
+        Assert.Equal("Revisada", db.SelGuiaCargar(p.IdGuia).Tables(0).Rows(0)("GLOSA"))
     End Sub
 
     <Fact>
