@@ -469,8 +469,8 @@ Public Class Frm_GenerarInformeProduccion
 
     Private Sub Imprimir()
         Try
-            user = "sa"
-            pass = "<db-password>"
+            user = My.Settings.UsuarioBD
+            pass = My.Settings.ClaveInforme
 
             Dim crConnectionInfo As New CrystalDecisions.Shared.ConnectionInfo()
             With crConnectionInfo
