@@ -610,15 +610,17 @@ Public Class Frm_Mantenedor_Clientes
     ''' <summary>
     ''' This runs in FormClosing, so the close can be cancelled. Answering No discards the edits.
     ''' Answering Yes raises evtGrabar while the window is still open, with the flag cleared first as
-    ''' Guardar does. A saved edit sets DialogResult OK, and a saved new record empties the fields,
-    ''' which sets the flag again; the window then closes. Otherwise the save was refused, and the
-    ''' window stays open with the edits, still flagged.
+    ''' Guardar does, and DialogResult too, as Regresar closes by setting it OK. A saved edit sets
+    ''' DialogResult OK, and a saved new record empties the fields, which sets the flag again; the
+    ''' window then closes. Otherwise the save was refused, and the window stays open with the edits,
+    ''' still flagged.
     ''' </summary>
     Private Sub Frm_Mantenedor_Clientes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If bolCambio = True Then
             Dim resp As Integer = MsgBox(My.Resources.Mensajes.msgGuardar, MsgBoxStyle.Information + MsgBoxStyle.YesNo, My.Resources.Mensajes.msgMensaje)
             If resp = MsgBoxResult.Yes Then
                 bolCambio = False
+                Me.DialogResult = Windows.Forms.DialogResult.None
                 RaiseEvent evtGrabar()
                 e.Cancel = Me.DialogResult <> Windows.Forms.DialogResult.OK AndAlso Not bolCambio
                 bolCambio = e.Cancel

@@ -203,16 +203,16 @@ Public Class MaestrosTests
                                                                      f.btnGuardar.PerformClick()
                                                                  End Sub)
         Assert.Empty(Responder(Sub() cls = New Cls_Mantenedor_Clientes(False, idCliente)))
-        ' Closed with Yes to saving an edit the save refuses (no business name): the window stays open with
-        ' the edit; closed again with the name typed, it saves and closes.
+        ' Closed with Regresar and Yes to saving an edit the save refuses (no business name): the window stays
+        ' open with the edit; closed again with the name typed, it saves and closes.
         Dim pasos As New List(Of String)
         AdministracionTests.AlMostrar(Of Frm_Mantenedor_Clientes)(
             Sub(f)
                 f.tbxRazonSocial.Text = ""
-                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.AddRange(Responder(AddressOf f.btnRegresar.PerformClick, si:=True))
                 pasos.Add(f.Visible & " " & f.tbxRut.Text)
                 f.tbxRazonSocial.Text = "OTRA " & id
-                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.AddRange(Responder(AddressOf f.btnRegresar.PerformClick, si:=True))
             End Sub)
         cls = New Cls_Mantenedor_Clientes(False, idCliente)
         Assert.Equal({"¿Desea guardar los datos?", "Debe ingresar la razón social.", "True " & strRut, "¿Desea guardar los datos?"}, pasos)
@@ -243,16 +243,16 @@ Public Class MaestrosTests
         Dim drw = db.SelProductosClientes(1, idProducto).Tables(0).Rows(0)
         Assert.Equal("TUBO " & id, drw("Descripcion"))
         Assert.Equal(idCliente, CInt(drw("Id")))
-        ' In its screen, closed with Yes to saving an emptied description: refused, the window stays open;
-        ' closed again with a description, it saves and closes.
+        ' In its screen, closed with Cerrar and Yes to saving an emptied description: refused, the window
+        ' stays open; closed again with a description, it saves and closes.
         Dim pasos As New List(Of String)
         AdministracionTests.AlMostrar(Of Frm_Mantenedor_Productos)(
             Sub(f)
                 f.tbxDescripcion.Text = ""
-                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.AddRange(Responder(AddressOf f.btnCancelar.PerformClick, si:=True))
                 pasos.Add(f.Visible.ToString)
                 f.tbxDescripcion.Text = "CANAL " & id
-                pasos.AddRange(Responder(AddressOf f.Close, si:=True))
+                pasos.AddRange(Responder(AddressOf f.btnCancelar.PerformClick, si:=True))
             End Sub)
         Dim cls As New Cls_Mantenedor_Productos(False, idProducto, id.ToString)
         Assert.Equal({"¿Desea guardar los datos?", "Debe ingresar la descripción del producto.", "True", "¿Desea guardar los datos?"}, pasos)

@@ -155,10 +155,10 @@ Public Class RecepcionTests
         Next
         Assert.Equal({120}, db.SelGuiaCargar(p.IdGuia).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
 
-        ' Closed with Yes to saving a due date the save refuses (before the guide's date): the window stays
-        ' open with the note typed; closed again with the due date put back, it saves and closes.
+        ' Closed with Cancelar and Yes to saving a due date the save refuses (before the guide's date): the
+        ' window stays open with the note typed; closed again with the due date put back, it saves and closes.
         Dim abierta As New Cls_Ingreso_Guia(Dueno(), False, "", p.IdGuia)
-        Dim cerrar = Function() Responder(Sub() Ventana(abierta).Close(), si:=True)
+        Dim cerrar = Function() Responder(Sub() CType(Control(abierta, "btnCancelar"), Button).PerformClick(), si:=True)
         Dim compromiso = CType(Control(abierta, "dtpFechaCompromiso"), DateTimePicker)
         Dim fecha = compromiso.Value
         Control(abierta, "tbxGlosa").Text = "Revisada"
