@@ -20,7 +20,7 @@ Public Class AdministracionTests
         tmr.Start()
     End Sub
 
-    Private Shared Function Nombre() As String
+    Friend Shared Function Nombre() As String
         Return "U" & Guid.NewGuid.ToString("N").Substring(0, 9).ToUpper
     End Function
 

@@ -277,7 +277,7 @@ Public Class RecepcionTests
 
         ' A user who may create orders but not change them: the order picked in the order help opens without
         ' Grabar, and Nuevo gives Grabar back for a new order's guide.
-        Dim idUsuario = db.InsUsuario("U" & Guid.NewGuid.ToString("N").Substring(0, 9), 2, New Cls_Utiles().GenerateHashMD5("CLAVE1"), "PRUEBA")
+        Dim idUsuario = db.InsUsuario(AdministracionTests.Nombre(), 2, New Cls_Utiles().GenerateHashMD5("CLAVE1"), "PRUEBA")
         db.InsPrivilegio(idUsuario, CInt(Control_Recepcion.My.Resources.msgValoresFormulario.OrdendeTrabajo), True, True, False, False, 1)
         clsParametros.Id_Usuario = idUsuario
         Try
