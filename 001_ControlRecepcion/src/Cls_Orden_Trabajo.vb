@@ -224,6 +224,7 @@ Public Class Cls_Orden_Trabajo
     Private Sub evtBuscar() Handles objform.evtBuscar
         With objform
             Try
+                bollimpiar = False
                 Me.CargarEncabezado(.tbxNGuia.Text.Trim)
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, Mensajes.msgMensaje)
@@ -361,7 +362,8 @@ Public Class Cls_Orden_Trabajo
     ''' <summary>
     ''' Loads the delivery note header from Tables(0) and its lines from Tables(1). The Id comes
     ''' from converting the trimmed text in evtBuscar, or is Nothing, which means 0, when
-    ''' LimpiarFormulario clears the screen.
+    ''' LimpiarFormulario clears the screen. A number with no guide shows the not-found message,
+    ''' except while LimpiarFormulario clears (bollimpiar).
     ''' </summary>
     Private Sub CargarEncabezado(ByVal Id As Integer)
         With objform
@@ -390,8 +392,7 @@ Public Class Cls_Orden_Trabajo
                             .btnImprimir.Enabled = bolPermisoGrabar
                         Next
                         .tbxRecFechaEmision.Focus()
-                    End If
-                    If bollimpiar = False Then
+                    ElseIf bollimpiar = False Then
                         MsgBox(msgOT.msgGuiaNoExiste, vbOKOnly, Mensajes.msgMensaje)
                         .tbxNGuia.Text = ""
                         .tbxNGuia.Focus()
@@ -479,7 +480,7 @@ Public Class Cls_Orden_Trabajo
                             .tbxValorAd2.Text = drwBuscar.Item("ValorAd2").ToString
                             .tbxValorAd3.Text = drwBuscar.Item("ValorAd3").ToString
                             .ddlVendedor.SelectedValue = drwBuscar.Item("Id_Vendedor")
-                            .tbDocRef.Text = drwBuscar.Item("DOC_REFERENCIA")
+                            .tbDocRef.Text = drwBuscar.Item("DOC_REFERENCIA").ToString
                             Id_OT = CInt(drwBuscar.Item("Id"))
                             .btnGrabar.Enabled = bolPermisoGrabar
                         Next
@@ -520,7 +521,7 @@ Public Class Cls_Orden_Trabajo
     ''' <summary>
     ''' Checks run in this order: line prices, service, dispatch, freight details when dispatch
     ''' index 0 is chosen, and then the payment condition. Each check stops at the first failure. An
-    ''' exception falls through to the default return of False, which lets the caller continue.
+    ''' exception is shown and returns True, so the caller does not save.
     ''' </summary>
     Private Function Validar_Campo_vacio() As Boolean
         With objform
@@ -569,6 +570,8 @@ Public Class Cls_Orden_Trabajo
                 End If
                 Return False
             Catch ex As Exception
+                MsgBox(ex.Message, vbOKOnly, Mensajes.msgMensaje)
+                Return True
             End Try
         End With
     End Function
@@ -659,6 +662,7 @@ Public Class Cls_Orden_Trabajo
     Private Sub LimpiarFormulario()
         With objform
             Try
+                bollimpiar = True
                 CargarEncabezado(Nothing)
                 .tbxNGuia.ReadOnly = False
                 .tbxCodRut.Clear()
@@ -832,6 +836,12 @@ Public Class Cls_Orden_Trabajo
                             End If
                         End If
                     Next
+                    ' The saved order is loaded in edit mode, as one picked in the order help, so a
+                    ' second save updates it with its own line Ids.
+                    Me.Estado_Form = False
+                    Me.Permiso(msgValoresFormulario.OrdendeTrabajo)
+                    CargarOT(iIdOT)
+                    .tbxNGuia.Enabled = False
                     MsgBox(msgOT.msgGrabadoExitoso, vbOKOnly, Mensajes.msgMensaje)
                     ' Later Print requests go straight to the report without asking to save.
                     bolGrabar = True

@@ -235,9 +235,10 @@ Public Class RecepcionTests
     End Sub
 
     ''' <summary>
-    ''' The work-order screen asks for each missing datum in turn and saves only then; a price typed with Enter
+    ''' The work-order screen answers a number with no guide, asks for each missing datum in turn and saves only
+    ''' then; a price typed with Enter
     ''' makes the total and sends the cursor to the next line's Cantidad, and out of the grid on the last line;
-    ''' the typed prices are saved and printed. A user who may create orders but not change them gets no Grabar
+    ''' the typed prices are saved and printed, and a second save updates the order. A user who may create orders but not change them gets no Grabar
     ''' on an order picked in the order help, and gets it back with Nuevo.
     ''' </summary>
     <Fact>
@@ -245,8 +246,15 @@ Public Class RecepcionTests
         Dim db = Bd.Datos()
         Dim g = NuevaGuia(db, 10, 5, 7)
         Dim cls As New Cls_Orden_Trabajo(Dueno(), True, 0)
+        Dim buscar = Sub() cls.GetType.GetMethod("evtBuscar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
         Control(cls, "tbxNGuia").Text = g.Nro.ToString
-        cls.GetType.GetMethod("evtBuscar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cls, Nothing)
+        buscar()
+        ' A number with no guide is answered and leaves no Grabar; the guide is then searched again.
+        Control(cls, "tbxNGuia").Text = "999999999"
+        Assert.Equal({"La guía no existe."}, Responder(buscar))
+        Assert.False(CType(Control(cls, "btnGrabar"), Button).Enabled)
+        Control(cls, "tbxNGuia").Text = g.Nro.ToString
+        buscar()
         Dim grabar = Sub() CType(Control(cls, "btnGrabar"), Button).PerformClick()
         Assert.Equal({"Falta el precio en una o más líneas."}, Responder(grabar))
         Dim grilla As DataGridView = Control(cls, "dtgPrincipal")
@@ -274,6 +282,10 @@ Public Class RecepcionTests
         ' Saved, it prints without asking.
         Dim informes = Dialogos.Informes(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick())
         Assert.Equal({120, 95, 110}, informes.Single.dtsODBC.paOrdenTrabajo_Rpt.Select(Function(r) CInt(r("Precio"))))
+        ' Saved again with a price changed, the same order is updated.
+        grilla(Cls_Orden_Trabajo.ColGrid.Precio, 1).Value = 99
+        Assert.Equal({"La orden de trabajo se grabó correctamente."}, Responder(grabar))
+        Assert.Equal({120, 99, 110}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
 
         ' A user who may create orders but not change them: the order picked in the order help opens without
         ' Grabar, and Nuevo gives Grabar back for a new order's guide.
