@@ -401,6 +401,8 @@ Public Class Cls_Ingreso_ProcColgado
                 End If
                 Return False
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                Return True
             End Try
         End With
 
@@ -589,6 +591,7 @@ Public Class Cls_Ingreso_ProcColgado
                 Try
                     Dim strCampos(5) As String
                     Dim cuentaIdAux, cuentaId, i As Integer
+                    Dim bolFallo As Boolean = False
                     ' In edit mode the existing process Id is reused and no header is written.
                     ' Otherwise a header row is inserted and its returned Id links the detail
                     ' lines.
@@ -626,14 +629,18 @@ Public Class Cls_Ingreso_ProcColgado
                                     strCampos(5) = "'" & Replace(.dtgPrincipal.Item(2, i).Value & "", "'", "''") & "'"
                                     strCampos(6) = "'" & Replace(.dtgPrincipal.Item(3, i).Value & "", "'", "''") & "'"
                                     cuentaId = clsBaseDatos.AgregarActualizarDatos("ProcesoDet", strCampos, 6, True)
+                                    bolFallo = bolFallo Or cuentaId <= 0
                                 End If
                             Else
                                 If .dtgPrincipal.Item(4, i).Value & "" <> "" Then
                                     cuentaId = clsBaseDatos.UpdProcesoColgadoDet(.dtgPrincipal.Item(0, i).Value, .dtgPrincipal.Item(1, i).Value, .dtgPrincipal.Item(4, i).Value, .dtgPrincipal.Item(5, i).Value, .dtgPrincipal.Item(2, i).Value, .dtgPrincipal.Item(3, i).Value)
+                                    bolFallo = bolFallo Or cuentaId <= 0
                                 End If
                             End If
                         Next
-                        MsgBox(My.Resources.msgProceso.frmGrabadoExistoso, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                        ' A line refused by the database (a result of 0 or less) turns the message into
+                        ' the failed-operation one; the other lines stay saved.
+                        MsgBox(IIf(bolFallo, My.Resources.Mensajes.ErrorOperacionNorealizada, My.Resources.msgProceso.frmGrabadoExistoso), MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                         Id_Guia = cuentaIdAux
                         ' Reloading after a save finds the stored lines, which sets Estado_Form to
                         ' False so later saves do not insert another header.

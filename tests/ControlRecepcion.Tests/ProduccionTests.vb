@@ -415,7 +415,7 @@ Public Class ProduccionTests
     ''' (two lines picked in the new row (*) on two beams, by a double-click and by F4, the total following
     ''' the quantities; under Mono the bound grid leaves blank rows, with or without data behind them,
     ''' which are no lines; refused while a line lacks its quantity or the document is empty), one
-    ''' line's quantity corrected and two lines added (the first of 0, refused), beam 1 unhung with kilos
+    ''' line's quantity corrected and two lines added (the first of 0, refused, and Grabar says so), beam 1 unhung with kilos
     ''' and a reprocess, and the day's processes turned into guides and a program; then its reports.
     ''' </summary>
     <Fact>
@@ -447,14 +447,15 @@ Public Class ProduccionTests
         Control(colgado, "tbxDocRef").Text = "4711"
         grabar()
         ' The screen now shows the stored lines; the second one is corrected, and two lines are added on
-        ' beam 2: a quantity of 0, which the database refuses, and then 5, which is still saved on this process.
+        ' beam 2: a quantity of 0, which the database refuses, so Grabar tells of the failure, and then 5,
+        ' which is still saved on this process.
         Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, 1, "12")
         CType(Control(colgado, "ddlViga"), ComboBox).SelectedValue = p.IdViga2
         For Each intCantidad In {0, 5}
             Dim fila = Linea(colgado, Cls_Ingreso_ProcColgado.ColGrid.IdProduto, Cls_Ingreso_ProcColgado.ColGrid.Descripcion, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, p.IdProd2, 0, nueva:=True)
             Escribir(colgado, Cls_Ingreso_ProcColgado.ColGrid.Cantidad, fila, intCantidad.ToString)
         Next
-        grabar()
+        Assert.Equal({"La operación no se pudo realizar."}, pulsar())
         Dim lineas = Planta.Tabla(bd.SelProcAuxColgado(p.Rut, 4711))
         Assert.Equal({20, 12, 5}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Cantidad"))))
         Assert.Equal({p.IdViga1, p.IdViga2, p.IdViga2}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id_Viga"))))
