@@ -725,6 +725,7 @@ Public Class Cls_Ingreso_Programa
 
             Dim intResultado As Integer
             Dim intResultado2 As Integer
+            Dim bolFallo As Boolean = False
             Dim j As Integer
 
             If Not Validar_Campo_vacio() Then
@@ -750,7 +751,8 @@ Public Class Cls_Ingreso_Programa
 
 
                     ' Details are written one call per ticked row. A failing row call does not
-                    ' stop the loop or roll back rows already inserted.
+                    ' stop the loop or roll back rows already inserted, but the message then
+                    ' tells of the failure.
                     If intResultado > 0 Then
                         For j = 0 To .dtgPrincipal.RowCount - 1
 
@@ -769,12 +771,13 @@ Public Class Cls_Ingreso_Programa
                                                                                 IIf(.dtgPrincipal(10, j).Value = .dtgPrincipal(13, j).Value, "1", "0"),
                                                                                                 IIf(.dtgPrincipal(14, j).Value = "N", 0, IIf(.dtgPrincipal(14, j).Value = "P", 1, IIf(.dtgPrincipal(14, j).Value = "E", 2, -1))), .dtgPrincipal(0, j).Value,
                                              .dtgPrincipal(6, j).Value, .dtgPrincipal(7, j).Value, .dtgPrincipal(16, j).Value)
+                                    bolFallo = bolFallo Or intResultado2 <= 0
 
                                 End If
                             End If
 
                         Next
-                        MsgBox(My.Resources.Mensajes.msgOperacionRealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+                        MsgBox(IIf(bolFallo, My.Resources.Mensajes.ErrorOperacionNorealizada, My.Resources.Mensajes.msgOperacionRealizada), MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
 
                     ElseIf intResultado = 0 Then
 

@@ -22,7 +22,8 @@ Public Class ProgramasTests
     ''' <summary>
     ''' The program screen as the menu opens it: each click on a tick toggles it and the cell shows it (row 0
     ''' included); with none left ticked Guardar saves nothing; then the guide's lines 1, 2, 2 again and 3
-    ''' clicked, 3 of line 3's 7 typed, Guardar saves lines 1 and 3 under the proposed number and prints.
+    ''' clicked, 3 of line 3's 7 typed, Guardar saves lines 1 and 3 under the proposed number and prints; a line
+    ''' given more than it still has is refused, and Guardar says so.
     ''' </summary>
     <Fact>
     Public Sub ProgramaEnSuPantallaGrabaLasLineasMarcadasYSeImprime()
@@ -75,6 +76,14 @@ Public Class ProgramasTests
         Dim imp As New dtsODBC.paConsPrograma_rptDataTable
         Call New paConsPrograma_rptTableAdapter().Fill(imp, CInt(nro))
         Assert.Equal({10D, 3D}, imp.Rows.Cast(Of dtsODBC.paConsPrograma_rptRow).Select(Function(r) r.CANTIDAD))
+
+        ' More than a line still has (6 of line 2's 5) is refused by the database, and Guardar says so.
+        Dim linea2 = grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.Id).Value) = g.Id AndAlso CInt(r.Cells(Cls_Ingreso_Programa.ColGrid.LINEA).Value) = 2).Index
+        grilla.CurrentCell = grilla(sel, linea2)
+        Clic(grilla, sel, linea2)
+        Escribir(cls, Cls_Ingreso_Programa.ColGrid.TOTAL, linea2, "6")
+        Assert.Equal({"La operación no se pudo realizar.", "¿Desea imprimir?"}, Responder(guardar))
+        Assert.Equal(5, Pendientes(db, g.Id, Hoy())(2))
     End Sub
 
     ''' <summary>The correction screen takes a new quantity only on lines still to hang, whichever row is current.</summary>
