@@ -100,9 +100,14 @@ Public Class Cls_Control_Calidad
     Private Sub evtImprimir() Handles objform.evtImprimir
         With objform
             .btnImprimir.Enabled = False
-            ' The button is disabled while the report dialog is open. CInt requires a numeric
-            ' program number in the textbox.
-            imprimir(CInt(.tbxNPrograma.Text.Trim))
+            ' The button is disabled while the report dialog is open. Without a numeric program
+            ' number in the textbox the number message is shown instead.
+            Dim intNPrograma As Integer
+            If Integer.TryParse(.tbxNPrograma.Text.Trim, intNPrograma) Then
+                imprimir(intNPrograma)
+            Else
+                MsgBox(My.Resources.msgColgado.msgNumeroPrograma, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
+            End If
             .btnImprimir.Enabled = True
         End With
     End Sub
@@ -551,8 +556,9 @@ Public Class Cls_Control_Calidad
                 For intFila As Integer = 0 To .dtgPrincipal.RowCount - 1
                     'si codigo producto es >0
                     ' Every loaded row has a Marca, and every row goes on, a set one too (Marca is a flag:
-                    ' True is -1 as a number, so >= 0 would leave it out).
-                    If Not .dtgPrincipal(ColGrid.Marca, intFila).Value Is DBNull.Value Then
+                    ' True is -1 as a number, so >= 0 would leave it out). A row with no total yet is
+                    ' skipped, as a zero total is.
+                    If Not .dtgPrincipal(ColGrid.Marca, intFila).Value Is DBNull.Value AndAlso Not .dtgPrincipal(ColGrid.Total_Control, intFila).Value Is DBNull.Value Then
                         Dim strEstado As String
                         'estado solo antes de ingresar en BD
                         If .dtgPrincipal(ColGrid.Marca, intFila).Value Is DBNull.Value Then

@@ -24,7 +24,8 @@ Public Class CalidadTests
     ''' The quality-control screen: the control quantities typed with Enter make each line's total (under
     ''' Mono, which raises CellValueChanged for the total the screen writes, that must not recompute it),
     ''' lines ticked to close by clicks (lines 1, 2, 3 and 3 again: each click toggles and the tick shows,
-    ''' under Mono too), line 3 ticked by hand in Marca, saved, reloaded and printed.
+    ''' under Mono too), line 3 ticked by hand in Marca, saved, reloaded and printed; printed with the program
+    ''' box emptied, it asks for the number.
     ''' </summary>
     <Fact>
     Public Sub ControlDeCalidadCierraLineasYHaceProgramaDeReproceso()
@@ -70,6 +71,10 @@ Public Class CalidadTests
         ' Saved, it prints without asking.
         Assert.Empty(Responder(Sub() informes = Dialogos.Informes(Sub() boton("btnImprimir").PerformClick())))
         Assert.Equal({96, 40, 30}, informes.Single.dtsODBC.paControlCalidad_rpt.Select(Function(r) CInt(r("Control_Calidad"))))
+        ' With the program box emptied, Imprimir asks for the number and stays usable.
+        Control(cls, "tbxNPrograma").Text = ""
+        Assert.Equal({"Debe ingresar el número de programa."}, Responder(Sub() boton("btnImprimir").PerformClick()))
+        Assert.True(boton("btnImprimir").Enabled)
     End Sub
 
     ''' <summary>
