@@ -69,7 +69,7 @@ Public Class Cls_InformeGenerarProc
                 Case BusquedaCliente.Desde
                     Select Case objform.Name
                         Case (My.Resources.msgFormulario.msgInformeGenerarProc)
-                            If .tbxRutDesde.Text.Trim <> "" Then clsParametros.str_PorRut = CStr(CInt(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)))
+                            If .tbxRutDesde.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)) Then clsParametros.str_PorRut = CStr(CInt(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)))
                             Dim frm As New Cls_AyudaCliente(objform, 1) 'Por RUT
                             .tbxRutDesde.Text = clsParametros.str_PorRut
                             .tbxRutDesde.Focus()
@@ -77,7 +77,7 @@ Public Class Cls_InformeGenerarProc
                 Case BusquedaCliente.Hasta
                     Select Case objform.Name
                         Case (My.Resources.msgFormulario.msgInformeGenerarProc)
-                            If .tbxRutHasta.Text.Trim <> "" Then clsParametros.str_PorRut = CStr(CInt(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)))
+                            If .tbxRutHasta.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)) Then clsParametros.str_PorRut = CStr(CInt(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)))
                             Dim frm As New Cls_AyudaCliente(objform, 1) 'Por RUT
                             .tbxRutHasta.Text = clsParametros.str_PorRut.ToString
                             .tbxRutHasta.Focus()
@@ -137,7 +137,9 @@ Public Class Cls_InformeGenerarProc
                     MsgBox(My.Resources.Mensajes.ErrorOperacionNorealizada, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
                 End If
             Catch ex As Exception
-
+                .dtgPrincipal.DataSource = Nothing
+                .btnImprimir.Enabled = False
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, My.Resources.Mensajes.msgMensaje)
             End Try
         End With
     End Sub
@@ -149,12 +151,12 @@ Public Class Cls_InformeGenerarProc
             If .chkRangoCliente.Checked Then
                 If .tbxRutDesde.Text.Trim <> "" Then
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
-                        filtro = "(Substring(Rut,1,len(Rut)-2) >= ''" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''''") & "'') "
+                        filtro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= ''" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''''") & "'') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim <> "" Then
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        filtro = filtro & IIf(filtro = "", "", "And ") & "(Substring(Rut,1,len(Rut)-2) <= ''" & (.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)).Replace("'", "''''") & "'')"
+                        filtro = filtro & IIf(filtro = "", "", "And ") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= ''" & (.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)).Replace("'", "''''") & "'')"
                     End If
                 End If
             End If
@@ -186,12 +188,12 @@ Public Class Cls_InformeGenerarProc
             If .chkRangoCliente.Checked Then
                 If .tbxRutDesde.Text.Trim <> "" Then
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
-                        filtro = "(Substring(Rut,1,len(Rut)-2) >= '" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''") & "') "
+                        filtro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= '" & (.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)).Replace("'", "''") & "') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim <> "" Then
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        filtro = filtro & IIf(filtro = "", "", "And ") & "(Substring(Rut,1,len(Rut)-2) <= '" & (.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)).Replace("'", "''") & "')"
+                        filtro = filtro & IIf(filtro = "", "", "And ") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= '" & (.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)).Replace("'", "''") & "')"
                     End If
                 End If
             End If

@@ -72,7 +72,7 @@ Public Class Cls_InformeProcColgado
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgInformeProduccionProcColgado
                             'solo si hay un rut ingresado
-                            If .tbxRutDesde.Text.Trim <> "" Then
+                            If .tbxRutDesde.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2)) Then
                                 clsParametros.str_PorRut = CInt(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2))
                             End If
 
@@ -86,7 +86,7 @@ Public Class Cls_InformeProcColgado
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgInformeProduccionProcColgado
                             'solo si hay un rut ingresado
-                            If .tbxRutHasta.Text.Trim <> "" Then
+                            If .tbxRutHasta.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2)) Then
                                 clsParametros.str_PorRut = CInt(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2))
                             End If
 
@@ -147,13 +147,13 @@ Public Class Cls_InformeProcColgado
                 If .tbxRutDesde.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
-                        strFiltro = "(Substring(Rut,1,len(Rut)-2) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "") & "'') "
+                        strFiltro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "") & "'') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        strFiltro += IIf(strFiltro <> "", "And ", "") & "(Substring(Rut,1,len(Rut)-2) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "") & "'')"
+                        strFiltro += IIf(strFiltro <> "", "And ", "") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "") & "'')"
                     End If
                 End If
             End If
@@ -181,13 +181,13 @@ Public Class Cls_InformeProcColgado
                 If .tbxRutDesde.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
-                        strFiltro = "(Substring(Rut,1,len(Rut)-2) >= '" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "") & "') "
+                        strFiltro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= '" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "") & "') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim() <> "" Then
                     'por si el rut viene con digito verificador lo ignora en la busqueda
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        strFiltro += IIf(strFiltro <> "", "And ", "") & "(Substring(Rut,1,len(Rut)-2) <= '" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "") & "')"
+                        strFiltro += IIf(strFiltro <> "", "And ", "") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= '" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "") & "')"
                     End If
                 End If
             End If

@@ -80,10 +80,10 @@ Public Class Cls_InformeProcDesColgado
                     ' Otherwise the click does nothing.
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgInformeProduccionProcDescolgado
-                            If .tbxRutDesde.Text.Trim = "" Then
+                            If Not (.tbxRutDesde.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2))) Then
                             Else
                                 ' Only the RUT body without its last two characters goes to the
-                                ' lookup. CInt needs that body to be numeric.
+                                ' lookup, and only when it is numeric, as CInt needs.
                                 clsParametros.str_PorRut = CInt(.tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2))
                             End If
                             clsFrmAyudaClientes = New Cls_AyudaCliente(objform, 1)
@@ -96,7 +96,7 @@ Public Class Cls_InformeProcDesColgado
                 Case BusquedaCliente.Hasta
                     Select Case objform.Name
                         Case My.Resources.msgFormulario.msgInformeProduccionProcDescolgado
-                            If .tbxRutHasta.Text.Trim = "" Then
+                            If Not (.tbxRutHasta.Text.Trim.Length > 2 AndAlso IsNumeric(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2))) Then
                             Else
                                 clsParametros.str_PorRut = CInt(.tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2))
                             End If
@@ -153,7 +153,7 @@ Public Class Cls_InformeProcDesColgado
         With frm
             ' The RUT range applies only when its checkbox is ticked.
             If .chkRangoCliente.Checked Then
-                ' The bounds are compared as text, not as numbers, so "9" sorts after "10000000".
+                ' The bounds are compared as numbers, so "9" sorts before "10000000".
                 If .tbxRutDesde.Text.Trim <> "" Then
                     ' The last two characters are dropped (the check digit and its separator),
                     ' e.g. "12345678-9" gives "12345678". Input of two characters or fewer adds no
@@ -162,12 +162,12 @@ Public Class Cls_InformeProcDesColgado
                         ' Quotes are doubled because the whole filter is later wrapped as a quoted
                         ' literal. A quote typed in the RUT becomes four quotes, which still
                         ' leaves an escaped quote once the outer literal is read.
-                        FormarFiltro = "(Substring(Rut,1,len(Rut)-2) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''''") & "'') "
+                        FormarFiltro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''''") & "'') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim <> "" Then
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        FormarFiltro = FormarFiltro & IIf(Not FormarFiltro = "", "And ", "") & "(Substring(Rut,1,len(Rut)-2) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''''") & "'')"
+                        FormarFiltro = FormarFiltro & IIf(Not FormarFiltro = "", "And ", "") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''''") & "'')"
                     End If
                 End If
             End If
@@ -204,12 +204,12 @@ Public Class Cls_InformeProcDesColgado
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
                         ' A typed quote is doubled once here, since this clause is not wrapped
                         ' again.
-                        FormarFiltroImprimir = "(Substring(Rut,1,len(Rut)-2) >= '" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''") & "') "
+                        FormarFiltroImprimir = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= '" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''") & "') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim <> "" Then
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        FormarFiltroImprimir = FormarFiltroImprimir & IIf(Not FormarFiltroImprimir = "", "And ", "") & "(Substring(Rut,1,len(Rut)-2) <= '" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''") & "')"
+                        FormarFiltroImprimir = FormarFiltroImprimir & IIf(Not FormarFiltroImprimir = "", "And ", "") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= '" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''") & "')"
                     End If
                 End If
             End If

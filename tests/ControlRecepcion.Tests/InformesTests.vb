@@ -48,12 +48,26 @@ Public Class InformesTests
                             CType(Control(cls, "btnImprimir"), Button).PerformClick()
                             Return (grilla.Rows.Count, Application.OpenForms.OfType(Of frmReportes).Last.dtsODBC.Tables(informe.Item2).Rows.Count)
                         End Function
-            Control(cls, "tbxRutDesde").Text = p.Rut
-            Control(cls, "tbxRutHasta").Text = p.Rut
+            ' A RUT cut to one character still opens the customer help, and the client picked there fills the box.
+            CType(Control(cls, "chkRangoCliente"), CheckBox).Checked = True
+            For Each caja In {"Desde", "Hasta"}
+                Control(cls, "tbxRut" & caja).Text = "7"
+                AdministracionTests.AlMostrar(Of Frm_AyudaCliente)(
+                    Sub(f)
+                        Dim fila = f.dtgPrincipal.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(Cls_AyudaCliente.ColGrid.Rut).Value.ToString = p.Rut)
+                        f.GetType.GetMethod("dtgPrincipal_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f.dtgPrincipal, New DataGridViewCellEventArgs(0, fila.Index)})
+                    End Sub)
+                CType(Control(cls, "btnRangoCliente" & caja), Button).PerformClick()
+                Assert.Equal(p.Rut, Control(cls, "tbxRut" & caja).Text)
+            Next
             Dim cliente = filas(True)
             Assert.True(cliente.Item1 > 0 AndAlso cliente.Item1 = cliente.Item2, informe.Item2)
             Dim todas = filas(False)
             Assert.True(todas.Item1 > cliente.Item1 AndAlso todas.Item2 > cliente.Item2, informe.Item2)
+            ' From the client's seven-digit RUT to an eight-digit one: the bounds are compared as numbers.
+            Control(cls, "tbxRutHasta").Text = "10000000-8"
+            Dim rango = filas(True)
+            Assert.True(rango.Item1 >= cliente.Item1 AndAlso rango.Item1 = rango.Item2, informe.Item2)
         Next
     End Sub
 
