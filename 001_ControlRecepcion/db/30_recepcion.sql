@@ -377,7 +377,7 @@ DELIMITER ;
 DELIMITER $$
 
 -- ============================================================ guide reports
--- Filters: RUT bounds without check digit, guide numbers, 'yyyyMMdd' dates; 0, '0' or '' = open.
+-- Filters: RUT bounds without check digit (compared as numbers), guide numbers, 'yyyyMMdd' dates; 0, '0' or '' = open.
 -- The printed columns fit the report's typed table: state code and Si/No pending (2), services (20).
 CREATE PROCEDURE paGuiaCons_rpt(IN pRutDesde VARCHAR(50), IN pRutHasta VARCHAR(50), IN pGuiaInicio INT, IN pGuiaFin INT,
     IN pFechaInicio VARCHAR(10), IN pFechaFinal VARCHAR(10), IN pFechaComInicio VARCHAR(10), IN pFechaComFinal VARCHAR(10),
@@ -389,8 +389,8 @@ BEGIN
                   WHERE d.Id_Guia = g.Id AND d.Borrado = 0), 20) AS Servicio
       FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
      WHERE g.Anulada = 0
-       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
-       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) <= pRutHasta)
+       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR CAST(SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) AS INT) >= pRutDesde)
+       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR CAST(SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) AS INT) <= pRutHasta)
        AND (COALESCE(pGuiaInicio, 0) = 0 OR g.NRO_GUIA >= pGuiaInicio)
        AND (COALESCE(pGuiaFin, 0) = 0 OR g.NRO_GUIA <= pGuiaFin)
        AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)
@@ -411,8 +411,8 @@ BEGIN
       FROM TBL_GUIA_ENCABEZADO g JOIN TBL_CLIENTES c ON c.Id = g.Id_Cliente
       JOIN TBL_GUIA_DETALLE d ON d.Id_Guia = g.Id AND d.Borrado = 0
      WHERE g.Anulada = 0
-       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) >= pRutDesde)
-       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) <= pRutHasta)
+       AND (COALESCE(pRutDesde, '0') IN ('0', '') OR CAST(SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) AS INT) >= pRutDesde)
+       AND (COALESCE(pRutHasta, '0') IN ('0', '') OR CAST(SUBSTRING(c.RUT, 1, CHAR_LENGTH(c.RUT) - 2) AS INT) <= pRutHasta)
        AND (COALESCE(pGuiaInicio, 0) = 0 OR g.NRO_GUIA >= pGuiaInicio)
        AND (COALESCE(pGuiaFin, 0) = 0 OR g.NRO_GUIA <= pGuiaFin)
        AND (COALESCE(pFechaInicio, '0') IN ('0', '') OR DATE_FORMAT(g.FECHA, '%Y%m%d') >= pFechaInicio)

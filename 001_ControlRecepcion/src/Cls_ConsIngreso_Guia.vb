@@ -216,12 +216,12 @@ Public Class Cls_ConsIngreso_Guia
                 If .tbxRutDesde.Text.Trim <> "" Then
 
                     If .tbxRutDesde.Text.Trim.Length > 2 Then
-                        filtro = "(Substring(Rut,1,len(Rut)-2) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''''") & "'') "
+                        filtro = "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) >= ''" & .tbxRutDesde.Text.Trim.Substring(0, .tbxRutDesde.Text.Trim.Length - 2).Replace("'", "''''") & "'') "
                     End If
                 End If
                 If .tbxRutHasta.Text.Trim <> "" Then
                     If .tbxRutHasta.Text.Trim.Length > 2 Then
-                        filtro = filtro & IIf(filtro <> "", "And ", "") & "(Substring(Rut,1,len(Rut)-2) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''''") & "'')"
+                        filtro = filtro & IIf(filtro <> "", "And ", "") & "(CAST(Substring(Rut,1,len(Rut)-2) AS INT) <= ''" & .tbxRutHasta.Text.Trim.Substring(0, .tbxRutHasta.Text.Trim.Length - 2).Replace("'", "''''") & "'')"
                     End If
                 End If
             End If

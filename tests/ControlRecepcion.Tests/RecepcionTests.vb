@@ -100,6 +100,18 @@ Public Class RecepcionTests
         Dim grilla As DataGridView = Control(cons, "dtgPrincipal")
         Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_ConsIngreso_Guia.ColGrid.Id).Value) = g.Id)
         Assert.Equal("Pend.", grilla.Columns(9).HeaderText)
+        ' Its customer range from the client's seven-digit RUT to an eight-digit one lists and prints the guide:
+        ' the bounds are compared as numbers.
+        CType(Control(cons, "chkRangoCliente"), CheckBox).Checked = True
+        Control(cons, "tbxRutDesde").Text = g.Rut
+        Control(cons, "tbxRutHasta").Text = "10000000-8"
+        CType(Control(cons, "btnBusqueda"), Button).PerformClick()
+        Assert.Contains(grilla.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(Cls_ConsIngreso_Guia.ColGrid.Id).Value) = g.Id)
+        For Each reporte In {(0, "paGuiaCons_rpt"), (1, "paGuiaCargar_rpt")}
+            Planta.Campo(Ventana(cons), "ddlReporte").SelectedIndex = reporte.Item1
+            Dim informes = Dialogos.Informes(Sub() Planta.Campo(Ventana(cons), "btnImprimir").PerformClick())
+            Assert.Contains(informes.Single.dtsODBC.Tables(reporte.Item2).Rows.Cast(Of DataRow), Function(r) CInt(r("NRO_GUIA")) = g.Nro)
+        Next
     End Sub
 
     ''' <summary>
