@@ -167,8 +167,9 @@ Public Class Cls_Corregir_Programa
     End Sub
     Private Sub evtAgregar() Handles objform.evtAgregar
         With objform
-            ' This reads the Id_Programa of the row holding the current cell, so a current cell
-            ' must exist when the user adds.
+            ' This reads the Id_Programa of the row holding the current cell; with no program
+            ' listed there is none, and Agregar does nothing.
+            If .dtgPrincipal.CurrentCell Is Nothing Then Exit Sub
             Dim clsIngresoPrograma As Cls_Ingreso_Programa = New Cls_Ingreso_Programa(objform, False, .dtgPrincipal(ColGrid.Id_Programa, .dtgPrincipal.CurrentCell.RowIndex).Value, .tbxNPrograma.Text.Trim)
         End With
     End Sub

@@ -105,13 +105,18 @@ Public Class ProgramasTests
     End Sub
 
     ''' <summary>
-    ''' The correction screen on a program of three lines: shift and date changed, line 2's quantity and comment
+    ''' The correction screen, whose Agregar does nothing before a program is listed, on a program of three
+    ''' lines: shift and date changed, line 2's quantity and comment
     ''' typed; Marcar todo and Desmarcar todo tick and untick every line; the ticks of lines 1, 2, 2 again and 3
     ''' clicked; Guardar stores the change and removes lines 1 and 3, whose quantities are pending again.
     ''' </summary>
     <Fact>
     Public Sub CorreccionDeProgramaCambiaCantidadTurnoFechaYQuitaLasLineasMarcadas()
         Dim db = Bd.Datos()
+        ' Agregar before a program is listed does nothing.
+        Dim vacia As New Cls_Corregir_Programa(Dueno(), False)
+        CType(Control(vacia, "btnAgregar"), Button).PerformClick()
+        Ventana(vacia).Close()
         Dim p = Planta.Nueva(db)
         Dim gd3 As Integer = db.InsGuiaDetalle(p.IdGuia, 3, p.IdProd1, 30, p.IdCliente, 2, p.Codigo & "0001", "Perfil L 50", "Galvanizado")
         Assert.True(db.InsProgramaDet(2, p.IdPrograma, gd3, p.IdCliente, p.IdProd1, 30, 3, New Date(2019, 3, 20).ToString, "1", 0, p.IdGuia, p.Codigo & "0001", "Perfil L 50", "") > 0)
