@@ -842,6 +842,8 @@ Public Class Cls_Orden_Trabajo
                     Me.Permiso(msgValoresFormulario.OrdendeTrabajo)
                     CargarOT(iIdOT)
                     .tbxNGuia.Enabled = False
+                    .tbxNGuia.BackColor = Color.LightGoldenrodYellow
+                    .btnRangoClienteDesde.Visible = False
                     MsgBox(msgOT.msgGrabadoExitoso, vbOKOnly, Mensajes.msgMensaje)
                     ' Later Print requests go straight to the report without asking to save.
                     bolGrabar = True

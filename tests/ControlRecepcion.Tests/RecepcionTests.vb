@@ -294,7 +294,10 @@ Public Class RecepcionTests
         ' Saved, it prints without asking.
         Dim informes = Dialogos.Informes(Sub() CType(Control(cls, "btnImprimir"), Button).PerformClick())
         Assert.Equal({120, 95, 110}, informes.Single.dtsODBC.paOrdenTrabajo_Rpt.Select(Function(r) CInt(r("Precio"))))
-        ' Saved again with a price changed, the same order is updated.
+        ' Saved, its guide can no longer be changed (the guide help is hidden, as for an order picked in the order
+        ' help); saved again with a price changed, the same order is updated.
+        CType(Control(cls, "tclPrincipal"), TabControl).SelectedIndex = 0
+        Assert.False(Control(cls, "btnRangoClienteDesde").Visible)
         grilla(Cls_Orden_Trabajo.ColGrid.Precio, 1).Value = 99
         Assert.Equal({"La orden de trabajo se grabó correctamente."}, Responder(grabar))
         Assert.Equal({120, 99, 110}, db.SelOrdenTrabajoCons(cls.Id_OT).Tables(1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Precio"))))
